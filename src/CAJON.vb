@@ -1,0 +1,17 @@
+Public Class CAJON
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        AbrirCajon()
+    End Sub
+
+    Private Sub AbrirCajon()
+        Try
+            Dim esstr11 As String = "\\172.16.1.28\Compartido\CajonMonetario_7a8.exe " & My.Computer.Name & " " & Trim(frmPOSicion.LabelLogin.Text)
+            Dim esta As Integer = Shell("TaskKill /F /IM CajonMonetario_7a8.exe ", AppWinStyle.Hide, False, -1)
+            Dim esta2 As Integer = Shell(esstr11, AppWinStyle.Hide, False, -1)
+
+        Catch t As IO.FileNotFoundException
+        End Try
+
+    End Sub
+End Class

@@ -1,0 +1,52 @@
+Partial Class Principal
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents c77638366a167a6bb5579a0aea1d25b4c As System.Windows.Forms.TabControl
+    Friend WithEvents cf4b770aba004f91ef91951a349d9dad7 As System.Windows.Forms.TabPage
+    Friend WithEvents c1f0772a9e1d3c204ef74488a4a4b93de As System.Windows.Forms.Panel
+    Friend WithEvents c40045216d7a7af4f310d53329f65f87e As System.Windows.Forms.Button
+    Friend WithEvents c8a3fc2d519bbee80ed6711d7e5a47077 As System.Windows.Forms.TabPage
+    Friend WithEvents c2e45766e10e8bbbb64acd9b9dae9b81b As System.Windows.Forms.TabPage
+    Friend WithEvents cc35d85702730c9cd4271a5e955d93dfa As System.Windows.Forms.TabPage
+    Friend WithEvents cd35e762f9ba4029e35b9349383c8bd5a As System.Windows.Forms.TabPage
+    Friend WithEvents c621be1780fd9239cff8b00c3980f9f1e As System.Windows.Forms.Panel
+    Friend WithEvents cca865b8789d1c348b8ea9526aa528b37 As System.Windows.Forms.Button
+    Friend WithEvents cc5f4461a83be4a0d079247441ab0fd5b As System.Windows.Forms.Label
+    Friend WithEvents c5f76b3036413574a1d393082abc16f7e As System.Windows.Forms.TextBox
+    Friend WithEvents c8f3ba851c06343b291387ee2dd7e4e34 As System.Windows.Forms.Label
+    Friend WithEvents c0773aadba2d094f6615d8230f03a306f As System.Windows.Forms.Button
+    Friend WithEvents cd4aca9005b5fee8472e9262cc486f47b As System.Windows.Forms.PictureBox
+    Friend WithEvents c9d1880d809e6611266f394c8e9e739ad As System.Windows.Forms.Button
+    Friend WithEvents c3019eed3d59d5c636c5bce4a127c85a2 As System.Windows.Forms.Button
+    Friend WithEvents c0b796fb9d5af6bc1a046e7d52fe9f23b As System.Windows.Forms.Button
+    Friend WithEvents c37b584defb544975fd018eb239512bbc As System.Windows.Forms.Button
+    Friend WithEvents ce5cc77df4e202f8faa13f8038d0a69b7 As System.Windows.Forms.TabControl
+    Friend WithEvents cb89c1068a349f9853edaf473be162355 As System.Windows.Forms.TabPage
+    Friend WithEvents c87473b8c04a86ed1f2db243ee94b45d8 As System.Windows.Forms.Button
+    Friend WithEvents ca1ff60ad6289903d79654fb4ee42dd8e As System.Windows.Forms.Button
+    Friend WithEvents c05c8821b9b237fbfd634a059c8f69ca3 As System.Windows.Forms.Button
+    Friend WithEvents ca17d2cd484ab9a74c5a8b03496d7f6cc As System.Windows.Forms.Button
+    Friend WithEvents cc574aae3b1b6fe8788bb1d0718a23c7c As System.Windows.Forms.Button
+    Friend WithEvents c8772cc087de02d15d88a73956e2ccfa9 As System.Windows.Forms.Button
+    Friend WithEvents c479a3510fa254d8d9a483bc65e2d1442 As System.Windows.Forms.Button
+    Friend WithEvents cc480a24df0dc2c11e6d2b20386371435 As System.Windows.Forms.DataGridView
+    Friend WithEvents c4f324a00fcdf48c9e02932747fd55fe6 As System.Windows.Forms.TabPage
+    Friend WithEvents c40c5b15667c5d8fc3eded6a8071dee03 As System.Windows.Forms.TabPage
+    Friend WithEvents c52241cee65a5924115301beaf75be865 As System.Windows.Forms.TabControl
+    Friend WithEvents c233634282e30be242d8c6439b91a5b5b As System.Windows.Forms.TabPage
+    Friend WithEvents c0dc65fcc149313f1f6f3c5eee4dbdb43 As System.Windows.Forms.TabPage
+    Friend WithEvents c169f88d07460168e2ba770fd9f83add6 As System.Windows.Forms.TabPage
+    Friend WithEvents cfdf3f50a6ef345de6dc57995d1fa1603 As System.Windows.Forms.TabPage
+    Friend WithEvents c963b5971d18faeaefffcc32c24c5f9a3 As System.Windows.Forms.Label
+    Friend WithEvents cb1c6f17d08ff4bef6b033d2f03d39bcf As System.Windows.Forms.Label
+    Friend WithEvents cc772016425e4ad437550b54fd5793fba As System.Windows.Forms.Label
+    Friend WithEvents c245c6ca251c4836c50274f0162b14a63 As System.Windows.Forms.TabControl
+    Friend WithEvents c46ed60176114d1f0dd7fbeb41dd2d825 As System.Windows.Forms.TabPage
+    Friend WithEvents cd48331bb7733c708abd64bd654ab549e As System.Windows.Forms.TabPage
+    Friend WithEvents c719eb5c7ac3142910eb697932db9bca8 As System.Windows.Forms.Label
+    Friend WithEvents c89f499b0de8303a096d14aac55afe60b As System.Windows.Forms.TabControl
+    Friend WithEvents ce411c0a6901dd238afaae0468a9c3ffa As System.Windows.Forms.TabPage
+    Friend WithEvents cd170c9516fbc5823ec8a6a72ae716295 As System.Windows.Forms.TabPage
+    Friend WithEvents c4d7ae9d38eb67f25ef2a4639d9246cd6 As System.Windows.Forms.TabPage
+    Friend WithEvents cd5c6dc09c2843d9476f76370aa2a434c As System.Windows.Forms.TabPage
+End Class

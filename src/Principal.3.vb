@@ -1,0 +1,173 @@
+Partial Public Class Principal
+    Inherits Form
+
+    Private Sub PasoAMovimientos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPasoAMovimientos.Click
+        Dim c As Object
+        Dim conSQL As Odbc.OdbcConnection
+
+        conSQL = ModConexion.AbrirConexion()
+
+        Try
+            If txtCodigoDeBarraMovimientos.Text <> "" Then
+                Dim cmdSQL As New Odbc.OdbcCommand(Cadenas.Obtener(52273) + txtCodigoDeBarraMovimientos.Text + Cadenas.Obtener(3110), conSQL)
+                Dim drdDatosSQLIngreso As Odbc.OdbcDataReader = cmdSQL.ExecuteReader
+                Dim datos As New DataTable
+                datos.Load(drdDatosSQLIngreso)
+
+                Dim cmdSQLMaximoMovimiento As New Odbc.OdbcCommand(Cadenas.Obtener(71815) + txtCodigoDeBarraMovimientos.Text + Cadenas.Obtener(3110), conSQL)
+                Dim drdDatosMaxMov As Odbc.OdbcDataReader = cmdSQLMaximoMovimiento.ExecuteReader
+                Dim datosMovMax As New DataTable
+                datosMovMax.Load(drdDatosMaxMov)
+
+                If datos.Rows(0)(0) > 0 Then
+                    Dim cmdSQLMovimiento As New Odbc.OdbcCommand(Cadenas.Obtener(2912) + cmbMovimientosCorrespondiente.Text + Cadenas.Obtener(3058) + txtCodigoDeBarraMovimientos.Text + Cadenas.Obtener(3085) + ModGlobal.Usuario + Cadenas.Obtener(3110), conSQL)
+                    Dim drdDatosMovimientos As Odbc.OdbcDataReader = cmdSQLMovimiento.ExecuteReader
+                    Dim datosMovimientos As New DataTable
+                    datosMovimientos.Load(drdDatosMovimientos)
+
+                    If Trim(datosMovMax.Rows(0)(1).ToString) = Cadenas.Obtener(2864) Then
+                        My.Forms.frmCantidad.nudPrecio.Value = datosMovMax.Rows(0)(Cadenas.Obtener(2766))
+                        My.Forms.frmCantidad.Text = Trim(datosMovMax.Rows(0)(3))
+                        My.Forms.frmCantidad.txtCodigoDeBarra.Text = txtCodigoDeBarraMovimientos.Text
+                        txtCodigoDeBarraMovimientos.Text = ""
+                        My.Forms.frmCantidad.ShowDialog()
+                        My.Forms.frmCantidad.txtCantidad.Focus()
+                        Exit Sub
+                    End If
+
+                    If datosMovimientos.Rows.Count > 0 Then
+                        Dim MovNro As Double = Val(datosMovimientos.Rows(0)(0) + 1)
+                        Dim NuevaCantidad As Object = Val(MovNro) * datosMovimientos.Rows(0)(1)
+                        Dim NuevoCosto As Double = Val(datosMovimientos.Rows(0)(3))
+                        Dim CostoV As Double = Val(NuevaCantidad / (1 + NuevoCosto))
+
+                        If chkAcumularCantidad.Checked = True And Trim(datosMovMax.Rows(0)(Cadenas.Obtener(23250))) = Cadenas.Obtener(23271) Then
+                            If MovNro <= datosMovMax.Rows(0)(Cadenas.Obtener(3233)) Then
+                                Dim CadenaSQL As Object = Cadenas.Obtener(3256) & CostoV & Cadenas.Obtener(3325) & MovNro & Cadenas.Obtener(3348) & NuevaCantidad & Cadenas.Obtener(3365) & cmbMovimientosCorrespondiente.Text & Cadenas.Obtener(3058) & txtCodigoDeBarraMovimientos.Text & Cadenas.Obtener(3085) & ModGlobal.Usuario & Cadenas.Obtener(3110)
+                                Dim cmdSQLInsertMovimientos = New Odbc.OdbcCommand(CadenaSQL, conSQL)
+                                Dim intAfectadas As Integer = cmdSQLInsertMovimientos.ExecuteNonQuery()
+                                c = 1
+                            Else
+                                c = 0
+                                MessageBox.Show(Cadenas.Obtener(42848), Cadenas.Obtener(2224), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                            End If
+                        Else
+                            Dim CadenaSQL As Object = Cadenas.Obtener(3256) & CostoV & Cadenas.Obtener(3325) & MovNro & Cadenas.Obtener(3348) & NuevaCantidad & Cadenas.Obtener(3365) & cmbMovimientosCorrespondiente.Text & Cadenas.Obtener(3058) & txtCodigoDeBarraMovimientos.Text & Cadenas.Obtener(3085) & ModGlobal.Usuario & Cadenas.Obtener(3110)
+                            Dim cmdSQLInsertMovimientos = New Odbc.OdbcCommand(CadenaSQL, conSQL)
+                            Dim intAfectadas As Integer = cmdSQLInsertMovimientos.ExecuteNonQuery()
+                            c = 1
+                        End If
+                    ElseIf chkAcumularCantidad.Checked = True And Trim(datosMovMax.Rows(0)(Cadenas.Obtener(23250))) = Cadenas.Obtener(23271) Then
+                        If 1 <= datosMovMax.Rows(0)(Cadenas.Obtener(3233)) Then
+                            Dim PrecioSinIva As Double = Val(datosMovMax.Rows(0)(2)) / (1 + Val(datosMovMax.Rows(0)(5)))
+                            Dim CadenaSQL As String = Cadenas.Obtener(3551) & txtCodigoDeBarraMovimientos.Text & Cadenas.Obtener(3797) & Trim(datosMovMax.Rows(0)(3).ToString) & Cadenas.Obtener(72069) & Val(datosMovMax.Rows(0)(2)) & Cadenas.Obtener(3813) & Val(datosMovMax.Rows(0)(2)) & Cadenas.Obtener(3818) & Trim(datosMovMax.Rows(0)(4)) & Cadenas.Obtener(3797) & cmbMovimientosCorrespondiente.Text & Cadenas.Obtener(3825) & PrecioSinIva & Cadenas.Obtener(3813) & Val(datosMovMax.Rows(0)(5)) & Cadenas.Obtener(3818) & ModGlobal.Usuario & Cadenas.Obtener(3838)
+                            Dim cmdSQLInsertMovimientos = New Odbc.OdbcCommand(CadenaSQL, conSQL)
+                            Dim intAfectadas As Integer = cmdSQLInsertMovimientos.ExecuteNonQuery()
+
+                            c = 1
+                        Else
+                            c = 0
+                            txtCodigoDeBarraMovimientos.Focus()
+                            MessageBox.Show(Cadenas.Obtener(42848), Cadenas.Obtener(2224), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        End If
+                    Else
+                        c = 1
+                        Dim PrecioSinIva As Double = Val(datosMovMax.Rows(0)(2)) / (1 + Val(datosMovMax.Rows(0)(5)))
+                        Dim CadenaSQL As String = Cadenas.Obtener(3551) & txtCodigoDeBarraMovimientos.Text & Cadenas.Obtener(3797) & Trim(datosMovMax.Rows(0)(3).ToString) & Cadenas.Obtener(72069) & Val(datosMovMax.Rows(0)(2)) & Cadenas.Obtener(3813) & Val(datosMovMax.Rows(0)(2)) & Cadenas.Obtener(3818) & Trim(datosMovMax.Rows(0)(4)) & Cadenas.Obtener(3797) & cmbMovimientosCorrespondiente.Text & Cadenas.Obtener(3825) & PrecioSinIva & Cadenas.Obtener(3813) & Val(datosMovMax.Rows(0)(5)) & Cadenas.Obtener(3818) & ModGlobal.Usuario & Cadenas.Obtener(3838)
+                        Dim cmdSQLInsertMovimientos = New Odbc.OdbcCommand(CadenaSQL, conSQL)
+                        cmdSQLInsertMovimientos.ExecuteNonQuery()
+                    End If
+                    If c = 1 Then
+                        Dim cmdSQLsoloMovin As New Odbc.OdbcCommand(Cadenas.Obtener(3843) & cmbMovimientosCorrespondiente.Text & Cadenas.Obtener(3085) & ModGlobal.Usuario & Cadenas.Obtener(3110), conSQL)
+                        Dim drdDatosSoloMovin As Odbc.OdbcDataReader = cmdSQLsoloMovin.ExecuteReader
+                        Dim datosMov As New DataTable
+                        datosMov.Load(drdDatosSoloMovin)
+                        dtgMovimientos.DataSource = datosMov
+
+                        Dim cmdSQLSoloTotales As New Odbc.OdbcCommand(Cadenas.Obtener(4003) & cmbMovimientosCorrespondiente.Text & Cadenas.Obtener(3085) & ModGlobal.Usuario & Cadenas.Obtener(3110), conSQL)
+                        Dim drdDatosSoloTotales As Odbc.OdbcDataReader = cmdSQLSoloTotales.ExecuteReader
+                        Dim datosTotales As New DataTable
+                        datosTotales.Load(drdDatosSoloTotales)
+                        LblNro.Text = Format(datosTotales.Rows(0)(Cadenas.Obtener(4205)), Trim(txtDecimales.Text) & Cadenas.Obtener(14672) & ModGlobal.Formato)
+                        lblTotalPrecio.Text = Cadenas.Obtener(15276) & Format(datosTotales.Rows(0)(Cadenas.Obtener(4256)), Trim(txtDecimales.Text) & Cadenas.Obtener(14672) & ModGlobal.Formato)
+                        txtTotalCosto.Text = Format(datosTotales.Rows(0)(2), Cadenas.Obtener(42358))
+                    End If
+
+                    txtCodigoDeBarraMovimientos.Text = ""
+                    txtCodigoDeBarraMovimientos.Focus()
+                Else
+                    If txtBuscarmovimientos.Text.Length > 0 And txtCodigoDeBarraMovimientos.Text.Length = 13 Then
+                        Dim casete As Integer = Trim(txtBuscarmovimientos.Text).Length
+                        Dim casete2 As Integer = Trim(txtCodigoDeBarraMovimientos.Text).Length - casete
+
+                        Dim geromedio As String = CadenaSinCeros(txtCodigoDeBarraMovimientos.Text.Substring(casete, casete2 - 6))
+                        Dim preclose As Double = Val(txtCodigoDeBarraMovimientos.Text.Substring(casete + 6, 2) & Cadenas.Obtener(72084) & txtCodigoDeBarraMovimientos.Text.Substring(casete + 8, 3))
+                        Dim UnidadDeMil As Double = Val(txtCodigoDeBarraMovimientos.Text.Substring(casete + 6, 2) & Cadenas.Obtener(72084) & txtCodigoDeBarraMovimientos.Text.Substring(casete + 8, 3))
+
+                        Dim cmdSQLRibGer As New Odbc.OdbcCommand(Cadenas.Obtener(71815) + geromedio + Cadenas.Obtener(3110), conSQL)
+                        Dim drdDatosSQLRibGer As Odbc.OdbcDataReader = cmdSQLRibGer.ExecuteReader
+                        Dim datosRibGer As New DataTable
+                        datosRibGer.Load(drdDatosSQLRibGer)
+
+                        If datosRibGer.Rows.Count < 1 Then
+                            Dim opcion As MsgBoxResult = MsgBox(Cadenas.Obtener(72087), MsgBoxStyle.YesNo, Cadenas.Obtener(2224))
+                            If opcion = MsgBoxResult.Yes Then
+                                My.Forms.frmAltaProducto.ShowDialog()
+                                My.Forms.frmAltaProducto.txtCodigoDeBarra.Text = txtCodigoDeBarraMovimientos.Text
+                            Else
+                                txtCodigoDeBarraMovimientos.Text = ""
+                                txtCodigoDeBarraMovimientos.Focus()
+                            End If
+                        Else
+                            Dim CadenaSQL As Object
+                            If chkUnidadDeMedida.Checked = True Then
+                                Dim Cantidad As Double = preclose
+                                Dim PrecioSinIva As Double = Val(datosRibGer.Rows(0)(Cadenas.Obtener(2766)) * preclose) / (1 + Val(datosRibGer.Rows(0)(Cadenas.Obtener(3216))))
+                                Dim Canti As Object = datosRibGer.Rows(0)(Cadenas.Obtener(2766)) * preclose
+                                CadenaSQL = Cadenas.Obtener(3551) & geromedio & Cadenas.Obtener(3797) & Trim(datosRibGer.Rows(0)(3).ToString) & Cadenas.Obtener(72204) & Cantidad & Cadenas.Obtener(3813) & (Val(datosRibGer.Rows(0)(2))) & Cadenas.Obtener(3813) & Canti & Cadenas.Obtener(3818) & Trim(datosRibGer.Rows(0)(4)) & Cadenas.Obtener(3797) & cmbMovimientosCorrespondiente.Text & Cadenas.Obtener(3825) & PrecioSinIva & Cadenas.Obtener(3813) & Val(datosRibGer.Rows(0)(5)) & Cadenas.Obtener(3818) & ModGlobal.Usuario & Cadenas.Obtener(3838)
+                            Else
+                                Dim Cantidad As Object = UnidadDeMil / datosRibGer.Rows(0)(Cadenas.Obtener(2766))
+                                Dim PrecioSinIva As Double = UnidadDeMil / (1 + Val(datosRibGer.Rows(0)(Cadenas.Obtener(3216))))
+                                Dim Canti As Double = UnidadDeMil
+                                CadenaSQL = Cadenas.Obtener(3551) & geromedio & Cadenas.Obtener(3797) & Trim(datosRibGer.Rows(0)(3).ToString) & Cadenas.Obtener(72204) & Cantidad & Cadenas.Obtener(3813) & (Val(datosRibGer.Rows(0)(2))) & Cadenas.Obtener(3813) & Canti & Cadenas.Obtener(3818) & Trim(datosRibGer.Rows(0)(4)) & Cadenas.Obtener(3797) & cmbMovimientosCorrespondiente.Text & Cadenas.Obtener(3825) & PrecioSinIva & Cadenas.Obtener(3813) & Val(datosRibGer.Rows(0)(5)) & Cadenas.Obtener(3818) & ModGlobal.Usuario & Cadenas.Obtener(3838)
+                            End If
+                            Dim cmdSQLInsertMovimientos2 = New Odbc.OdbcCommand(CadenaSQL, conSQL)
+                            cmdSQLInsertMovimientos2.ExecuteNonQuery()
+
+                            Dim cmdSQLsoloMovin2 As New Odbc.OdbcCommand(Cadenas.Obtener(3843) & cmbMovimientosCorrespondiente.Text & Cadenas.Obtener(3085) & ModGlobal.Usuario & Cadenas.Obtener(3110), conSQL)
+                            Dim drdDatosSoloMovin2 As Odbc.OdbcDataReader = cmdSQLsoloMovin2.ExecuteReader
+                            Dim datosMovSoloTot As New DataTable
+                            datosMovSoloTot.Load(drdDatosSoloMovin2)
+                            dtgMovimientos.DataSource = datosMovSoloTot
+
+                            Dim cmdSQLSoloTotales2 As New Odbc.OdbcCommand(Cadenas.Obtener(4003) & cmbMovimientosCorrespondiente.Text & Cadenas.Obtener(3085) & ModGlobal.Usuario & Cadenas.Obtener(3110), conSQL)
+                            Dim drdDatosSoloTotales2 As Odbc.OdbcDataReader = cmdSQLSoloTotales2.ExecuteReader
+                            Dim datosTotales2 As New DataTable
+                            datosTotales2.Load(drdDatosSoloTotales2)
+
+                            LblNro.Text = Format(datosTotales2.Rows(0)(Cadenas.Obtener(4205)), Trim(txtDecimales.Text) & Cadenas.Obtener(14672) & ModGlobal.Formato)
+                            lblTotalPrecio.Text = Cadenas.Obtener(15276) & Format(datosTotales2.Rows(0)(Cadenas.Obtener(4256)), Trim(txtDecimales.Text) & Cadenas.Obtener(14672) & ModGlobal.Formato)
+                            txtTotalCosto.Text = Format(datosTotales2.Rows(0)(2), Cadenas.Obtener(42358))
+                            txtCodigoDeBarraMovimientos.Text = ""
+                            txtCodigoDeBarraMovimientos.Focus()
+                        End If
+                    Else
+                        Dim opcion As MsgBoxResult = MsgBox(Cadenas.Obtener(72087), MsgBoxStyle.YesNo, Cadenas.Obtener(2224))
+                        If opcion = MsgBoxResult.Yes Then
+                            My.Forms.frmAltaProducto.ShowDialog()
+                            My.Forms.frmAltaProducto.txtCodigoDeBarra.Text = txtCodigoDeBarraMovimientos.Text
+                        Else
+                            txtCodigoDeBarraMovimientos.Text = ""
+                            txtCodigoDeBarraMovimientos.Focus()
+                        End If
+                    End If
+                End If
+            Else
+                txtCodigoDeBarraMovimientos.Focus()
+            End If
+        Finally
+            If Not conSQL Is Nothing Then conSQL.Dispose()
+        End Try
+    End Sub
+
+End Class

@@ -1,0 +1,424 @@
+Imports System.Data.Odbc
+Partial Public Class Principal
+    Inherits System.Windows.Forms.Form
+
+    Private Sub eventGridViral(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+        If cboFacturas.SelectedIndex = 0 Then
+            Using RegistroOdbc As OdbcConnection = ConexionODBC.abrirRegistroOdbc
+                If e.KeyCode = Keys.F11 Then
+                    Dim zzx = MessageBox.Show(mensaje(69446), mensaje(6085), MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
+                    If zzx = Windows.Forms.DialogResult.OK Then
+                        Dim zz1 = New OdbcCommand(mensaje(69511) & txtSerieDsc.Text & mensaje(3085) & idEmpresa & mensaje(3110), RegistroOdbc).ExecuteNonQuery
+                        Dim zz2 = New OdbcCommand(mensaje(69592), RegistroOdbc).ExecuteReader
+                        Dim zz3 As New DataTable
+                        zz3.Load(zz2)
+                        dgFactura.DataSource = zz3
+                        dgFactura.Columns(2).DefaultCellStyle.Format = mensaje(69758)
+                        dgFactura.Columns(3).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & Dato
+                        dgFactura.Columns(4).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & Dato
+                        lblTotalImporte.Text = mensaje(69763) & Trim(lblMoneda.Text) & mensaje(24401)
+                        txtTotalImporte.Text = Trim(lblMoneda.Text) & mensaje(24401)
+                        txtNro.Text = 0
+                        txtSerieDsc.Text = mensaje(53439)
+                        pnlAviso.BackColor = Color.Red
+                        pnlAviso.ForeColor = Color.White
+                        pnlAviso.Text = mensaje(69784)
+                        pnlAviso.Visible = True
+                        mostrarPnlAviso(1)
+                        pnlAviso.Visible = False
+                    End If
+                    txtFac.Focus()
+                End If
+
+                If e.KeyCode = Keys.Add Then
+                    Dim pox As Double
+                    Dim cox As OdbcCommand
+                    pox = Val(dgFactura.CurrentRow.Index)
+                    cox = New OdbcCommand(mensaje(69853) & txtSerieDsc.Text & mensaje(3058) & dgFactura.CurrentRow.Cells(0).Value & mensaje(3085) & idEmpresa & mensaje(3110), RegistroOdbc)
+                    Dim dar1 As OdbcDataReader
+                    dar1 = cox.ExecuteReader
+                    Dim table1 As New DataTable
+                    table1.Load(dar1)
+
+                    Dim cox2 As OdbcCommand
+                    cox2 = New OdbcCommand(mensaje(69991) & dgFactura.CurrentRow.Cells(0).Value & mensaje(3110), RegistroOdbc)
+                    Dim dar2 As OdbcDataReader
+                    dar2 = cox2.ExecuteReader
+                    Dim table2 As New DataTable
+                    table2.Load(dar2)
+
+                    'Operacion para calcular el Proximo numero de factura
+                    Dim valorPre, valorMax, valorProxTxt As Object
+                    Dim valorProx As String
+                    valorPre = table1.Rows(0).Item(0) + 1
+                    valorMax = valorPre * table1.Rows(0).Item(mensaje(14392))
+                    valorProxTxt = valorMax / (1 + table2.Rows(0).Item(mensaje(70108)))
+                    valorProx = Format(valorProxTxt, mensaje(70125))
+                    'Solo Calculando
+                    If chkInclIGV.Checked = False Then
+                        Dim cox3 As OdbcCommand
+                        cox3 = New OdbcCommand(mensaje(3256) & Val(valorProx) & mensaje(3325) & Val(valorPre) & mensaje(3348) & Val(valorMax) & mensaje(3365) & txtSerieDsc.Text & mensaje(3058) & dgFactura.CurrentRow.Cells(0).Value & mensaje(3085) & idEmpresa & mensaje(3110), RegistroOdbc)
+                        Dim n3 As Integer
+                        n3 = cox3.ExecuteNonQuery
+                    Else
+                        'Edita para guardar numero de factura, Nuevo Tipo de Cambio, Minimo Tipo de Cambio, Nuevo Minimo
+                        If valorPre <= table2.Rows(0).Item(0) Then
+                            Dim cox3 As OdbcCommand
+                            cox3 = New OdbcCommand(mensaje(3256) & Val(valorProx) & mensaje(3325) & Val(valorPre) & mensaje(3348) & Val(valorMax) & mensaje(3365) & txtSerieDsc.Text & mensaje(3058) & dgFactura.CurrentRow.Cells(0).Value & mensaje(3085) & idEmpresa & mensaje(3110), RegistroOdbc)
+                            Dim n3 As Integer
+                            n3 = cox3.ExecuteNonQuery
+                        Else
+                            'Msg infomandole que es tipo de cambio esta por debajo del minimo permitido
+                            Dim xMensaje = MessageBox.Show(mensaje(70138), mensaje(5079), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        End If
+                    End If
+
+                    Dim cox1 As OdbcCommand
+                    cox1 = New OdbcCommand(mensaje(3843) & txtSerieDsc.Text & mensaje(3085) & idEmpresa & mensaje(3110), RegistroOdbc)
+                    Dim dar4 As OdbcDataReader
+                    dar4 = cox1.ExecuteReader
+                    Dim table As New DataTable
+                    table.Load(dar4)
+
+                    dgFactura.DataSource = table
+
+                    dgFactura.Columns(2).DefaultCellStyle.Format = Dato
+                    dgFactura.Columns(3).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & Dato
+                    dgFactura.Columns(4).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & Dato
+
+                    dgFactura.Columns(2).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+                    dgFactura.Columns(3).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+                    dgFactura.Columns(4).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+
+                    Dim cox4 As OdbcCommand
+                    cox4 = New OdbcCommand(mensaje(4003) & txtSerieDsc.Text & mensaje(3085) & idEmpresa & mensaje(3110), RegistroOdbc)
+                    Dim dar5 As OdbcDataReader
+                    dar5 = cox4.ExecuteReader
+                    Dim table4 As New DataTable
+                    table4.Load(dar5)
+
+                    txtTotalImporte.Text = Format(table4.Rows(0).Item(0), Trim(lblMoneda.Text) & mensaje(14672) & Dato)
+                    lblTotalImporte.Text = mensaje(15276) & Format(table4.Rows(0).Item(1), Trim(lblMoneda.Text) & mensaje(14672) & Dato)
+                    txtNro.Text = Format(table4.Rows(0).Item(2), mensaje(4301))
+                    dgFactura.CurrentCell = dgFactura.Rows(pox).Cells(0)
+                    txtFac.Text = ""
+                    txtFac.Focus()
+                End If
+
+                If e.KeyCode = Keys.Subtract Then
+                    Dim pox As Double
+                    Dim cox As OdbcCommand
+                    pox = Val(dgFactura.CurrentRow.Index)
+                    cox = New OdbcCommand(mensaje(70243) & txtSerieDsc.Text & mensaje(3058) & dgFactura.CurrentRow.Cells(0).Value & mensaje(3085) & idEmpresa & mensaje(3110), RegistroOdbc)
+                    Dim dar1 As OdbcDataReader
+                    dar1 = cox.ExecuteReader
+                    Dim table1 As New DataTable
+                    table1.Load(dar1)
+
+                    Dim valorPre, valorMax As Object
+                    Dim valorProx As String
+
+                    valorPre = table1.Rows(0).Item(0) - 1
+                    valorMax = valorPre * table1.Rows(0).Item(mensaje(2766))
+                    valorProx = Format(valorMax / (1 + table1.Rows(0).Item(mensaje(3216))), mensaje(70125))
+
+                    'Operación solo es aplicable cuando puede retroceder
+                    If table1.Rows(0).Item(0) > 1 Then
+                        Dim cox1 As OdbcCommand
+                        cox1 = New OdbcCommand(mensaje(3256) & Val(valorProx) & mensaje(3325) & Val(valorPre) & mensaje(3348) & Val(valorMax) & mensaje(3365) & txtSerieDsc.Text & mensaje(3058) & dgFactura.CurrentRow.Cells(0).Value & mensaje(3085) & idEmpresa & mensaje(3110), RegistroOdbc)
+                        Dim n2 As Integer
+                        n2 = cox1.ExecuteNonQuery
+
+                        Dim ssql2 As OdbcCommand
+                        ssql2 = New OdbcCommand(mensaje(3843) & txtSerieDsc.Text & mensaje(3085) & idEmpresa & mensaje(3110), RegistroOdbc)
+                        dgFactura.DataSource = Nothing
+                        Dim dar3 As OdbcDataReader
+                        dar3 = ssql2.ExecuteReader
+                        Dim table2 As New DataTable
+                        table2.Load(dar3)
+
+                        dgFactura.DataSource = table2
+
+                        dgFactura.Columns(2).DefaultCellStyle.Format = Dato
+                        dgFactura.Columns(3).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & Dato
+                        dgFactura.Columns(4).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & Dato
+
+                        dgFactura.Columns(2).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+                        dgFactura.Columns(3).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+                        dgFactura.Columns(4).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+
+                        Dim cox2 As OdbcCommand
+                        cox2 = New OdbcCommand(mensaje(4003) & txtSerieDsc.Text & mensaje(3085) & idEmpresa & mensaje(3110), RegistroOdbc)
+                        Dim dar5 As OdbcDataReader
+                        dar5 = cox2.ExecuteReader
+                        Dim table4 As New DataTable
+                        table4.Load(dar5)
+
+                        txtTotalImporte.Text = Format(table4.Rows(0).Item(0), Trim(lblMoneda.Text) & mensaje(14672) & Dato)
+                        lblTotalImporte.Text = mensaje(43890) & Format(table4.Rows(0).Item(1), Trim(lblMoneda.Text) & mensaje(14672) & Dato)
+                        txtNro.Text = Format(table4.Rows(0).Item(2), mensaje(4301))
+
+                        dgFactura.CurrentCell = dgFactura.Rows(pox).Cells(0)
+                    End If
+
+                    txtFac.Text = ""
+                    txtFac.Focus()
+                End If
+
+                If e.KeyCode = Keys.Delete Then
+                    If dgFactura.CurrentRow IsNot Nothing Then
+                        Dim cox As DialogResult
+                        cox = MessageBox.Show(mensaje(70379), mensaje(6085), MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
+                        If cox = Windows.Forms.DialogResult.OK Then
+                            If dgFactura.RowCount > 0 Then
+                                Dim rc1 As OdbcCommand
+                                rc1 = New OdbcCommand(mensaje(70498) & dgFactura.CurrentRow.Cells(0).Value & mensaje(42790) & txtSerieDsc.Text & mensaje(3085) & idEmpresa & mensaje(3110), RegistroOdbc)
+                                Dim rr1 As Integer
+                                rr1 = rc1.ExecuteNonQuery
+                                Dim cox1 As OdbcCommand
+                                cox1 = New OdbcCommand(mensaje(3843) & txtSerieDsc.Text & mensaje(3085) & idEmpresa & mensaje(3110), RegistroOdbc)
+                                Dim dar2 As OdbcDataReader
+                                dar2 = cox1.ExecuteReader
+                                Dim table1 As New DataTable
+                                table1.Load(dar2)
+                                dgFactura.DataSource = table1
+                                dgFactura.Columns(2).DefaultCellStyle.Format = Dato
+                                dgFactura.Columns(3).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & Dato
+                                dgFactura.Columns(4).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & Dato
+
+                                Dim cox2 As OdbcCommand
+                                cox2 = New OdbcCommand(mensaje(4003) & txtSerieDsc.Text & mensaje(3085) & idEmpresa & mensaje(3110), RegistroOdbc)
+                                Dim dar3 As OdbcDataReader
+                                dar3 = cox2.ExecuteReader
+                                Dim table2 As New DataTable
+                                table2.Load(dar3)
+
+                                If dgFactura.RowCount > 0 Then
+                                    txtTotalImporte.Text = Format(table2.Rows(0).Item(mensaje(4205)), Trim(lblMoneda.Text) & mensaje(14672) & Dato)
+                                    lblTotalImporte.Text = mensaje(15276) & Format(table2.Rows(0).Item(mensaje(4256)), Trim(lblMoneda.Text) & mensaje(14672) & Dato)
+                                    txtNro.Text = Format(table2.Rows(0).Item(mensaje(4286)), mensaje(42358))
+                                Else
+                                    lblTotalImporte.Text = mensaje(15276) & Trim(lblMoneda.Text) & mensaje(24401)
+                                    txtNro.Text = mensaje(24114)
+                                    txtTotalImporte.Text = Trim(lblMoneda.Text) & mensaje(24401)
+                                End If
+
+                                pnlAviso.Text = mensaje(70577)
+                                pnlAviso.Visible = True
+                                mostrarPnlAviso(1)
+                                pnlAviso.Visible = False
+                                txtFac.Focus()
+                            End If
+                        End If
+                    End If
+                End If
+
+                If e.KeyCode = Keys.Up Then
+                    If Val(dgFactura.CurrentRow.Index - 1) >= 0 Then
+                        dgFactura.ClearSelection()
+                        dgFactura.CurrentCell = dgFactura.Rows(Val(dgFactura.CurrentRow.Index - 1)).Cells(0)
+                        dgFactura.Refresh()
+                    Else
+                        Beep()
+                    End If
+                End If
+
+                If e.KeyCode = Keys.Down Then
+                    If Val(dgFactura.CurrentRow.Index + 1) < dgFactura.RowCount Then
+                        dgFactura.ClearSelection()
+                        dgFactura.CurrentCell = dgFactura.Rows(Val(dgFactura.CurrentRow.Index + 1)).Cells(0)
+                        dgFactura.Refresh()
+                    Else
+                        Beep()
+                    End If
+                End If
+
+                Select Case e.KeyCode
+                    Case Keys.F6
+                        If btnNuevo.Enabled = True Then
+                            Dim i As DialogResult
+                            i = frmVentas.ShowDialog()
+                        End If
+                    Case Keys.F7
+                        If btnTablas.Enabled = True Then
+                            Dim i As DialogResult
+                            i = frmTablas.ShowDialog()
+                        End If
+                    Case Keys.F8
+                        If dgFactura.RowCount > 0 And btnImprimir.Enabled = True Then
+                            Dim i As DialogResult
+                            i = frmListadoFacturas.ShowDialog()
+                        End If
+                    Case Keys.F9
+                        If btnDelivery.Enabled = True Then
+                            frmDeliveryFacturas.ShowDialog()
+                        End If
+                    Case Keys.F10
+                        Dim i As DialogResult
+                        i = frmLibroRepLibroCV.ShowDialog()
+                    Case Keys.F11
+                    Case Keys.F12
+                        If dgFactura.RowCount > 0 Then
+                            Dim i As DialogResult
+                            i = frmRegistroFacturas.ShowDialog()
+                        End If
+                End Select
+
+            End Using
+
+        End If '=======================================FIN DE FACTURAS===========================================================================
+        '=======================================INICIO DE NOTAS CREDITO===========================================================================
+        If cboFacturas.SelectedIndex = 1 Then
+            Using RegistroOdbc As OdbcConnection = ConexionODBC.abrirRegistroOdbc
+                Select Case e.KeyCode
+
+                    Case Keys.F6
+                        If btnNuevoNC.Enabled = True Then
+                            Dim i As DialogResult
+                            i = frmVentaNC.ShowDialog()
+
+                        End If
+
+                    Case Keys.F7
+                        If btnInventario.Enabled = True Then
+                            Dim i As DialogResult
+                            i = frmInventario.ShowDialog()
+
+                        End If
+
+                    Case Keys.F8
+                        If btnEliminarNC.Enabled = True Then
+                            Dim xx As DialogResult = MessageBox.Show(mensaje(70650), mensaje(6085), MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
+                            If xx = Windows.Forms.DialogResult.OK Then
+                                Dim zz1 = New OdbcCommand(mensaje(70731) & dgFacturas.CurrentRow.Cells(0).Value & mensaje(3110), RegistroOdbc).ExecuteNonQuery
+                                Dim cxc As OdbcCommand
+                                cxc = New OdbcCommand(mensaje(41009), RegistroOdbc)
+                                Dim dar1 As OdbcDataReader
+                                dar1 = cxc.ExecuteReader
+                                Dim table14 As New DataTable
+                                table14.Load(dar1)
+                                dgFacturas.DataSource = table14
+                            End If
+                        End If
+
+                        dgFacturas.Focus()
+
+                    Case Keys.F9
+                        If btnEmitidas.Enabled = True Then
+                            Dim i As DialogResult
+                            i = frmLibroVenEmi.ShowDialog()
+
+                        End If
+
+                    Case Keys.F10
+                        If btnRecibidas.Enabled = True Then
+                            Dim i As DialogResult
+                            i = frmLibroVenRec.ShowDialog()
+
+                        End If
+                    Case Keys.Up
+                        If Val(dgFacturas.CurrentRow.Index - 1) >= 0 Then
+                            dgFacturas.ClearSelection()
+                            dgFacturas.CurrentCell = dgFacturas.Rows(Val(dgFacturas.CurrentRow.Index - 1)).Cells(0)
+                            dgFacturas.Refresh()
+                        Else
+                            Beep()
+                        End If
+
+                    Case Keys.Down
+                        If Val(dgFacturas.CurrentRow.Index + 1) < dgFacturas.RowCount Then
+                            dgFacturas.ClearSelection()
+                            dgFacturas.CurrentCell = dgFacturas.Rows(Val(dgFacturas.CurrentRow.Index + 1)).Cells(0)
+                            dgFacturas.Refresh()
+                        Else
+                            Beep()
+                        End If
+
+                End Select
+            End Using
+        End If
+        '=======================================INCIO DE COMPRAS===========================================================================
+        If cboFacturas.SelectedIndex = 3 Then
+            Select Case e.KeyCode
+                Case Keys.F6
+                    If btnComCompras.Enabled = True Then
+                        Dim i As DialogResult
+                        i = frmCompras.ShowDialog()
+
+                    End If
+
+                Case Keys.F7
+                    If btnComOtrosGastos.Enabled = True And dgComOtrosGastos.RowCount > 0 Then
+                        Dim i As DialogResult
+                        i = frmRegistroOtrosGastos.ShowDialog
+                    End If
+
+                Case Keys.F8
+                    If btnEliminarFac.Enabled = True And dgComOtrosGastos.RowCount > 0 Then
+                        Dim xx As DialogResult = MessageBox.Show(mensaje(70802) & Trim(dgComOtrosGastos.CurrentRow.Cells(0).Value) & mensaje(70837), mensaje(6085), MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
+                        Using RegistroOdbc As OdbcConnection = ConexionODBC.abrirRegistroOdbc
+                            If xx = Windows.Forms.DialogResult.OK Then
+                                Dim ec1 As OdbcCommand
+                                ec1 = New OdbcCommand(mensaje(70866) & dgComOtrosGastos.CurrentRow.Cells(0).Value & mensaje(3110), RegistroOdbc)
+                                ec1.ExecuteNonQuery()
+
+                                '<<<<<<<<<<<<<<<<<<<<Mostrando lo de la lista>>>>>>>>>>>>>>>
+
+                                Dim cox0 As OdbcCommand
+                                cox0 = New OdbcCommand(mensaje(17258), RegistroOdbc)
+
+                                Dim dar0 As OdbcDataReader
+                                dar0 = cox0.ExecuteReader
+                                Dim table0 As New DataTable
+                                table0.Load(dar0)
+
+                                dgComOtrosGastos.DataSource = table0
+
+                                dgComOtrosGastos.Columns(6).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & Dato
+                                dgComOtrosGastos.Columns(5).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & Dato
+                                dgComOtrosGastos.Columns(4).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & Dato
+
+                                Dim eso0 As OdbcCommand
+                                eso0 = New OdbcCommand(mensaje(18988), RegistroOdbc)
+
+                                Dim seso0 As OdbcDataReader
+                                seso0 = eso0.ExecuteReader()
+                                Dim teso0 As New DataTable
+                                teso0.Load(seso0)
+
+                                lblTotalGastos.Text = mensaje(19057) & Format(teso0.Rows(0).Item(mensaje(19090)), mensaje(4301))
+                            End If
+
+                        End Using
+                        txtGastos.Focus()
+
+                    End If
+
+            End Select
+        End If
+
+        '=======================================FIN DE COMPRAS===========================================================================
+
+
+        Select Case e.KeyCode
+            Case Keys.F1
+                cboFacturas.SelectedIndex = 0
+                txtFac.Focus()
+            Case Keys.F2
+                txtNC.Focus()
+                cboFacturas.SelectedIndex = 1
+                txtNC.Focus()
+            Case Keys.F3
+                cboFacturas.SelectedIndex = 2
+                dgtrasnportista.Focus()
+            Case Keys.F4
+                cboFacturas.SelectedIndex = 3
+                dgComOtrosGastos.Focus()
+            Case Keys.F5
+                cboFacturas.SelectedIndex = 4
+        End Select
+
+    End Sub
+
+
+End Class

@@ -1,0 +1,85 @@
+Public Class producto_temporal
+    Private Sub cancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cancelar.Click
+        registro_produccion.nombre_producto.Focus()
+        Me.Close()
+    End Sub
+
+    Private Sub ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ok.Click
+        ' Precio has no minimum set, so it rests at 0; only a positive price gets past this check.
+        If precio.Value > 0 Then
+            Using cn As Odbc.OdbcConnection = c_conexion()
+                Dim x As Single = Rnd() * 100
+                Dim s As String = x.ToString
+                ' Builds an id from "50" plus the first two characters of a random 0–100 value,
+                ' e.g. 37.5 gives "5037" and 4.25 gives "504.".
+                Dim idp As String = "50" & s.Substring(0, 2)
+
+                ' Line amount, e.g. 3 × 12.50 = 37.50, stored as both importe and total.
+                Dim t As Decimal = cantidad.Value * precio.Value
+                Dim ca As New Odbc.OdbcCommand("INSERT INTO produccionproductos (idproducto,producto,cantidad,unitario,importe,idproduccion,vigencia,total,adcddx) VALUES (?,?,?,?,?,?,'1',?,?)", cn)
+                ca.Parameters.AddWithValue("@idproducto", idp)
+                ca.Parameters.AddWithValue("@producto", nombre.Text)
+                ca.Parameters.AddWithValue("@cantidad", Val(cantidad.Value))
+                ca.Parameters.AddWithValue("@unitario", Val(precio.Value))
+                ca.Parameters.AddWithValue("@importe", Val(t))
+                ca.Parameters.AddWithValue("@idproduccion", registro_produccion.ideespecif.Text)
+                ca.Parameters.AddWithValue("@total", Val(t))
+                ca.Parameters.AddWithValue("@adcddx", own.cdd)
+                Dim toof As Integer = ca.ExecuteNonQuery
+
+                ' Reloads every line of this production with the same adcddx used in the insert.
+                Dim d As New Odbc.OdbcCommand("SELECT * FROM produccionproductos WHERE idproduccion=? AND adcddx=? ", cn)
+                d.Parameters.AddWithValue("@idproduccion", registro_produccion.ideespecif.Text)
+                d.Parameters.AddWithValue("@adcddx", own.cdd)
+                Dim r As Odbc.OdbcDataReader = d.ExecuteReader
+                Dim dt As New DataTable
+                dt.Load(r)
+                registro_produccion.gridprods.DataSource = dt
+
+                Dim a As New Odbc.OdbcCommand("SELECT * FROM produccionproductos WHERE idproduccion=? AND adcddx=? ", cn)
+                a.Parameters.AddWithValue("@idproduccion", registro_produccion.ideespecif.Text)
+                a.Parameters.AddWithValue("@adcddx", own.cdd)
+                Dim rr As Odbc.OdbcDataReader = a.ExecuteReader
+                Dim da As New DataTable
+                da.Load(rr)
+                ' Totals come from the first returned row, which need not be the line just
+                ' inserted.
+                registro_produccion.total.Text = Format(da.Rows(0)("importe"), Trim(registro_produccion.simbo.Text) + " " & own.formato)
+                registro_produccion.desglose.Text = "Cantidad :" + Format(da.Rows(0)("cantidad"), Trim(registro_produccion.simbo.Text) + " " & own.formato)
+                ' Column 2 is taken by position from SELECT *, so it follows the table's column
+                ' order.
+                cantidad.Text = Format(da.Rows(0)(2), own.formato)
+                registro_produccion.nombre_producto.Text = ""
+                registro_produccion.nombre_producto.Focus()
+                Me.Close()
+            End Using
+        Else
+            MessageBox.Show("El precio del producto no puede ser Cero", "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            precio.Focus()
+        End If
+    End Sub
+
+    Private Sub cantidad_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cantidad.GotFocus
+        ' Selects the text on entry so typing replaces the value.
+        cantidad.Select(0, 20)
+    End Sub
+
+    Private Sub precio_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles precio.GotFocus
+        precio.Select(0, 20)
+    End Sub
+
+    Private Sub nombre_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles nombre.GotFocus
+        nombre.Select(0, 50)
+    End Sub
+
+    Private Sub producto_temporal_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' Decimal places follow diva before the values are set.
+        cantidad.DecimalPlaces = registro_produccion.diva.Value
+        precio.DecimalPlaces = registro_produccion.diva.Value
+        cantidad.Value = 1
+        precio.Value = 0
+        nombre.Text = "ENTREGA A DOMICILIO"
+        simbo.Text = Trim(registro_produccion.simbo.Text)
+
+    End Sub
+End Class
