@@ -57,7 +57,7 @@ Partial Public Class Principal
         Dim ds As New DataSet
         ' Each reader below is loaded fully into a DataTable before the next command runs on this
         ' same connection.
-        Dim conn As Odbc.OdbcConnection = Conexion.ConexionOCBD
+        Dim conn As Odbc.OdbcConnection = BaseDatos.conexion()
         Dim dta As OdbcDataReader
         Dim comm As OdbcCommand
         Dim comm2 As OdbcCommand

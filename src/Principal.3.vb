@@ -5,7 +5,7 @@ Partial Public Class Principal
         Dim c As Object
         Dim conSQL As Odbc.OdbcConnection
 
-        conSQL = ModConexion.AbrirConexion()
+        conSQL = BaseDatos.conexion()
 
         Try
             If txtCodigoDeBarraMovimientos.Text <> "" Then

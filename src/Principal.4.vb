@@ -30,7 +30,7 @@ Partial Public Class Principal
             If result = DialogResult.OK Then
                 On Error Resume Next
 
-                Dim conexcionSQL As OdbcConnection = obtconexion()
+                Dim conexcionSQL As OdbcConnection = BaseDatos.conexion()
                 Dim sqlcmd As OdbcCommand
                 Dim lector As OdbcDataReader
 
@@ -100,7 +100,7 @@ Partial Public Class Principal
     End Sub
 
     Private Sub btnActualizarRegistro_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnActualizarRegistro.Click
-        Using conexcionSQL As OdbcConnection = obtconexion()
+        Using conexcionSQL As OdbcConnection = BaseDatos.conexion()
             Dim sqlcmd As OdbcCommand
 
             sqlcmd = New OdbcCommand("" & Trim(txtActualizar1.Text) & "" & txtActualizar2.Text & "" & txtActualizar3.Text & "" & txtActualizar4.Text & "" & txtActualizar5.Text & "" & txtActualizar6.Text & "'", conexcionSQL)
@@ -110,7 +110,7 @@ Partial Public Class Principal
     End Sub
 
     Private Sub btnModificarDatos_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnModificarDatos.Click
-        Using conexcionSQL As OdbcConnection = obtconexion()
+        Using conexcionSQL As OdbcConnection = BaseDatos.conexion()
             Dim sqlcmd As OdbcCommand
             Dim consulta As String
 
@@ -134,7 +134,7 @@ Partial Public Class Principal
     End Sub
 
     Private Sub btnBuscarDiferenciaFecha_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnBuscarDiferenciaFecha.Click
-        Using conexcionSQL As OdbcConnection = obtconexion()
+        Using conexcionSQL As OdbcConnection = BaseDatos.conexion()
 
             Dim sqlcmd As OdbcCommand
             Dim lector As OdbcDataReader
@@ -208,7 +208,7 @@ Partial Public Class Principal
 
 
     Private Sub btnImprimirRequisicion_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnImprimirRequisicion.Click
-        Using conexcionSQL As OdbcConnection = obtconexion()
+        Using conexcionSQL As OdbcConnection = BaseDatos.conexion()
             Dim sqlcmd As OdbcCommand
             Dim miFecha2 As Date
             Dim lector As OdbcDataReader

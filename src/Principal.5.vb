@@ -38,7 +38,7 @@ Partial Public Class Principal
 
     Private Sub btnBuscaLibVenta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBuscaLibVenta.Click
 
-        Using Conexion As OdbcConnection = ConexionUnica.GetConnection()
+        Using Conexion As OdbcConnection = BaseDatos.conexion()
 
             ' The picker text is parsed with the current culture and rewritten as yyyy-MM-dd, so
             ' the SQL compares fixed-width text whatever the regional date format is.
@@ -104,7 +104,7 @@ Partial Public Class Principal
 
     Private Sub btnBuscaBalance_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBuscaBalance.Click
 
-        Using Conexion As OdbcConnection = ConexionUnica.GetConnection()
+        Using Conexion As OdbcConnection = BaseDatos.conexion()
 
             Dim dpkFechaInicioBalanceValor As DateTime = CDate(dpkFechaInicioBalance.Text)
             Dim BalanceDesdeFecha As String = dpkFechaInicioBalanceValor.ToString("yyyy-MM-dd")
@@ -167,7 +167,7 @@ Partial Public Class Principal
             LogoPic.ImageLocation = txtRutaLogo.Text
 
             'Creamos la conexión
-            Using Conexion As OdbcConnection = ConexionUnica.GetConnection()
+            Using Conexion As OdbcConnection = BaseDatos.conexion()
 
                 ' Grabamos la ruta del logo en la base de datos
                 Dim Comando As OdbcCommand = New OdbcCommand("UPDATE Configuracion SET Nombre_Propietario = ?;", Conexion)
@@ -191,7 +191,7 @@ Partial Public Class Principal
 
     Private Sub btnGuardaDatos_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnGuardaDatos.Click
 
-        Using Conexion As OdbcConnection = ConexionUnica.GetConnection()
+        Using Conexion As OdbcConnection = BaseDatos.conexion()
             Dim ComandoGuardaDatos As OdbcCommand
 
             ' Grabamos los Datos en la base de datos

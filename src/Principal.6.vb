@@ -29,7 +29,7 @@ Partial Public Class Principal
         If Me.dgvConsultaCedula.RowCount > 0 Then
             ' Chr(13) starts the message with a line break.
             Dim result As DialogResult = MessageBox.Show(Chr(13) & "Datos Consultado Cedula", "Consulta", MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
-            Using conCD1 As OdbcConnection = ConexionSQL()
+            Using conCD1 As OdbcConnection = BaseDatos.conexion()
                 ' Cancel skips the delete, but focus still moves to TextBox15 at the end.
                 If result = DialogResult.OK Then
                     Dim cmd As OdbcCommand
@@ -81,7 +81,7 @@ Partial Public Class Principal
     Private Sub Label63_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label63.Click
 
 
-        Using conDEF As OdbcConnection = ConexionSQL()
+        Using conDEF As OdbcConnection = BaseDatos.conexion()
             ' The picker's shown text is parsed back using the current culture, so its display
             ' format must be one CType can read.
             Dim ldesdeDef As Date = CType(Me.DtpConsultaxCedulaFechadeMatrimonio.Text, Date)
@@ -122,7 +122,7 @@ Partial Public Class Principal
         End Using
     End Sub
     Private Sub Label29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label29.Click
-        Using conMTR As OdbcConnection = ConexionSQL()
+        Using conMTR As OdbcConnection = BaseDatos.conexion()
             Dim ldesdeMatr As Date = CType(Me.DtpConsultaxCedulaTcomodinHasta.Text, Date)
             Dim strldesdeMatr As String = ldesdeMatr.ToString("yyyy-MM-dd")
 
@@ -154,7 +154,7 @@ Partial Public Class Principal
     End Sub
     Private Sub CmdConsultaxCedulaBuscarTcomodin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdConsultaxCedulaBuscarTcomodin.Click
 
-        Using conTC As OdbcConnection = ConexionSQL()
+        Using conTC As OdbcConnection = BaseDatos.conexion()
             Dim ldesdeTC As Date = CType(Me.DtpConsultaxCedulaFechadeDefuncionDesde.Text, Date)
             Dim strldesdeTC As String = ldesdeTC.ToString("yyyy-MM-dd")
 

@@ -6,7 +6,7 @@ Partial Public Class Principal
     Inherits System.Windows.Forms.Form
 
     Private Sub BtnBuscarNumero_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnBuscarNumero.Click
-        Using Conexion As OdbcConnection = ModuloConexion.ObtenerConexion()
+        Using Conexion As OdbcConnection = BaseDatos.conexion()
 
             If Len(TxtNumero.Text) > 0 Then
                 Dim cm As New OdbcCommand(Cadenas.Texto(76409) & Val(TxtNumero.Text), Conexion)
@@ -42,7 +42,7 @@ Partial Public Class Principal
     End Sub
 
     Private Sub BtnBuscarFechas_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnBuscarFechas.Click
-        Using Conexion As OdbcConnection = ModuloConexion.ObtenerConexion()
+        Using Conexion As OdbcConnection = BaseDatos.conexion()
             Dim tr, ta As Date
             tr = CDate(DtpDesde.Text)
 
@@ -94,7 +94,7 @@ Partial Public Class Principal
     End Sub
 
     Private Sub BtnEliminarRegistro_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnEliminarRegistro.Click
-        Using Conexion As OdbcConnection = ModuloConexion.ObtenerConexion()
+        Using Conexion As OdbcConnection = BaseDatos.conexion()
             If DgvRegistros.CurrentRow IsNot Nothing Then
                 If Trim(DgvRegistros.CurrentRow.Cells(0).Value) <> Cadenas.Texto(13617) Then
                     Dim respuesta As DialogResult = MessageBox.Show(Cadenas.Texto(70802) & Trim(DgvRegistros.CurrentRow.Cells(0).Value) & Cadenas.Texto(70837), Cadenas.Texto(6085), MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
@@ -120,7 +120,7 @@ Partial Public Class Principal
     End Sub
 
     Private Sub CmbSeleccion_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CmbSeleccion.SelectedIndexChanged
-        Using Conexion As OdbcConnection = ModuloConexion.ObtenerConexion()
+        Using Conexion As OdbcConnection = BaseDatos.conexion()
             Dim cm2 As New OdbcCommand(Cadenas.Texto(77702) & CmbSeleccion.SelectedItem & Cadenas.Texto(3110), Conexion)
             Dim n As Integer = cm2.ExecuteNonQuery()
         End Using
@@ -142,7 +142,7 @@ Partial Public Class Principal
     Private Sub BtnEliminarItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnEliminarItem.Click
         If DgvItems.RowCount > 0 Then
             Dim respuesta As DialogResult = MessageBox.Show(Cadenas.Texto(70802) & Trim(DgvItems.CurrentRow.Cells(0).Value) & Cadenas.Texto(70837), Cadenas.Texto(6085), MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
-            Using Conexion As OdbcConnection = ModuloConexion.ObtenerConexion()
+            Using Conexion As OdbcConnection = BaseDatos.conexion()
                 If respuesta = DialogResult.OK Then
                     Dim cm2 As New OdbcCommand(Cadenas.Texto(70866) & DgvItems.CurrentRow.Cells(0).Value & Cadenas.Texto(3110), Conexion)
                     Dim m As Integer = cm2.ExecuteNonQuery()
@@ -178,7 +178,7 @@ Partial Public Class Principal
     End Sub
 
     Private Sub TxtBuscar_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TxtBuscar.TextChanged
-        Using Conexion As OdbcConnection = ModuloConexion.ObtenerConexion()
+        Using Conexion As OdbcConnection = BaseDatos.conexion()
             Dim filtro As String = TxtBuscar.Text & Cadenas.Texto(30785)
             Dim sql As String
             If RbOpcionBusqueda1.Checked Then

@@ -107,7 +107,7 @@ Partial Class Principal
         Dim respuesta As DialogResult = MessageBox.Show(Cadenas.Texto(85536), Cadenas.Texto(5079), MessageBoxButtons.OKCancel, MessageBoxIcon.Hand)
         If respuesta = DialogResult.OK Then
             PictureBox3.Visible = True
-            Using conexion As OdbcConnection = ModuloConexion.ObtenerConexion()
+            Using conexion As OdbcConnection = BaseDatos.conexion()
                 Dim comando As OdbcCommand = New OdbcCommand(Cadenas.Texto(85706), conexion)
                 comando.ExecuteNonQuery()
             End Using
@@ -122,7 +122,7 @@ Partial Class Principal
     End Sub
 
     Private Sub CheckBoxOcultaPestana_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxOcultaPestana.CheckedChanged
-        Using conexion As OdbcConnection = ModuloConexion.ObtenerConexion()
+        Using conexion As OdbcConnection = BaseDatos.conexion()
             Dim comando As OdbcCommand = New OdbcCommand(Cadenas.Texto(86037), conexion)
             Dim filas As Integer = comando.ExecuteNonQuery()
         End Using
@@ -145,7 +145,7 @@ Partial Class Principal
             Label22.Visible = False
             Label23.Visible = False
         End If
-        Using conexion As OdbcConnection = ModuloConexion.ObtenerConexion()
+        Using conexion As OdbcConnection = BaseDatos.conexion()
             ' The stored value is always 1 or 0, appended to the command text.
             Dim comando As OdbcCommand = New OdbcCommand(Cadenas.Texto(86100) & valor, conexion)
             Dim filas As Integer = comando.ExecuteNonQuery()
@@ -163,7 +163,7 @@ Partial Class Principal
         Else
             valor = 0
         End If
-        Using conexion As OdbcConnection = ModuloConexion.ObtenerConexion()
+        Using conexion As OdbcConnection = BaseDatos.conexion()
             Dim comando As OdbcCommand = New OdbcCommand(Cadenas.Texto(86161) & valor, conexion)
             Dim filas As Integer = comando.ExecuteNonQuery()
         End Using
@@ -181,7 +181,7 @@ Partial Class Principal
     End Sub
 
     Private Sub GuardarResponsable_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Using conexion As OdbcConnection = ModuloConexion.ObtenerConexion()
+        Using conexion As OdbcConnection = BaseDatos.conexion()
             Dim estado As Object
             ' The status is one of two fixed texts, chosen by the radio button.
             If RadioButtonNResponsable.Checked Then

@@ -483,7 +483,7 @@ Partial Class Principal
     Friend WithEvents Label83 As System.Windows.Forms.Label
     Friend WithEvents Label84 As System.Windows.Forms.Label
     Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
-    Friend WithEvents mensaje As System.Windows.Forms.Label
+    Friend WithEvents lblMensaje As System.Windows.Forms.Label
     Friend WithEvents PictureBox35 As System.Windows.Forms.PictureBox
     Friend WithEvents Label92 As System.Windows.Forms.Label
     Friend WithEvents encabezados As System.Windows.Forms.CheckBox

@@ -4,7 +4,7 @@ Partial Public Class Principal
 
     Private Sub eventGridViral(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If cboFacturas.SelectedIndex = 0 Then
-            Using RegistroOdbc As OdbcConnection = ConexionODBC.abrirRegistroOdbc
+            Using RegistroOdbc As OdbcConnection = BaseDatos.conexion()
                 If e.KeyCode = Keys.F11 Then
                     Dim zzx = MessageBox.Show(mensaje(69446), mensaje(6085), MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
                     If zzx = Windows.Forms.DialogResult.OK Then
@@ -269,7 +269,7 @@ Partial Public Class Principal
         End If '=======================================FIN DE FACTURAS===========================================================================
         '=======================================INICIO DE NOTAS CREDITO===========================================================================
         If cboFacturas.SelectedIndex = 1 Then
-            Using RegistroOdbc As OdbcConnection = ConexionODBC.abrirRegistroOdbc
+            Using RegistroOdbc As OdbcConnection = BaseDatos.conexion()
                 Select Case e.KeyCode
 
                     Case Keys.F6
@@ -356,7 +356,7 @@ Partial Public Class Principal
                 Case Keys.F8
                     If btnEliminarFac.Enabled = True And dgComOtrosGastos.RowCount > 0 Then
                         Dim xx As DialogResult = MessageBox.Show(mensaje(70802) & Trim(dgComOtrosGastos.CurrentRow.Cells(0).Value) & mensaje(70837), mensaje(6085), MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
-                        Using RegistroOdbc As OdbcConnection = ConexionODBC.abrirRegistroOdbc
+                        Using RegistroOdbc As OdbcConnection = BaseDatos.conexion()
                             If xx = Windows.Forms.DialogResult.OK Then
                                 Dim ec1 As OdbcCommand
                                 ec1 = New OdbcCommand(mensaje(70866) & dgComOtrosGastos.CurrentRow.Cells(0).Value & mensaje(3110), RegistroOdbc)

@@ -8,7 +8,7 @@ Public Class cajero_agregar
 
     Private Sub ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ok.Click
         If (apodo.Text.Length > 0) Then
-            Using conn As OdbcConnection = modulo.conectar
+            Using conn As OdbcConnection = BaseDatos.conexion()
                 Dim cmd As OdbcCommand
                 Dim sql As OdbcCommand
                 Dim reader As OdbcDataReader

@@ -12,7 +12,7 @@ Public Class cambiar_contrase
 
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
 
-        Using conn As OdbcConnection = cConexion.cn()
+        Using conn As OdbcConnection = BaseDatos.conexion()
 
             Dim vl_clveVieja As String = vieja.Text
             Dim vl_login As String = Trim(Login.LabelLogin.Text).ToUpper

@@ -10,7 +10,7 @@ Public Class cambio_caja
 
     Private Sub cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cancel.Click
 
-        Using cn As OdbcConnection = conxx.conectar
+        Using cn As OdbcConnection = BaseDatos.conexion()
 
             Dim cmd As OdbcCommand
 
@@ -42,7 +42,7 @@ Public Class cambio_caja
 
     Private Sub ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ok.Click
 
-        Using cn As OdbcConnection = conxx.conectar
+        Using cn As OdbcConnection = BaseDatos.conexion()
 
             Dim cmd As OdbcCommand
             Dim cmd0 As OdbcCommand

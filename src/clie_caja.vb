@@ -7,7 +7,7 @@ Public Class clie_caja
     End Sub
 
     Private Sub clie_caja_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Using conn As OdbcConnection = getConexion()
+        Using conn As OdbcConnection = BaseDatos.conexion()
             Dim comm As New OdbcCommand("select * from clientes order by nombre", conn)
             Dim data As OdbcDataReader = comm.ExecuteReader()
             Dim dt As New DataTable
@@ -90,7 +90,7 @@ Public Class clie_caja
     End Sub
 
     Private Sub ncliente_TextChanged(sender As System.Object, e As System.EventArgs) Handles ncliente.TextChanged
-        Using conn As OdbcConnection = getConexion()
+        Using conn As OdbcConnection = BaseDatos.conexion()
             Dim comm As New OdbcCommand("select * from clientes where ( " + " nombre like ?  ) order by nombre", conn)
             ' ODBC binds "?" by position, so the "@nombre" name is ignored and parameters must
             ' follow placeholder order. The text is upper-cased and wrapped in % for a substring

@@ -89,7 +89,7 @@ Public Class clie_importar
                 Dim dsTotales As New DataSet
 
                 'creo nueva conexion
-                Using conECEXCEL As OdbcConnection = descubrir.odbc
+                Using conECEXCEL As OdbcConnection = BaseDatos.conexion()
 
                     Dim cmAgregar As New OdbcCommand("SELECT * FROM SER_CLI WHERE codigo_cli=?", conECEXCEL)
                     ' The lookup matches on the upper-cased code, while the update and insert
@@ -140,7 +140,7 @@ Public Class clie_importar
 
             'LLENO LA GRILLA
             'creo una nueva conexion
-            Using CONCARGA As OdbcConnection = descubrir.odbc
+            Using CONCARGA As OdbcConnection = BaseDatos.conexion()
                 Dim cmAgregar As New OdbcCommand("SELECT * FROM SER_CLI", CONCARGA)
                 Dim drLista As OdbcDataReader = cmAgregar.ExecuteReader
                 Dim dtLista As New DataTable
@@ -165,7 +165,7 @@ Public Class clie_importar
     End Sub
 
     Private Sub clie_importar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Using conk As OdbcConnection = descubrir.odbc
+        Using conk As OdbcConnection = BaseDatos.conexion()
             'cargo grilla 
             Dim Cmvotos As New OdbcCommand("select '-id' AS 'id', 'codigo' AS 'codigo', 'nombres' AS 'Nombres y Apellidos', 'direccion' AS 'direccion', 'telefono' AS 'telefono', '?' AS 'descuento', '$' AS 'Saldo', '#' AS 'stock' FROM ser_cli", conk)
             Dim Drvotos As OdbcDataReader = Cmvotos.ExecuteReader

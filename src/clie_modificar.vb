@@ -19,7 +19,7 @@ Public Class clie_modificar
         Dim modificar As OdbcCommand
 
         If (Not clientes.DataGridView1.CurrentRow Is Nothing) Then
-            Using cn2 As OdbcConnection = funciones.conexion()
+            Using cn2 As OdbcConnection = BaseDatos.conexion()
                 ' The test is strict, so a limit equal to Cells(5) is rejected.
                 If maximo.Value > clientes.DataGridView1.CurrentRow.Cells(5).Value Then
                     Dim saldonuevo As Object

@@ -25,7 +25,7 @@ Public Class cobrar
         End If
         pago.Text = ""
         pago.Focus()
-        Using con As OdbcConnection = conexion.get_connection()
+        Using con As OdbcConnection = BaseDatos.conexion()
             Dim cmd4 As New OdbcCommand("SELECT * FROM TABLA_MONEDAS WHERE MONEDA='USA' AND FECHA='" & fecha & "'", con)
             Dim dr4 As OdbcDataReader = cmd4.ExecuteReader
             Dim dt4 As New DataTable
@@ -112,7 +112,7 @@ Public Class cobrar
     End Sub
 
     Private Sub dolares_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles dolares.GotFocus
-        Using con2 As OdbcConnection = conexion.get_connection()
+        Using con2 As OdbcConnection = BaseDatos.conexion()
             Dim d As Date
             d = Date.Today
             Dim fecha2 As String = d.ToString("yyyy-MM-dd")
@@ -242,7 +242,7 @@ Public Class cobrar
         Else
             nu = 0
         End If
-        Using con As OdbcConnection = conexion.get_connection()
+        Using con As OdbcConnection = BaseDatos.conexion()
             Dim cmd As New OdbcCommand("SELECT * FROM ventas WHERE VEN_ID=? AND CAJA=?", con)
             cmd.Parameters.AddWithValue("?", General.lbl_number.Text)
             cmd.Parameters.AddWithValue("?", caja_id)
@@ -441,7 +441,7 @@ Public Class cobrar
     End Sub
 
     Private Sub pago_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pago.TextChanged
-        Using con As OdbcConnection = conexion.get_connection()
+        Using con As OdbcConnection = BaseDatos.conexion()
 
             Dim cmd3 As New OdbcCommand("SELECT SUM(total) AS total FROM ventas WHERE VEN_ID=? AND CAJA=?", con)
             cmd3.Parameters.AddWithValue("?", Trim(General.lbl_number.Text))
@@ -522,7 +522,7 @@ Public Class cobrar
 
     Private Sub cotizacion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cotizacion.Click
         Dim totalcot As Object
-        Using con As OdbcConnection = conexion.get_connection()
+        Using con As OdbcConnection = BaseDatos.conexion()
             If Len(General.c0_impre.Text) > 0 Then
                 If General.c0_impre.Text <> "NINGUNA" Then
                     Dim cmd As New OdbcCommand("SELECT SUM(total) FROM VENTAS_DETALLE WHERE VEN_ID=? AND CAJA=?", con)
@@ -625,7 +625,7 @@ Public Class cobrar
             Catch ex As FileNotFoundException
             End Try
         End If
-        Using con As OdbcConnection = conexion.get_connection()
+        Using con As OdbcConnection = BaseDatos.conexion()
             Dim cmd2 As New OdbcCommand("SELECT MAX(TICKET_FOLIO) AS FOLIO FROM TICKET_CONCEPTOS", con)
             Dim dr2 As OdbcDataReader = cmd2.ExecuteReader
             Dim dt2 As New DataTable

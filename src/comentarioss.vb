@@ -6,7 +6,7 @@ Public Class comentarioss
     End Sub
 
     Private Sub ok_Click(sender As Object, e As EventArgs) Handles ok.Click
-        Using cn As OdbcConnection = CONEX()
+        Using cn As OdbcConnection = BaseDatos.conexion()
             Dim cmd = New OdbcCommand("UPDATE inventario SET prior='1',comentario = ? WHERE serie = ? AND Fecha_entrega = ?", cn)
             ' ODBC binds the ? markers by position, not by name, so keep these adds in marker
             ' order.
@@ -25,7 +25,7 @@ Public Class comentarioss
     ''' Updates every row of the lot, whatever its date.
     ''' </summary>
     Private Sub imprime_CheckedChanged(sender As Object, e As EventArgs) Handles imprime.CheckedChanged
-        Using cn As OdbcConnection = CONEX()
+        Using cn As OdbcConnection = BaseDatos.conexion()
             If imprime.Checked = True Then
                 Dim cmd = New OdbcCommand("UPDATE inventario SET imprime='0,1' WHERE serie = ?", cn)
                 cmd.Parameters.AddWithValue("@serie", TimbradoLote.dlotes.Text)

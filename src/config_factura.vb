@@ -4,7 +4,7 @@ Imports System.Data.Odbc
 Public Class config_factura
 
     Private Sub ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ok.Click
-        Using mysql As OdbcConnection = modGeneral.conexion
+        Using mysql As OdbcConnection = BaseDatos.conexion()
             Dim mydr As OdbcDataReader
             Dim cm As OdbcCommand = New OdbcCommand("UPDATE c_comun SET ReguFiscal=?,RutaImg=?,cbb=? WHERE nombre='comun'", mysql)
             ' ODBC binds "?" placeholders by position, not by name, so these parameters must stay
@@ -19,7 +19,7 @@ Public Class config_factura
     End Sub
 
     Private Sub config_factura_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Using mysql As OdbcConnection = modGeneral.conexion
+        Using mysql As OdbcConnection = BaseDatos.conexion()
             Dim mydr As OdbcDataReader
             Dim cm As OdbcCommand = New OdbcCommand("SELECT * FROM c_comun WHERE nombre='comun' limit 1", mysql)
             mydr = cm.ExecuteReader

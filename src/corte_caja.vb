@@ -16,7 +16,7 @@ Public Class corte_caja
         Me.ventas.Text = "Ventas Menudeo " + Trim(cf.moneda.Text) + "0"
         Me.utilidad.Text = "Utilidad " + Trim(cf.moneda.Text) + "0"
         Me.total.Text = "Corte de Caja " + Trim(cf.moneda.Text) + "0"
-        Using conex As Odbc.OdbcConnection = Conexiones.conexion_remota
+        Using conex As Odbc.OdbcConnection = BaseDatos.conexion()
             'cajero
             Grid1.Font = New Font("Tahoma", 10, FontStyle.Regular)
             Grid2.Font = New Font("Tahoma", 10, FontStyle.Regular)
@@ -53,7 +53,7 @@ Public Class corte_caja
         ' These are declared as Object because they hold either the raw SUM value or the Integer 0
         ' fallback.
         Dim abono, inicial, entrada, salida, venta, cancelaciones As Object
-        Using conex As Odbc.OdbcConnection = Conexiones.conexion_remota
+        Using conex As Odbc.OdbcConnection = BaseDatos.conexion()
             ' Parses the picker's short-format text with the current culture.
             Dim fecha As Date = CDate(ffecha.Text)
             Dim frm As String = fecha.ToString("yyyy-MM-dd")

@@ -39,7 +39,7 @@ Partial Class departamento_agregar
         '
         'ok
         '
-        Me.ok.Image = Global.PelbeTia.My.Resources.imagenes.aceptar
+        Me.ok.Image = Global.PelbeTia.My.Resources.Resources.aceptar
         Me.ok.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.ok.Location = New System.Drawing.Point(224, 91)
         Me.ok.Name = "ok"
@@ -51,7 +51,7 @@ Partial Class departamento_agregar
         'cancelar
         '
         Me.cancelar.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.cancelar.Image = Global.PelbeTia.My.Resources.imagenes.can
+        Me.cancelar.Image = Global.PelbeTia.My.Resources.Resources.can
         Me.cancelar.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.cancelar.Location = New System.Drawing.Point(115, 91)
         Me.cancelar.Name = "cancelar"
@@ -78,7 +78,7 @@ Partial Class departamento_agregar
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White
-        Me.BackgroundImage = Global.PelbeTia.My.Resources.imagenes.encabezado2
+        Me.BackgroundImage = Global.PelbeTia.My.Resources.Resources.encabezado2
         Me.CancelButton = Me.cancelar
         Me.ClientSize = New System.Drawing.Size(372, 132)
         Me.Controls.Add(Me.Label1)

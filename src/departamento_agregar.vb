@@ -7,7 +7,7 @@ Public Class departamento_agregar
     End Sub
 
     Private Sub ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ok.Click
-        Using conexion As OdbcConnection = conexiones.crear_conexion
+        Using conexion As OdbcConnection = BaseDatos.conexion()
             ' ODBC binds "?" placeholders by position, so the "@nombre" name is ignored and
             ' parameters must be added in placeholder order.
             Dim comando As New OdbcCommand("INSERT INTO departamento (nombre) VALUES (?)", conexion)

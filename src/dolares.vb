@@ -13,7 +13,7 @@ Public Class dolares
 
 
         consulta = "insert into bolsa value(?,?)"
-        Using connection As OdbcConnection = Conexion.conectar
+        Using connection As OdbcConnection = BaseDatos.conexion()
             Dim com2 As New OdbcCommand(consulta, connection)
             ' ODBC binds ? placeholders by position, not by name, so the date must be added before
             ' the rate.

@@ -26,7 +26,7 @@ Public Class efectivo_ing
             Dim fe_insert As String = elija.ToString("yyyy/MM/dd")
             Dim ho_insert As String = TimeOfDay.ToShortTimeString
             Dim suc_insert As String = caja_fuerte_entradas.sucursal.Text
-            Using cn As OdbcConnection = conectar.CONECTA()
+            Using cn As OdbcConnection = BaseDatos.conexion()
                 Dim cmm As OdbcCommand
 
                 ' ODBC binds "?" markers by position, not name: the five values fill the table's

@@ -71,7 +71,7 @@ Public Class facturar
         Dim Dt As New DataTable
         Dim miquery As New StringBuilder
         Dim miAdap As New OleDb.OleDbDataAdapter
-        Using conn = fnOpenConnection()
+        Using conn = BaseDatos.conexion()
             ' Writes the shown folio plus one into numero_factura. Val reads only the leading
             ' digits of the text, so a blank folio gives 0 and the counter becomes 1.
             Dim micom As New Odbc.OdbcCommand("update contador set numero_factura=" & Val(folio.Text) + 1, conn)
@@ -221,7 +221,7 @@ Public Class facturar
     ''' Fills the client list and shows the next series and folio from the first contador row.
     ''' </summary>
     Private Sub facturar_Load(sender As Object, e As System.EventArgs) Handles Me.Load
-        Using conn = fnOpenConnection()
+        Using conn = BaseDatos.conexion()
             Dim com As New Odbc.OdbcCommand("select * from dat_cliente", conn)
             Dim dtr2 As Odbc.OdbcDataReader = com.ExecuteReader
             Dim dt2 As New DataTable

@@ -8,7 +8,7 @@ Public Class folios
 
     Private Sub folios_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Using conda As Odbc.OdbcConnection = GetConnection()
+        Using conda As Odbc.OdbcConnection = BaseDatos.conexion()
 
             Dim consulta As New Odbc.OdbcCommand("Select * from tbl_folios1 where idfolio1 = 1", conda)
             Dim reader As Odbc.OdbcDataReader = consulta.ExecuteReader
@@ -44,7 +44,7 @@ Public Class folios
                             Dim fech As Date = CDate(fecha.Text)
                             Dim fecha1 As String = fech.ToString("yyyy-MM-dd")
 
-                            Using conda As Odbc.OdbcConnection = GetConnection()
+                            Using conda As Odbc.OdbcConnection = BaseDatos.conexion()
 
                                 Dim query As Odbc.OdbcDataReader
                                 Dim consulta As New Odbc.OdbcCommand("update tbl_folios1 set sicofi = ?, fecha = ?, serie = ?, inicio = ?, rengo = ?, actual = ?", conda)

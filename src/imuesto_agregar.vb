@@ -7,7 +7,7 @@ Public Class imuesto_agregar
     End Sub
 
     Private Sub ok_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ok.Click
-        Using c As OdbcConnection = db.connection()
+        Using c As OdbcConnection = BaseDatos.conexion()
             Dim sq As New OdbcCommand("INSERT INTO impuesto VALUES (Null, ?, ?)", c)
             ' ODBC binds each ? by position, not by name, so keep the name first and the
             ' percentage second, matching the table's columns after the id.

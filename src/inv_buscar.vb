@@ -13,7 +13,7 @@ Public Class inv_buscar
 
     Private Sub inv_buscar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         producto.Text = ""
-        Using conn As OdbcConnection = Conectar()
+        Using conn As OdbcConnection = BaseDatos.conexion()
             ' Products without a matching tb_unidad row are dropped by the inner join. The
             ' correlated subquery yields NULL for the category when no tb_categoria row matches.
             Dim command As New OdbcCommand("SELECT cod_producto,pro_descripcion," + _
@@ -36,7 +36,7 @@ Public Class inv_buscar
     ''' </summary>
     Private Sub ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ok.Click
         Dim exe As Object
-        Using conn As OdbcConnection = Conectar()
+        Using conn As OdbcConnection = BaseDatos.conexion()
             If Me.Grid.CurrentRow IsNot Nothing Then
                 Dim tipo As String
                 Dim command4 As New OdbcCommand("Select * from tb_producto where cod_producto=?", conn)
@@ -183,7 +183,7 @@ Public Class inv_buscar
     ''' "%%", which lists every product as on load.
     ''' </summary>
     Private Sub producto_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles producto.TextChanged
-        Using conn As OdbcConnection = Conectar()
+        Using conn As OdbcConnection = BaseDatos.conexion()
             Dim command As New OdbcCommand("SELECT cod_producto,pro_descripcion," + _
                                            "uni_descripcion as unidad,(select nombre_categoria from tb_categoria where id_linea=h.categoria) as categoria" +
                                            " from tb_producto as h " +
@@ -245,7 +245,7 @@ Public Class inv_buscar
     ''' </summary>
     Private Sub Grid_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Grid.DoubleClick
         Dim exe As Object
-        Using conn As OdbcConnection = Conectar()
+        Using conn As OdbcConnection = BaseDatos.conexion()
             If Me.Grid.CurrentRow IsNot Nothing Then
                 Dim tipo As String
                 Dim command4 As New OdbcCommand("Select * from tb_producto where cod_producto=?", conn)

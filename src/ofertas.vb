@@ -7,7 +7,7 @@ Public Class ofertas
         Descripcion.Text = ""
         precio.Value = 0
         apartir.Value = 0
-        Using cnx As OdbcConnection = conectar.conectar()
+        Using cnx As OdbcConnection = BaseDatos.conexion()
 
             Dim cmx2 As New OdbcCommand("SELECT * FROM productos", cnx)
             Dim dr2 As OdbcDataReader = cmx2.ExecuteReader()
@@ -32,7 +32,7 @@ Public Class ofertas
     Private Sub Agregar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Agregar.Click
         ' Only the code is required; description, quantity and price may stay empty or zero.
         If (clave.Text.Length > 0) Then
-            Using cnx As OdbcConnection = conectar.conectar()
+            Using cnx As OdbcConnection = BaseDatos.conexion()
                 Dim cmx As New OdbcCommand("select * from productos where clave=?", cnx)
                 ' The code is trimmed here and again for the insert, so the lookup and the stored
                 ' value match.
@@ -78,7 +78,7 @@ Public Class ofertas
     Private Sub Eliminar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Eliminar.Click
         ' With AllowUserToAddRows off, a zero count means the table is empty.
         If (grid.Rows.Count > 0) Then
-            Using cnx As OdbcConnection = conectar.conectar()
+            Using cnx As OdbcConnection = BaseDatos.conexion()
                 Dim cmx As New OdbcCommand("DELETE from productos WHERE clave=?", cnx)
                 ' The value of the hidden first column of the current row is matched against
                 ' clave.
@@ -100,7 +100,7 @@ Public Class ofertas
     End Sub
 
     Private Sub clave_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clave.LostFocus
-        Using cnx As OdbcConnection = conectar.conectar()
+        Using cnx As OdbcConnection = BaseDatos.conexion()
             Dim cmx As New OdbcCommand("select clave from productos where clave=?", cnx)
             cmx.Parameters.AddWithValue("clave", Trim(clave.Text))
             Dim dr As OdbcDataReader = cmx.ExecuteReader()

@@ -75,7 +75,7 @@ Partial Class producto_temporal
         '
         'ok
         '
-        Me.ok.Image = My.Resources.fondos.aceptar
+        Me.ok.Image = My.Resources.Resources.aceptar
         Me.ok.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.ok.Location = New System.Drawing.Point(358, 8)
         Me.ok.Name = My.Resources.globales.G2499
@@ -87,7 +87,7 @@ Partial Class producto_temporal
         'cancelar
         '
         Me.cancelar.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.cancelar.Image = My.Resources.fondos.can
+        Me.cancelar.Image = My.Resources.Resources.can
         Me.cancelar.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.cancelar.Location = New System.Drawing.Point(359, 46)
         Me.cancelar.Name = My.Resources.globales.G281
@@ -147,7 +147,7 @@ Partial Class producto_temporal
         'PictureBox1
         '
         Me.PictureBox1.BackColor = System.Drawing.Color.Transparent
-        Me.PictureBox1.Image = My.Resources.fondos._1347246140_ChronologicalReview
+        Me.PictureBox1.Image = My.Resources.Resources._1347246140_ChronologicalReview
         Me.PictureBox1.Location = New System.Drawing.Point(383, 117)
         Me.PictureBox1.Name = My.Resources.globales.G2520
         Me.PictureBox1.Size = New System.Drawing.Size(90, 68)
@@ -172,7 +172,7 @@ Partial Class producto_temporal
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White
-        Me.BackgroundImage = Global.PelbeTia.My.Resources.fondos.encabezado2
+        Me.BackgroundImage = Global.PelbeTia.My.Resources.Resources.encabezado2
         Me.CancelButton = Me.cancelar
         Me.ClientSize = New System.Drawing.Size(480, 186)
         Me.Controls.Add(Me.simbo)

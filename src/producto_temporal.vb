@@ -7,7 +7,7 @@ Public Class producto_temporal
     Private Sub ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ok.Click
         ' Precio has no minimum set, so it rests at 0; only a positive price gets past this check.
         If precio.Value > 0 Then
-            Using cn As Odbc.OdbcConnection = c_conexion()
+            Using cn As Odbc.OdbcConnection = BaseDatos.conexion()
                 Dim x As Single = Rnd() * 100
                 Dim s As String = x.ToString
                 ' Builds an id from "50" plus the first two characters of a random 0–100 value,

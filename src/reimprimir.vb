@@ -25,7 +25,7 @@ Public Class reimprimir
         Me.total.Text = arranque.cajero
         Me.cantidad.Text = arranque.cajero
         Me.nticket.Text = ""
-        Using cn As Odbc.OdbcConnection = conectar.conectar
+        Using cn As Odbc.OdbcConnection = BaseDatos.conexion()
             Dim sql As New Odbc.OdbcCommand("SELECT nticket,cliente,fecha FROM tickets ORDER  by nticket DESC ", cn)
 
             Dim leer As Odbc.OdbcDataReader
@@ -49,7 +49,7 @@ Public Class reimprimir
     ''' non-numeric text searches 0.
     ''' </summary>
     Private Sub ok3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nticket.TextChanged
-        Using cn As Odbc.OdbcConnection = conectar.conectar
+        Using cn As Odbc.OdbcConnection = BaseDatos.conexion()
 
             If Len(Me.nticket.Text) > 0 Then
 
@@ -156,7 +156,7 @@ Public Class reimprimir
             ' of the ticket shown.
             If Not Form1.impresion.Text = "ANULADO" Then
 
-                Using cn As Odbc.OdbcConnection = conectar.conectar
+                Using cn As Odbc.OdbcConnection = BaseDatos.conexion()
 
                     Dim sql As New Odbc.OdbcCommand("SELECT *  FROM det_tickets WHERE ticket = ?", cn)
                     ' The ticket number goes in as the raw text, not through Val as in the lookup
@@ -264,7 +264,7 @@ Public Class reimprimir
     ''' to stock. No transaction wraps these statements.
     ''' </summary>
     Private Sub devolver_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cancelar.Click
-        Using cn As Odbc.OdbcConnection = conectar.conectar
+        Using cn As Odbc.OdbcConnection = BaseDatos.conexion()
 
 
             ' fecha.Text is parsed with the current culture and rewritten as yyyy-MM-dd for the

@@ -7,7 +7,7 @@ Public Class ticket_pendiente
     End Sub
 
     Private Sub ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ok.Click
-        Using conexion As OdbcConnection = conex()
+        Using conexion As OdbcConnection = BaseDatos.conexion()
             'CONTINUAR ABONO
             Dim comando As New OdbcCommand( _
           "update ticket SET pago='1',clave=?,fecha_Ultimo_abono=? where num_ticket=?", conexion)

@@ -7,7 +7,7 @@ Public Class ventas_cajero_g
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
-        Using cnn As OdbcConnection = ConexionODBC.openconnection
+        Using cnn As OdbcConnection = BaseDatos.conexion()
             ' The picker's Text is a short date with no time of day, so only the date part reaches
             ' the query.
             Dim fec1 As DateTime = CDate(fcliente1.Text)

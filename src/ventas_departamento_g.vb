@@ -5,7 +5,7 @@ Imports System.Data.DataSet
 Public Class ventas_departamento_g
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Using conex As Odbc.OdbcConnection = Conectar()
+        Using conex As Odbc.OdbcConnection = BaseDatos.conexion()
             Dim sdate As Date = fcliente1.Text
             Dim stringDate As String
             Dim sdate2 As Date = fcliente2.Text

@@ -2,7 +2,7 @@ Imports System.Data
 Imports System.Data.Odbc
 Public Class ventas_periodo_g
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Using conexion As OdbcConnection = ConectarDB()
+        Using conexion As OdbcConnection = BaseDatos.conexion()
             Dim dFecha1 As Date = fcliente1.Text
             ' Both bounds go into the query as month/day/year text.
             Dim sFecha1 As String = dFecha1.ToString("MM/dd/yyyy")

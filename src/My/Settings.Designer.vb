@@ -42,6 +42,24 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("Driver={MariaDB Unicode};Server=localhost;Database=pelbetia;User=pelbetia;Password=pelbetia;")> _
+        Public ReadOnly Property CadenaConexion() As String
+            Get
+                Return CType(Me("CadenaConexion"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("localhost")> _
+        Public ReadOnly Property ServidorCajon() As String
+            Get
+                Return CType(Me("ServidorCajon"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 

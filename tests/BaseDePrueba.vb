@@ -1,0 +1,30 @@
+''' <summary>
+''' The test database pelbetia_prueba (tests/run.sh loads src/base.sql into it): plain SQL for
+''' laying out the rows a test needs and reading back what a job stored.
+''' </summary>
+Public Module BaseDePrueba
+    Public Sub Ejecutar(ByVal sql As String, ParamArray valores() As Object)
+        Using cn = PelbeTia.BaseDatos.conexion(), cmd As New OdbcCommand(sql, cn)
+            For Each v In valores
+                cmd.Parameters.AddWithValue("", v)
+            Next
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Public Function Valor(ByVal sql As String, ParamArray valores() As Object) As Object
+        Using cn = PelbeTia.BaseDatos.conexion(), cmd As New OdbcCommand(sql, cn)
+            For Each v In valores
+                cmd.Parameters.AddWithValue("", v)
+            Next
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>Empties the tables a test is about to fill.</summary>
+    Public Sub Vaciar(ParamArray tablas() As String)
+        For Each t In tablas
+            Ejecutar("DELETE FROM " & t)
+        Next
+    End Sub
+End Module
