@@ -10,4 +10,12 @@ sed -i "s/Database=[a-z_]*;/Database=$db;/" tests/bin/Debug/net48/PelbeTia.Tests
 mariadb -e "DROP DATABASE IF EXISTS $db; CREATE DATABASE $db CHARACTER SET utf8mb4"
 mariadb "$db" < src/base.sql
 runner=$(find ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48 -name xunit.console.exe | head -n 1)
-MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/bin/Debug/net48/PelbeTia.Tests.dll -noshadow -parallel none "$@"
+out=$(mktemp)
+rc=0
+MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/bin/Debug/net48/PelbeTia.Tests.dll \
+  -noshadow -parallel none "$@" 2>&1 | tee "$out" || rc=$?
+# The closing line in the plain form: N passed, N failed, N skipped
+sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' "$out" |
+  awk '{print $1-$2-$3-$4 " passed, " $2+$3 " failed, " $4 " skipped"}'
+rm -f "$out"
+exit $rc
