@@ -8,7 +8,7 @@ Public Class clie_modificar
 
     Private Sub cancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cancelar.Click
         Dim FoCo As Boolean
-        FoCo = clientes.TextBox1.Focus
+        FoCo = Principal.bcliente.Focus
         Me.Close()
     End Sub
 
@@ -18,14 +18,14 @@ Public Class clie_modificar
         Dim DT As DataTable
         Dim modificar As OdbcCommand
 
-        If (Not clientes.DataGridView1.CurrentRow Is Nothing) Then
+        If (Not Principal.cliGrid.CurrentRow Is Nothing) Then
             Using cn2 As OdbcConnection = BaseDatos.conexion()
                 ' The test is strict, so a limit equal to Cells(5) is rejected.
-                If maximo.Value > clientes.DataGridView1.CurrentRow.Cells(5).Value Then
+                If maximo.Value > Principal.cliGrid.CurrentRow.Cells(5).Value Then
                     Dim saldonuevo As Object
                     ' Cells(4) holds the limit loaded into maximo; its excess over Cells(5) is
                     ' taken from the new limit, e.g. 5000 - (3000 - 1000) = 3000.
-                    saldonuevo = maximo.Value - (clientes.DataGridView1.CurrentRow.Cells(4).Value - clientes.DataGridView1.CurrentRow.Cells(5).Value)
+                    saldonuevo = maximo.Value - (Principal.cliGrid.CurrentRow.Cells(4).Value - Principal.cliGrid.CurrentRow.Cells(5).Value)
                     modificar = New OdbcCommand("update Tclientes set ciudad=?,nombre_cliente=?,domicilio=?,rfc=?,telefono=?,maximo_credito=?,disponible=? where nombre_cliente=?", cn2)
                     ' ODBC binds ? markers by position, so these adds must keep the SQL's order;
                     ' the names are ignored.
@@ -38,7 +38,7 @@ Public Class clie_modificar
                     modificar.Parameters.AddWithValue("disponible", Val(saldonuevo))
                     ' The row is matched on the name as loaded, because nombre may have been
                     ' edited.
-                    modificar.Parameters.AddWithValue("nombre_anterior", clientes.DataGridView1.CurrentRow.Cells(0).Value)
+                    modificar.Parameters.AddWithValue("nombre_anterior", Principal.cliGrid.CurrentRow.Cells(0).Value)
                     Dim filas As Integer = modificar.ExecuteNonQuery
 
                     clie = New OdbcCommand("select *from Tclientes", cn2)
@@ -47,12 +47,12 @@ Public Class clie_modificar
                     DT.Load(data)
                     ' Binding a new DataTable creates new columns, so the formats below must be
                     ' set again.
-                    clientes.DataGridView1.DataSource = DT
-                    clientes.DataGridView1.Columns(5).DefaultCellStyle.Format = "#,##0.00"
-                    clientes.DataGridView1.Columns(4).DefaultCellStyle.Format = "#,##0.00"
+                    Principal.cliGrid.DataSource = DT
+                    Principal.cliGrid.Columns(5).DefaultCellStyle.Format = "#,##0.00"
+                    Principal.cliGrid.Columns(4).DefaultCellStyle.Format = "#,##0.00"
                 Else
                     maximo.Focus()
-                    MessageBox.Show("El maximo de credito no puede ser menor al saldo adeudado de la cuenta " & clientes.DataGridView1.CurrentRow.Cells(5).Value.ToString, "Priberel", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    MessageBox.Show("El maximo de credito no puede ser menor al saldo adeudado de la cuenta " & Principal.cliGrid.CurrentRow.Cells(5).Value.ToString, "Priberel", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     ' Keeps the dialog open so the limit can be corrected.
                     Exit Sub
                 End If
@@ -60,7 +60,7 @@ Public Class clie_modificar
         End If
         Me.Close()
         Dim FoCo As Boolean
-        FoCo = clientes.TextBox1.Focus
+        FoCo = Principal.bcliente.Focus
         Dim pregunta As DialogResult
         pregunta = MessageBox.Show("Cliente modificado satisfactoriamente", "Priberel", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
@@ -68,12 +68,12 @@ Public Class clie_modificar
 
     Private Sub clie_modificar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        nombre.Text = clientes.DataGridView1.CurrentRow.Cells(0).Value
-        domicilio.Text = clientes.DataGridView1.CurrentRow.Cells(1).Value
-        rfc.Text = clientes.DataGridView1.CurrentRow.Cells(2).Value
-        telefono.Text = clientes.DataGridView1.CurrentRow.Cells(3).Value
+        nombre.Text = Principal.cliGrid.CurrentRow.Cells(0).Value
+        domicilio.Text = Principal.cliGrid.CurrentRow.Cells(1).Value
+        rfc.Text = Principal.cliGrid.CurrentRow.Cells(2).Value
+        telefono.Text = Principal.cliGrid.CurrentRow.Cells(3).Value
         ' Throws if the stored value is outside maximo's 1 to 1,000,000 range.
-        maximo.Value = clientes.DataGridView1.CurrentRow.Cells(4).Value
+        maximo.Value = Principal.cliGrid.CurrentRow.Cells(4).Value
         ciudad.Text = ""
 
     End Sub
