@@ -49,4 +49,22 @@ Public Class InvTests
         Assert.Equal("IVA", F.impuesto_2.impuesto.Rows(0).Cells(1).Value)
         F.impuesto_2.Close()
     End Sub
+
+    <Fact>
+    Public Sub AjustarExistenciaYCosto()
+        Vaciar("pos_transaction_XY", "POSCR_TRANSACTION_XCR", "POSCR_FECHAK_XCR")
+        Ejecutar("INSERT INTO pos_transaction_XY (tran_unidad, tran_lista, tran_prod_codigo, tran_cantidad, tran_valor) VALUES ('PZA', 'GENERAL', 'A1', 10, 5)")
+        F.orden_venta.Show()
+        F.orden_venta.referencia.Text = "R-7"
+        F.inv_ajustar.Show()
+        F.inv_ajustar.cantidad.Value = 5
+        F.inv_ajustar.costo.Value = 8
+        F.inv_ajustar.ok.PerformClick()
+        ' 10 at 5.00 plus 5 at 8.00: 15 at 6.00.
+        Assert.Equal(6D, CDec(Valor("SELECT TRAN_VALOR FROM POSCR_TRANSACTION_XCR WHERE TRAN_PROD_CODIGO='A1'")))
+        Assert.Equal(15D, CDec(Valor("SELECT TRAN_UNITARIO FROM POSCR_TRANSACTION_XCR WHERE TRAN_PROD_CODIGO='A1'")))
+        Assert.Equal("ADJUST +", Valor("SELECT TRAN_TIPO FROM POSCR_FECHAK_XCR WHERE TRAN_PROD_CODIGO='A1' AND TRAN_NUMERO_DOCUMENT='R-7' AND TRAN_CANTIDAD=5"))
+        Assert.Equal("Valor: $ 5.00", F.orden_venta.valor.Text)
+        F.orden_venta.Close()
+    End Sub
 End Class
