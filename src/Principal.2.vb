@@ -11,7 +11,7 @@ Partial Public Class Principal
     ''' re_impresion, so an empty table throws at that point and the remaining controls stay
     ''' unfilled. The Finally block still disposes the connection.
     ''' </summary>
-    Private Sub Principal_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Principal_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Each listed label gets the configured font family at 10 points, regular style.
         Label85.Font = New Font(clave.mifuente, 10, FontStyle.Regular)
@@ -250,12 +250,6 @@ Partial Public Class Principal
             CheckBox25.Checked = dt3.Rows(0).Item("reimpresion")
             NumericUpDown15.Value = dt3.Rows(0).Item("numero")
 
-            TextBox15.Text = Trim(dt3.Rows(0).Item("").ToString.ToUpper)
-            TextBox16.Text = Trim(dt3.Rows(0).Item("").ToString)
-            TextBox17.Text = Trim(dt3.Rows(0).Item("").ToString.ToUpper)
-            TextBox18.Text = Trim(dt3.Rows(0).Item("").ToString.ToUpper)
-            TextBox19.Text = Trim(dt3.Rows(0).Item("").ToString.ToUpper)
-            TextBox20.Text = Trim(dt3.Rows(0).Item("").ToString.ToUpper)
             ComboBox3.Text = Trim(TextBox20.Text)
             ComboBox4.Text = Trim(TextBox17.Text.ToLower)
             ComboBox5.Text = Trim(TextBox18.Text.ToLower)
@@ -274,8 +268,6 @@ Partial Public Class Principal
             If dt3.Rows(0).Item("nombrec").ToString.ToUpper <> bandera Then
                 TextBox73.Text = dt3.Rows(0).Item("nombrec").ToString.ToUpper
                 TextBox74.Text = dt3.Rows(0).Item("rfc").ToString.ToUpper
-                TextBox75.Text = dt3.Rows(0).Item("").ToString.ToUpper
-                TextBox76.Text = dt3.Rows(0).Item("").ToString.ToUpper
             End If
         Finally
             If (conn IsNot Nothing) Then

@@ -70,8 +70,8 @@ Partial Public Class Principal
 
                 'Fin de la tabla temporal
                 If dtTable.Rows.Count > 0 And dato > 0 Then
-                    txtExistenciaFisica.Text = Format(dtTable.Rows(0)(0), Trim(txtCantidad.Text) & "" & cFormato)
-                    lblCantidadDiferencia.Text = "Cantidad: " & Format(dtTable.Rows(0)(1), Trim(txtCantidad.Text) & "" & cFormato)
+                    txtExistenciaFisica.Text = Format(dtTable.Rows(0)(0), Trim(txtCantidad.Text) & "" & ModGlobal.Formato)
+                    lblCantidadDiferencia.Text = "Cantidad: " & Format(dtTable.Rows(0)(1), Trim(txtCantidad.Text) & "" & ModGlobal.Formato)
                     lblDiferencia.Text = Format(dtTable.Rows(0)(2), "00")
                 Else
                     lblCantidadDiferencia.Text = "Cantidad: " & Trim(txtCantidad.Text) & "."
@@ -81,7 +81,7 @@ Partial Public Class Principal
 
                 lblObservaciones.Text = "El producto ha sido QUITADO del listado."
                 lblObservaciones.Visible = True
-                Timer1(1)
+                Esperar(1)
                 lblObservaciones.Visible = False
 
                 txtCodigoProducto.Focus()
@@ -152,7 +152,7 @@ Partial Public Class Principal
             dtTable = New DataTable()
             dtTable.Load(CType(lector, IDataReader))
             dtgRegistro.DataSource = dtTable
-            dtgRegistro.Columns(5).DefaultCellStyle.Format = Trim(txtCantidad.Text) & "" & cFormato
+            dtgRegistro.Columns(5).DefaultCellStyle.Format = Trim(txtCantidad.Text) & "" & ModGlobal.Formato
             If dtTable.Rows.Count > 0 Then
                 Dim lector2 As OdbcDataReader
 
@@ -168,7 +168,7 @@ Partial Public Class Principal
                 dtTable3 = New DataTable()
                 dtTable3.Load(CType(lector3, IDataReader))
                 If Not IsDBNull(dtTable3.Rows(0)("Suma_de_Existencia_Verificado")) Then
-                    lblExistenciaFisicaVerificado.Text = "Existencia física verificado: " & Format(dtTable3.Rows(0)("Suma_de_Existencia_Verificado"), Trim(txtCantidad.Text) & "" & cFormato)
+                    lblExistenciaFisicaVerificado.Text = "Existencia física verificado: " & Format(dtTable3.Rows(0)("Suma_de_Existencia_Verificado"), Trim(txtCantidad.Text) & "" & ModGlobal.Formato)
                 Else
                     lblExistenciaFisicaVerificado.Text = "Existencia física verificado: " & Trim(txtCantidad.Text) & "."
                 End If
@@ -178,7 +178,7 @@ Partial Public Class Principal
                 dtTable4 = New DataTable()
                 dtTable4.Load(CType(lector4, IDataReader))
                 If Not IsDBNull(dtTable4.Rows(0)(0)) Then
-                    lblDiferenciaGeneral2.Text = "Diferencia: " & Format(dtTable4.Rows(0)(0), Trim(txtCantidad.Text) & "" & cFormato)
+                    lblDiferenciaGeneral2.Text = "Diferencia: " & Format(dtTable4.Rows(0)(0), Trim(txtCantidad.Text) & "" & ModGlobal.Formato)
                 Else
                     lblDiferenciaGeneral2.Text = "Diferencia: " & Trim(txtCantidad.Text) & "."
                 End If
@@ -230,7 +230,7 @@ Partial Public Class Principal
             dtTable.Load(CType(lector, IDataReader))
 
             dtgReporteRequisicion.DataSource = dtTable
-            dtgReporteRequisicion.Columns(6).DefaultCellStyle.Format = cFormato
+            dtgReporteRequisicion.Columns(6).DefaultCellStyle.Format = ModGlobal.Formato
             Dim enfocado As Boolean = dtgReporteRequisicion.Focus()
 
         'Fin SQL
@@ -269,7 +269,7 @@ Partial Public Class Principal
         Dim enfocado As Boolean = txtCodigoProducto.Focus()
     End Sub
 
-    Private Sub dtgProductosFaltantes_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dtgProductosFaltantes.KeyPress
+    Private Sub dtgProductosFaltantes_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dtgProductosFaltantes.KeyPress, inventario.KeyPress
         If e.KeyChar = "t"c Then
             Dim result As DialogResult = frmBuscarProductoPendiente.ShowDialog()
         End If

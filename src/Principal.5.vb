@@ -61,7 +61,7 @@ Partial Public Class Principal
             DT.Load(DR)
             gridLibVentas.DataSource = DT
             'para que el último elemento en el Grid aparezca con el signo del Euro
-            gridLibVentas.Columns(5).DefaultCellStyle.Format = Trim(txtSimboloDivisa.Text) + " " & ConstantesDelSistema.FormatoDecimal
+            gridLibVentas.Columns(5).DefaultCellStyle.Format = Trim(txtSimboloDivisa.Text) + " " & ModGlobal.Formato
 
 
             ' Buscar el importe de Caja que hay en la fecha de busqueda
@@ -81,7 +81,7 @@ Partial Public Class Principal
             If IsDBNull(DT1.Rows(0)("importe")) Then
                 lbImporteVentas.Text = "Total Facturas : " & Trim(txtSimboloDivisa.Text) & " 0.00"
             Else
-                lbImporteVentas.Text = "Total Facturas : " & Format(DT1.Rows(0)("importe"), Trim(txtSimboloDivisa.Text) + " " & ConstantesDelSistema.FormatoDecimal)
+                lbImporteVentas.Text = "Total Facturas : " & Format(DT1.Rows(0)("importe"), Trim(txtSimboloDivisa.Text) + " " & ModGlobal.Formato)
             End If
 
 
@@ -97,7 +97,7 @@ Partial Public Class Principal
             If IsDBNull(DT2.Rows(0)("importe")) Then
                 lblBalanceGrid.Text = "Compras : " & Trim(txtSimboloDivisa.Text) & " 0.00"
             Else
-                lblBalanceGrid.Text = "Compras : " & Format(DT2.Rows(0)("importe"), Trim(txtSimboloDivisa.Text) + " " & ConstantesDelSistema.FormatoDecimal)
+                lblBalanceGrid.Text = "Compras : " & Format(DT2.Rows(0)("importe"), Trim(txtSimboloDivisa.Text) + " " & ModGlobal.Formato)
             End If
         End Using
     End Sub
@@ -119,7 +119,7 @@ Partial Public Class Principal
             DT.Load(DR)
             gridControlesCaja.DataSource = DT
             'para que el último elemento en el Grid aparezca con el signo del Euro
-            gridControlesCaja.Columns(5).DefaultCellStyle.Format = Trim(txtSimboloDivisa.Text) + " " & ConstantesDelSistema.FormatoDecimal
+            gridControlesCaja.Columns(5).DefaultCellStyle.Format = Trim(txtSimboloDivisa.Text) + " " & ModGlobal.Formato
 
             Dim ComandoCajaBalance1 As OdbcCommand = New OdbcCommand("" & BalanceDesdeFecha & "' and C.Fecha<='" & BalanceHastaFecha & "';", Conexion)
             Dim DR1 As OdbcDataReader = ComandoCajaBalance1.ExecuteReader
@@ -129,7 +129,7 @@ Partial Public Class Principal
             If IsDBNull(DT1.Rows(0)("importe")) Then
                 lbImporteCompras.Text = "" & Trim(txtSimboloDivisa.Text) & " 0.00"
             Else
-                lbImporteCompras.Text = "Total Facturas : " & Format(DT1.Rows(0)("importe"), Trim(txtSimboloDivisa.Text) + " " & ConstantesDelSistema.FormatoDecimal)
+                lbImporteCompras.Text = "Total Facturas : " & Format(DT1.Rows(0)("importe"), Trim(txtSimboloDivisa.Text) + " " & ModGlobal.Formato)
             End If
 
             Dim ComandoCajaBalance2 As OdbcCommand = New OdbcCommand("" & BalanceDesdeFecha & "' and C.Fecha<='" & BalanceHastaFecha & "';", Conexion)
@@ -137,7 +137,7 @@ Partial Public Class Principal
             If IsDBNull(DT1.Rows(0)("importe")) Then
                 lbGananciaDiaria.Text = "" & Trim(txtSimboloDivisa.Text) & " 0.00"
             Else
-                lbGananciaDiaria.Text = "" & Format(DT1.Rows(0)("importe"), Trim(txtSimboloDivisa.Text) + " " & ConstantesDelSistema.FormatoDecimal)
+                lbGananciaDiaria.Text = "" & Format(DT1.Rows(0)("importe"), Trim(txtSimboloDivisa.Text) + " " & ModGlobal.Formato)
             End If
         End Using
     End Sub

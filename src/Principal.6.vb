@@ -37,7 +37,7 @@ Partial Public Class Principal
                     ' second fills coduse. Swapping the two adds would swap the filters.
                     cmd = New OdbcCommand("delete from consulta where CONSULTA = ? and coduse = ?", conCD1)
                     cmd.Parameters.AddWithValue("@CONSULTA", Me.Label57.Text)
-                    cmd.Parameters.AddWithValue("@coduse", Archivos.some)
+                    cmd.Parameters.AddWithValue("@coduse", ModGlobal.Usuario)
 
                     Dim p As Integer = cmd.ExecuteNonQuery()
                     ' Reloads the whole table, not only this user's rows, so the grid shows every
@@ -57,10 +57,10 @@ Partial Public Class Principal
                     Label72.BackColor = Drawing.Color.Red
                     Label72.ForeColor = Drawing.Color.White
                     Label72.Text = "Borrado Satisfactorio"
-                    ' Label72 is visible only while Asignar_ColorF runs and is hidden right after
+                    ' Label72 is visible only while Esperar runs and is hidden right after
                     ' it.
                     Label72.Visible = True
-                    Asignar_ColorF(1)
+                    Esperar(1)
                     Label72.Visible = False
                     Beep()
                 End If
@@ -70,7 +70,7 @@ Partial Public Class Principal
     End Sub
     Private Sub Timer1_Tick1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' Uses the current culture's long time pattern.
-        Me.Label65.Text = Date.Now.ToLongTimeString
+        Me.HORA.Text = Date.Now.ToLongTimeString
     End Sub
 
 

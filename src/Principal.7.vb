@@ -15,13 +15,13 @@ Partial Public Class Principal
                 dr = cm.ExecuteReader()
                 dt.Load(dr)
                 DgvDetalleNumero.DataSource = dt
-                DgvDetalleNumero.Columns(8).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & Formatos.FormatoNumero
-                DgvDetalleNumero.Columns(9).DefaultCellStyle.Format = Formatos.FormatoNumero
-                DgvDetalleNumero.Columns(10).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & Formatos.FormatoNumero
+                DgvDetalleNumero.Columns(8).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
+                DgvDetalleNumero.Columns(9).DefaultCellStyle.Format = ModGlobal.Formato
+                DgvDetalleNumero.Columns(10).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
 
-                DgvDetalleNumero.Columns(11).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & Formatos.FormatoNumero
+                DgvDetalleNumero.Columns(11).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
 
-                DgvDetalleNumero.Columns(12).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & Formatos.FormatoNumero
+                DgvDetalleNumero.Columns(12).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
 
                 If dt.Rows.Count > 0 Then
                     Dim cm5 As New OdbcCommand(Cadenas.Texto(76773) & Val(TxtNumero.Text), Conexion)
@@ -31,8 +31,8 @@ Partial Public Class Principal
                     dr5 = cm5.ExecuteReader()
                     dt5.Load(dr5)
                     total = (dt5.Rows(0)(Cadenas.Texto(75898)) - dt5.Rows(0)(Cadenas.Texto(75903)))
-                    LblTotalNumero.Text = Cadenas.Texto(76167) & Format(dt5.Rows(0)(Cadenas.Texto(75898)), Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & Formatos.FormatoNumero)
-                    LblSaldoNumero.Text = Cadenas.Texto(76194) & Format(total, Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & Formatos.FormatoNumero)
+                    LblTotalNumero.Text = Cadenas.Texto(76167) & Format(dt5.Rows(0)(Cadenas.Texto(75898)), Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato)
+                    LblSaldoNumero.Text = Cadenas.Texto(76194) & Format(total, Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato)
                 Else
                     LblTotalNumero.Text = Cadenas.Texto(76167) & Trim(TxtMoneda.Text) & Cadenas.Texto(24401)
                     LblSaldoNumero.Text = Cadenas.Texto(76194) & Trim(TxtMoneda.Text) & Cadenas.Texto(24401)
@@ -58,15 +58,15 @@ Partial Public Class Principal
             dt1.Load(dr1)
             DgvFechas.DataSource = dt1
 
-            DgvFechas.Columns(8).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & Formatos.FormatoNumero
-            DgvFechas.Columns(9).DefaultCellStyle.Format = Formatos.FormatoNumero
-            DgvFechas.Columns(10).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & Formatos.FormatoNumero
-            DgvFechas.Columns(11).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & Formatos.FormatoNumero
-            DgvFechas.Columns(12).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & Formatos.FormatoNumero
+            DgvFechas.Columns(8).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
+            DgvFechas.Columns(9).DefaultCellStyle.Format = ModGlobal.Formato
+            DgvFechas.Columns(10).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
+            DgvFechas.Columns(11).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
+            DgvFechas.Columns(12).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
 
-            DgvFechas.Columns(13).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & Formatos.FormatoNumero
+            DgvFechas.Columns(13).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
 
-            DgvFechas.Columns(14).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & Formatos.FormatoNumero
+            DgvFechas.Columns(14).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
 
             If dt1.Rows.Count > 0 Then
                 Dim cm5 As New OdbcCommand(Cadenas.Texto(77309) & rr & Cadenas.Texto(73173) & ra & Cadenas.Texto(3110), Conexion)
@@ -77,7 +77,7 @@ Partial Public Class Principal
                 dt5.Load(dr5)
                 total = (dt5.Rows(0)(Cadenas.Texto(75898)) - dt5.Rows(0)(Cadenas.Texto(75903)))
 
-                LblTotalFechas.Text = Cadenas.Texto(77529) & Format(dt5.Rows(0)(Cadenas.Texto(75898)), Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & Formatos.FormatoNumero)
+                LblTotalFechas.Text = Cadenas.Texto(77529) & Format(dt5.Rows(0)(Cadenas.Texto(75898)), Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato)
 
             End If
         End Using
@@ -153,9 +153,9 @@ Partial Public Class Principal
                     dt.Load(dr)
                     DgvItems.DataSource = dt
 
-                    DgvItems.Columns(6).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & Formatos.FormatoNumero
-                    DgvItems.Columns(5).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & Formatos.FormatoNumero
-                    DgvItems.Columns(4).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & Formatos.FormatoNumero
+                    DgvItems.Columns(6).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
+                    DgvItems.Columns(5).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
+                    DgvItems.Columns(4).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
 
                     Dim cm1 As New OdbcCommand(Cadenas.Texto(18988), Conexion)
                     Dim dr1 As OdbcDataReader

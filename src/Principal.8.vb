@@ -12,10 +12,11 @@ Partial Class Principal
     Friend WithEvents TextBoxNResponsable As System.Windows.Forms.TextBox
     Friend WithEvents RadioButtonNResponsable As System.Windows.Forms.RadioButton
 
-    Private Sub TabControl4_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles TabControl4.DrawItem
-        Dim pagina As TabPage = TabControl4.TabPages(e.Index)
+    Private Sub TabControl4_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles TabControl4.DrawItem, FICHAS.DrawItem, pag_inventario.DrawItem, paginas_configuracion.DrawItem, PAGE_ventas.DrawItem, page_clientes.DrawItem
+        Dim pestanasDibujadas As TabControl = DirectCast(sender, TabControl)
+        Dim pagina As TabPage = pestanasDibujadas.TabPages(e.Index)
         Dim fondo As SolidBrush
-        Dim rect As Rectangle = TabControl4.GetTabRect(e.Index)
+        Dim rect As Rectangle = pestanasDibujadas.GetTabRect(e.Index)
         fondo = New SolidBrush(Color.White)
         Dim formato As StringFormat
         Dim pincel As SolidBrush = New SolidBrush(Color.Black)
@@ -29,10 +30,10 @@ Partial Class Principal
             ' stands out from its neighbours.
             rect.Inflate(2, 2)
         End If
-        If TabControl4.Alignment = TabAlignment.Left Or TabControl4.Alignment = TabAlignment.Right Then
+        If pestanasDibujadas.Alignment = TabAlignment.Left Or pestanasDibujadas.Alignment = TabAlignment.Right Then
             Dim centro As PointF
             Dim angulo As Single = 90
-            If TabControl4.Alignment = TabAlignment.Left Then
+            If pestanasDibujadas.Alignment = TabAlignment.Left Then
                 ' Left-aligned tabs are turned 270 degrees and right-aligned ones 90. Top and
                 ' bottom tabs are drawn without rotation.
                 angulo = 270
@@ -156,7 +157,7 @@ Partial Class Principal
         Dim resultado As DialogResult = My.Forms.FormConfiguracion.ShowDialog()
     End Sub
 
-    Private Sub CheckBoxPesosH_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxPesosH_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxPesosH.CheckedChanged
         Dim valor As Object
         If CheckBoxPesosH.Checked Then
             valor = 1

@@ -2,20 +2,20 @@ Imports System.Data.Odbc
 Partial Public Class Principal
     Inherits System.Windows.Forms.Form
 
-    Private Sub eventGridViral(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub eventGridViral(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
         If cboFacturas.SelectedIndex = 0 Then
             Using RegistroOdbc As OdbcConnection = BaseDatos.conexion()
                 If e.KeyCode = Keys.F11 Then
                     Dim zzx = MessageBox.Show(mensaje(69446), mensaje(6085), MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
                     If zzx = Windows.Forms.DialogResult.OK Then
-                        Dim zz1 = New OdbcCommand(mensaje(69511) & txtSerieDsc.Text & mensaje(3085) & idEmpresa & mensaje(3110), RegistroOdbc).ExecuteNonQuery
+                        Dim zz1 = New OdbcCommand(mensaje(69511) & txtSerieDsc.Text & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc).ExecuteNonQuery
                         Dim zz2 = New OdbcCommand(mensaje(69592), RegistroOdbc).ExecuteReader
                         Dim zz3 As New DataTable
                         zz3.Load(zz2)
                         dgFactura.DataSource = zz3
                         dgFactura.Columns(2).DefaultCellStyle.Format = mensaje(69758)
-                        dgFactura.Columns(3).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & Dato
-                        dgFactura.Columns(4).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & Dato
+                        dgFactura.Columns(3).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & ModGlobal.Formato
+                        dgFactura.Columns(4).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & ModGlobal.Formato
                         lblTotalImporte.Text = mensaje(69763) & Trim(lblMoneda.Text) & mensaje(24401)
                         txtTotalImporte.Text = Trim(lblMoneda.Text) & mensaje(24401)
                         txtNro.Text = 0
@@ -24,7 +24,7 @@ Partial Public Class Principal
                         pnlAviso.ForeColor = Color.White
                         pnlAviso.Text = mensaje(69784)
                         pnlAviso.Visible = True
-                        mostrarPnlAviso(1)
+                        Esperar(1)
                         pnlAviso.Visible = False
                     End If
                     txtFac.Focus()
@@ -34,7 +34,7 @@ Partial Public Class Principal
                     Dim pox As Double
                     Dim cox As OdbcCommand
                     pox = Val(dgFactura.CurrentRow.Index)
-                    cox = New OdbcCommand(mensaje(69853) & txtSerieDsc.Text & mensaje(3058) & dgFactura.CurrentRow.Cells(0).Value & mensaje(3085) & idEmpresa & mensaje(3110), RegistroOdbc)
+                    cox = New OdbcCommand(mensaje(69853) & txtSerieDsc.Text & mensaje(3058) & dgFactura.CurrentRow.Cells(0).Value & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
                     Dim dar1 As OdbcDataReader
                     dar1 = cox.ExecuteReader
                     Dim table1 As New DataTable
@@ -57,14 +57,14 @@ Partial Public Class Principal
                     'Solo Calculando
                     If chkInclIGV.Checked = False Then
                         Dim cox3 As OdbcCommand
-                        cox3 = New OdbcCommand(mensaje(3256) & Val(valorProx) & mensaje(3325) & Val(valorPre) & mensaje(3348) & Val(valorMax) & mensaje(3365) & txtSerieDsc.Text & mensaje(3058) & dgFactura.CurrentRow.Cells(0).Value & mensaje(3085) & idEmpresa & mensaje(3110), RegistroOdbc)
+                        cox3 = New OdbcCommand(mensaje(3256) & Val(valorProx) & mensaje(3325) & Val(valorPre) & mensaje(3348) & Val(valorMax) & mensaje(3365) & txtSerieDsc.Text & mensaje(3058) & dgFactura.CurrentRow.Cells(0).Value & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
                         Dim n3 As Integer
                         n3 = cox3.ExecuteNonQuery
                     Else
                         'Edita para guardar numero de factura, Nuevo Tipo de Cambio, Minimo Tipo de Cambio, Nuevo Minimo
                         If valorPre <= table2.Rows(0).Item(0) Then
                             Dim cox3 As OdbcCommand
-                            cox3 = New OdbcCommand(mensaje(3256) & Val(valorProx) & mensaje(3325) & Val(valorPre) & mensaje(3348) & Val(valorMax) & mensaje(3365) & txtSerieDsc.Text & mensaje(3058) & dgFactura.CurrentRow.Cells(0).Value & mensaje(3085) & idEmpresa & mensaje(3110), RegistroOdbc)
+                            cox3 = New OdbcCommand(mensaje(3256) & Val(valorProx) & mensaje(3325) & Val(valorPre) & mensaje(3348) & Val(valorMax) & mensaje(3365) & txtSerieDsc.Text & mensaje(3058) & dgFactura.CurrentRow.Cells(0).Value & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
                             Dim n3 As Integer
                             n3 = cox3.ExecuteNonQuery
                         Else
@@ -74,7 +74,7 @@ Partial Public Class Principal
                     End If
 
                     Dim cox1 As OdbcCommand
-                    cox1 = New OdbcCommand(mensaje(3843) & txtSerieDsc.Text & mensaje(3085) & idEmpresa & mensaje(3110), RegistroOdbc)
+                    cox1 = New OdbcCommand(mensaje(3843) & txtSerieDsc.Text & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
                     Dim dar4 As OdbcDataReader
                     dar4 = cox1.ExecuteReader
                     Dim table As New DataTable
@@ -82,23 +82,23 @@ Partial Public Class Principal
 
                     dgFactura.DataSource = table
 
-                    dgFactura.Columns(2).DefaultCellStyle.Format = Dato
-                    dgFactura.Columns(3).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & Dato
-                    dgFactura.Columns(4).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & Dato
+                    dgFactura.Columns(2).DefaultCellStyle.Format = ModGlobal.Formato
+                    dgFactura.Columns(3).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & ModGlobal.Formato
+                    dgFactura.Columns(4).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & ModGlobal.Formato
 
                     dgFactura.Columns(2).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
                     dgFactura.Columns(3).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
                     dgFactura.Columns(4).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
 
                     Dim cox4 As OdbcCommand
-                    cox4 = New OdbcCommand(mensaje(4003) & txtSerieDsc.Text & mensaje(3085) & idEmpresa & mensaje(3110), RegistroOdbc)
+                    cox4 = New OdbcCommand(mensaje(4003) & txtSerieDsc.Text & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
                     Dim dar5 As OdbcDataReader
                     dar5 = cox4.ExecuteReader
                     Dim table4 As New DataTable
                     table4.Load(dar5)
 
-                    txtTotalImporte.Text = Format(table4.Rows(0).Item(0), Trim(lblMoneda.Text) & mensaje(14672) & Dato)
-                    lblTotalImporte.Text = mensaje(15276) & Format(table4.Rows(0).Item(1), Trim(lblMoneda.Text) & mensaje(14672) & Dato)
+                    txtTotalImporte.Text = Format(table4.Rows(0).Item(0), Trim(lblMoneda.Text) & mensaje(14672) & ModGlobal.Formato)
+                    lblTotalImporte.Text = mensaje(15276) & Format(table4.Rows(0).Item(1), Trim(lblMoneda.Text) & mensaje(14672) & ModGlobal.Formato)
                     txtNro.Text = Format(table4.Rows(0).Item(2), mensaje(4301))
                     dgFactura.CurrentCell = dgFactura.Rows(pox).Cells(0)
                     txtFac.Text = ""
@@ -109,7 +109,7 @@ Partial Public Class Principal
                     Dim pox As Double
                     Dim cox As OdbcCommand
                     pox = Val(dgFactura.CurrentRow.Index)
-                    cox = New OdbcCommand(mensaje(70243) & txtSerieDsc.Text & mensaje(3058) & dgFactura.CurrentRow.Cells(0).Value & mensaje(3085) & idEmpresa & mensaje(3110), RegistroOdbc)
+                    cox = New OdbcCommand(mensaje(70243) & txtSerieDsc.Text & mensaje(3058) & dgFactura.CurrentRow.Cells(0).Value & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
                     Dim dar1 As OdbcDataReader
                     dar1 = cox.ExecuteReader
                     Dim table1 As New DataTable
@@ -125,12 +125,12 @@ Partial Public Class Principal
                     'Operación solo es aplicable cuando puede retroceder
                     If table1.Rows(0).Item(0) > 1 Then
                         Dim cox1 As OdbcCommand
-                        cox1 = New OdbcCommand(mensaje(3256) & Val(valorProx) & mensaje(3325) & Val(valorPre) & mensaje(3348) & Val(valorMax) & mensaje(3365) & txtSerieDsc.Text & mensaje(3058) & dgFactura.CurrentRow.Cells(0).Value & mensaje(3085) & idEmpresa & mensaje(3110), RegistroOdbc)
+                        cox1 = New OdbcCommand(mensaje(3256) & Val(valorProx) & mensaje(3325) & Val(valorPre) & mensaje(3348) & Val(valorMax) & mensaje(3365) & txtSerieDsc.Text & mensaje(3058) & dgFactura.CurrentRow.Cells(0).Value & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
                         Dim n2 As Integer
                         n2 = cox1.ExecuteNonQuery
 
                         Dim ssql2 As OdbcCommand
-                        ssql2 = New OdbcCommand(mensaje(3843) & txtSerieDsc.Text & mensaje(3085) & idEmpresa & mensaje(3110), RegistroOdbc)
+                        ssql2 = New OdbcCommand(mensaje(3843) & txtSerieDsc.Text & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
                         dgFactura.DataSource = Nothing
                         Dim dar3 As OdbcDataReader
                         dar3 = ssql2.ExecuteReader
@@ -139,23 +139,23 @@ Partial Public Class Principal
 
                         dgFactura.DataSource = table2
 
-                        dgFactura.Columns(2).DefaultCellStyle.Format = Dato
-                        dgFactura.Columns(3).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & Dato
-                        dgFactura.Columns(4).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & Dato
+                        dgFactura.Columns(2).DefaultCellStyle.Format = ModGlobal.Formato
+                        dgFactura.Columns(3).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & ModGlobal.Formato
+                        dgFactura.Columns(4).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & ModGlobal.Formato
 
                         dgFactura.Columns(2).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
                         dgFactura.Columns(3).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
                         dgFactura.Columns(4).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
 
                         Dim cox2 As OdbcCommand
-                        cox2 = New OdbcCommand(mensaje(4003) & txtSerieDsc.Text & mensaje(3085) & idEmpresa & mensaje(3110), RegistroOdbc)
+                        cox2 = New OdbcCommand(mensaje(4003) & txtSerieDsc.Text & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
                         Dim dar5 As OdbcDataReader
                         dar5 = cox2.ExecuteReader
                         Dim table4 As New DataTable
                         table4.Load(dar5)
 
-                        txtTotalImporte.Text = Format(table4.Rows(0).Item(0), Trim(lblMoneda.Text) & mensaje(14672) & Dato)
-                        lblTotalImporte.Text = mensaje(43890) & Format(table4.Rows(0).Item(1), Trim(lblMoneda.Text) & mensaje(14672) & Dato)
+                        txtTotalImporte.Text = Format(table4.Rows(0).Item(0), Trim(lblMoneda.Text) & mensaje(14672) & ModGlobal.Formato)
+                        lblTotalImporte.Text = mensaje(43890) & Format(table4.Rows(0).Item(1), Trim(lblMoneda.Text) & mensaje(14672) & ModGlobal.Formato)
                         txtNro.Text = Format(table4.Rows(0).Item(2), mensaje(4301))
 
                         dgFactura.CurrentCell = dgFactura.Rows(pox).Cells(0)
@@ -172,30 +172,30 @@ Partial Public Class Principal
                         If cox = Windows.Forms.DialogResult.OK Then
                             If dgFactura.RowCount > 0 Then
                                 Dim rc1 As OdbcCommand
-                                rc1 = New OdbcCommand(mensaje(70498) & dgFactura.CurrentRow.Cells(0).Value & mensaje(42790) & txtSerieDsc.Text & mensaje(3085) & idEmpresa & mensaje(3110), RegistroOdbc)
+                                rc1 = New OdbcCommand(mensaje(70498) & dgFactura.CurrentRow.Cells(0).Value & mensaje(42790) & txtSerieDsc.Text & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
                                 Dim rr1 As Integer
                                 rr1 = rc1.ExecuteNonQuery
                                 Dim cox1 As OdbcCommand
-                                cox1 = New OdbcCommand(mensaje(3843) & txtSerieDsc.Text & mensaje(3085) & idEmpresa & mensaje(3110), RegistroOdbc)
+                                cox1 = New OdbcCommand(mensaje(3843) & txtSerieDsc.Text & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
                                 Dim dar2 As OdbcDataReader
                                 dar2 = cox1.ExecuteReader
                                 Dim table1 As New DataTable
                                 table1.Load(dar2)
                                 dgFactura.DataSource = table1
-                                dgFactura.Columns(2).DefaultCellStyle.Format = Dato
-                                dgFactura.Columns(3).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & Dato
-                                dgFactura.Columns(4).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & Dato
+                                dgFactura.Columns(2).DefaultCellStyle.Format = ModGlobal.Formato
+                                dgFactura.Columns(3).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & ModGlobal.Formato
+                                dgFactura.Columns(4).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & ModGlobal.Formato
 
                                 Dim cox2 As OdbcCommand
-                                cox2 = New OdbcCommand(mensaje(4003) & txtSerieDsc.Text & mensaje(3085) & idEmpresa & mensaje(3110), RegistroOdbc)
+                                cox2 = New OdbcCommand(mensaje(4003) & txtSerieDsc.Text & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
                                 Dim dar3 As OdbcDataReader
                                 dar3 = cox2.ExecuteReader
                                 Dim table2 As New DataTable
                                 table2.Load(dar3)
 
                                 If dgFactura.RowCount > 0 Then
-                                    txtTotalImporte.Text = Format(table2.Rows(0).Item(mensaje(4205)), Trim(lblMoneda.Text) & mensaje(14672) & Dato)
-                                    lblTotalImporte.Text = mensaje(15276) & Format(table2.Rows(0).Item(mensaje(4256)), Trim(lblMoneda.Text) & mensaje(14672) & Dato)
+                                    txtTotalImporte.Text = Format(table2.Rows(0).Item(mensaje(4205)), Trim(lblMoneda.Text) & mensaje(14672) & ModGlobal.Formato)
+                                    lblTotalImporte.Text = mensaje(15276) & Format(table2.Rows(0).Item(mensaje(4256)), Trim(lblMoneda.Text) & mensaje(14672) & ModGlobal.Formato)
                                     txtNro.Text = Format(table2.Rows(0).Item(mensaje(4286)), mensaje(42358))
                                 Else
                                     lblTotalImporte.Text = mensaje(15276) & Trim(lblMoneda.Text) & mensaje(24401)
@@ -205,7 +205,7 @@ Partial Public Class Principal
 
                                 pnlAviso.Text = mensaje(70577)
                                 pnlAviso.Visible = True
-                                mostrarPnlAviso(1)
+                                Esperar(1)
                                 pnlAviso.Visible = False
                                 txtFac.Focus()
                             End If
@@ -374,9 +374,9 @@ Partial Public Class Principal
 
                                 dgComOtrosGastos.DataSource = table0
 
-                                dgComOtrosGastos.Columns(6).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & Dato
-                                dgComOtrosGastos.Columns(5).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & Dato
-                                dgComOtrosGastos.Columns(4).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & Dato
+                                dgComOtrosGastos.Columns(6).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & ModGlobal.Formato
+                                dgComOtrosGastos.Columns(5).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & ModGlobal.Formato
+                                dgComOtrosGastos.Columns(4).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & ModGlobal.Formato
 
                                 Dim eso0 As OdbcCommand
                                 eso0 = New OdbcCommand(mensaje(18988), RegistroOdbc)

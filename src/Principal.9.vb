@@ -1,0 +1,83 @@
+Imports System.Data.Odbc
+
+Partial Public Class Principal
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>The user / company id of the session, which inv_buscar filters the products by.</summary>
+    Public Shared ReadOnly Property id_empresa As String
+        Get
+            Return ModGlobal.Usuario
+        End Get
+    End Property
+
+    ' The buttons of the till and of the inventory do what their keys do on the same page (eventGridViral).
+    Private Sub cancelar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cancelar.Click
+        eventGridViral(sender, New KeyEventArgs(Keys.F11))
+    End Sub
+
+    Private Sub borrar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles borrar.Click
+        eventGridViral(sender, New KeyEventArgs(Keys.Delete))
+    End Sub
+
+    Private Sub a_inventario_Click(ByVal sender As Object, ByVal e As EventArgs) Handles a_inventario.Click
+        eventGridViral(sender, New KeyEventArgs(Keys.F6))
+    End Sub
+
+    Private Sub m_inventario_Click(ByVal sender As Object, ByVal e As EventArgs) Handles m_inventario.Click
+        eventGridViral(sender, New KeyEventArgs(Keys.F7))
+    End Sub
+
+    Private Sub e_inventario_Click(ByVal sender As Object, ByVal e As EventArgs) Handles e_inventario.Click
+        eventGridViral(sender, New KeyEventArgs(Keys.F8))
+    End Sub
+
+    ''' <summary>The page shown takes the focus in its entry box, as F1–F4 do; the clients page lists the clients.</summary>
+    Private Sub FICHAS_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles FICHAS.SelectedIndexChanged
+        Select Case FICHAS.SelectedIndex
+            Case 0
+                clav.Focus()
+            Case 1
+                bproducto.Focus()
+            Case 3
+                bcliente_TextChanged(sender, e)
+                bcliente.Focus()
+        End Select
+    End Sub
+
+    ''' <summary>Clients whose name holds the text typed, into the catalogue.</summary>
+    Private Sub bcliente_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles bcliente.TextChanged
+        Using cn As OdbcConnection = BaseDatos.conexion()
+            Dim cmd As New OdbcCommand("SELECT * FROM Tclientes WHERE nombre_cliente LIKE ? ORDER BY nombre_cliente", cn)
+            cmd.Parameters.AddWithValue("?", "%" & bcliente.Text & "%")
+            Dim dt As New DataTable
+            dt.Load(cmd.ExecuteReader())
+            cliGrid.DataSource = dt
+            TCLIENTES.Text = "Clientes: " & dt.Rows.Count
+        End Using
+    End Sub
+
+    Private Sub mas_vendidos_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mas_vendidos.Click
+        Estadistica(inv_mas_vendidos, fecha1, fecha2, "Cantidad DESC")
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button6.Click
+        Estadistica(inv_mas_productivos, fecha111, fecha222, "Importe DESC")
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button4.Click
+        Estadistica(inv_menos_vendidos, FECHA11, FECHA22, "Cantidad ASC")
+    End Sub
+
+    ''' <summary>The products the till sold (TICKET_CONCEPTOS) between two dates, by code, in the order given.</summary>
+    Private Sub Estadistica(ByVal grid As DataGridView, ByVal desde As DateTimePicker, ByVal hasta As DateTimePicker, ByVal orden As String)
+        Using cn As OdbcConnection = BaseDatos.conexion()
+            Dim cmd As New OdbcCommand("SELECT TICKET_CV AS Clave, TICKET_DESCRIPCION AS Descripcion, SUM(TICKET_CANTIDAD) AS Cantidad, SUM(TICKET_TOTAL) AS Importe " &
+                                       "FROM TICKET_CONCEPTOS WHERE TICKET_FECHA BETWEEN ? AND ? GROUP BY TICKET_CV, TICKET_DESCRIPCION ORDER BY " & orden, cn)
+            cmd.Parameters.AddWithValue("?", desde.Value.ToString("yyyy-MM-dd"))
+            cmd.Parameters.AddWithValue("?", hasta.Value.ToString("yyyy-MM-dd"))
+            Dim dt As New DataTable
+            dt.Load(cmd.ExecuteReader())
+            grid.DataSource = dt
+        End Using
+    End Sub
+End Class
