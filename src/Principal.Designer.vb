@@ -1654,7 +1654,9 @@ Partial Class Principal
         Me.Bascula.Text = "Báscula"
         Me.publiciad.Text = "Publicidad"
         Me.TabPage11.Text = "Impresión y folios"
+        Me.TabPage11.AutoScroll = True
         Me.TabPage18.Text = "Cheques y cierre"
+        Me.TabPage18.AutoScroll = True
         Me.TabPage79.Text = "Órdenes"
         '
         'general
@@ -2324,6 +2326,7 @@ Partial Class Principal
         '
         Me.pestanas.Controls.AddRange(New Control() {Me.pagInfoLibGrid})
         Me.pagInfoLibGrid.Text = "Libro de ventas"
+        Me.pagInfoLibGrid.AutoScroll = True
         '
         'pagInfoLibGrid
         '
@@ -2444,7 +2447,9 @@ Partial Class Principal
         '
         Me.TabControl4.Controls.AddRange(New Control() {Me.tbpRegistros, Me.tbpDetalle})
         Me.tbpRegistros.Text = "Registros"
+        Me.tbpRegistros.AutoScroll = True
         Me.tbpDetalle.Text = "Detalle"
+        Me.tbpDetalle.AutoScroll = True
         '
         'tbpRegistros
         '
@@ -2625,6 +2630,7 @@ Partial Class Principal
         '
         Me.TabControl_GenerarOrdenesTrabajo.Controls.AddRange(New Control() {Me.TabPage_Reciclaje, Me.TabPage_Poda, Me.TabPage_Jardineria, Me.TabPage_Mantenimiento, Me.TabPage_Granja})
         Me.TabPage_Reciclaje.Text = "TabPage_Reciclaje"
+        Me.TabPage_Reciclaje.AutoScroll = True
         Me.TabPage_Poda.Text = "TabPage_Poda"
         Me.TabPage_Jardineria.Text = "TabPage_Jardineria"
         Me.TabPage_Mantenimiento.Text = "TabPage_Mantenimiento"

@@ -113,8 +113,8 @@ Public Class Validar
         If (MessageBox.Show(msg, "", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes) Then
             CrearLlave()
             GuardaKey()
-            Me.Close()
             GUIPrincipal.Cargaactualizar.Show()
+            Me.Close()
         End If
     End Sub
 
@@ -135,9 +135,9 @@ Public Class Validar
             If lectura = GetSerialNumber(0) Then
                 GuardaKey()
                 GenerarLlave()
+                GUIPrincipal.Cargaentrar.Show()
                 Me.Close()
                 MessageBox.Show("Operación Registrada." & vbNewLine & "Felicitaciones, Usted ahora puedes sumergirse como desarrollador de Alto Nivel en un Exquisito Mundo de Posibilidades.", "PelbeTia", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                GUIPrincipal.Cargaentrar.Show()
             Else
                 MessageBox.Show("La clave que Registro NO corresponde al PC Actual." & vbNewLine & "Si conservas problemas por favor revise en: http://licencias.example/", "PelbeTia", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
