@@ -9,8 +9,8 @@ Public Class PrincipalTests
         Dim vista As T = Nothing
         Dim reloj As New Timer With {.Interval = 200}
         AddHandler reloj.Tick, Sub()
-                                   Dim abierta = Application.OpenForms.OfType(Of T)().FirstOrDefault()
-                                   If abierta IsNot Nothing Then vista = abierta : abierta.Close()
+                                   Dim hallada = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+                                   If hallada IsNot Nothing Then vista = hallada : hallada.Close()
                                End Sub
         reloj.Start()
         accion()
