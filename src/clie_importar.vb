@@ -42,18 +42,10 @@ Public Class clie_importar
                                     "Data Source=" + ruta + _
                                     ";Extended Properties='Excel 8.0'" 'borré ; al final
 
-            Dim cn As New OleDbConnection(cnString)
-            ' Jet addresses a whole worksheet as its name plus "$". The brackets allow spaces in
-            ' the name.
-            Dim cmText As New OleDbCommand("select * FROM [" & hoja.Text & "$]")
             Dim dsHojas As New DataSet 'dataset que almacena hojas y deptos de excel
 
-            Dim daHojas As New OleDbDataAdapter 'almacena las consultas
             Dim tabla As New DataTable
-            cn.Open()
-            cmText.Connection = cn
-            daHojas.SelectCommand = cmText
-            Dim filas3 As Integer = daHojas.Fill(dsHojas) ' carga todos los datos de la hoja en dsHojas
+            dsHojas.Tables.Add(Excel.Workbook.ReadSheet(ruta, hoja.Text)) ' carga todos los datos de la hoja en dsHojas
             tabla = dsHojas.Tables(0)
             Grid1.DataSource = tabla
             Label1.Text = "Clientes a importar:" & FormatNumber(Grid1.RowCount.ToString) 'total clientes del excel

@@ -53,15 +53,9 @@ Public Class inv_importa
             ' HDR=Yes makes the first sheet row the column headers, so it is never imported as an
             ' article.
             lc_conexion = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" + lc_archivo + ";Extended Properties='Excel 8.0;HDR=Yes'" 'Ahora usas el nombre de la hoja de trabajo antes de utilizar los rangos
-            Dim cnnB As New OleDb.OleDbConnection(lc_conexion)
-            Dim cdm As New OleDb.OleDbCommand("SELECT * FROM [" & hoja.Text & "$]")
             Dim resultado As DataSet = New DataSet
-            Dim DataB As New OleDb.OleDbDataAdapter()
             Dim tablaB As New DataTable
-            cnnB.Open()
-            cdm.Connection = cnnB
-            DataB.SelectCommand = cdm
-            Dim liConta As Integer = DataB.Fill(resultado)
+            resultado.Tables.Add(Microsoft.Office.Interop.Excel.Workbook.ReadSheet(lc_archivo, hoja.Text))
             tablaB = resultado.Tables(0)
 
             Grid1.DataSource = tablaB
