@@ -1080,7 +1080,6 @@ Partial Class Principal
         Me.txtNro.SetBounds(767, 472, 60, 24)
         Me.txtNro.Text = "Artículos"
         Me.PictureBox9.SetBounds(833, 472, 40, 40)
-        Me.ShapeContainer3.SetBounds(6, 518, 300, 10)
         Me.btnNuevo.SetBounds(6, 534, 110, 28)
         Me.btnNuevo.Text = "Nuevo (F6)"
         Me.btnTablas.SetBounds(122, 534, 110, 28)
@@ -1869,7 +1868,6 @@ Partial Class Principal
         Me.permisos.SetBounds(462, 70, 480, 300)
         Me.Guarda_privilegios.SetBounds(6, 376, 149, 28)
         Me.Guarda_privilegios.Text = "Guardar privilegios"
-        Me.ShapeContainer2.SetBounds(161, 376, 400, 10)
         '
         'Panel3
         '
@@ -2080,7 +2078,6 @@ Partial Class Principal
         Me.Label96.Text = "Label96"
         Me.Label97.SetBounds(128, 212, 55, 20)
         Me.Label97.Text = "Label97"
-        Me.ShapeContainer4.SetBounds(189, 212, 400, 10)
         '
         'GroupBox1
         '
@@ -2539,7 +2536,6 @@ Partial Class Principal
         Me.btnConsultarDetalle.Text = "btnConsultarDetalle"
         Me.TabControl5.DrawMode = TabDrawMode.OwnerDrawFixed
         Me.TabControl5.SetBounds(6, 290, 400, 60)
-        Me.shcDetalle.SetBounds(412, 290, 400, 10)
         '
         'grbFiltrosDetalle
         '
@@ -2800,7 +2796,6 @@ Partial Class Principal
         Me.Label14.Text = "Label14"
         Me.Label2.SetBounds(128, 582, 50, 20)
         Me.Label2.Text = "Label2"
-        Me.ShapeContainer1.SetBounds(184, 582, 600, 10)
         '
         'GroupBox20
         '
