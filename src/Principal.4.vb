@@ -167,8 +167,8 @@ Partial Public Class Principal
                 lector3 = sqlcmd2.ExecuteReader()
                 dtTable3 = New DataTable()
                 dtTable3.Load(CType(lector3, IDataReader))
-                If Not IsDBNull(dtTable3.Rows(0)("Suma_de_Existencia_Verificado")) Then
-                    lblExistenciaFisicaVerificado.Text = "Existencia física verificado: " & Format(dtTable3.Rows(0)("Suma_de_Existencia_Verificado"), Trim(txtCantidad.Text) & "" & ModGlobal.Formato)
+                If Not IsDBNull(dtTable3.Rows(0)(0)) Then
+                    lblExistenciaFisicaVerificado.Text = "Existencia física verificado: " & Format(dtTable3.Rows(0)(0), Trim(txtCantidad.Text) & "" & ModGlobal.Formato)
                 Else
                     lblExistenciaFisicaVerificado.Text = "Existencia física verificado: " & Trim(txtCantidad.Text) & "."
                 End If

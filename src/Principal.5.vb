@@ -67,7 +67,7 @@ Partial Public Class Principal
             ' Buscar el importe de Caja que hay en la fecha de busqueda
 
             ' Primero encuentro el último registro de caja 
-            Dim ComandoCajaFecha1 As OdbcCommand = New OdbcCommand("SELECT id_fecha as '_',(importe+importe_tpv) as 'importe' FROM Caja WHERE Tipo='COMPRA' and id_fecha>=? and id_fecha<=? and Tipo=? ORDER BY Codigo_Caja DESC LIMIT 1", Conexion)
+            Dim ComandoCajaFecha1 As OdbcCommand = New OdbcCommand("SELECT id_fecha as '_',(importe+importe_tpv) as 'importe' FROM Caja WHERE id_fecha>=? and id_fecha<=? and Tipo=? ORDER BY Codigo_Caja DESC LIMIT 1", Conexion)
             ComandoCajaFecha1.Parameters.AddWithValue("?", LibDesdefechaGrid)
             ComandoCajaFecha1.Parameters.AddWithValue("?", LibHastaFechaGrid)
             ComandoCajaFecha1.Parameters.AddWithValue("?", cboTipoVentaGrid.Text.ToUpper)
@@ -86,10 +86,9 @@ Partial Public Class Principal
 
 
             ' Buscar el importe de compras en el balance de tienda de hoy (tambien en tipo caja)
-            Dim ComandoCajaFecha2 As OdbcCommand = New OdbcCommand("SELECT id_fecha as '_',(importe+importe_tpv) as 'importe' FROM Caja WHERE Tipo='COMPRA' and id_fecha>=? and id_fecha<=? and Tipo=? ORDER BY Codigo_Caja DESC LIMIT 1", Conexion)
+            Dim ComandoCajaFecha2 As OdbcCommand = New OdbcCommand("SELECT id_fecha as '_',(importe+importe_tpv) as 'importe' FROM Caja WHERE Tipo='COMPRA' and id_fecha>=? and id_fecha<=? ORDER BY Codigo_Caja DESC LIMIT 1", Conexion)
             ComandoCajaFecha2.Parameters.AddWithValue("?", LibDesdefechaGrid)
             ComandoCajaFecha2.Parameters.AddWithValue("?", LibHastaFechaGrid)
-            ComandoCajaFecha2.Parameters.AddWithValue("?", cboTipoVentaGrid.Text.ToUpper)
             Dim DR2 As OdbcDataReader = ComandoCajaFecha2.ExecuteReader
             Dim DT2 As New DataTable
             DT2.Load(DR2)

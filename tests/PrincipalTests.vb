@@ -18,6 +18,15 @@ Public Class PrincipalTests
         Return vista
     End Function
 
+    ''' <summary>Brings forward the pages that hold the control, as a user does before using it.</summary>
+    Private Shared Sub Mostrar(ByVal control As Control)
+        Dim c = control
+        While c IsNot Nothing
+            If TypeOf c Is TabPage Then CType(c.Parent, TabControl).SelectedTab = c
+            c = c.Parent
+        End While
+    End Sub
+
     <Fact>
     Public Sub ElArranqueAbreValidarYDespuesLaVentanaPrincipalConTodasSusFichas()
         Dim app As New Global.PelbeTia.My.MyApplication()
@@ -104,6 +113,41 @@ Public Class PrincipalTests
             f.btnImprimirRequisicion.PerformClick()
             Assert.Equal(1, f.dtgReporteRequisicion.Rows.Count)
             Assert.Equal("A1", f.dtgReporteRequisicion.Rows(0).Cells("Codigo_Producto").Value)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LasDiferenciasDelConteoSeSumanEnElPeriodo()
+        Vaciar("Registros")
+        Ejecutar("INSERT INTO Registros (Codigo_Producto, Fecha, Existencia_Verificado, Diferencia) VALUES ('A1', '03/05/2026', 4, -1), ('B2', '03/09/2026', 6, 2), ('C3', '04/01/2026', 9, 9)")
+        Using f As New Principal()
+            f.Show()
+            Mostrar(f.btnBuscarDiferenciaFecha)
+            f.txtFechaInicio.Value = #3/1/2026#
+            f.txtFechaFin.Value = #3/31/2026#
+            f.btnBuscarDiferenciaFecha.PerformClick()
+            Assert.Equal(2, f.dtgRegistro.Rows.Count)
+            Assert.EndsWith(" 10.00", f.lblExistenciaFisicaVerificado.Text)
+            Assert.EndsWith(" 1.00", f.lblDiferenciaGeneral2.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ElLibroDeVentasDaLoDelTipoYLaUltimaCompraDelPeriodo()
+        Vaciar("Caja")
+        Ejecutar("INSERT INTO Caja (Codigo_contador, codigo_ticket, Producto, Fecha, id_fecha, Cantidad, Precio, Tipo, importe, importe_tpv) VALUES " &
+                 "(1, 1, 'ARROZ', '2026-03-05', '2026-03-05', 2, 10, 'VENTA', 20, 5), (2, 2, 'FRIJOL', '2026-03-06', '2026-03-06', 3, 10, 'COMPRA', 30, 0), " &
+                 "(3, 3, 'SAL', '2026-04-06', '2026-04-06', 1, 10, 'VENTA', 99, 0)")
+        Using f As New Principal()
+            f.Show()
+            Mostrar(f.btnBuscaLibVenta)
+            f.dpkDesdeFechaGrid.Value = #3/1/2026#
+            f.dpkHastaFechaGrid.Value = #3/31/2026#
+            f.cboTipoVentaGrid.Text = "venta"
+            f.btnBuscaLibVenta.PerformClick()
+            Assert.Equal("ARROZ", f.gridLibVentas.Rows(0).Cells("Producto").Value)
+            Assert.EndsWith(" 25.00", f.lbImporteVentas.Text)
+            Assert.EndsWith(" 30.00", f.lblBalanceGrid.Text)
         End Using
     End Sub
 
