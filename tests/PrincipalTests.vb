@@ -62,12 +62,13 @@ Public Class PrincipalTests
     End Sub
 
     <Fact>
-    Public Sub LaFichaDeClientesListaLosClientesYLosBuscaPorNombre()
+    Public Sub F4LlevaALosClientesQueSeListanYSeBuscanPorNombre()
         Vaciar("Tclientes")
         Ejecutar("INSERT INTO Tclientes (nombre_cliente, domicilio) VALUES ('ANA RUIZ', 'Centro 1'), ('LUIS PEREZ', 'Norte 2')")
         Using f As New Principal()
             f.Show()
-            f.FICHAS.SelectedIndex = 3
+            GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {New KeyEventArgs(Keys.F4)})
+            Assert.Same(f.TabPage4, f.FICHAS.SelectedTab)
             Assert.Equal(2, f.cliGrid.Rows.Count)
             f.bcliente.Text = "RUIZ"
             Assert.Equal(1, f.cliGrid.Rows.Count)
