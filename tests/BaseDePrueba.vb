@@ -1,3 +1,5 @@
+<Assembly: BaseDeDatosDePrueba()>
+
 ''' <summary>
 ''' The test database pelbetia_prueba (tests/run.sh loads src/base.sql into it): plain SQL for
 ''' laying out the rows a test needs and reading back what a job stored.
@@ -28,3 +30,17 @@ Public Module BaseDePrueba
         Next
     End Sub
 End Module
+
+''' <summary>
+''' Before each test: Mono gives the program the settings of the program that started it (the test
+''' runner), so the connection would fall back to its built-in database; take the test database
+''' from this test assembly's config instead.
+''' </summary>
+Public Class BaseDeDatosDePrueba
+    Inherits Xunit.Sdk.BeforeAfterTestAttribute
+
+    Public Overrides Sub Before(ByVal metodo As System.Reflection.MethodInfo)
+        Dim seccion = CType(Configuration.ConfigurationManager.GetSection("applicationSettings/PelbeTia.My.MySettings"), Configuration.ClientSettingsSection)
+        PelbeTia.My.MySettings.Default("CadenaConexion") = seccion.Settings.Get("CadenaConexion").Value.ValueXml.InnerText
+    End Sub
+End Class
