@@ -1,4 +1,5 @@
 Imports System.Drawing.Printing
+Imports System.Data.Odbc
 Imports System.Windows.Forms
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
@@ -210,5 +211,207 @@ Partial Public Class bienvenido
             ' and the child controls.
             MyBase.Dispose(disposing)
         End Try
+    End Sub
+
+    ''' <summary>The cashier whose permissions the cajeros step shows (codigo of cajeros), or Nothing.</summary>
+    Private codigo_cajero As Object
+
+    ''' <summary>
+    ''' Where each step's values go, as the rest of the program reads them: the table, its columns and
+    ''' the control of each column. re_impresion is the settings row Principal_Load reads (company,
+    ''' RFC, logo in empre, printer in pais, copies); datos_de_emp is what facturar prints; Configuracion
+    ''' takes the ticket lines and sizes with the same columns as Principal's btnGuardaDatos.
+    ''' </summary>
+    Private Function Campos() As Object()()
+        Return New Object()() { _
+            New Object() {"re_impresion", "nombrec,rfc,empre,pais,cantidad_copias", NEGOCIO, rfc, logo, imp_instaladas, NumericUpDown5}, _
+            New Object() {"datos_de_emp", "nombre_com,calle,telefono,responsable", NEGOCIO, domicilio, telefono, responsable}, _
+            New Object() {"Configuracion", "tamletra_ticket,product_fullname,exempl_ivainclient_pctdiscount,codigo_descuento,license_mode,Tienda,codigo_unidades,Localidad,Provincia", _
+                          NumericUpDown3, NumericUpDown2, Ticket1, Ticket2, Ticket3, Ticket4, Ticket5, Ticket6, Ticket7}}
+    End Function
+
+    ''' <summary>True while nothing has been set up: the settings row that the main window reads is missing.</summary>
+    Public Shared Function Pendiente() As Boolean
+        Using cn As OdbcConnection = BaseDatos.conexion(), cmd As New OdbcCommand("SELECT COUNT(*) FROM re_impresion", cn)
+            Return CInt(cmd.ExecuteScalar()) = 0
+        End Using
+    End Function
+
+    Private Sub bienvenido_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        For Each nombre As String In PrinterSettings.InstalledPrinters
+            imp_instaladas.Items.Add(nombre)
+        Next
+        imp_instaladas.SelectedItem = New PrinterSettings().PrinterName
+        For Each familia As FontFamily In FontFamily.Families
+            fuentes.Items.Add(familia.Name)
+        Next
+        fuentes.SelectedItem = Font.FontFamily.Name
+        Using cn As OdbcConnection = BaseDatos.conexion()
+            For Each campo As Object() In Campos()
+                Dim fila As DataTable = Leer(cn, "SELECT " & campo(1) & " FROM " & campo(0))
+                For i As Integer = 2 To campo.Length - 1
+                    If fila.Rows.Count > 0 AndAlso Not IsDBNull(fila.Rows(0)(i - 2)) Then Mostrar(campo(i), fila.Rows(0)(i - 2))
+                Next
+            Next
+            Dim pagos As DataTable = Leer(cn, "SELECT nombre FROM forma_pago")
+            For Each casilla As CheckBox In New CheckBox() {efectivo, tarjeta, vales, credito, dolares}
+                If pagos.Rows.Count > 0 Then casilla.Checked = pagos.Select("nombre = '" & casilla.Text & "'").Length > 0
+            Next
+        End Using
+        CargarCajeros()
+        fichas.SelectedIndex = 0
+        fichas_SelectedIndexChanged(fichas, EventArgs.Empty)
+        prapido_CheckedChanged(prapido, EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Shows a stored value in its control; a printer stored as NINGUNA means no ticket printing.</summary>
+    Private Sub Mostrar(ByVal control As Control, ByVal valor As Object)
+        If TypeOf control Is NumericUpDown Then
+            Dim numero As NumericUpDown = control
+            numero.Value = Math.Min(numero.Maximum, Math.Max(numero.Minimum, CDec(valor)))
+        ElseIf control Is imp_instaladas AndAlso valor = "NINGUNA" Then
+            impresora.Checked = False
+        Else
+            control.Text = valor
+        End If
+    End Sub
+
+    Private Function Dato(ByVal control As Control) As Object
+        If TypeOf control Is NumericUpDown Then Return CType(control, NumericUpDown).Value
+        If control Is imp_instaladas AndAlso Not impresora.Checked Then Return "NINGUNA"
+        Return control.Text.Trim
+    End Function
+
+    Private Function Leer(ByVal cn As OdbcConnection, ByVal sql As String, ByVal ParamArray valores() As Object) As DataTable
+        Dim tabla As New DataTable
+        Using cmd As New OdbcCommand(sql, cn)
+            For Each v In valores
+                cmd.Parameters.AddWithValue("?", v)
+            Next
+            tabla.Load(cmd.ExecuteReader())
+        End Using
+        Return tabla
+    End Function
+
+    Private Sub Ejecutar(ByVal cn As OdbcConnection, ByVal sql As String, ByVal ParamArray valores() As Object)
+        Using cmd As New OdbcCommand(sql, cn)
+            For Each v In valores
+                cmd.Parameters.AddWithValue("?", v)
+            Next
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Private Sub CargarCajeros()
+        Using cn As OdbcConnection = BaseDatos.conexion()
+            cajeroGrid.DataSource = Leer(cn, "SELECT codigo, nombre, apodo, telefono FROM cajeros ORDER BY nombre")
+        End Using
+    End Sub
+
+    Private Sub fichas_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles fichas.SelectedIndexChanged
+        atras.Enabled = fichas.SelectedIndex > 0
+        siguiente.Text = If(fichas.SelectedTab Is listo, "Terminar", "Siguiente >")
+    End Sub
+
+    Private Sub atras_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles atras.Click
+        fichas.SelectedIndex -= 1
+    End Sub
+
+    ''' <summary>
+    ''' Goes to the next step; past the datos step the business name is required. On the last step it
+    ''' saves everything and closes.
+    ''' </summary>
+    Private Sub siguiente_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles siguiente.Click
+        If NEGOCIO.Text.Trim = "" AndAlso fichas.SelectedIndex >= fichas.TabPages.IndexOf(datos) Then
+            fichas.SelectedTab = datos
+            MessageBox.Show("Escriba el nombre del negocio", "Bienvenido", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+            NEGOCIO.Focus()
+        ElseIf fichas.SelectedTab Is listo Then
+            Guardar()
+            DialogResult = DialogResult.OK
+            Close()
+        Else
+            fichas.SelectedIndex += 1
+        End If
+    End Sub
+
+    Private Sub Guardar()
+        Using cn As OdbcConnection = BaseDatos.conexion()
+            For Each campo As Object() In Campos()
+                Dim columnas() As String = campo(1).Split(","c)
+                Dim sql As String = "UPDATE " & campo(0) & " SET " & String.Join("=?,", columnas) & "=?"
+                If Leer(cn, "SELECT COUNT(*) FROM " & campo(0)).Rows(0)(0) = 0 Then
+                    sql = "INSERT INTO " & campo(0) & " (" & campo(1) & ") VALUES (" & String.Join(",", Enumerable.Repeat("?", columnas.Length)) & ")"
+                End If
+                Dim valores As New List(Of Object)
+                For i As Integer = 2 To campo.Length - 1
+                    valores.Add(Dato(campo(i)))
+                Next
+                Ejecutar(cn, sql, valores.ToArray())
+            Next
+            For Each casilla As CheckBox In New CheckBox() {efectivo, tarjeta, vales, credito, dolares}
+                Ejecutar(cn, "DELETE FROM forma_pago WHERE nombre=?", casilla.Text)
+                If casilla.Checked Then Ejecutar(cn, "INSERT INTO forma_pago (nombre) VALUES (?)", casilla.Text)
+            Next
+        End Using
+        GuardarPermisos()
+    End Sub
+
+    ''' <summary>The permission boxes of the permisos pages; each is stored under its control name.</summary>
+    Private Function Casillas() As IEnumerable(Of CheckBox)
+        Return New GroupBox() {ccaja, cinventario, cventas, cclientes, cconfiguracion}.SelectMany(Function(g) g.Controls.OfType(Of CheckBox)())
+    End Function
+
+    Private Sub GuardarPermisos()
+        If codigo_cajero Is Nothing Then Return
+        Using cn As OdbcConnection = BaseDatos.conexion()
+            Ejecutar(cn, "DELETE FROM permisos WHERE codigo=?", codigo_cajero)
+            For Each casilla As CheckBox In Casillas()
+                If casilla.Checked Then Ejecutar(cn, "INSERT INTO permisos (codigo, permiso) VALUES (?,?)", codigo_cajero, casilla.Name)
+            Next
+        End Using
+    End Sub
+
+    ''' <summary>Keeps the permissions of the cashier left, then shows those of the one chosen.</summary>
+    Private Sub cajeroGrid_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cajeroGrid.SelectionChanged
+        GuardarPermisos()
+        codigo_cajero = Nothing
+        cajero.Text = ""
+        If cajeroGrid.CurrentRow Is Nothing Then Return
+        codigo_cajero = cajeroGrid.CurrentRow.Cells("codigo").Value
+        cajero.Text = cajeroGrid.CurrentRow.Cells("apodo").Value.ToString
+        Using cn As OdbcConnection = BaseDatos.conexion()
+            Dim dados As DataTable = Leer(cn, "SELECT permiso FROM permisos WHERE codigo=?", codigo_cajero)
+            For Each casilla As CheckBox In Casillas()
+                casilla.Checked = dados.Select("permiso = '" & casilla.Name & "'").Length > 0
+            Next
+        End Using
+    End Sub
+
+    Private Sub Button35_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button35.Click
+        If codigo_cajero Is Nothing Then Return
+        Using cn As OdbcConnection = BaseDatos.conexion()
+            Ejecutar(cn, "DELETE FROM permisos WHERE codigo=?", codigo_cajero)
+            Ejecutar(cn, "DELETE FROM cajeros WHERE codigo=?", codigo_cajero)
+        End Using
+        codigo_cajero = Nothing
+        CargarCajeros()
+    End Sub
+
+    Private Sub Button37_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button37.Click
+        Using dialogo As New OpenFileDialog
+            dialogo.Filter = "Imágenes|*.bmp;*.jpg;*.jpeg;*.png;*.gif"
+            If dialogo.ShowDialog() = DialogResult.OK Then
+                logo.Text = dialogo.FileName
+                flogo.ImageLocation = dialogo.FileName
+            End If
+        End Using
+    End Sub
+
+    ''' <summary>Quick charge: its own options (ticket, drawer, copies) apply only while it is on.</summary>
+    Private Sub prapido_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles prapido.CheckedChanged
+        CheckBox1.Enabled = prapido.Checked
+        CheckBox2.Enabled = prapido.Checked
+        NumericUpDown1.Enabled = prapido.Checked
     End Sub
 End Class
