@@ -213,12 +213,12 @@ Partial Public Class bienvenido
         End Try
     End Sub
 
-    ''' <summary>The cashier whose permissions the cajeros step shows (codigo of cajeros), or Nothing.</summary>
-    Private codigo_cajero As Object
+    ''' <summary>The cashier whose permissions the cajeros step shows (codigo of cajeros), or 0.</summary>
+    Private codigo_cajero As Integer
 
     ''' <summary>
-    ''' Where each step's values go, as the rest of the program reads them: the table, its columns and
-    ''' the control of each column. re_impresion is the settings row Principal_Load reads (company,
+    ''' Where each step's values go, as the rest of the program reads them: the table (one row each,
+    ''' laid by base.sql), its columns and the control of each column. re_impresion is the settings row Principal_Load reads (company,
     ''' RFC, logo in empre, printer in pais, copies); datos_de_emp is what facturar prints; Configuracion
     ''' takes the ticket lines and sizes with the same columns as Principal's btnGuardaDatos.
     ''' </summary>
@@ -230,9 +230,9 @@ Partial Public Class bienvenido
                           NumericUpDown3, NumericUpDown2, Ticket1, Ticket2, Ticket3, Ticket4, Ticket5, Ticket6, Ticket7}}
     End Function
 
-    ''' <summary>True while nothing has been set up: the settings row that the main window reads is missing.</summary>
+    ''' <summary>True while nothing has been set up: the settings row that the main window reads has no business name.</summary>
     Public Shared Function Pendiente() As Boolean
-        Using cn As OdbcConnection = BaseDatos.conexion(), cmd As New OdbcCommand("SELECT COUNT(*) FROM re_impresion", cn)
+        Using cn As OdbcConnection = BaseDatos.conexion(), cmd As New OdbcCommand("SELECT COUNT(*) FROM re_impresion WHERE nombrec <> ''", cn)
             Return CInt(cmd.ExecuteScalar()) = 0
         End Using
     End Function
@@ -248,9 +248,9 @@ Partial Public Class bienvenido
         fuentes.SelectedItem = Font.FontFamily.Name
         Using cn As OdbcConnection = BaseDatos.conexion()
             For Each campo As Object() In Campos()
-                Dim fila As DataTable = Leer(cn, "SELECT " & campo(1) & " FROM " & campo(0))
+                Dim fila As DataTable = Leer(cn, "SELECT " & CStr(campo(1)) & " FROM " & CStr(campo(0)))
                 For i As Integer = 2 To campo.Length - 1
-                    If fila.Rows.Count > 0 AndAlso Not IsDBNull(fila.Rows(0)(i - 2)) Then Mostrar(campo(i), fila.Rows(0)(i - 2))
+                    If fila.Rows.Count > 0 AndAlso fila.Rows(0)(i - 2).ToString <> "" Then Mostrar(campo(i), fila.Rows(0)(i - 2))
                 Next
             Next
             Dim pagos As DataTable = Leer(cn, "SELECT nombre FROM forma_pago")
@@ -338,20 +338,15 @@ Partial Public Class bienvenido
     Private Sub Guardar()
         Using cn As OdbcConnection = BaseDatos.conexion()
             For Each campo As Object() In Campos()
-                Dim columnas() As String = campo(1).Split(","c)
-                Dim sql As String = "UPDATE " & campo(0) & " SET " & String.Join("=?,", columnas) & "=?"
-                If Leer(cn, "SELECT COUNT(*) FROM " & campo(0)).Rows(0)(0) = 0 Then
-                    sql = "INSERT INTO " & campo(0) & " (" & campo(1) & ") VALUES (" & String.Join(",", Enumerable.Repeat("?", columnas.Length)) & ")"
-                End If
                 Dim valores As New List(Of Object)
                 For i As Integer = 2 To campo.Length - 1
                     valores.Add(Dato(campo(i)))
                 Next
-                Ejecutar(cn, sql, valores.ToArray())
+                Ejecutar(cn, "UPDATE " & CStr(campo(0)) & " SET " & CStr(campo(1)).Replace(",", "=?,") & "=?", valores.ToArray())
             Next
             For Each casilla As CheckBox In New CheckBox() {efectivo, tarjeta, vales, credito, dolares}
                 Ejecutar(cn, "DELETE FROM forma_pago WHERE nombre=?", casilla.Text)
-                If casilla.Checked Then Ejecutar(cn, "INSERT INTO forma_pago (nombre) VALUES (?)", casilla.Text)
+                If casilla.Checked Then Ejecutar(cn, "INSERT INTO forma_pago (idforma_pago, nombre) SELECT COALESCE(MAX(idforma_pago), 0) + 1, ? FROM forma_pago", casilla.Text)
             Next
         End Using
         GuardarPermisos()
@@ -363,7 +358,7 @@ Partial Public Class bienvenido
     End Function
 
     Private Sub GuardarPermisos()
-        If codigo_cajero Is Nothing Then Return
+        If codigo_cajero = 0 Then Return
         Using cn As OdbcConnection = BaseDatos.conexion()
             Ejecutar(cn, "DELETE FROM permisos WHERE codigo=?", codigo_cajero)
             For Each casilla As CheckBox In Casillas()
@@ -375,7 +370,7 @@ Partial Public Class bienvenido
     ''' <summary>Keeps the permissions of the cashier left, then shows those of the one chosen.</summary>
     Private Sub cajeroGrid_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cajeroGrid.SelectionChanged
         GuardarPermisos()
-        codigo_cajero = Nothing
+        codigo_cajero = 0
         cajero.Text = ""
         If cajeroGrid.CurrentRow Is Nothing Then Return
         codigo_cajero = cajeroGrid.CurrentRow.Cells("codigo").Value
@@ -389,12 +384,12 @@ Partial Public Class bienvenido
     End Sub
 
     Private Sub Button35_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button35.Click
-        If codigo_cajero Is Nothing Then Return
+        If codigo_cajero = 0 Then Return
         Using cn As OdbcConnection = BaseDatos.conexion()
             Ejecutar(cn, "DELETE FROM permisos WHERE codigo=?", codigo_cajero)
             Ejecutar(cn, "DELETE FROM cajeros WHERE codigo=?", codigo_cajero)
         End Using
-        codigo_cajero = Nothing
+        codigo_cajero = 0
         CargarCajeros()
     End Sub
 
