@@ -250,7 +250,7 @@ Partial Public Class bienvenido
             For Each campo As Object() In Campos()
                 Dim fila As DataTable = Leer(cn, "SELECT " & CStr(campo(1)) & " FROM " & CStr(campo(0)))
                 For i As Integer = 2 To campo.Length - 1
-                    If fila.Rows.Count > 0 AndAlso fila.Rows(0)(i - 2).ToString <> "" Then Mostrar(campo(i), fila.Rows(0)(i - 2))
+                    If fila.Rows.Count > 0 AndAlso Not {"", "0"}.Contains(fila.Rows(0)(i - 2).ToString) Then Mostrar(campo(i), fila.Rows(0)(i - 2))
                 Next
             Next
             Dim pagos As DataTable = Leer(cn, "SELECT nombre FROM forma_pago")
@@ -264,7 +264,10 @@ Partial Public Class bienvenido
         prapido_CheckedChanged(prapido, EventArgs.Empty)
     End Sub
 
-    ''' <summary>Shows a stored value in its control; a printer stored as NINGUNA means no ticket printing.</summary>
+    ''' <summary>
+    ''' Shows a stored value in its control (the blank row of base.sql holds '' and 0, which stay unshown); a
+    ''' printer stored as NINGUNA means no ticket printing.
+    ''' </summary>
     Private Sub Mostrar(ByVal control As Control, ByVal valor As Object)
         If TypeOf control Is NumericUpDown Then
             Dim numero As NumericUpDown = control
@@ -305,6 +308,7 @@ Partial Public Class bienvenido
     Private Sub CargarCajeros()
         Using cn As OdbcConnection = BaseDatos.conexion()
             cajeroGrid.DataSource = Leer(cn, "SELECT codigo, nombre, apodo, telefono FROM cajeros ORDER BY nombre")
+            cajeroGrid.Columns("codigo").Visible = False
         End Using
     End Sub
 
