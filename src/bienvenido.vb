@@ -218,9 +218,10 @@ Partial Public Class bienvenido
 
     ''' <summary>
     ''' Where each step's values go, as the rest of the program reads them: the table (one row each,
-    ''' laid by base.sql), its columns and the control of each column. re_impresion is the settings row Principal_Load reads (company,
-    ''' RFC, logo in empre, printer in pais, copies); datos_de_emp is what facturar prints; Configuracion
-    ''' takes the ticket lines and sizes with the same columns as Principal's btnGuardaDatos.
+    ''' laid by base.sql), its columns and the control of each column. re_impresion is the settings
+    ''' row Principal_Load reads (company, RFC, logo in empre, printer in pais, copies); datos_de_emp
+    ''' is what facturar prints; Configuracion takes the ticket lines and sizes in the same columns
+    ''' as Principal's btnGuardaDatos.
     ''' </summary>
     Private Function Campos() As Object()()
         Return New Object()() { _
@@ -380,15 +381,15 @@ Partial Public Class bienvenido
         codigo_cajero = cajeroGrid.CurrentRow.Cells("codigo").Value
         cajero.Text = cajeroGrid.CurrentRow.Cells("apodo").Value.ToString
         Using cn As OdbcConnection = BaseDatos.conexion()
-            Dim dados As DataTable = Leer(cn, "SELECT permiso FROM permisos WHERE codigo=?", codigo_cajero)
+            Dim suyos As DataTable = Leer(cn, "SELECT permiso FROM permisos WHERE codigo=?", codigo_cajero)
             For Each casilla As CheckBox In Casillas()
-                casilla.Checked = dados.Select("permiso = '" & casilla.Name & "'").Length > 0
+                casilla.Checked = suyos.Select("permiso = '" & casilla.Name & "'").Length > 0
             Next
         End Using
     End Sub
 
     Private Sub Button35_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button35.Click
-        If codigo_cajero = 0 Then Return
+        If codigo_cajero = 0 OrElse MessageBox.Show("¿Quitar al cajero " & cajero.Text & "?", "Cajeros", MessageBoxButtons.YesNo) = DialogResult.No Then Return
         Using cn As OdbcConnection = BaseDatos.conexion()
             Ejecutar(cn, "DELETE FROM permisos WHERE codigo=?", codigo_cajero)
             Ejecutar(cn, "DELETE FROM cajeros WHERE codigo=?", codigo_cajero)
