@@ -408,6 +408,21 @@ Partial Public Class bienvenido
         End Using
     End Sub
 
+    ''' <summary>A test ticket with the lines written, on the chosen printer, as many copies as asked.</summary>
+    Private Sub Button26_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button26.Click
+        For copia As Integer = 1 To NumericUpDown5.Value
+            Dim prueba As New Global.PelbeTia.ticket
+            For Each linea As TextBox In New TextBox() {Ticket1, Ticket2, Ticket3, Ticket4}
+                prueba.AnadirLineaCabeza(linea.Text)
+            Next
+            prueba.AnadirElemento("1", "Producto de prueba", "10.00")
+            For Each linea As TextBox In New TextBox() {Ticket5, Ticket6, Ticket7}
+                prueba.AnadeLineaAlPie(linea.Text)
+            Next
+            prueba.ImprimeTicket(imp_instaladas.Text)
+        Next
+    End Sub
+
     ''' <summary>Quick charge: its own options (ticket, drawer, copies) apply only while it is on.</summary>
     Private Sub prapido_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles prapido.CheckedChanged
         CheckBox1.Enabled = prapido.Checked
