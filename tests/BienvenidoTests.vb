@@ -2,16 +2,6 @@ Imports PelbeTia
 
 ''' <summary>The first-run wizard: its steps, what finishing it stores, and the required business name.</summary>
 Public Class BienvenidoTests
-    ''' <summary>
-    ''' Mono reads the program's settings from the entry program's config, which a test run has not,
-    ''' so the connection would fall back to the built-in database: take the test database from this
-    ''' test config instead.
-    ''' </summary>
-    Shared Sub New()
-        Dim seccion = CType(Configuration.ConfigurationManager.GetSection("applicationSettings/PelbeTia.My.MySettings"), Configuration.ClientSettingsSection)
-        PelbeTia.My.MySettings.Default("CadenaConexion") = seccion.Settings.Get("CadenaConexion").Value.ValueXml.InnerText
-    End Sub
-
     ''' <summary>Opens the wizard on a database where nothing is set up (the rows base.sql lays).</summary>
     Private Function Abrir() As bienvenido
         Ejecutar("UPDATE re_impresion SET nombrec='', rfc='', pais=''")
