@@ -12,6 +12,7 @@ Partial Public Class Principal
     ''' unfilled. The Finally block still disposes the connection.
     ''' </summary>
     Private Sub Principal_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If bienvenido.Pendiente() Then bienvenido.ShowDialog()
 
         ' Each listed label gets the configured font family at 10 points, regular style.
         Label85.Font = New Font(clave.mifuente, 10, FontStyle.Regular)
