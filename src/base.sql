@@ -697,3 +697,11 @@ CREATE TABLE IF NOT EXISTS permisos (
   permiso VARCHAR(40) NOT NULL,
   PRIMARY KEY (codigo, permiso)
 ) DEFAULT CHARSET=utf8mb4;
+
+-- ------------------------------------------------------------------------------------------ inv
+-- orden_venta lists the order's products (unit, list, code, quantity, cost) from pos_transaction_XY.
+ALTER TABLE pos_transaction_XY ADD COLUMN IF NOT EXISTS tran_unidad VARCHAR(20),
+  ADD COLUMN IF NOT EXISTS tran_lista VARCHAR(30), ADD COLUMN IF NOT EXISTS tran_prod_codigo VARCHAR(30),
+  ADD COLUMN IF NOT EXISTS tran_cantidad DECIMAL(12,3);
+-- inv_buscar shows column 2 of tb_producto as the product's date (lbl_tinv, dd/MM/yyyy).
+ALTER TABLE tb_producto ADD COLUMN IF NOT EXISTS pro_fecha DATE NOT NULL DEFAULT (CURRENT_DATE) AFTER pro_descripcion;

@@ -52,13 +52,13 @@ Public Class inv_ajustar
             insertar.Parameters.AddWithValue("@hora", a)
             insertar.Parameters.AddWithValue("@tipo", tipoTrans)
             okk = insertar.ExecuteNonQuery
-            Dim selecordenada As New OdbcCommand("Select * from poscr_fechak_xcr", conn)
+            Dim selecordenada As New OdbcCommand("Select * from POSCR_FECHAK_XCR", conn)
             Dim tventas As OdbcDataReader = selecordenada.ExecuteReader
             Dim datatablevent As New DataTable
             datatablevent.Load(tventas)
             ' Rebinding replaces the previous grid rows.
             orden_venta.productos.DataSource = datatablevent
-            Dim selecf As New OdbcCommand("SELECT (Select sum (transs.tran_valor) from pos_transaction_XY as transs)as valor,count(*) as resultadoventa from pos_transaction_XY", conn)
+            Dim selecf As New OdbcCommand("SELECT (Select sum(transs.tran_valor) from pos_transaction_XY as transs)as valor,count(*) as resultadoventa from pos_transaction_XY", conn)
             Dim valorventas As OdbcDataReader = selecf.ExecuteReader
             Dim tablaValores As New DataTable
             tablaValores.Load(valorventas)

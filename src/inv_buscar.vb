@@ -147,9 +147,9 @@ Public Class inv_buscar
                         Dim dataReader1 As OdbcDataReader = command1.ExecuteReader()
                         Dim dt1 As DataTable = New DataTable()
                         dt1.Load(dataReader1)
-                        sucursal1.stock_producto.Text = Format(dt1.Rows(0).Item("pro_nstock"), Trim(sucursal1.cant_decimales.Text) & "N")
+                        sucursal1.stock_producto.Text = Format(dt1.Rows(0).Item("pro_nstock"), "N" & Trim(sucursal1.cant_decimales.Text))
 
-                        sucursal1.cboUnidad.Text = "UNIDAD MEDIDA :" & Format(dt1.Rows(0).Item("uni_descripcion"), Trim(sucursal1.cant_decimales.Text) & "N")
+                        sucursal1.cboUnidad.Text = "UNIDAD MEDIDA :" & dt1.Rows(0).Item("uni_descripcion")
                         ' Column index 2 of tb_producto is shown as a date. Reordering the table's
                         ' columns changes what this label shows.
                         sucursal1.lbl_tinv.Text = Format(dt1.Rows(0).Item(2), "dd/MM/yyyy")
@@ -350,9 +350,9 @@ Public Class inv_buscar
                         Dim dataReader1 As OdbcDataReader = command1.ExecuteReader()
                         Dim dt1 As DataTable = New DataTable()
                         dt1.Load(dataReader1)
-                        sucursal1.stock_producto.Text = Format(dt1.Rows(0).Item("pro_nstock"), Trim(sucursal1.cant_decimales.Text) & "N")
+                        sucursal1.stock_producto.Text = Format(dt1.Rows(0).Item("pro_nstock"), "N" & Trim(sucursal1.cant_decimales.Text))
 
-                        sucursal1.cboUnidad.Text = "UNIDAD MEDIDA :" & Format(dt1.Rows(0).Item("uni_descripcion"), Trim(sucursal1.cant_decimales.Text) & "N")
+                        sucursal1.cboUnidad.Text = "UNIDAD MEDIDA :" & dt1.Rows(0).Item("uni_descripcion")
                         ' Column index 2 of tb_producto is formatted as a date, as in ok_Click.
                         sucursal1.lbl_tinv.Text = Format(dt1.Rows(0).Item(2), "dd/MM/yyyy")
 
@@ -393,7 +393,6 @@ Public Class inv_buscar
         Else
             Dim foco = sucursal1.cantidad_p.Focus()
         End If
-        Close()
     End Sub
 
 End Class

@@ -7,18 +7,25 @@ Imports System.Data.Odbc
 Public Class orden_venta
 
     Private Sub orden_venta_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        cargar()
+    End Sub
+
+    Private Sub cargar()
         Using cn As OdbcConnection = BaseDatos.conexion()
             Dim tabla As New DataTable
             tabla.Load(New OdbcCommand("SELECT tran_unidad, tran_lista, tran_prod_codigo, tran_cantidad, tran_valor FROM pos_transaction_XY", cn).ExecuteReader)
             productos.DataSource = tabla
             Dim totales As New DataTable
             totales.Load(New OdbcCommand("SELECT sum(tran_valor), count(*) FROM pos_transaction_XY", cn).ExecuteReader)
-            valor.Text = "Valor: $ " & Format(Val("" & totales.Rows(0)(0)), "#,###,##0.00")
+            valor.Text = "Valor: $ " & Format(Val("" & totales.Rows(0)(0)), "#,###,###.#0")
             existencias.Text = "Existencias: " & Format(totales.Rows(0)(1), "###,###,##0")
         End Using
     End Sub
 
     Private Sub ajustar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ajustar.Click
-        If productos.CurrentRow IsNot Nothing Then inv_ajustar.ShowDialog()
+        If productos.CurrentRow Is Nothing Then Exit Sub
+        inv_ajustar.ShowDialog()
+        ' inv_ajustar leaves the movement log in the grid: the products come back for the next adjustment.
+        cargar()
     End Sub
 End Class

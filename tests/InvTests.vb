@@ -67,4 +67,38 @@ Public Class InvTests
         Assert.Equal("Valor: $ 5.00", F.orden_venta.valor.Text)
         F.orden_venta.Close()
     End Sub
+
+    <Fact>
+    Public Sub BuscarProductoYTomarSuPrecio()
+        Vaciar("tb_producto", "tb_unidad")
+        Ejecutar("INSERT INTO tb_unidad (id_unidad) VALUES (1)")
+        Ejecutar("INSERT INTO tb_producto (cod_producto, pro_descripcion, id_unidad, uni_descripcion, pro_control, pro_valor) VALUES ('P1', 'ARROZ', 1, 'KG', 'n', 23.5), ('P9', 'SAL', 1, 'KG', 'n', 9)")
+        F.inv_buscar.Show()
+        F.inv_buscar.producto.Text = "arr"
+        Assert.Equal(1, F.inv_buscar.Grid.Rows.Count)
+        F.inv_buscar.ok.PerformClick()
+        Assert.Equal("ARROZ", F.item_precio.Text)
+        Assert.Equal("KG", F.item_precio.lbl_unidad.Text)
+        Assert.Equal(23.5D, F.item_precio.precio_p.Value)
+        F.item_precio.Close()
+    End Sub
+
+    <Fact>
+    Public Sub BuscarProductoDeSucursalSubeSuExistencia()
+        Vaciar("tb_producto", "tb_unidad")
+        ModGlobal.Usuario = "1"
+        Ejecutar("INSERT INTO tb_unidad (id_unidad) VALUES (1)")
+        Ejecutar("INSERT INTO tb_producto (cod_producto, pro_descripcion, id_unidad, uni_descripcion, pro_control, alm_id, id_empresa, pro_nstock, pro_valor, pro_codigobarra, cat_producto1, pro_tentrada) VALUES ('P2', 'FRIJOL', 1, 'KG', 'm', 'CENTRO', 1, 4, 2.5, 0.25, 'NO', 10)")
+        F.sucursal1.Show()
+        F.inv_buscar.Show()
+        F.inv_buscar.ok.PerformClick()
+        ' Stock 4 + 1 = 5 at 2.50 is 12.50, which is 10 before the 25 % of pro_codigobarra.
+        Assert.Equal(10D, CDec(Valor("SELECT pro_nstock FROM tb_producto WHERE cod_producto='P2'")))
+        Assert.Equal(12.5D, CDec(Valor("SELECT pro_precio FROM tb_producto WHERE cod_producto='P2'")))
+        Assert.Equal("10.00", F.sucursal1.stock_producto.Text)
+        Assert.Equal("UNIDAD MEDIDA :KG", F.sucursal1.cboUnidad.Text)
+        Assert.Equal(Date.Today.ToString("dd/MM/yyyy"), F.sucursal1.lbl_tinv.Text)
+        Assert.Equal(10D, CDec(F.sucursal1.Grid.Rows(0).Cells("pro_nstock").Value))
+        F.sucursal1.Close()
+    End Sub
 End Class
