@@ -40,9 +40,8 @@ Public Class ofertas
                 Dim dr As OdbcDataReader = cmx.ExecuteReader()
                 Dim dt As New DataTable()
                 dt.Load(dr)
-                ' The insert runs only when the first row returned for this code has clave equal
-                ' to 1; any other value shows the duplicate message instead.
-                If dt.Rows(0).Item("clave") = 1 Then
+                ' The insert runs only when no row has this code; otherwise the duplicate message shows.
+                If dt.Rows.Count = 0 Then
                     ' ODBC parameters are positional: the names passed to AddWithValue are
                     ' ignored, so their order must match the four ? marks.
                     Dim cmx1 As New OdbcCommand("INSERT INTO productos(producto,contenido,precio,clave) VALUES (?,?,?,?)", cnx)
@@ -64,6 +63,7 @@ Public Class ofertas
                     dt2.Load(dr2)
                     grid.DataSource = dt2
                     grid.Columns(0).Visible = False
+                    eltotal.Text = "Presentaciones  :" & dt2.Rows.Count
                 Else
                     Dim rr As DialogResult = MessageBox.Show("La clave Ya Existe", "SISTEMA", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     clave.Focus()
@@ -92,6 +92,7 @@ Public Class ofertas
                 dt2.Load(dr2)
                 grid.DataSource = dt2
                 grid.Columns(0).Visible = False
+                eltotal.Text = "Presentaciones  :" & dt2.Rows.Count
             End Using
             Dim a As DialogResult = MessageBox.Show("El registro ha sido Eliminado Correctamente ", "SISTEMA", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else

@@ -101,4 +101,26 @@ Public Class InvTests
         Assert.Equal(10D, CDec(F.sucursal1.Grid.Rows(0).Cells("pro_nstock").Value))
         F.sucursal1.Close()
     End Sub
+
+    <Fact>
+    Public Sub AgregarYEliminarOferta()
+        Vaciar("productos")
+        F.ofertas.Show()
+        F.ofertas.clave.Text = "OF1"
+        F.ofertas.Descripcion.Text = "CAJA CON 12"
+        F.ofertas.apartir.Value = 12
+        F.ofertas.precio.Value = 90
+        F.ofertas.Agregar.PerformClick()
+        Assert.Equal(90D, CDec(Valor("SELECT precio FROM productos WHERE clave='OF1' AND producto='CAJA CON 12' AND contenido=12")))
+        Assert.Equal("Presentaciones  :1", F.ofertas.eltotal.Text)
+        ' The same code again is refused.
+        F.ofertas.clave.Text = "OF1"
+        F.ofertas.Agregar.PerformClick()
+        Assert.Equal(1, CInt(Valor("SELECT count(*) FROM productos")))
+        Assert.Contains(Avisos, Function(a) a.Contains("La clave Ya Existe"))
+        F.ofertas.Eliminar.PerformClick()
+        Assert.Equal(0, CInt(Valor("SELECT count(*) FROM productos")))
+        Assert.Equal(0, F.ofertas.grid.Rows.Count)
+        F.ofertas.Close()
+    End Sub
 End Class
