@@ -74,7 +74,7 @@ Public Class clie_modificar
         telefono.Text = Principal.cliGrid.CurrentRow.Cells(3).Value
         ' Throws if the stored value is outside maximo's 1 to 1,000,000 range.
         maximo.Value = Principal.cliGrid.CurrentRow.Cells(4).Value
-        ciudad.Text = ""
+        ciudad.Text = Principal.cliGrid.CurrentRow.Cells(6).Value
 
     End Sub
 End Class

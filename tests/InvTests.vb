@@ -123,4 +123,30 @@ Public Class InvTests
         Assert.Equal(0, F.ofertas.grid.Rows.Count)
         F.ofertas.Close()
     End Sub
+
+    <Fact>
+    Public Sub ModificarCliente()
+        Vaciar("Tclientes")
+        Ejecutar("UPDATE re_impresion SET nombrec='TIENDA'")
+        Ejecutar("INSERT INTO Tclientes VALUES ('ANA RUIZ', 'CENTRO 1', 'RUAA800101', '555', 5000, 3000, 'MORELIA')")
+        F.Principal.Show()
+        F.Principal.FICHAS.SelectedTab = F.Principal.TabPage4
+        F.clie_modificar.Show()
+        Assert.Equal("CENTRO 1", F.clie_modificar.domicilio.Text)
+        F.clie_modificar.telefono.Text = "444"
+        F.clie_modificar.maximo.Value = 8000
+        F.clie_modificar.ok.PerformClick()
+        ' The debt (5000 - 3000) stays: 8000 - 2000 available.
+        Assert.Equal(6000D, CDec(Valor("SELECT disponible FROM Tclientes WHERE telefono='444' AND maximo_credito=8000")))
+        Assert.Equal("MORELIA", Valor("SELECT ciudad FROM Tclientes"))
+        Assert.Equal(6000D, CDec(F.Principal.cliGrid.Rows(0).Cells("disponible").Value))
+        ' A limit not above the available credit is refused and nothing changes.
+        F.clie_modificar.Show()
+        F.clie_modificar.maximo.Value = 6000
+        F.clie_modificar.ok.PerformClick()
+        Assert.Contains(Avisos, Function(a) a.Contains("El maximo de credito no puede ser menor"))
+        Assert.Equal(8000D, CDec(Valor("SELECT maximo_credito FROM Tclientes")))
+        F.clie_modificar.Close()
+        F.Principal.Close()
+    End Sub
 End Class
