@@ -17,7 +17,6 @@ Partial Class ap_entrada
         '
         Me.clientes.AllowUserToAddRows = False
         Me.clientes.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
-        Me.clientes.DataSource = Me.ClientesBindingSource1
         Me.clientes.Location = New System.Drawing.Point(12, 12)
         Me.clientes.Name = "clientes"
         Me.clientes.ReadOnly = True

@@ -11,6 +11,7 @@ Public Class ap_entrada
             Dim tabla As New DataTable
             tabla.Load(cmd.ExecuteReader)
             ClientesBindingSource1.DataSource = tabla
+            clientes.DataSource = ClientesBindingSource1
         End Using
     End Sub
 

@@ -68,14 +68,14 @@ Public Class clie_importar
                 barra.Value = 100 * i / clientes
                 Label1.Text = "Completado al: " & (100 * i) / clientes
                 Dim codigo As String = Trim(Grid1.Rows(i).Cells(0).Value.ToString)
-                Dim nombres As String = Trim(Grid1.Rows(i).Cells(1).Value).ToString
-                Dim direccion As String = Trim(Grid1.Rows(i).Cells(2).Value).ToString
-                Dim telefono As String = Trim(Grid1.Rows(i).Cells(3).Value)
+                Dim nombres As String = Trim(Grid1.Rows(i).Cells(1).Value.ToString)
+                Dim direccion As String = Trim(Grid1.Rows(i).Cells(2).Value.ToString)
+                Dim telefono As String = Trim(Grid1.Rows(i).Cells(3).Value.ToString)
                 ' Val reads the leading number and gives 0 for text or empty cells, e.g. "12abc"
                 ' gives 12 and "abc" gives 0.
-                Dim descuento As Double = Val(Grid1.Rows(i).Cells(4).Value)
-                Dim saldo As Double = Val(Grid1.Rows(i).Cells(5).Value)
-                Dim stock As Double = Val(Grid1.Rows(i).Cells(6).Value)
+                Dim descuento As Double = Val(Grid1.Rows(i).Cells(4).Value.ToString)
+                Dim saldo As Double = Val(Grid1.Rows(i).Cells(5).Value.ToString)
+                Dim stock As Double = Val(Grid1.Rows(i).Cells(6).Value.ToString)
 
                 Dim dsLista As New DataSet
                 Dim dsTotales As New DataSet
@@ -159,7 +159,7 @@ Public Class clie_importar
     Private Sub clie_importar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Using conk As OdbcConnection = BaseDatos.conexion()
             'cargo grilla 
-            Dim Cmvotos As New OdbcCommand("select '-id' AS 'id', 'codigo' AS 'codigo', 'nombres' AS 'Nombres y Apellidos', 'direccion' AS 'direccion', 'telefono' AS 'telefono', '?' AS 'descuento', '$' AS 'Saldo', '#' AS 'stock' FROM ser_cli", conk)
+            Dim Cmvotos As New OdbcCommand("select '-id' AS 'id', 'codigo' AS 'codigo', 'nombres' AS 'Nombres y Apellidos', 'direccion' AS 'direccion', 'telefono' AS 'telefono', '?' AS 'descuento', '$' AS 'Saldo', '#' AS 'stock' FROM SER_CLI", conk)
             Dim Drvotos As OdbcDataReader = Cmvotos.ExecuteReader
             Dim Tbvotos As New DataTable
             Tbvotos.Load(Drvotos)

@@ -99,9 +99,9 @@ Public Class inv_importa
                 Dim ClaveAlter As New DataSet
                 Dim RsClav As New DataSet
 
-                ' A matching key in MS_CLAV_PARTI selects the update; otherwise a new SIC_ARTIC
+                ' An article already under this key selects the update; otherwise a new SIC_ARTIC
                 ' row is inserted.
-                Using cnn = Conexion(), cmd As New Odbc.OdbcCommand("SELECT CLAV_CLAV_ALTER FROM MS_CLAV_PARTI WHERE CLAV_CLAV_ALTER = ?", cnn)
+                Using cnn = Conexion(), cmd As New Odbc.OdbcCommand("SELECT CVE_ART FROM SIC_ARTIC WHERE CVE_ART = ?", cnn)
                     cmd.Parameters.AddWithValue("?", LPROD)
                     Using reader As Odbc.OdbcDataReader = cmd.ExecuteReader
                         Dim dt As New DataTable

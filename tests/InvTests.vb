@@ -10,7 +10,15 @@ Public Class InvTests
     Private Shared Avisos As New List(Of String)
     Private Shared WithEvents Reloj As New System.Windows.Forms.Timer With {.Interval = 100, .Enabled = True}
 
+    ''' <summary>The file dialog the next job opens, and the file it is to give.</summary>
+    Private Shared Dialogo As FileDialog
+
     Private Shared Sub Reloj_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Reloj.Tick
+        If Dialogo IsNot Nothing Then
+            ' Mono shows the dialog as a form of its own; its Open button takes the preset file name.
+            Dim vista = CType(GetType(FileDialog).GetField("form", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Dialogo), Form)
+            If vista.Visible Then Dialogo = Nothing : CType(vista.AcceptButton, Button).PerformClick()
+        End If
         For Each m In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
             Dim texto = m.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Where(Function(c) c.FieldType Is GetType(String)).Select(Function(c) "" & c.GetValue(m))
             Avisos.Add(m.Text & ": " & String.Join("|", texto))
@@ -23,6 +31,37 @@ Public Class InvTests
             Return PelbeTia.My.MyProject.Forms
         End Get
     End Property
+
+    ''' <summary>Writes a one-sheet .xlsx (sheet Hoja1) with these rows; Nothing leaves a cell empty.</summary>
+    Private Shared Function Libro(ByVal ParamArray filas()() As Object) As String
+        Dim ruta = IO.Path.Combine(IO.Path.GetTempPath(), "inv_prueba.xlsx")
+        IO.File.Delete(ruta)
+        Dim hoja As New Text.StringBuilder("<worksheet xmlns=""http://schemas.openxmlformats.org/spreadsheetml/2006/main""><sheetData>")
+        For n = 0 To filas.Length - 1
+            hoja.Append("<row r=""" & (n + 1) & """>")
+            For c = 0 To filas(n).Length - 1
+                Dim v = filas(n)(c), celda = ChrW(65 + c) & (n + 1)
+                If TypeOf v Is String Then hoja.Append("<c r=""" & celda & """ t=""inlineStr""><is><t>" & v & "</t></is></c>")
+                If v IsNot Nothing AndAlso Not TypeOf v Is String Then hoja.Append("<c r=""" & celda & """><v>" & CDbl(v).ToString(Globalization.CultureInfo.InvariantCulture) & "</v></c>")
+            Next
+            hoja.Append("</row>")
+        Next
+        Const R = "http://schemas.openxmlformats.org/officeDocument/2006/relationships", P = "http://schemas.openxmlformats.org/package/2006/relationships"
+        Dim partes As New Dictionary(Of String, String) From {
+            {"[Content_Types].xml", "<Types xmlns=""http://schemas.openxmlformats.org/package/2006/content-types""><Default Extension=""rels"" ContentType=""application/vnd.openxmlformats-package.relationships+xml""/><Default Extension=""xml"" ContentType=""application/xml""/><Override PartName=""/xl/workbook.xml"" ContentType=""application/vnd.openxmlformats-officedocument.spreadsheetml.sheet.main+xml""/><Override PartName=""/xl/worksheets/sheet1.xml"" ContentType=""application/vnd.openxmlformats-officedocument.spreadsheetml.worksheet+xml""/></Types>"},
+            {"_rels/.rels", "<Relationships xmlns=""" & P & """><Relationship Id=""rId1"" Type=""" & R & "/officeDocument"" Target=""xl/workbook.xml""/></Relationships>"},
+            {"xl/workbook.xml", "<workbook xmlns=""http://schemas.openxmlformats.org/spreadsheetml/2006/main"" xmlns:r=""" & R & """><sheets><sheet name=""Hoja1"" sheetId=""1"" r:id=""rId1""/></sheets></workbook>"},
+            {"xl/_rels/workbook.xml.rels", "<Relationships xmlns=""" & P & """><Relationship Id=""rId1"" Type=""" & R & "/worksheet"" Target=""worksheets/sheet1.xml""/></Relationships>"},
+            {"xl/worksheets/sheet1.xml", hoja.ToString() & "</sheetData></worksheet>"}}
+        Using zip = IO.Compression.ZipFile.Open(ruta, IO.Compression.ZipArchiveMode.Create)
+            For Each parte In partes
+                Using w As New IO.StreamWriter(zip.CreateEntry(parte.Key).Open())
+                    w.Write(parte.Value)
+                End Using
+            Next
+        End Using
+        Return ruta
+    End Function
 
     <Fact>
     Public Sub AgregarDepartamento()
@@ -148,5 +187,58 @@ Public Class InvTests
         Assert.Equal(8000D, CDec(Valor("SELECT maximo_credito FROM Tclientes")))
         F.clie_modificar.Close()
         F.Principal.Close()
+    End Sub
+    <Fact>
+    Public Sub ImportarInventarioInicialDeUnLibro()
+        Vaciar("SIC_ARTIC", "SIC_ORGANI")
+        Ejecutar("INSERT INTO SIC_ORGANI (ATN_NOMBRE_ORGA, ORG) VALUES ('MATRIZ', '01')")
+        Dim titulos() As Object = {"CLAVE", "DESCRIPCION", "UNIDAD", "COSTO", "COMPRA", "TEMP", "SAC", "SACAC", "MIN", "MAX", "TAG", "PRECIO"}
+        F.inv_inicial.Show()
+        F.inv_importa.Show()
+        F.inv_importa.OpenFD.FileName = Libro(titulos, {"A100", "TORNILLO", "PZA", 10, 3, 2, 1.5, 0, 1, "N", "S", 4}, {"A101", Nothing, Nothing, 5, 1, 0, 0, 0, 0, Nothing, Nothing, 2})
+        Dialogo = F.inv_importa.OpenFD
+        F.inv_importa.Button1.PerformClick()
+        Assert.Equal("TORNILLO", Valor("SELECT DES_ART FROM SIC_ARTIC WHERE CVE_ART='A100' AND UME_ART='PZA' AND TEMP_COMP=10 AND ULT_COS=1.5"))
+        Assert.Equal("S/D UNI", Valor("SELECT concat(DES_ART, ' ', UME_ART) FROM SIC_ARTIC WHERE CVE_ART='A101'"))
+        Assert.Equal("Registros en existencia 2", F.inv_inicial.Label5.Text)
+        Assert.Equal("MATRIZ", F.inv_inicial.Grid1.Rows(0).Cells(0).Value)
+        ' Importing the sheet again updates the articles instead of adding them twice.
+        F.inv_importa.Show()
+        F.inv_importa.OpenFD.FileName = Libro(titulos, {"A100", "TORNILLO", "PZA", 20, 3, 2, 1.5, 0, 1, "N", "S", 4})
+        Dialogo = F.inv_importa.OpenFD
+        F.inv_importa.Button1.PerformClick()
+        Assert.Equal(20D, CDec(Valor("SELECT TEMP_COMP FROM SIC_ARTIC WHERE CVE_ART='A100'")))
+        Assert.Equal(2, CInt(Valor("SELECT count(*) FROM SIC_ARTIC")))
+        F.inv_inicial.Close()
+    End Sub
+
+    <Fact>
+    Public Sub UnaHojaDeMenosDeDoceColumnasNoSeImporta()
+        Vaciar("SIC_ARTIC")
+        F.inv_importa.Show()
+        F.inv_importa.OpenFD.FileName = Libro({"CLAVE", "DESCRIPCION"}, {"A100", "TORNILLO"})
+        Dialogo = F.inv_importa.OpenFD
+        F.inv_importa.Button1.PerformClick()
+        Assert.True(F.inv_importa.ESTAMAL.Visible)
+        Assert.Equal(0, CInt(Valor("SELECT count(*) FROM SIC_ARTIC")))
+        F.inv_importa.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ImportarClientesDeUnLibro()
+        Vaciar("SER_CLI")
+        Ejecutar("INSERT INTO SER_CLI (codigo_cli, nombres, saldo) VALUES ('C1', 'ANA', 50)")
+        F.ap_entrada.Show()
+        F.clie_importar.Show()
+        F.clie_importar.OpenFD.FileName = Libro({"CODIGO", "NOMBRES", "DIRECCION", "TELEFONO", "DESCUENTO", "SALDO", "STOCK"},
+                                                {"C1", "ANA RUIZ", "CENTRO 1", "555", 5, 100, 1}, {"C2", "LUIS", Nothing, Nothing, Nothing, Nothing, Nothing})
+        Dialogo = F.clie_importar.OpenFD
+        F.clie_importar.Button1.PerformClick()
+        Assert.Equal(100D, CDec(Valor("SELECT saldo FROM SER_CLI WHERE codigo_cli='C1' AND nombres='ANA RUIZ' AND telefono='555'")))
+        Assert.Equal(0D, CDec(Valor("SELECT saldo FROM SER_CLI WHERE codigo_cli='C2' AND nombres='LUIS' AND direccion=''")))
+        Assert.Equal(2, CInt(Valor("SELECT count(*) FROM SER_CLI")))
+        Assert.Equal(2, F.ap_entrada.clientes.Rows.Count)
+        Assert.Equal("Total de clientes importados:2.00", F.ap_entrada.TextBox12.Text)
+        F.ap_entrada.Close()
     End Sub
 End Class
