@@ -444,15 +444,13 @@ CREATE TABLE IF NOT EXISTS caestado (
   Caest19 DECIMAL(12,2)
 ) DEFAULT CHARSET=utf8mb4;
 
--- dalldremis.FECHA is compared with 'dd/MM/yyyy' text.
 CREATE TABLE IF NOT EXISTS dalldremis (
   DEPARTAMENTO VARCHAR(50),
   DEBE DECIMAL(12,2),
   FECHA VARCHAR(10)
 ) DEFAULT CHARSET=utf8mb4;
 
--- docs_det.Fecha is compared with 'MM/dd/yyyy' text; docs must not hold fecha/cantidad/precio/
--- costo (the query names them unqualified).
+-- docs must not hold fecha/cantidad/precio/costo (the query names them unqualified).
 CREATE TABLE IF NOT EXISTS docs_det (
   Id_Factura INT,
   Id_Sucursal INT,
@@ -705,3 +703,6 @@ ALTER TABLE pos_transaction_XY ADD COLUMN IF NOT EXISTS tran_unidad VARCHAR(20),
   ADD COLUMN IF NOT EXISTS tran_cantidad DECIMAL(12,3);
 -- inv_buscar shows column 2 of tb_producto as the product's date (lbl_tinv, dd/MM/yyyy).
 ALTER TABLE tb_producto ADD COLUMN IF NOT EXISTS pro_fecha DATE NOT NULL DEFAULT (CURRENT_DATE) AFTER pro_descripcion;
+-- The sales charts compare the date ranges as dates (yyyy-MM-dd), not as dd/MM/yyyy or MM/dd/yyyy text.
+ALTER TABLE dalldremis MODIFY FECHA DATE;
+ALTER TABLE docs_det MODIFY Fecha DATE;

@@ -10,9 +10,9 @@ Public Class ventas_departamento_g
             Dim stringDate As String
             Dim sdate2 As Date = fcliente2.Text
             Dim stringDate2 As String
-            ' Both bounds reach the query as dd/MM/yyyy text, not Date values.
-            stringDate = sdate.ToString("dd/MM/yyyy")
-            stringDate2 = sdate2.ToString("dd/MM/yyyy")
+            ' Both bounds reach the query as yyyy-MM-dd text, which the DATE column compares as dates.
+            stringDate = sdate.ToString("yyyy-MM-dd")
+            stringDate2 = sdate2.ToString("yyyy-MM-dd")
             Dim comando As New Odbc.OdbcCommand("SELECT '' AS 'CODIGO',DEPARTAMENTO,SUM(DEBE) AS 'MONTO' FROM dalldremis " & _
                                       "WHERE FECHA BETWEEN ? AND ? GROUP BY DEPARTAMENTO", conex)
             ' ODBC fills ? placeholders by position, not name, so fecha1 must be added before

@@ -241,4 +241,48 @@ Public Class InvTests
         Assert.Equal("Total de clientes importados:2.00", F.ap_entrada.TextBox12.Text)
         F.ap_entrada.Close()
     End Sub
+    ''' <summary>The points the chart draws, as "x=y" in order.</summary>
+    Private Shared Function Puntos(ByVal grafica As DataVisualization.Charting.Chart) As String
+        grafica.DataBind()
+        Dim puntosDe = GetType(DataVisualization.Charting.Series).GetField("Points", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Return String.Join(" ", CType(puntosDe.GetValue(grafica.Series("Series1")), List(Of KeyValuePair(Of String, Double))).Select(Function(p) p.Key & "=" & p.Value))
+    End Function
+
+    <Fact>
+    Public Sub LaGraficaDeIngresosMuestraLosDelPeriodo()
+        Vaciar("caestado")
+        Ejecutar("INSERT INTO caestado (Caest02, Caest03, Caest06, Caest19) VALUES ('ANA', 0, '2025-01-25', 150.5), ('LUIS', 0, '2025-02-05', 80), ('OTRO', 1, '2025-02-01', 999), ('VIEJO', 0, '2025-02-15', 5)")
+        F.ventas_cajero_g.Show()
+        F.ventas_cajero_g.fcliente1.Value = #1/20/2025#
+        F.ventas_cajero_g.fcliente2.Value = #2/10/2025#
+        F.ventas_cajero_g.Button1.PerformClick()
+        Assert.Equal("ANA=150.5 LUIS=80", Puntos(F.ventas_cajero_g.Chart1))
+        F.ventas_cajero_g.Close()
+    End Sub
+
+    <Fact>
+    Public Sub LaGraficaPorDepartamentoSumaLoDelPeriodo()
+        Vaciar("dalldremis")
+        Ejecutar("INSERT INTO dalldremis (DEPARTAMENTO, DEBE, FECHA) VALUES ('FRUTAS', 10, ?), ('FRUTAS', 15.5, ?), ('LACTEOS', 7, ?), ('LACTEOS', 100, ?)", "2025-01-25", "2025-02-05", "2025-02-05", "2025-02-15")
+        F.ventas_departamento_g.Show()
+        F.ventas_departamento_g.fcliente1.Value = #1/20/2025#
+        F.ventas_departamento_g.fcliente2.Value = #2/10/2025#
+        F.ventas_departamento_g.Button1.PerformClick()
+        Assert.Equal("FRUTAS=25.5 LACTEOS=7", Puntos(F.ventas_departamento_g.Chart1))
+        Assert.Equal(2, F.ventas_departamento_g.clientes.Rows.Count)
+        F.ventas_departamento_g.Close()
+    End Sub
+
+    <Fact>
+    Public Sub LaGraficaPorPeriodoSumaLasVentasPorCobrarDeCadaDia()
+        Vaciar("docs", "docs_det")
+        Ejecutar("INSERT INTO docs (Id_Factura, Id_Sucursal, Id_Documento, status) VALUES (1, 1, 1, 'POR_COBRAR'), (2, 1, 1, 'POR_COBRAR'), (3, 1, 1, 'PAGADO')")
+        Ejecutar("INSERT INTO docs_det (Id_Factura, Id_Sucursal, Id_Documento, Fecha, cantidad, precio, costo) VALUES (1, 1, 1, ?, 2, 10, 6), (1, 1, 1, ?, 1, 5, 3), (2, 1, 1, ?, 3, 4, 2), (3, 1, 1, ?, 9, 9, 9), (2, 1, 1, ?, 1, 1, 1)", "2025-01-25", "2025-01-25", "2025-02-05", "2025-02-05", "2025-02-15")
+        F.ventas_periodo_g.Show()
+        F.ventas_periodo_g.fcliente1.Value = #1/20/2025#
+        F.ventas_periodo_g.fcliente2.Value = #2/10/2025#
+        F.ventas_periodo_g.Button1.PerformClick()
+        Assert.Equal("25/01/2025=25 05/02/2025=12", Puntos(F.ventas_periodo_g.Chart1))
+        F.ventas_periodo_g.Close()
+    End Sub
 End Class
