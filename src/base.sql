@@ -701,6 +701,8 @@ CREATE TABLE IF NOT EXISTS permisos (
 ALTER TABLE pos_transaction_XY ADD COLUMN IF NOT EXISTS tran_unidad VARCHAR(20),
   ADD COLUMN IF NOT EXISTS tran_lista VARCHAR(30), ADD COLUMN IF NOT EXISTS tran_prod_codigo VARCHAR(30),
   ADD COLUMN IF NOT EXISTS tran_cantidad DECIMAL(12,3);
+-- ... with the quantity and cost of each product's last adjustment (inv_ajustar appends one row each time).
+ALTER TABLE POSCR_TRANSACTION_XCR ADD COLUMN IF NOT EXISTS TRAN_ID INT AUTO_INCREMENT PRIMARY KEY;
 -- inv_buscar shows column 2 of tb_producto as the product's date (lbl_tinv, dd/MM/yyyy).
 ALTER TABLE tb_producto ADD COLUMN IF NOT EXISTS pro_fecha DATE NOT NULL DEFAULT (CURRENT_DATE) AFTER pro_descripcion;
 -- The sales charts compare the date ranges as dates (yyyy-MM-dd), not as dd/MM/yyyy or MM/dd/yyyy text.

@@ -58,7 +58,7 @@ Partial Class imuesto_agregar
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(23, 20)
         Me.Label2.TabIndex = 3
-        Me.Label2.Text = "put_Izq_Up"
+        Me.Label2.Text = "%"
         '
         'ok
         '

@@ -13,7 +13,9 @@ Public Class orden_venta
     Private Sub cargar()
         Using cn As OdbcConnection = BaseDatos.conexion()
             Dim tabla As New DataTable
-            tabla.Load(New OdbcCommand("SELECT tran_unidad, tran_lista, tran_prod_codigo, tran_cantidad, tran_valor FROM pos_transaction_XY", cn).ExecuteReader)
+            ' Quantity and cost are those of the product's last adjustment (POSCR_TRANSACTION_XCR), if any.
+            tabla.Load(New OdbcCommand("SELECT p.tran_unidad, p.tran_lista, p.tran_prod_codigo, coalesce(x.TRAN_UNITARIO, p.tran_cantidad) AS tran_cantidad, coalesce(x.TRAN_VALOR, p.tran_valor) AS tran_valor " &
+                                       "FROM pos_transaction_XY p LEFT JOIN POSCR_TRANSACTION_XCR x ON x.TRAN_ID = (SELECT max(TRAN_ID) FROM POSCR_TRANSACTION_XCR WHERE TRAN_PROD_CODIGO = p.tran_prod_codigo)", cn).ExecuteReader)
             productos.DataSource = tabla
             Dim totales As New DataTable
             totales.Load(New OdbcCommand("SELECT sum(tran_valor), count(*) FROM pos_transaction_XY", cn).ExecuteReader)

@@ -105,6 +105,15 @@ Public Class InvTests
         Assert.Equal("ADJUST +", Valor("SELECT TRAN_TIPO FROM POSCR_FECHAK_XCR WHERE TRAN_PROD_CODIGO='A1' AND TRAN_NUMERO_DOCUMENT='R-7' AND TRAN_CANTIDAD=5"))
         Assert.Equal("Valor: $ 5.00", F.orden_venta.valor.Text)
         F.orden_venta.Close()
+        ' The list shows the adjusted stock and cost; taking 3 out keeps the cost.
+        F.orden_venta.Show()
+        Assert.Equal(15D, CDec(F.orden_venta.productos.Rows(0).Cells(3).Value))
+        F.inv_ajustar.Show()
+        F.inv_ajustar.cantidad.Value = -3
+        F.inv_ajustar.ok.PerformClick()
+        Assert.Equal("6.0000 12.000", Valor("SELECT concat(TRAN_VALOR, ' ', TRAN_UNITARIO) FROM POSCR_TRANSACTION_XCR ORDER BY TRAN_ID DESC LIMIT 1"))
+        Assert.Equal(1, CInt(Valor("SELECT count(*) FROM POSCR_FECHAK_XCR WHERE TRAN_TIPO='ADJUST -' AND TRAN_CANTIDAD=-3")))
+        F.orden_venta.Close()
     End Sub
 
     <Fact>
