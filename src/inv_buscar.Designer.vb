@@ -47,6 +47,7 @@ Partial Class inv_buscar
         Me.Grid.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle5
         Me.Grid.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.Grid.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.DisplayedCells
+        Me.Grid.RowTemplate.Height = 30
         Me.Grid.BackgroundColor = System.Drawing.Color.White
         Me.Grid.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         DataGridViewCellStyle6.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
