@@ -127,7 +127,7 @@ Partial Class cambiar_contrase
         Me.Name = "cambiar_contrase"
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "Cambiar Contrase├▒a"
+        Me.Text = "Cambiar Contraseña"
         Me.TopMost = True
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)

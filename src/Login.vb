@@ -1,0 +1,31 @@
+Imports System.Data.Odbc
+
+''' <summary>
+''' Login of a cashier against BASN (HABAL = login, CODHEAD = password), the table cambiar_contrase
+''' changes. On success LabelLogin holds the logged-in cashier, which cambiar_contrase and CAJON read,
+''' and the dialog returns OK.
+''' </summary>
+Public Class Login
+
+    Private Sub entrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles entrar.Click
+        Using conn As OdbcConnection = BaseDatos.conexion()
+            Dim cmd As New OdbcCommand("SELECT CODHEAD FROM BASN WHERE rtrim(HABAL)=?", conn)
+            cmd.Parameters.AddWithValue("@habal", Trim(txtLogin.Text).ToUpper)
+            Dim guardada As Object = cmd.ExecuteScalar()
+            ' The password is compared ignoring case, as cambiar_contrase compares it.
+            If guardada IsNot Nothing AndAlso txtPassword.Text.ToUpper = Trim(guardada.ToString.ToUpper) Then
+                LabelLogin.Text = Trim(txtLogin.Text)
+                Me.DialogResult = DialogResult.OK
+            Else
+                txtPassword.Text = ""
+                txtPassword.Focus()
+                MessageBox.Show("Usuario o clave incorrectos", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End If
+        End Using
+    End Sub
+
+    Private Sub cambiar_LinkClicked(ByVal sender As System.Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles cambiar.LinkClicked
+        LabelLogin.Text = Trim(txtLogin.Text)
+        cambiar_contrase.ShowDialog()
+    End Sub
+End Class
