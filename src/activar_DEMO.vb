@@ -2,7 +2,7 @@ Imports Microsoft.Win32
 Imports System.IO
 Public Class activar_DEMO
     Private key As String
-    Public Declare Sub SetLicenseKey Lib "GetDiskSerial.dll" (ByRef RegCode As String)
+    Public Declare Sub SetLicenseKey Lib "GetDiskSerial.dll" (ByVal RegCode As String)
     Public Declare Function GetSerialNumber Lib "GetDiskSerial.dll" (ByVal DriveIndex As Byte) As String
 
     Private Sub gest_DEMO()
@@ -124,12 +124,12 @@ Public Class activar_DEMO
         fechac = Date.Now
         Dim fecha As String = fechac.ToString("dd/MM/yyyy HH:mm:ss")
         Dim fecha_ahora As Long
-        fecha_ahora = DateDiff("d", Date.Parse(fechaguardar), Date.Parse(fecha))
+        fecha_ahora = DateDiff("d", Date.ParseExact(fechaguardar, "dd/MM/yyyy HH:mm:ss", Nothing), Date.ParseExact(fecha, "dd/MM/yyyy HH:mm:ss", Nothing))
         If (fecha_ahora >= 0) Then
             Dim dato As Date
-            dato = DateAdd(DateInterval.Day, 30, Date.Parse(fechaA))
+            dato = DateAdd(DateInterval.Day, 30, Date.ParseExact(fechaA, "dd/MM/yyyy HH:mm:ss", Nothing))
             Dim dias_f As Long
-            dias_f = DateDiff("d", Date.Parse(fecha), dato.ToString("dd/MM/yyyy HH:mm:ss"))
+            dias_f = DateDiff("d", Date.ParseExact(fecha, "dd/MM/yyyy HH:mm:ss", Nothing), dato)
             If (dias_f > 0) Then
                 barra.Value = CInt(dias_f)
             Else
