@@ -14,15 +14,17 @@ Public Class Respaldar_base
     End Sub
 
     Private Sub ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ok.Click
-        Dim ubicar As String
-        ubicar = Application.StartupPath + "\base.mdb"
+        ' The program's database is the MariaDB one of My.Settings.CadenaConexion (not a base.mdb
+        ' file): mariadb-dump writes it as base.sql into the chosen folder.
+        Dim cadena As New Odbc.OdbcConnectionStringBuilder(My.Settings.CadenaConexion)
 
         ' rutad is disabled, so only the folder dialog fills it; empty text means no folder was
         ' chosen.
         If Len(rutad.Text) > 0 Then
-            ' Overwrite is True, so an earlier base.mdb in that folder is replaced instead of
-            ' raising an error.
-            System.IO.File.Copy(ubicar, rutad.Text & "\base.mdb", True)
+            ' An earlier base.sql in that folder is replaced instead of raising an error.
+            Dim volcado As Process = Process.Start(New ProcessStartInfo("mariadb-dump", String.Format("--host={0} --user={1} --password={2} --result-file=""{3}"" {4}", cadena("Server"), cadena("User"), cadena("Password"), IO.Path.Combine(rutad.Text, "base.sql"), cadena("Database"))) With {.UseShellExecute = False})
+            volcado.WaitForExit()
+            If volcado.ExitCode <> 0 Then Throw New IO.IOException("mariadb-dump: " & volcado.ExitCode)
             Dim resp As DialogResult
             resp = MessageBox.Show("La base de datos se respaldo con exito", "Información", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Me.Close()
