@@ -6,7 +6,7 @@ Public Class config_factura
     Private Sub ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ok.Click
         Using mysql As OdbcConnection = BaseDatos.conexion()
             Dim mydr As OdbcDataReader
-            Dim cm As OdbcCommand = New OdbcCommand("UPDATE c_comun SET ReguFiscal=?,RutaImg=?,cbb=? WHERE nombre='comun'", mysql)
+            Dim cm As OdbcCommand = New OdbcCommand("UPDATE c_comun SET regimen=?,logo=?,cbb=? WHERE nombre='comun'", mysql)
             ' ODBC binds "?" placeholders by position, not by name, so these parameters must stay
             ' in the same order as the columns in the UPDATE.
             cm.Parameters.AddWithValue("ReguFiscal", Trim(regimen.Text))
@@ -50,10 +50,10 @@ Public Class config_factura
             Dim tamarch As Integer
             ' Splitting at the last backslash and joining again gives back the full path, e.g.
             ' "C:\img\logo.png" becomes "C:\img" and "logo.png".
-            tamarch = openFD.FileName.LastIndexOf("\")
+            tamarch = openFD.FileName.LastIndexOf(IO.Path.DirectorySeparatorChar)
             ruta = openFD.FileName.Remove(tamarch, (openFD.FileName.Length - tamarch))
             nombre = openFD.FileName.Substring(tamarch + 1)
-            logo.Text = ruta & "\" & nombre
+            logo.Text = ruta & IO.Path.DirectorySeparatorChar & nombre
             ' Both picker buttons share this preview, so it shows whichever image was picked last.
             IMAGEN.ImageLocation = logo.Text
         End If
@@ -64,10 +64,10 @@ Public Class config_factura
         If openFD.ShowDialog() = DialogResult.OK Then
             Dim nombre, ruta As String
             Dim tamarch As Integer
-            tamarch = openFD.FileName.LastIndexOf("\")
+            tamarch = openFD.FileName.LastIndexOf(IO.Path.DirectorySeparatorChar)
             ruta = openFD.FileName.Remove(tamarch, (openFD.FileName.Length - tamarch))
             nombre = openFD.FileName.Substring(tamarch + 1)
-            cbb.Text = ruta & "\" & nombre
+            cbb.Text = ruta & IO.Path.DirectorySeparatorChar & nombre
             IMAGEN.ImageLocation = cbb.Text
         End If
     End Sub

@@ -59,7 +59,7 @@ Public Class facturar
     ''' </summary>
     Sub LlenarReporte()
         Dim reporte As New Imprime_factura
-        FormReporte.CrystalReportViewer1.ReportSource = reporte
+        lafactura.CrystalReportViewer1.ReportSource = reporte
     End Sub
     ''' <summary>
     ''' Order matters. The counter is advanced first, then the rows are read, then the report is
@@ -72,12 +72,13 @@ Public Class facturar
         Dim miquery As New StringBuilder
         Dim miAdap As New OleDb.OleDbDataAdapter
         Using conn = BaseDatos.conexion()
-            ' Writes the shown folio plus one into numero_factura. Val reads only the leading
-            ' digits of the text, so a blank folio gives 0 and the counter becomes 1.
-            Dim micom As New Odbc.OdbcCommand("update contador set numero_factura=" & Val(folio.Text) + 1, conn)
+            ' Advances the folio the invoice takes (numero_facturabox, shown in folio) by one.
+            ' Val reads only the leading digits of the text, so a blank folio gives 0 and the
+            ' counter becomes 1.
+            Dim micom As New Odbc.OdbcCommand("update contador set numero_facturabox=" & Val(folio.Text) + 1, conn)
             Dim sataran As Integer = micom.ExecuteNonQuery
             ' Only this first sale row of the client becomes the report's data source.
-            Dim endu As New Odbc.OdbcCommand("select top 1 * from venta where idcliente=" & Val(nota.Text), conn)
+            Dim endu As New Odbc.OdbcCommand("select * from venta where idcliente=" & Val(nota.Text) & " limit 1", conn)
             Dim dtr2 As Odbc.OdbcDataReader = endu.ExecuteReader
             Dim dt2 As New DataTable
             dt2.Load(dtr2)
@@ -95,16 +96,12 @@ Public Class facturar
             Dim cdt As Integer = Len(Format(CDbl(total), "00000000.00"))
             Dim cdecimales1 As String = Mid(Format(CDbl(total), "00000000.00"), cdt - 2)
             ' Continuing the example: 1234.5 - ".50" is 1234, and Mid(".50", 2) is "50". The
-            ' result reads "mil doscientos treinta y cuatro pesos 50 centavos 00/100 M.N.".
-            Dim ct As String = "" + Num2Text(total - cdecimales1) + " pesos " + Mid(cdecimales1, Len(cdecimales1) - 1) + " centavos 00/100 M.N."
+            ' result reads "mil doscientos treinta y cuatro pesos 50/100 M.N.".
+            Dim ct As String = "" + Num2Text(total - cdecimales1) + " pesos " + Mid(cdecimales1, Len(cdecimales1) - 1) + "/100 M.N."
             Dim endu4 As New Odbc.OdbcCommand("select * from datos_de_emp ", conn)
             Dim dtr26 As Odbc.OdbcDataReader = endu4.ExecuteReader
             Dim dt26 As New DataTable
             dt26.Load(dtr26)
-            Dim endu3 As New Odbc.OdbcCommand("", conn)
-            Dim dtr3 As Odbc.OdbcDataReader = endu3.ExecuteReader
-            Dim dt3 As New DataTable
-            dt3.Load(dtr3)
             ' ODBC binds "?" markers by position, so the name given to AddWithValue does not
             ' select the marker.
             Dim com As New Odbc.OdbcCommand("select * from dat_cliente where pk_id_cliente=?", conn)
@@ -119,10 +116,10 @@ Public Class facturar
             ' The template is loaded from a template folder next to the executable.
             cr.Load(Application.StartupPath & "/template/factura.rpt")
             cr.SetDataSource(dt2)
-            FormReporte.CrystalReportViewer1.ShowRefreshButton = False
-            FormReporte.CrystalReportViewer1.ShowCloseButton = False
-            FormReporte.CrystalReportViewer1.ShowGroupTreeButton = False
-            FormReporte.CrystalReportViewer1.ReportSource = cr
+            lafactura.CrystalReportViewer1.ShowRefreshButton = False
+            lafactura.CrystalReportViewer1.ShowCloseButton = False
+            lafactura.CrystalReportViewer1.ShowGroupTreeButton = False
+            lafactura.CrystalReportViewer1.ReportSource = cr
             ' Each ParameterFieldName must match a parameter defined in factura.rpt, or the value
             ' does not reach the report.
             parametro1.ParameterFieldName = "nombre_com"
@@ -132,7 +129,7 @@ Public Class facturar
             parametro3.ParameterFieldName = "colonia"
             valorDiscreto3.Value = Trim(dt26.Rows(0).Item("colonia"))
             parametro4.ParameterFieldName = "importe"
-            valorDiscreto4.Value = dt3.Rows(0).Item("importe")
+            valorDiscreto4.Value = total
             parametro5.ParameterFieldName = "localidad"
             ' The report's localidad slot carries the payment method, and municipio carries the
             ' selected client text.
@@ -144,9 +141,9 @@ Public Class facturar
             parametro8.ParameterFieldName = "telefono"
             valorDiscreto8.Value = Trim(dt2345.Rows(0).Item("telefono"))
             parametro9.ParameterFieldName = ""
-            valorDiscreto9.Value = Trim(dt3.Rows(0).Item(""))
+            valorDiscreto9.Value = ""
             parametro10.ParameterFieldName = ""
-            valorDiscreto10.Value = Trim(dt26.Rows(0).Item(""))
+            valorDiscreto10.Value = ""
             parametro11.ParameterFieldName = "serie"
             valorDiscreto11.Value = Trim(serie.Text)
             parametro12.ParameterFieldName = "folio"
@@ -162,11 +159,11 @@ Public Class facturar
             parametro17.ParameterFieldName = ""
             valorDiscreto17.Value = Trim(dt26.Rows(0).Item("telefono"))
             parametro18.ParameterFieldName = ""
-            valorDiscreto18.Value = Trim(dt3.Rows(0).Item(""))
+            valorDiscreto18.Value = ""
             parametro19.ParameterFieldName = ""
-            valorDiscreto19.Value = Trim(dt3.Rows(0).Item(""))
+            valorDiscreto19.Value = ""
             parametro20.ParameterFieldName = ""
-            valorDiscreto20.Value = Trim(dt3.Rows(0).Item(""))
+            valorDiscreto20.Value = ""
             ' Each field gets its value before it is added to the list assigned to the viewer.
             parametro1.CurrentValues.Add(valorDiscreto1)
             parametro2.CurrentValues.Add(valorDiscreto2)
@@ -210,10 +207,11 @@ Public Class facturar
             lista_parametros.Add((parametro20))
             ' Set after ReportSource so these values go with the loaded report when the viewer
             ' opens.
-            FormReporte.CrystalReportViewer1.ParameterFieldInfo = lista_parametros
+            lafactura.CrystalReportViewer1.ParameterFieldInfo = lista_parametros
         End Using
-        ' Modal. The dialog result is not used.
-        Dim dr = FormReporte.ShowDialog
+        ' Modal. The dialog result is not used. One invoice per opening: the folio shown is used.
+        Dim dr = lafactura.ShowDialog
+        Me.Close()
     End Sub
 
 
@@ -228,7 +226,7 @@ Public Class facturar
             dt2.Load(dtr2)
             elCliente.DataSource = dt2
             elCliente.ValueMember = "pk_id_cliente"
-            Dim com3 As New Odbc.OdbcCommand("select top 1 * from contador", conn)
+            Dim com3 As New Odbc.OdbcCommand("select * from contador limit 1", conn)
             Dim dtr3 As Odbc.OdbcDataReader = com3.ExecuteReader
             Dim dt3 As New DataTable
             dt3.Load(dtr3)
@@ -239,7 +237,8 @@ Public Class facturar
                 Me.Close()
             End If
             serie.Text = Trim(dt3.Rows(0).Item("serie"))
-            ' The folio shown comes from numero_facturabox, while ok_Click writes numero_factura.
+            ' The folio shown comes from numero_facturabox, which ok_Click advances; numero_factura
+            ' is where the numbering ends.
             folio.Text = Trim(dt3.Rows(0).Item("numero_facturabox"))
         End Using
     End Sub

@@ -47,7 +47,7 @@ Public Class folios
                             Using conda As Odbc.OdbcConnection = BaseDatos.conexion()
 
                                 Dim query As Odbc.OdbcDataReader
-                                Dim consulta As New Odbc.OdbcCommand("update tbl_folios1 set sicofi = ?, fecha = ?, serie = ?, inicio = ?, rengo = ?, actual = ?", conda)
+                                Dim consulta As New Odbc.OdbcCommand("update tbl_folios1 set sicofi = ?, fecha = ?, serie = ?, inicio = ?, rengo = ?, actual = ? where idfolio1 = 1", conda)
                                 ' OdbcCommand binds "?" markers by position and ignores the names,
                                 ' so these Add calls must stay in the same order as the columns in
                                 ' the SET list.
