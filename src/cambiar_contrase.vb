@@ -16,7 +16,7 @@ Public Class cambiar_contrase
 
             Dim vl_clveVieja As String = vieja.Text
             Dim vl_login As String = Trim(Login.LabelLogin.Text).ToUpper
-            Dim corre As OdbcCommand = New OdbcCommand("SELECT CODHEAD from BAsn WHERE rtrim(habal)=?", conn)
+            Dim corre As OdbcCommand = New OdbcCommand("SELECT CODHEAD from BASN WHERE rtrim(habal)=?", conn)
             corre.Parameters.AddWithValue("@habal", vl_login)
             Dim lalee As OdbcDataReader = corre.ExecuteReader
             Dim dt As New DataTable
