@@ -30,8 +30,8 @@ Public Class cajero_agregar
                 myDatatable = New DataTable
                 myDatatable.Load(reader)
 
-                Membresia.lista.DataSource = myDatatable
-                cajero.lista.DataSource = myDatatable
+                Principal.cajeroGrid.DataSource = myDatatable
+                bienvenido.cajeroGrid.DataSource = myDatatable
             End Using
             Me.Close()
         Else

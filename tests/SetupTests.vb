@@ -45,6 +45,20 @@ Public Class SetupTests
     End Sub
 
     <Fact>
+    Public Sub Validar_rechaza_la_clave_hecha_para_otro_disco()
+        Dim llave = Registry.LocalMachine.CreateSubKey("SOFTWARE\PelbeTia")
+        llave.DeleteValue("ID", False)
+        Dim archivo = IO.Path.Combine(IO.Path.GetTempPath(), "clave_otro_disco.txt")
+        Using v As New Validar
+            v.Show()
+            IO.File.WriteAllText(archivo, v.EncryptStr("OTRO-DISCO-0001" & New String("0"c, 30), "CLAVE_ARCHIVO_LICENCIA"))
+            v.buscar.FileName = archivo
+            Assert.Contains("NO corresponde al PC Actual", Assert.Single(Responder(Sub() v.ok.PerformClick())))
+        End Using
+        Assert.Null(llave.GetValue("ID"))
+    End Sub
+
+    <Fact>
     Public Sub La_prueba_caduca_pasados_30_dias_de_instalada()
         Dim demo As New activar_DEMO
         Dim formato = Function(d As Date) demo.EncryptStr(d.ToString("dd/MM/yyyy HH:mm:ss"), "DATE_KEY_PLACEHOLDER")
@@ -60,6 +74,32 @@ Public Class SetupTests
             llave.DeleteValue("pelbeTialc", False)
             llave.DeleteValue("pelbeTialfC", False)
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub Agrega_un_cajero_a_las_listas()
+        Vaciar("cajeros")
+        Using f As New cajero_agregar
+            f.Show()
+            f.nombre.Text = "LUIS PEREZ" : f.apodo.Text = "luis" : f.clave.Text = "4321"
+            Assert.Empty(Responder(Sub() f.ok.PerformClick()))
+        End Using
+        Assert.Equal("LUIS PEREZ|luis|4321", Valor("SELECT CONCAT_WS('|', nombre, apodo, clave) FROM cajeros"))
+        For Each lista In {Ventanas.Principal.cajeroGrid, Ventanas.bienvenido.cajeroGrid}
+            Assert.Equal("luis", CType(lista.DataSource, DataTable).Rows.Cast(Of DataRow)().Single()("apodo"))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Sin_apodo_no_agrega_el_cajero()
+        Vaciar("cajeros")
+        Using f As New cajero_agregar
+            f.Show()
+            f.nombre.Text = "LUIS PEREZ"
+            Assert.Equal({"Al menos coloque un apodo"}, Responder(Sub() f.ok.PerformClick()))
+            Assert.True(f.Visible)
+        End Using
+        Assert.Equal(0L, Convert.ToInt64(Valor("SELECT COUNT(*) FROM cajeros")))
     End Sub
 
     ''' <summary>The cashier ANA with the password vieja1; cambiar_contrase open for her.</summary>
