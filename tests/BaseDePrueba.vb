@@ -1,4 +1,4 @@
-<Assembly: BaseDeDatosDePrueba()>
+<Assembly: Xunit.TestFramework("PelbeTia.Tests.BaseDeDatosDePrueba", "PelbeTia.Tests")>
 
 ''' <summary>
 ''' The test database pelbetia_prueba (tests/run.sh loads src/base.sql into it): plain SQL for
@@ -32,14 +32,15 @@ Public Module BaseDePrueba
 End Module
 
 ''' <summary>
-''' Before each test: Mono gives the program the settings of the program that started it (the test
-''' runner), so the connection would fall back to its built-in database; take the test database
-''' from this test assembly's config instead.
+''' The test framework, set up before any test class: Mono gives the program the settings of the
+''' program that started it (the test runner), so the connection would fall back to its built-in
+''' database; take the test database from this test assembly's config instead.
 ''' </summary>
 Public Class BaseDeDatosDePrueba
-    Inherits Xunit.Sdk.BeforeAfterTestAttribute
+    Inherits Xunit.Sdk.XunitTestFramework
 
-    Public Overrides Sub Before(ByVal metodo As System.Reflection.MethodInfo)
+    Public Sub New(ByVal mensajes As Xunit.Abstractions.IMessageSink)
+        MyBase.New(mensajes)
         Dim seccion = CType(Configuration.ConfigurationManager.GetSection("applicationSettings/PelbeTia.My.MySettings"), Configuration.ClientSettingsSection)
         PelbeTia.My.MySettings.Default("CadenaConexion") = seccion.Settings.Get("CadenaConexion").Value.ValueXml.InnerText
     End Sub
