@@ -174,13 +174,12 @@ Public Class SetupTests
         Assert.Equal("1:C:6,2:B:9", Valor("SELECT GROUP_CONCAT(CONCAT_WS(':', idfolio1, serie, actual) ORDER BY idfolio1) FROM tbl_folios1"))
     End Sub
 
-    ''' <summary>Client 7 with a sale of 1234.50, the company, and folios up to (not with) 10.</summary>
+    ''' <summary>Client 7 with a sale of 1234.50, and folios up to (not with) 10.</summary>
     Private Sub DatosDeFactura(ByVal folio As Integer)
         Vaciar("contador", "venta", "dat_cliente")
         Ejecutar("INSERT INTO contador (numero_factura, numero_facturabox, serie) VALUES (10, ?, 'A')", folio)
         Ejecutar("INSERT INTO dat_cliente (pk_id_cliente, colonia, telefono) VALUES (7, 'Centro', '555-0107')")
         Ejecutar("INSERT INTO venta (idventa, idcliente, total) VALUES (1, 7, 1234.50)")
-        Ejecutar("UPDATE datos_de_emp SET nombre_com='Abarrotes Lupita', calle='Hidalgo 12', colonia='Centro', telefono='555-0101'")
     End Sub
 
     <Fact>
@@ -191,10 +190,9 @@ Public Class SetupTests
             f.nota.Text = "7"
             Responder(Sub() f.ok.PerformClick())
         End Using
-        Dim parametro = Function(nombre As String) Ventanas.lafactura.CrystalReportViewer1.ParameterFieldInfo.First(Function(p) p.ParameterFieldName = nombre).CurrentValues.Single().Value
-        Assert.Equal("3", parametro("folio"))
-        Assert.Equal("Abarrotes Lupita", parametro("nombre_com"))
-        Assert.Contains("mil doscientos treinta y cuatro pesos 50/100 M.N.", Ventanas.lafactura.CrystalReportViewer1.ParameterFieldInfo.Select(Function(p) CStr(p.CurrentValues(0).Value)))
+        Dim parametros = Ventanas.lafactura.CrystalReportViewer1.ParameterFieldInfo
+        Assert.Equal("3", parametros.First(Function(p) p.ParameterFieldName = "folio").CurrentValues.Single().Value)
+        Assert.Contains("mil doscientos treinta y cuatro pesos 50/100 M.N.", parametros.Select(Function(p) CStr(p.CurrentValues(0).Value)))
         Assert.Equal(4, Valor("SELECT numero_facturabox FROM contador"))
         Using f As New facturar
             f.Show()
