@@ -5,15 +5,16 @@ Imports PelbeTia
 ''' form, with the rows it needs laid in the test database.
 ''' </summary>
 Public Class InvTests
+    Implements IDisposable
 
-    ''' <summary>Closes each message box the job shows and keeps its caption and text.</summary>
-    Private Shared Avisos As New List(Of String)
-    Private Shared WithEvents Reloj As New System.Windows.Forms.Timer With {.Interval = 100, .Enabled = True}
+    ''' <summary>While a test runs: closes each message box the job shows and keeps its caption and text.</summary>
+    Private Avisos As New List(Of String)
+    Private WithEvents Reloj As New System.Windows.Forms.Timer With {.Interval = 100, .Enabled = True}
 
     ''' <summary>The file dialog the next job opens, and the file it is to give.</summary>
-    Private Shared Dialogo As FileDialog
+    Private Dialogo As FileDialog
 
-    Private Shared Sub Reloj_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Reloj.Tick
+    Private Sub Reloj_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Reloj.Tick
         If Dialogo IsNot Nothing Then
             ' Mono shows the dialog as a form of its own; its Open button takes the preset file name.
             Dim vista = CType(GetType(FileDialog).GetField("form", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Dialogo), Form)
@@ -24,6 +25,11 @@ Public Class InvTests
             Avisos.Add(m.Text & ": " & String.Join("|", texto))
             m.Close()
         Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Reloj.Stop()
+        Reloj.Dispose()
     End Sub
 
     Private Shared ReadOnly Property F As PelbeTia.My.MyProject.MyForms
