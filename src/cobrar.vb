@@ -133,8 +133,8 @@ Public Class cobrar
             ok2.Enabled = False
             referencia = "USD"
             TIPO_CAMBIO.Visible = True
-            TIPO_CAMBIO.Text = "DOLARES A ENTREGAR " + Format(dt.Rows(0).Item("cambio"), Trim(General.tot.Text) + "0,00")
-            Dim cmd2 As New OdbcCommand("SELECT * FROM ventas WHERE VEN_ID=? AND CAJA=?", con2)
+            TIPO_CAMBIO.Text = "DOLARES A ENTREGAR " + Format(dt.Rows(0).Item("cambio"), Trim(General.tot.Text) + "0.00")
+            Dim cmd2 As New OdbcCommand("SELECT * FROM VENTAS WHERE VEN_ID=? AND CAJA=?", con2)
             cmd2.Parameters.AddWithValue("?", General.lbl_number.Text)
             cmd2.Parameters.AddWithValue("?", caja_id)
             Dim dr2 As OdbcDataReader = cmd2.ExecuteReader
@@ -243,7 +243,7 @@ Public Class cobrar
             nu = 0
         End If
         Using con As OdbcConnection = BaseDatos.conexion()
-            Dim cmd As New OdbcCommand("SELECT * FROM ventas WHERE VEN_ID=? AND CAJA=?", con)
+            Dim cmd As New OdbcCommand("SELECT * FROM VENTAS WHERE VEN_ID=? AND CAJA=?", con)
             cmd.Parameters.AddWithValue("?", General.lbl_number.Text)
             cmd.Parameters.AddWithValue("?", caja_id)
             Dim dr As OdbcDataReader = cmd.ExecuteReader
@@ -329,7 +329,7 @@ Public Class cobrar
                 Dim r7 As Integer = cmd7.ExecuteNonQuery()
             Next
             If moneda = "CRÉDITO" Then
-                Dim cmd8 As New OdbcCommand("SELECT * FROM ventas WHERE VEN_ID=? AND CAJA=?", con)
+                Dim cmd8 As New OdbcCommand("SELECT * FROM VENTAS WHERE VEN_ID=? AND CAJA=?", con)
                 cmd8.Parameters.AddWithValue("?", General.lbl_number.Text)
                 cmd8.Parameters.AddWithValue("?", caja_id)
                 Dim dr8 As OdbcDataReader = cmd8.ExecuteReader
@@ -443,7 +443,7 @@ Public Class cobrar
     Private Sub pago_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pago.TextChanged
         Using con As OdbcConnection = BaseDatos.conexion()
 
-            Dim cmd3 As New OdbcCommand("SELECT SUM(total) AS total FROM ventas WHERE VEN_ID=? AND CAJA=?", con)
+            Dim cmd3 As New OdbcCommand("SELECT SUM(total) AS total FROM VENTAS WHERE VEN_ID=? AND CAJA=?", con)
             cmd3.Parameters.AddWithValue("?", Trim(General.lbl_number.Text))
             cmd3.Parameters.AddWithValue("?", caja_id)
             Dim dr3 As OdbcDataReader = cmd3.ExecuteReader
@@ -451,7 +451,7 @@ Public Class cobrar
             dt3.Load(dr3)
             If efectivo.Checked = True Then
                 If dt3.Rows(0).Item("total") <= Val(pago.Text) Then
-                    cambio.Text = Format(Val(pago.Text) - dt3.Rows(0).Item("total"), Trim(General.tot.Text) + "0,00")
+                    cambio.Text = Format(Val(pago.Text) - dt3.Rows(0).Item("total"), Trim(General.tot.Text) + "0.00")
                     OK.Enabled = True
                     ok2.Enabled = True
                     pagado = Val(pago.Text) - dt3.Rows(0).Item("total")
@@ -472,7 +472,7 @@ Public Class cobrar
                 If vals2 <= Val(pago.Text) Then
                     Dim CAMBOS_USD As Object
                     CAMBOS_USD = (Val(pago.Text) * dt.Rows(0).Item("cambio")) - dt3.Rows(0).Item("total")
-                    cambio.Text = Format(CAMBOS_USD, Trim(General.tot.Text) + "0,00")
+                    cambio.Text = Format(CAMBOS_USD, Trim(General.tot.Text) + "0.00")
                     OK.Enabled = True
                     ok2.Enabled = True
                     pagado = Val(pago.Text) - vals2
@@ -703,7 +703,7 @@ Public Class cobrar
                 Dim r7 As Integer = cmd7.ExecuteNonQuery()
             Next
             If moneda = "CRÉDITO" Then
-                Dim cmd8 As New OdbcCommand("SELECT * FROM ventas WHERE VEN_ID=? AND CAJA=?", con)
+                Dim cmd8 As New OdbcCommand("SELECT * FROM VENTAS WHERE VEN_ID=? AND CAJA=?", con)
                 cmd8.Parameters.AddWithValue("?", General.lbl_number.Text)
                 cmd8.Parameters.AddWithValue("?", caja_id)
                 Dim dr8 As OdbcDataReader = cmd8.ExecuteReader

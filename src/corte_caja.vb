@@ -1,7 +1,7 @@
 Public Class corte_caja
 
     Private Sub corte_caja_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
-        cf.codigo.Focus()
+        General.cliente.Focus()
     End Sub
 
     Private Sub corte_caja_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -9,13 +9,13 @@ Public Class corte_caja
         Grid2.DataSource = Nothing
         detalle.DataSource = Nothing
         ' Each label starts at the currency text followed by "0" until a query fills it.
-        Me.entradas.Text = "Entradas a Caja " + Trim(cf.moneda.Text) + "0"
-        Me.salidas.Text = "Salidas de Caja " + Trim(cf.moneda.Text) + "0"
-        Me.dinero_inicial.Text = "Dinero Inicial " + Trim(cf.moneda.Text) + "0"
-        Me.abonos.Text = "Abonos a Crédito " + Trim(cf.moneda.Text) + "0"
-        Me.ventas.Text = "Ventas Menudeo " + Trim(cf.moneda.Text) + "0"
-        Me.utilidad.Text = "Utilidad " + Trim(cf.moneda.Text) + "0"
-        Me.total.Text = "Corte de Caja " + Trim(cf.moneda.Text) + "0"
+        Me.entradas.Text = "Entradas a Caja " + Trim(General.tot.Text) + "0"
+        Me.salidas.Text = "Salidas de Caja " + Trim(General.tot.Text) + "0"
+        Me.dinero_inicial.Text = "Dinero Inicial " + Trim(General.tot.Text) + "0"
+        Me.abonos.Text = "Abonos a Crédito " + Trim(General.tot.Text) + "0"
+        Me.ventas.Text = "Ventas Menudeo " + Trim(General.tot.Text) + "0"
+        Me.utilidad.Text = "Utilidad " + Trim(General.tot.Text) + "0"
+        Me.total.Text = "Corte de Caja " + Trim(General.tot.Text) + "0"
         Using conex As Odbc.OdbcConnection = BaseDatos.conexion()
             'cajero
             Grid1.Font = New Font("Tahoma", 10, FontStyle.Regular)
@@ -38,13 +38,13 @@ Public Class corte_caja
         Grid1.DataSource = Nothing
         Grid2.DataSource = Nothing
         detalle.DataSource = Nothing
-        Me.entradas.Text = "Entradas a Caja " + Trim(cf.moneda.Text) + "0"
-        Me.salidas.Text = "Salidas de Caja " + Trim(cf.moneda.Text) + "0"
-        Me.dinero_inicial.Text = "Dinero Inicial " + Trim(cf.moneda.Text) + "0"
-        Me.abonos.Text = "Abonos a Crédito " + Trim(cf.moneda.Text) + "0"
-        Me.ventas.Text = "Ventas Menudeo " + Trim(cf.moneda.Text) + "0"
-        Me.utilidad.Text = "Utilidad " + Trim(cf.moneda.Text) + "0"
-        Me.total.Text = "Corte de Caja " + Trim(cf.moneda.Text) + "0"
+        Me.entradas.Text = "Entradas a Caja " + Trim(General.tot.Text) + "0"
+        Me.salidas.Text = "Salidas de Caja " + Trim(General.tot.Text) + "0"
+        Me.dinero_inicial.Text = "Dinero Inicial " + Trim(General.tot.Text) + "0"
+        Me.abonos.Text = "Abonos a Crédito " + Trim(General.tot.Text) + "0"
+        Me.ventas.Text = "Ventas Menudeo " + Trim(General.tot.Text) + "0"
+        Me.utilidad.Text = "Utilidad " + Trim(General.tot.Text) + "0"
+        Me.total.Text = "Corte de Caja " + Trim(General.tot.Text) + "0"
         Me.Label7.Visible = True
         Me.Label8.Visible = True
         Me.Grid1.Visible = True
@@ -72,10 +72,10 @@ Public Class corte_caja
             ' SUM with no matching rows still returns one row holding NULL, so Rows(0) exists and
             ' DBNull means nothing was recorded. In that case the figure falls back to 0.
             If Not DBNull.Value.Equals(dtt.Rows(0).Item(0)) Then
-                entradas.Text = "Entradas a Caja " + Format(dtt.Rows(0).Item(0), Trim(cf.moneda.Text) + "#,##0.00")
+                entradas.Text = "Entradas a Caja " + Format(dtt.Rows(0).Item(0), Trim(General.tot.Text) + "#,##0.00")
                 entrada = dtt.Rows(0).Item(0)
             Else
-                entradas.Text = "Entradas a Caja " + Trim(cf.moneda.Text) + "0"
+                entradas.Text = "Entradas a Caja " + Trim(General.tot.Text) + "0"
                 entrada = 0
             End If
 
@@ -87,10 +87,10 @@ Public Class corte_caja
             Dim dt1 As New DataTable
             dt1.Load(dr2)
             If Not DBNull.Value.Equals(dt1.Rows(0).Item(0)) Then
-                salidas.Text = "Salidas de Caja " + Format(dt1.Rows(0).Item(0), Trim(cf.moneda.Text) + "#,##0.00")
+                salidas.Text = "Salidas de Caja " + Format(dt1.Rows(0).Item(0), Trim(General.tot.Text) + "#,##0.00")
                 salida = dt1.Rows(0).Item(0)
             Else
-                salidas.Text = "Salidas de Caja " + Trim(cf.moneda.Text) + "0"
+                salidas.Text = "Salidas de Caja " + Trim(General.tot.Text) + "0"
                 salida = 0
             End If
 
@@ -103,10 +103,10 @@ Public Class corte_caja
             dt2.Load(dr3)
             Dim inicial_d As Object = dt2.Rows(0).Item(0)
             If Not DBNull.Value.Equals(inicial_d) Then
-                dinero_inicial.Text = "Dinero Inicial " + Format(dt2.Rows(0).Item(0), Trim(cf.moneda.Text) + "#,##0.00")
+                dinero_inicial.Text = "Dinero Inicial " + Format(dt2.Rows(0).Item(0), Trim(General.tot.Text) + "#,##0.00")
                 inicial = dt2.Rows(0).Item(0)
             Else
-                dinero_inicial.Text = "Dinero Inicial " + Trim(cf.moneda.Text) + "0"
+                dinero_inicial.Text = "Dinero Inicial " + Trim(General.tot.Text) + "0"
                 inicial = 0
             End If
 
@@ -118,7 +118,7 @@ Public Class corte_caja
             Dim dt3 As New DataTable
             dt3.Load(dr4)
             If Not DBNull.Value.Equals(dt3.Rows(0).Item(0)) Then
-                abonos.Text = "Abonos a Crédito " + Format(dt3.Rows(0).Item(0), Trim(cf.moneda.Text) + "#,##0.00")
+                abonos.Text = "Abonos a Crédito " + Format(dt3.Rows(0).Item(0), Trim(General.tot.Text) + "#,##0.00")
                 abono = dt3.Rows(0).Item(0)
                 Dim cmd4 As New Odbc.OdbcCommand("SELECT hora, abono FROM abono_salida_caja where fecha LIKE ? and cajero=? and tipo='Entrada'", conex)
                 cmd4.Parameters.AddWithValue("@fecha", "%" + frm + "%")
@@ -128,7 +128,7 @@ Public Class corte_caja
                 dt46.Load(dr67)
                 Grid1.DataSource = dt46
             Else
-                abonos.Text = "Abonos a Crédito " + Trim(cf.moneda.Text) + "0"
+                abonos.Text = "Abonos a Crédito " + Trim(General.tot.Text) + "0"
                 abono = 0
                 Grid1.DataSource = Nothing
             End If
@@ -141,7 +141,7 @@ Public Class corte_caja
             Dim dt5 As New DataTable
             dt5.Load(dr5)
             If Not DBNull.Value.Equals(dt5.Rows(0).Item(0)) Then
-                ventas.Text = "Ventas Menudeo " + Format(dt5.Rows(0).Item(0), Trim(cf.moneda.Text) + "#,##0.00")
+                ventas.Text = "Ventas Menudeo " + Format(dt5.Rows(0).Item(0), Trim(General.tot.Text) + "#,##0.00")
                 venta = dt5.Rows(0).Item(0)
                 Dim cmd40 As New Odbc.OdbcCommand("SELECT folio, hora, total FROM save where estado='ok' and fecha LIKE ? and cajero=? and t_venta='Credito'", conex)
                 cmd40.Parameters.AddWithValue("@fecha", "%" + frm + "%")
@@ -159,7 +159,7 @@ Public Class corte_caja
                 dt461f.Load(dr671f)
                 detalle.DataSource = dt461f
             Else
-                ventas.Text = "Ventas Menudeo " + Trim(cf.moneda.Text) + "0"
+                ventas.Text = "Ventas Menudeo " + Trim(General.tot.Text) + "0"
                 venta = 0
                 Grid2.DataSource = Nothing
             End If
@@ -185,7 +185,7 @@ Public Class corte_caja
             ' Adds the six figures as late-bound Objects. With entries 500, withdrawals 200,
             ' opening 1000, payments 300, sales 2000 and cancellations 100, the balance is 500 -
             ' 200 + 1000 + 300 + 2000 - 100 = 3500.
-            total.Text = "Corte de Caja " + Format(entrada - salida + inicial + abono + venta - cancelaciones, Trim(cf.moneda.Text) + "#,##0.00")
+            total.Text = "Corte de Caja " + Format(entrada - salida + inicial + abono + venta - cancelaciones, Trim(General.tot.Text) + "#,##0.00")
             ' Printing becomes available only after a query. The ticket copies the label texts, so
             ' it prints whatever the last query showed.
             imprimir.Visible = True
@@ -200,25 +200,25 @@ Public Class corte_caja
                 ' Takes the second column of the first row, so the column order of resulta_util
                 ' matters. The Rows.Count check guards only against no rows, not against a null
                 ' value.
-                utilidad.Text = "Utilidad " + Format(dt4.Rows(0).Item(1), Trim(cf.moneda.Text) + "#,##0.00")
+                utilidad.Text = "Utilidad " + Format(dt4.Rows(0).Item(1), Trim(General.tot.Text) + "#,##0.00")
             Else
-                utilidad.Text = "Utilidad " + Trim(cf.moneda.Text) + "0"
+                utilidad.Text = "Utilidad " + Trim(General.tot.Text) + "0"
             End If
         End Using
     End Sub
 
     Private Sub imprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imprimir.Click
         ' An empty printer name and "Ninguna" are both treated as having no printer.
-        If Len(cf.impresora.Text) > 0 Then
-            If cf.impresora.Text <> "Ninguna" Then
+        If Len(General.c0_impre.Text) > 0 Then
+            If General.c0_impre.Text <> "Ninguna" Then
                 Dim tk As New ticket
-                If cf.imprimir_logo.Checked Then
-                    tk.HeaderImage = cf.logo.Image
+                If General.C0_imagen.Checked Then
+                    tk.HeaderImage = General.C0_LOGO.Image
                 End If
-                tk.AnadirLineaCabeza(Trim(cf.encabezado1.Text).ToString())
-                tk.AnadirLineaCabeza(Trim(cf.encabezado2.Text).ToString())
-                tk.AnadirLineaCabeza(Trim(cf.encabezado3.Text).ToString())
-                tk.AnadirLineaCabeza(Trim(cf.encabezado4.Text).ToString())
+                tk.AnadirLineaCabeza(Trim(General.lblrazon.Text).ToString())
+                tk.AnadirLineaCabeza(Trim(General.C0_direccion.Text).ToString())
+                tk.AnadirLineaCabeza(Trim(General.C0_RFC.Text).ToString())
+                tk.AnadirLineaCabeza(Trim(General.C0_telefono.Text).ToString())
                 tk.AnadirLineaSubcabeza("CORTE DE CAJA")
                 tk.AnadirLineaSubcabeza("Cajero: " + cajero.Text)
                 ' Stamps the print time, not the closing date that was chosen.
@@ -226,7 +226,7 @@ Public Class corte_caja
                 tk.AnadeLineaAlPie(ventas.Text)
                 tk.AnadeLineaAlPie(total.Text)
                 tk.AnadeLineaAlPie(utilidad.Text)
-                tk.ImprimeTicket(cf.impresora.Text)
+                tk.ImprimeTicket(General.c0_impre.Text)
             Else
                 MessageBox.Show("No hay impresora configurada", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
             End If

@@ -12,7 +12,7 @@ Public Class dolares
         Dim fec As String = fecha.ToString("yyyy-MM-dd")
 
 
-        consulta = "insert into bolsa value(?,?)"
+        consulta = "insert into TABLA_MONEDAS (MONEDA,FECHA,cambio) value('USA',?,?)"
         Using connection As OdbcConnection = BaseDatos.conexion()
             Dim com2 As New OdbcCommand(consulta, connection)
             ' ODBC binds ? placeholders by position, not by name, so the date must be added before

@@ -7,16 +7,16 @@ Public Class efectivo_salida
             Dim dia As Date = Date.Now
             Dim fecha As String = dia.ToString("dd/MM/yyyy")
             Dim horario As String = TimeOfDay.ToShortTimeString
-            Dim moneda As String = Productos.moneda_principal.Text
-            Using conect As OdbcConnection = Module1.conectado
+            Dim moneda As String = titulos.fe.Text
+            Using conect As OdbcConnection = BaseDatos.conexion()
                 Dim comando As OdbcCommand
                 ' Single quotes are doubled so a quote in the currency or comment cannot end the
                 ' SQL string literal early.
-                comando = New OdbcCommand("insert into efectivo (fecha, hora, ingreso, moneda, comentario, status) values ('" + fecha + "','" + horario + "','" + moneda.Replace("'", "''") + "','" + comentario.Text.Replace("'", "''") + "','" + CStr(cantidad.Value) + "')", conect)
+                comando = New OdbcCommand("insert into efectivo (fecha, hora, moneda, comentario, ingreso) values ('" + fecha + "','" + horario + "','" + moneda.Replace("'", "''") + "','" + comentario.Text.Replace("'", "''") + "','" + CStr(cantidad.Value) + "')", conect)
                 comando.ExecuteNonQuery()
             End Using
             Me.Close()
-            Productos.codigopa.Focus()
+            titulos.clav.Focus()
             MessageBox.Show("Se agregó un movimiento de efectivo a la salida", "Acción válida", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             MessageBox.Show("Debe ingresar un importe mayor a cero para continuar", "Acción válida", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -25,7 +25,7 @@ Public Class efectivo_salida
 
     Private Sub cancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cancelar.Click
         Me.Close()
-        Productos.codigopa.Focus()
+        titulos.clav.Focus()
     End Sub
 
     Private Sub comentario_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles comentario.GotFocus
@@ -39,15 +39,15 @@ Public Class efectivo_salida
     ''' Refocuses the product field even when the form closes without ok or cancelar.
     ''' </summary>
     Private Sub efectivo_salida_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
-        Productos.codigopa.Focus()
+        titulos.clav.Focus()
     End Sub
 
     Private Sub efectivo_salida_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         cantidad.Value = 0
         comentario.Text = "Sin comentarios"
-        ' The decimal places follow Productos.cantidad2, which must stay between 0 and 99 or the
+        ' The decimal places follow titulos.decimales, which must stay between 0 and 99 or the
         ' assignment throws.
-        cantidad.DecimalPlaces = Productos.cantidad2.Value
+        cantidad.DecimalPlaces = titulos.decimales.Value
         cantidad.Select(0, 15)
     End Sub
 End Class

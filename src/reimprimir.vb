@@ -1,7 +1,7 @@
 Public Class reimprimir
 
     Private Sub devolver_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim foco As Boolean = Form1.devolucion.Focus()
+        Dim foco As Boolean = General.cliente.Focus()
         Me.Close()
     End Sub
 
@@ -14,16 +14,16 @@ Public Class reimprimir
     End Sub
 
     ''' <summary>
-    ''' Returns the focus to Form1.devolucion once this window is gone.
+    ''' Returns the focus to General.cliente once this window is gone.
     ''' </summary>
     Private Sub reimprimir_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
-        Form1.devolucion.Focus()
+        General.cliente.Focus()
     End Sub
 
     Private Sub reimprimir_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
-        Me.total.Text = arranque.cajero
-        Me.cantidad.Text = arranque.cajero
+        Me.total.Text = usuario
+        Me.cantidad.Text = usuario
         Me.nticket.Text = ""
         Using cn As Odbc.OdbcConnection = BaseDatos.conexion()
             Dim sql As New Odbc.OdbcCommand("SELECT nticket,cliente,fecha FROM tickets ORDER  by nticket DESC ", cn)
@@ -101,8 +101,8 @@ Public Class reimprimir
 
                     ' Needs at least one det_tickets row; the first row's partidas and nart fill
                     ' the totals.
-                    Me.total.Text = "Nº PARTIDAS: " & Format(table_2.Rows(0)("partidas"), arranque.mascara)
-                    Me.cantidad.Text = Format(table_2.Rows(0)("nart"), arranque.mascara)
+                    Me.total.Text = "Nº PARTIDAS: " & Format(table_2.Rows(0)("partidas"), own.formato)
+                    Me.cantidad.Text = Format(table_2.Rows(0)("nart"), own.formato)
 
                     ' Exit Sub still disposes the connection through Using. When no ticket
                     ' matches, labels keep what the previous lookup set.
@@ -152,9 +152,9 @@ Public Class reimprimir
         ' set by a lookup; ok only becomes visible after one.
         If Me.cantidad.Text > 0 Then
 
-            ' This tests Form1.impresion, the same text later passed to ImprimeTicket, not the pay
+            ' This tests General.c0_impre, the same text later passed to ImprimeTicket, not the pay
             ' of the ticket shown.
-            If Not Form1.impresion.Text = "ANULADO" Then
+            If Not General.c0_impre.Text = "ANULADO" Then
 
                 Using cn As Odbc.OdbcConnection = BaseDatos.conexion()
 
@@ -174,16 +174,16 @@ Public Class reimprimir
                     Dim rec As String
                     Dim det As String
 
-                    If Form1.printcab.Checked = True Then
+                    If General.C0_imagen.Checked = True Then
 
-                        lista.HeaderImage = Form1.PictureBox1.Image
+                        lista.HeaderImage = General.C0_LOGO.Image
 
                     End If
                     'imprimir cabecera
-                    lista.AnadirLineaCabeza(Trim(Form1.lcabe.Text))
-                    lista.AnadirLineaCabeza(Trim(Form1.lcabe_1.Text))
-                    lista.AnadirLineaCabeza(Trim(Form1.lcabe_2.Text))
-                    lista.AnadirLineaCabeza(Trim(Form1.lcabe_3.Text))
+                    lista.AnadirLineaCabeza(Trim(General.lblrazon.Text))
+                    lista.AnadirLineaCabeza(Trim(General.C0_direccion.Text))
+                    lista.AnadirLineaCabeza(Trim(General.C0_RFC.Text))
+                    lista.AnadirLineaCabeza(Trim(General.C0_telefono.Text))
                     lista.AnadirLineaSubcabeza("TICKET Nº: " & Me.nticket.Text)
                     lista.AnadirLineaSubcabeza("ATENDIDO POR: " & Me.cajero.Text)
                     lista.AnadirLineaSubcabeza("HECHA EL: " & Me.fecha.Text & " A LAS: " & Me.hora.Text)
@@ -203,9 +203,9 @@ Public Class reimprimir
                         ' sh caps the printed description at maxcaracteres. With a limit of 20, a
                         ' 32-character description prints its first 20, and a shorter one keeps
                         ' its full length so Substring never runs past the end.
-                        If Len(det) > Form1.maxcaracteres.Value Then
+                        If Len(det) > General.numcar.Value Then
 
-                            sh = Form1.maxcaracteres.Value
+                            sh = General.numcar.Value
 
                         Else
 
@@ -213,7 +213,7 @@ Public Class reimprimir
 
                         End If
 
-                        If Form1.truncamos.Checked = True Then
+                        If General.chaaa.Checked = True Then
 
                             lista.AnadirElemento(rec, det.Substring(0, sh), hgf)
 
@@ -230,12 +230,12 @@ Public Class reimprimir
                     lista.AnadirTotal("Total ==>", Me.total.Text)
                     'fin imprimir totales
                     'mensaje pie ticket
-                    lista.AnadeLineaAlPie(Trim(Form1.lpie.Text))
-                    lista.AnadeLineaAlPie(Trim(Form1.lpie_1.Text))
-                    lista.AnadeLineaAlPie(Trim(Form1.lpie_2.Text))
-                    lista.ImprimeTicket(Form1.impresion.Text)
+                    lista.AnadeLineaAlPie(Trim(General.C0_MES1.Text))
+                    lista.AnadeLineaAlPie(Trim(General.C0_MES2.Text))
+                    lista.AnadeLineaAlPie(Trim(General.C0_MES3.Text))
+                    lista.ImprimeTicket(General.c0_impre.Text)
                     'fin imprimir pie ticket
-                    Form1.devolucion.Focus()
+                    General.cliente.Focus()
 
                 End Using
 

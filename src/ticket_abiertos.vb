@@ -22,7 +22,7 @@ Public Class ticket_abiertos
             ' ODBC binds parameters by position, so the order of AddWithValue calls must match the
             ' order of the ? marks; the names are ignored.
             Dim cmd As OdbcCommand = New OdbcCommand(" select idventad as Nota,fecha from ventadetalle where estatus='PENDIENTE' and idemp=? GROUP BY idventad;", conn)
-            cmd.Parameters.AddWithValue("@idemp", usuario.empresa)
+            cmd.Parameters.AddWithValue("@idemp", empresa)
             Dim dr As OdbcDataReader = cmd.ExecuteReader()
             Dim dt = New DataTable
             dt.Load(dr)
@@ -37,7 +37,7 @@ Public Class ticket_abiertos
             Using conn As OdbcConnection = Conexion()
                 Dim cmd As OdbcCommand = New OdbcCommand("select venta.estatus,pedidos.idpedido as Factura,razonSocial as Cliente,pedidos.fecha from pedidos inner join cliente on cliente.idcliente=pedidos.idcliente inner join venta on venta.idpedido=pedidos.idpedido where idventa =? and venta.idemp=?;", conn)
                 cmd.Parameters.AddWithValue("@idventa", Grid.CurrentRow.Cells(0).Value)
-                cmd.Parameters.AddWithValue("@idemp", usuario.empresa)
+                cmd.Parameters.AddWithValue("@idemp", empresa)
                 Dim dr As OdbcDataReader = cmd.ExecuteReader()
                 Dim dt = New DataTable
                 dt.Load(dr)
@@ -46,7 +46,7 @@ Public Class ticket_abiertos
                 ' current company.
                 Dim cmd1 As OdbcCommand = New OdbcCommand("select pedidos.idpedido as Factura,forma_pago.nombre as fp,fechapago,sum(ventadetalle.cantidad*ventadetalle.precio) as TOTAL FROM ventadetalle inner join pedidos on pedidos.idpedido=ventadetalle.idpedido inner join forma_pago on forma_pago.idforma_pago=pedidos.idforma_pago inner join venta on venta.idventa=pedidos.idventa where ventadetalle.idventad =? and venta.idemp=?;", conn)
                 cmd1.Parameters.AddWithValue("@idventad", Grid.CurrentRow.Cells(0).Value)
-                cmd1.Parameters.AddWithValue("@idemp", usuario.empresa)
+                cmd1.Parameters.AddWithValue("@idemp", empresa)
                 Dim dr1 As OdbcDataReader = cmd1.ExecuteReader()
                 Dim dt1 = New DataTable
                 dt1.Load(dr1)
@@ -70,14 +70,14 @@ Public Class ticket_abiertos
             Using conn As OdbcConnection = Conexion()
                 Dim cmd As OdbcCommand = New OdbcCommand("select venta.estatus,pedidos.idpedido as Factura,razonSocial as Cliente,pedidos.fecha from pedidos inner join cliente on cliente.idcliente=pedidos.idcliente inner join venta on venta.idpedido=pedidos.idpedido where idventa =? and venta.idemp=?;", conn)
                 cmd.Parameters.AddWithValue("@idventa", Grid.CurrentRow.Cells(0).Value)
-                cmd.Parameters.AddWithValue("@idemp", usuario.empresa)
+                cmd.Parameters.AddWithValue("@idemp", empresa)
                 Dim dr As OdbcDataReader = cmd.ExecuteReader()
                 Dim dt = New DataTable
                 dt.Load(dr)
                 inventario.Grid.DataSource = dt
                 Dim cmd1 As OdbcCommand = New OdbcCommand("select pedidos.idpedido as Factura,forma_pago.nombre as fp,fechapago,sum(ventadetalle.cantidad*ventadetalle.precio) as TOTAL FROM ventadetalle inner join pedidos on pedidos.idpedido=ventadetalle.idpedido inner join forma_pago on forma_pago.idforma_pago=pedidos.idforma_pago inner join venta on venta.idventa=pedidos.idventa where ventadetalle.idventad =? and venta.idemp=?;", conn)
                 cmd1.Parameters.AddWithValue("@idventad", Grid.CurrentRow.Cells(0).Value)
-                cmd1.Parameters.AddWithValue("@idemp", usuario.empresa)
+                cmd1.Parameters.AddWithValue("@idemp", empresa)
                 Dim dr1 As OdbcDataReader = cmd1.ExecuteReader()
                 Dim dt1 = New DataTable
                 dt1.Load(dr1)
@@ -100,7 +100,7 @@ Public Class ticket_abiertos
             conn.Open()
             Dim cmd As OdbcCommand = New OdbcCommand(" select idventad as Nota,ventadetalle.fecha from ventadetalle inner join venta on venta.idventa=ventadetalle.idventad where ventadetalle.estatus='PENDIENTE' and idventad like ? and venta.idemp=? GROUP BY idventad;", conn)
             cmd.Parameters.AddWithValue("@texto", texto)
-            cmd.Parameters.AddWithValue("@idemp", usuario.empresa)
+            cmd.Parameters.AddWithValue("@idemp", empresa)
             Dim dr As OdbcDataReader = cmd.ExecuteReader()
             Dim dt = New DataTable
             dt.Load(dr)
