@@ -20,7 +20,7 @@ Public Class TimbradoLote
     End Sub
 
     Private Sub TimbradoLote_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
-        Using cn As OdbcConnection = BaseDatos.conexion(), da As New OdbcDataAdapter("SELECT DISTINCT serie, Fecha_entrega FROM inventario ORDER BY serie", cn)
+        Using cn As OdbcConnection = BaseDatos.conexion(), da As New OdbcDataAdapter("SELECT DISTINCT serie, Fecha_entrega FROM inventario ORDER BY serie, Fecha_entrega DESC", cn)
             da.Fill(lotes)
         End Using
         dlotes.DisplayMember = "serie"
@@ -28,7 +28,7 @@ Public Class TimbradoLote
     End Sub
 
     Private Sub dlotes_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles dlotes.SelectedIndexChanged
-        If dlotes.SelectedIndex >= 0 Then Globales.fecha = lotes.Rows(dlotes.SelectedIndex)("Fecha_entrega").ToString()
+        If dlotes.SelectedIndex >= 0 Then Globales.fecha = Format(lotes.Rows(dlotes.SelectedIndex)("Fecha_entrega"), "yyyy-MM-dd")
     End Sub
 
     Private Sub comentar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles comentar.Click

@@ -35,7 +35,7 @@ Public Class ticket_abiertos
         If Grid.CurrentRow Is Nothing Then
         Else
             Using conn As OdbcConnection = Conexion()
-                Dim cmd As OdbcCommand = New OdbcCommand("select venta.estatus,pedidos.idpedido as Factura,razonSocial as Cliente,pedidos.fecha from pedidos inner join cliente on cliente.idcliente=pedidos.idcliente inner join venta on venta.idpedido=pedidos.idpedido where idventa =? and venta.idemp=?;", conn)
+                Dim cmd As OdbcCommand = New OdbcCommand("select venta.estatus,pedidos.idpedido as Factura,razonSocial as Cliente,pedidos.fecha from pedidos inner join cliente on cliente.idcliente=pedidos.idcliente inner join venta on venta.idpedido=pedidos.idpedido where venta.idventa =? and venta.idemp=?;", conn)
                 cmd.Parameters.AddWithValue("@idventa", Grid.CurrentRow.Cells(0).Value)
                 cmd.Parameters.AddWithValue("@idemp", empresa)
                 Dim dr As OdbcDataReader = cmd.ExecuteReader()
@@ -68,7 +68,7 @@ Public Class ticket_abiertos
         ' product field.
         If Grid.RowCount > 0 Then
             Using conn As OdbcConnection = Conexion()
-                Dim cmd As OdbcCommand = New OdbcCommand("select venta.estatus,pedidos.idpedido as Factura,razonSocial as Cliente,pedidos.fecha from pedidos inner join cliente on cliente.idcliente=pedidos.idcliente inner join venta on venta.idpedido=pedidos.idpedido where idventa =? and venta.idemp=?;", conn)
+                Dim cmd As OdbcCommand = New OdbcCommand("select venta.estatus,pedidos.idpedido as Factura,razonSocial as Cliente,pedidos.fecha from pedidos inner join cliente on cliente.idcliente=pedidos.idcliente inner join venta on venta.idpedido=pedidos.idpedido where venta.idventa =? and venta.idemp=?;", conn)
                 cmd.Parameters.AddWithValue("@idventa", Grid.CurrentRow.Cells(0).Value)
                 cmd.Parameters.AddWithValue("@idemp", empresa)
                 Dim dr As OdbcDataReader = cmd.ExecuteReader()
@@ -97,7 +97,6 @@ Public Class ticket_abiertos
             ' empty text lists all pending notes.
             Dim texto As String = buscar.Text.ToUpper() & "%"
 
-            conn.Open()
             Dim cmd As OdbcCommand = New OdbcCommand(" select idventad as Nota,ventadetalle.fecha from ventadetalle inner join venta on venta.idventa=ventadetalle.idventad where ventadetalle.estatus='PENDIENTE' and idventad like ? and venta.idemp=? GROUP BY idventad;", conn)
             cmd.Parameters.AddWithValue("@texto", texto)
             cmd.Parameters.AddWithValue("@idemp", empresa)

@@ -43,7 +43,7 @@ Public Class CajaTests
     Private Sub UnaVenta()
         Vaciar("VENTAS_DETALLE", "TICKET_CONCEPTOS", "ARTICULOS", "TABLA_MONEDAS")
         Ejecutar("INSERT INTO ARTICULOS VALUES ('A1','CAFE','BEBIDAS',10,'SI',50)")
-        Ejecutar("INSERT INTO VENTAS_DETALLE (VEN_ID,CAJA,ART_ID,ART_DESCRIPCION,VEN_PRECIOPRODUCTO,VEN_CANTIDADPRODUCTO,total) VALUES (7,1,'A1','CAFE',25,3,75),(7,1,'VARI1','BOLSA',12.5,1,12.5)")
+        Ejecutar("INSERT INTO VENTAS_DETALLE (VEN_ID,CAJA,ART_ID,ART_DESCRIPCION,VEN_PRECIOPRODUCTO,VEN_CANTIDADPRODUCTO,total,VEN_IVA) VALUES (7,1,'A1','CAFE',25,3,75,0),(7,1,'VARI1','BOLSA',12.5,1,12.5,0)")
     End Sub
 
     Private Function Cobro() As cobrar
@@ -76,5 +76,203 @@ Public Class CajaTests
         Assert.False(f.OK.Enabled)
         Assert.False(f.ok2.Enabled)
         Assert.Equal("", f.cambio.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Dolares_guarda_el_tipo_de_cambio_y_cobrar_lo_usa()
+        UnaVenta()
+        Dim d As New dolares
+        d.Show()
+        d.cambio.Value = 17.5D
+        d.ok.PerformClick()
+        Assert.Equal(17.5D, CDec(Valor("SELECT cambio FROM TABLA_MONEDAS WHERE MONEDA='USA' AND FECHA=?", hoy)))
+        Dim f = Cobro()
+        Assert.True(f.dolares.Visible)
+        f.dolares.Focus() : f.dolares.Checked = True
+        Assert.Equal(FormatCurrency(5, 2), f.total.Text)
+        f.pago.Text = "10"
+        Assert.Equal("$87.50", f.cambio.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Corte_de_caja_suma_lo_del_dia_del_cajero()
+        Vaciar("usuarios", "abono_salida_caja", "cierre", "save", "save_ticket", "resulta_util")
+        Dim c = "ANA LOPEZ RUIZ"
+        Ejecutar("INSERT INTO usuarios VALUES ('Ana','Lopez','Ruiz','ACTIVO')")
+        Ejecutar("INSERT INTO abono_salida_caja (fecha,cajero,tipo,monto,abono) VALUES (?,?,'Entrada',500,300),(?,?,'Salida',200,0)", hoy, c, hoy, c)
+        Ejecutar("INSERT INTO cierre VALUES (?,?,1000)", hoy, c)
+        Ejecutar("INSERT INTO save (folio,fecha,cajero,estado,t_venta,total) VALUES (1,?,?,'ok','Contado',2000),(2,'2001-01-01',?,'ok','Contado',999)", hoy, c, c)
+        Ejecutar("INSERT INTO save_ticket VALUES (?,?,40,10,30,2,2,'cancelado','SI'),(?,?,50,0,20,10,10,'ok','NO')", hoy, c, hoy, c)
+        Dim f As New corte_caja
+        f.Show()
+        f.ffecha.Value = Date.Today
+        f.cajero.Text = "Ana Lopez Ruiz"
+        f.ok.PerformClick()
+        Assert.Equal("Corte de Caja $3,500.00", f.total.Text)
+        Assert.Equal("Utilidad $300.00", f.utilidad.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Cambio_de_caja_guarda_el_efectivo_inicial_y_entra()
+        Vaciar("caja_report")
+        Dim f As New cambio_caja
+        f.Show()
+        f.cambio.Value = 500
+        f.ok.PerformClick()
+        Assert.Equal(500D, CDec(Valor("SELECT cantidad_caja FROM caja_report WHERE fecha_caja=? AND usuario_caja='ANA'", hoy)))
+        Assert.True(Application.OpenForms.OfType(Of ingresar).Any())
+    End Sub
+
+    Private Function Control(Of T As Windows.Forms.Control)(ByVal f As Form, ByVal nombre As String) As T
+        Return DirectCast(f.Controls.Find(nombre, True)(0), T)
+    End Function
+
+    <Fact>
+    Public Sub Entrada_de_efectivo_se_guarda_en_la_caja_fuerte()
+        Vaciar("ingresos_efectivo")
+        Ejecutar("INSERT INTO config_caja (sucursal) VALUES ('CENTRO')")
+        Dim f As New efectivo_ing
+        f.Show()
+        Control(Of NumericUpDown)(f, "cantidad").Value = 250
+        f.comentario.Text = "Fondo"
+        f.ok.PerformClick()
+        Assert.Equal(1L, Valor("SELECT COUNT(*) FROM ingresos_efectivo WHERE fecha=? AND sucursal='CENTRO' AND comentario='Fondo' AND cantidad=250 AND ubicacion='En Tienda'", hoy))
+    End Sub
+
+    <Fact>
+    Public Sub Salida_de_efectivo_se_guarda()
+        Vaciar("efectivo")
+        Dim f As New efectivo_salida
+        f.Show()
+        f.cantidad.Value = 120.5D
+        f.comentario.Text = "Pago proveedor"
+        f.ok.PerformClick()
+        Assert.Equal(1L, Valor("SELECT COUNT(*) FROM efectivo WHERE fecha=? AND ingreso=120.5 AND moneda='$' AND comentario='Pago proveedor'", Date.Today.ToString("dd/MM/yyyy")))
+    End Sub
+
+    <Fact>
+    Public Sub Salida_de_efectivo_en_cero_no_se_guarda()
+        Vaciar("efectivo")
+        Dim f As New efectivo_salida
+        f.Show()
+        f.ok.PerformClick()
+        Assert.Equal(0L, Valor("SELECT COUNT(*) FROM efectivo"))
+        Assert.Equal({"Debe ingresar un importe mayor a cero para continuar"}, mensajes)
+    End Sub
+
+    <Fact>
+    Public Sub Notas_pendientes_se_listan_y_la_elegida_pasa_a_la_venta()
+        Vaciar("ventadetalle", "venta", "pedidos", "cliente", "forma_pago")
+        Globales.empresa = "3"
+        Ejecutar("INSERT INTO ventadetalle VALUES (21,5,?,'PENDIENTE',3,2,10.5),(21,5,?,'PENDIENTE',3,1,4),(22,6,?,'PENDIENTE',4,1,9),(23,7,?,'PAGADA',3,1,9)", hoy, hoy, hoy, hoy)
+        Ejecutar("INSERT INTO venta VALUES (21,5,9,'PENDIENTE',3,25)")
+        Ejecutar("INSERT INTO pedidos VALUES (5,21,9,1,?,?)", hoy, hoy)
+        Ejecutar("INSERT INTO cliente VALUES (9,'ACME')")
+        Ejecutar("INSERT INTO forma_pago VALUES (1,'EFECTIVO')")
+        Dim f As New ticket_abiertos
+        f.Show()
+        Assert.Equal(1, f.Grid.RowCount)
+        f.buscar.Text = "2"
+        Assert.Equal(21, CInt(f.Grid.Rows(0).Cells(0).Value))
+        f.ok.PerformClick()
+        Dim inv = Global.PelbeTia.My.MyProject.Forms.inventario
+        Assert.Equal("ACME", inv.Grid.Rows(0).Cells("Cliente").Value)
+        Assert.Equal("$25.00", inv.Grid_cantidad.Text)
+        Assert.Equal("EFECTIVO", inv.lbl_forma_pago.Text)
+        Assert.Equal("21", inv.facturaactiva.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Ticket_pendiente_se_autoriza_como_pagado()
+        Vaciar("ticket")
+        Ejecutar("INSERT INTO ticket (num_ticket,pago) VALUES (5,'0'),(6,'0')")
+        Global.PelbeTia.My.MyProject.Forms.frmTicketAbono.Show()
+        Globales.num_ticket = 5
+        Dim f As New ticket_pendiente
+        f.Show()
+        f.nombre.Text = "1234"
+        f.ok.PerformClick()
+        Assert.Equal(1L, Valor("SELECT COUNT(*) FROM ticket WHERE num_ticket=5 AND pago='1' AND clave='1234' AND fecha_Ultimo_abono=?", hoy))
+        Assert.Equal(1L, Valor("SELECT COUNT(*) FROM ticket WHERE pago='0'"))
+    End Sub
+
+    <Fact>
+    Public Sub Devolver_un_ticket_lo_anota_y_regresa_el_stock()
+        Vaciar("tickets", "det_tickets", "devoluciones", "articulos")
+        Ejecutar("INSERT INTO tickets VALUES (?,'10:30','ANA',8,'JUAN','EFECTIVO',30,3)", hoy)
+        Ejecutar("INSERT INTO det_tickets VALUES (8,1,'P1','r','PAN',2,2,'EFECTIVO','JUAN'),(8,2,'P2','r','LECHE',1,1,'EFECTIVO','JUAN')")
+        Ejecutar("INSERT INTO articulos VALUES ('P1',10),('P2',5)")
+        Dim f As New reimprimir
+        f.Show()
+        f.nticket.Text = "8"
+        Assert.Equal("ANA", f.cajero.Text)
+        Assert.True(f.cancelar.Visible)
+        f.cancelar.PerformClick()
+        Assert.Equal(1L, Valor("SELECT COUNT(*) FROM devoluciones WHERE ticket=8 AND fecha=?", hoy))
+        Assert.Equal(12D, CDec(Valor("SELECT nart FROM articulos WHERE cart='P1'")))
+        Assert.Equal(6D, CDec(Valor("SELECT nart FROM articulos WHERE cart='P2'")))
+    End Sub
+
+    <Fact>
+    Public Sub Varios_agrega_y_suma_un_articulo_a_la_venta()
+        Vaciar("productos", "ventas")
+        Ejecutar("INSERT INTO productos VALUES ('C1','P9',116,'JUGO','BEB',16,1,'PIEZAS',10,0.16)")
+        For Each cantidad In {2, 1}
+            Dim f As New varios
+            f.Show()
+            f.clav.Text = "P9"
+            f.cantidad.Value = cantidad
+            f.ok.PerformClick()
+        Next
+        Assert.Equal(1L, Valor("SELECT COUNT(*) FROM ventas WHERE cod_b='P9' AND descripcion='JUGO' AND cantexis=3 AND tot_iva=348 AND subtotal=300 AND elide='1' AND fechav=?", hoy))
+        Assert.Equal("348.00", Global.PelbeTia.My.MyProject.Forms.titulos.cantidad.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Comentario_del_lote_se_guarda()
+        Vaciar("inventario")
+        Ejecutar("INSERT INTO inventario (serie,Fecha_entrega) VALUES ('L1',?),('L1','2001-01-01'),('L2',?)", hoy, hoy)
+        Global.PelbeTia.My.MyProject.Forms.TimbradoLote.Show()
+        Dim f As New comentarioss
+        f.Show()
+        f.TextBox1.Text = "Revisar"
+        f.ok.PerformClick()
+        Assert.Equal(1L, Valor("SELECT COUNT(*) FROM inventario WHERE prior='1' AND comentario='Revisar' AND serie='L1' AND Fecha_entrega=?", hoy))
+        Assert.Equal(1L, Valor("SELECT COUNT(*) FROM inventario WHERE prior='1'"))
+    End Sub
+
+    <Fact>
+    Public Sub Producto_temporal_se_agrega_a_la_produccion()
+        Vaciar("produccionproductos")
+        Ejecutar("INSERT INTO config_caja (sucursal) VALUES ('CENTRO')")
+        Dim f As New producto_temporal
+        f.Show()
+        f.cantidad.Value = 3
+        f.precio.Value = 12.5D
+        f.ok.PerformClick()
+        Assert.Equal(1L, Valor("SELECT COUNT(*) FROM produccionproductos WHERE producto='ENTREGA A DOMICILIO' AND cantidad=3 AND unitario=12.5 AND importe=37.5 AND idproduccion='1' AND adcddx='CENTRO'"))
+        Assert.Equal("$ 37.50", Global.PelbeTia.My.MyProject.Forms.registro_produccion.total.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Producto_temporal_sin_precio_no_se_agrega()
+        Vaciar("produccionproductos")
+        Dim f As New producto_temporal
+        f.Show()
+        f.ok.PerformClick()
+        Assert.Equal(0L, Valor("SELECT COUNT(*) FROM produccionproductos"))
+        Assert.Equal({"El precio del producto no puede ser Cero"}, mensajes)
+    End Sub
+
+    <Fact>
+    Public Sub Se_elige_un_cliente_para_la_caja()
+        Vaciar("clientes")
+        Ejecutar("INSERT INTO clientes VALUES ('ANA'),('BETO'),('CARLA')")
+        Dim f As New clie_caja
+        f.Show()
+        f.ncliente.Text = "be"
+        Assert.Equal(1, f.Grid.RowCount)
+        f.ok.PerformClick()
+        Assert.Equal("BETO", Global.PelbeTia.My.MyProject.Forms.caja.cliente.cliente.Text)
     End Sub
 End Class
