@@ -196,8 +196,8 @@ Public Class CajaTests
         Assert.Equal(1L, Valor("SELECT COUNT(*) FROM ticket WHERE pago='0'"))
     End Sub
 
-    <Fact>
-    Public Sub Devolver_un_ticket_lo_anota_y_regresa_el_stock()
+    ''' <summary>Ticket 8 (ANA, EFECTIVO): 2 PAN (P1, 10 in stock) and 1 LECHE (P2, 5), shown in reimprimir.</summary>
+    Private Function Reimpresion() As reimprimir
         Vaciar("tickets", "det_tickets", "devoluciones", "articulos")
         Ejecutar("INSERT INTO tickets VALUES (?,'10:30','ANA',8,'JUAN','EFECTIVO',30,3)", hoy)
         Ejecutar("INSERT INTO det_tickets VALUES (8,1,'P1','r','PAN',2,2,'EFECTIVO','JUAN'),(8,2,'P2','r','LECHE',1,1,'EFECTIVO','JUAN')")
@@ -205,12 +205,41 @@ Public Class CajaTests
         Dim f As New reimprimir
         f.Show()
         f.nticket.Text = "8"
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub Devolver_un_ticket_lo_anota_y_regresa_el_stock()
+        Dim f = Reimpresion()
         Assert.Equal("ANA", f.cajero.Text)
-        Assert.True(f.cancelar.Visible)
         f.cancelar.PerformClick()
         Assert.Equal(1L, Valor("SELECT COUNT(*) FROM devoluciones WHERE ticket=8 AND fecha=?", hoy))
         Assert.Equal(12D, CDec(Valor("SELECT nart FROM articulos WHERE cart='P1'")))
         Assert.Equal(6D, CDec(Valor("SELECT nart FROM articulos WHERE cart='P2'")))
+    End Sub
+
+    ''' <summary>Prints through CUPS' PDF queue "PDF" (cups-pdf writes ~/PDF); pdftotext reads the result back.</summary>
+    <Fact>
+    Public Sub Reimprimir_un_ticket_lo_imprime_con_la_cabecera_del_negocio()
+        Ejecutar("INSERT INTO config_caja (negocio,pie1,impresora) VALUES ('PAPELERIA SOL','GRACIAS','PDF')")
+        Dim desde = Date.Now.AddSeconds(-1)
+        Reimpresion().ok.PerformClick()
+        Dim texto = ""
+        Dim carpeta = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        For intento = 1 To 40
+            Threading.Thread.Sleep(500)
+            If Not IO.Directory.Exists(carpeta) Then Continue For
+            For Each pdf In IO.Directory.GetFiles(carpeta, "*.pdf").Where(Function(a) IO.File.GetLastWriteTime(a) >= desde)
+                Dim p = Process.Start(New ProcessStartInfo("pdftotext", """" & pdf & """ -") With {.RedirectStandardOutput = True, .UseShellExecute = False})
+                Dim leido = p.StandardOutput.ReadToEnd()
+                If leido.Contains("TICKET N") Then texto = leido
+            Next
+            If texto <> "" Then Exit For
+        Next
+        Assert.Contains("PAPELERIA SOL", texto)
+        Assert.Contains("TICKET Nº: 8", texto)
+        Assert.Contains("PAN", texto)
+        Assert.Contains("GRACIAS", texto)
     End Sub
 
     <Fact>
