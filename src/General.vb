@@ -89,7 +89,7 @@ Public Class General
         End Using
     End Sub
 
-    Private Sub General_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub General_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load, MyBase.Activated
         Cargar()
     End Sub
 

@@ -251,7 +251,7 @@ Public Class cobrar
             dt.Load(dr)
             vtotal = dt.Rows(0)(0)
             subtotal = dt.Rows(0)(1)
-            vcambio = Format(nu - vtotal, "#,##0.00")
+            vcambio = Format(pagado, "#,##0.00")
             Dim cmd2 As New OdbcCommand("SELECT MAX(TICKET_FOLIO) AS FOLIO FROM TICKET_CONCEPTOS", con)
             Dim dr2 As OdbcDataReader = cmd2.ExecuteReader
             Dim dt2 As New DataTable
@@ -475,7 +475,7 @@ Public Class cobrar
                     cambio.Text = Format(CAMBOS_USD, Trim(General.tot.Text) + "0.00")
                     OK.Enabled = True
                     ok2.Enabled = True
-                    pagado = Val(pago.Text) - vals2
+                    pagado = CAMBOS_USD
                     recibido = Val(pago.Text)
                 Else
                     cambio.Text = ""

@@ -208,9 +208,9 @@ Public Class corte_caja
     End Sub
 
     Private Sub imprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imprimir.Click
-        ' An empty printer name and "Ninguna" are both treated as having no printer.
+        ' An empty printer name and "NINGUNA" are both treated as having no printer.
         If Len(General.c0_impre.Text) > 0 Then
-            If General.c0_impre.Text <> "Ninguna" Then
+            If General.c0_impre.Text <> "NINGUNA" Then
                 Dim tk As New ticket
                 If General.C0_imagen.Checked Then
                     tk.HeaderImage = General.C0_LOGO.Image

@@ -15,7 +15,7 @@ Public Class currency
         Text = "Dólares"
     End Sub
 
-    Private Sub Cargar(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Activated
+    Private Sub Cargar(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load, MyBase.Activated
         Using cn As OdbcConnection = BaseDatos.conexion(), da As New OdbcDataAdapter("SELECT FECHA, cambio FROM TABLA_MONEDAS WHERE MONEDA='USA' ORDER BY FECHA DESC", cn)
             Dim dt As New DataTable
             da.Fill(dt)

@@ -92,6 +92,8 @@ Public Class CajaTests
         Assert.Equal(FormatCurrency(5, 2), f.total.Text)
         f.pago.Text = "10"
         Assert.Equal("$87.50", f.cambio.Text)
+        f.ok2.PerformClick()
+        Assert.Equal(2L, Valor("SELECT COUNT(*) FROM TICKET_CONCEPTOS WHERE TICKET_TIPO='USD' AND TICKET_PAGO=10 AND TICKET_CAMBIO=87.5"))
     End Sub
 
     <Fact>
