@@ -3,14 +3,12 @@ Imports System.Data.Odbc
 <Assembly: System.Runtime.CompilerServices.InternalsVisibleTo("PelbeTia.Tests")>
 
 ''' <summary>
-''' The till's session values the dialogs read: the till number, the logged-in cashier and his
-''' company, the ticket being paid off, the active sale date, the lot's date and a number format;
+''' The till's session values the dialogs read: the till number, the ticket being paid off, the
+''' active sale date, the lot's date and a number format (the logged-in user is ModGlobal.Usuario);
 ''' and the row of receipt and till settings (table config_caja) the owner screens load.
 ''' </summary>
 Module Globales
     Public caja_id As Integer = 1
-    Public usuario As String = ""
-    Public empresa As String = ""
     Public num_ticket As Integer
     Public fecha_Activa As String = Date.Today.ToString("yyyy-MM-dd")
     Public formato_dec As String = ""

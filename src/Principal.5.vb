@@ -61,13 +61,13 @@ Partial Public Class Principal
             DT.Load(DR)
             gridLibVentas.DataSource = DT
             'para que el último elemento en el Grid aparezca con el signo del Euro
-            gridLibVentas.Columns(5).DefaultCellStyle.Format = Trim(txtSimboloDivisa.Text) + " " & ConstantesDelSistema.FormatoDecimal
+            gridLibVentas.Columns(5).DefaultCellStyle.Format = Trim(txtSimboloDivisa.Text) + " " & ModGlobal.Formato
 
 
             ' Buscar el importe de Caja que hay en la fecha de busqueda
 
             ' Primero encuentro el último registro de caja 
-            Dim ComandoCajaFecha1 As OdbcCommand = New OdbcCommand("SELECT id_fecha as '_',(importe+importe_tpv) as 'importe' FROM Caja WHERE Tipo='COMPRA' and id_fecha>=? and id_fecha<=? and Tipo=? ORDER BY Codigo_Caja DESC LIMIT 1", Conexion)
+            Dim ComandoCajaFecha1 As OdbcCommand = New OdbcCommand("SELECT id_fecha as '_',(importe+importe_tpv) as 'importe' FROM Caja WHERE id_fecha>=? and id_fecha<=? and Tipo=? ORDER BY Codigo_Caja DESC LIMIT 1", Conexion)
             ComandoCajaFecha1.Parameters.AddWithValue("?", LibDesdefechaGrid)
             ComandoCajaFecha1.Parameters.AddWithValue("?", LibHastaFechaGrid)
             ComandoCajaFecha1.Parameters.AddWithValue("?", cboTipoVentaGrid.Text.ToUpper)
@@ -81,15 +81,14 @@ Partial Public Class Principal
             If IsDBNull(DT1.Rows(0)("importe")) Then
                 lbImporteVentas.Text = "Total Facturas : " & Trim(txtSimboloDivisa.Text) & " 0.00"
             Else
-                lbImporteVentas.Text = "Total Facturas : " & Format(DT1.Rows(0)("importe"), Trim(txtSimboloDivisa.Text) + " " & ConstantesDelSistema.FormatoDecimal)
+                lbImporteVentas.Text = "Total Facturas : " & Format(DT1.Rows(0)("importe"), Trim(txtSimboloDivisa.Text) + " " & ModGlobal.Formato)
             End If
 
 
             ' Buscar el importe de compras en el balance de tienda de hoy (tambien en tipo caja)
-            Dim ComandoCajaFecha2 As OdbcCommand = New OdbcCommand("SELECT id_fecha as '_',(importe+importe_tpv) as 'importe' FROM Caja WHERE Tipo='COMPRA' and id_fecha>=? and id_fecha<=? and Tipo=? ORDER BY Codigo_Caja DESC LIMIT 1", Conexion)
+            Dim ComandoCajaFecha2 As OdbcCommand = New OdbcCommand("SELECT id_fecha as '_',(importe+importe_tpv) as 'importe' FROM Caja WHERE Tipo='COMPRA' and id_fecha>=? and id_fecha<=? ORDER BY Codigo_Caja DESC LIMIT 1", Conexion)
             ComandoCajaFecha2.Parameters.AddWithValue("?", LibDesdefechaGrid)
             ComandoCajaFecha2.Parameters.AddWithValue("?", LibHastaFechaGrid)
-            ComandoCajaFecha2.Parameters.AddWithValue("?", cboTipoVentaGrid.Text.ToUpper)
             Dim DR2 As OdbcDataReader = ComandoCajaFecha2.ExecuteReader
             Dim DT2 As New DataTable
             DT2.Load(DR2)
@@ -97,7 +96,7 @@ Partial Public Class Principal
             If IsDBNull(DT2.Rows(0)("importe")) Then
                 lblBalanceGrid.Text = "Compras : " & Trim(txtSimboloDivisa.Text) & " 0.00"
             Else
-                lblBalanceGrid.Text = "Compras : " & Format(DT2.Rows(0)("importe"), Trim(txtSimboloDivisa.Text) + " " & ConstantesDelSistema.FormatoDecimal)
+                lblBalanceGrid.Text = "Compras : " & Format(DT2.Rows(0)("importe"), Trim(txtSimboloDivisa.Text) + " " & ModGlobal.Formato)
             End If
         End Using
     End Sub
@@ -119,7 +118,7 @@ Partial Public Class Principal
             DT.Load(DR)
             gridControlesCaja.DataSource = DT
             'para que el último elemento en el Grid aparezca con el signo del Euro
-            gridControlesCaja.Columns(5).DefaultCellStyle.Format = Trim(txtSimboloDivisa.Text) + " " & ConstantesDelSistema.FormatoDecimal
+            gridControlesCaja.Columns(5).DefaultCellStyle.Format = Trim(txtSimboloDivisa.Text) + " " & ModGlobal.Formato
 
             Dim ComandoCajaBalance1 As OdbcCommand = New OdbcCommand("" & BalanceDesdeFecha & "' and C.Fecha<='" & BalanceHastaFecha & "';", Conexion)
             Dim DR1 As OdbcDataReader = ComandoCajaBalance1.ExecuteReader
@@ -129,7 +128,7 @@ Partial Public Class Principal
             If IsDBNull(DT1.Rows(0)("importe")) Then
                 lbImporteCompras.Text = "" & Trim(txtSimboloDivisa.Text) & " 0.00"
             Else
-                lbImporteCompras.Text = "Total Facturas : " & Format(DT1.Rows(0)("importe"), Trim(txtSimboloDivisa.Text) + " " & ConstantesDelSistema.FormatoDecimal)
+                lbImporteCompras.Text = "Total Facturas : " & Format(DT1.Rows(0)("importe"), Trim(txtSimboloDivisa.Text) + " " & ModGlobal.Formato)
             End If
 
             Dim ComandoCajaBalance2 As OdbcCommand = New OdbcCommand("" & BalanceDesdeFecha & "' and C.Fecha<='" & BalanceHastaFecha & "';", Conexion)
@@ -137,7 +136,7 @@ Partial Public Class Principal
             If IsDBNull(DT1.Rows(0)("importe")) Then
                 lbGananciaDiaria.Text = "" & Trim(txtSimboloDivisa.Text) & " 0.00"
             Else
-                lbGananciaDiaria.Text = "" & Format(DT1.Rows(0)("importe"), Trim(txtSimboloDivisa.Text) + " " & ConstantesDelSistema.FormatoDecimal)
+                lbGananciaDiaria.Text = "" & Format(DT1.Rows(0)("importe"), Trim(txtSimboloDivisa.Text) + " " & ModGlobal.Formato)
             End If
         End Using
     End Sub

@@ -14,7 +14,7 @@ Public Class CajaTests
 
     Public Sub New()
         Globales.caja_id = 1
-        Globales.usuario = "ANA"
+        ModGlobal.Usuario = "ANA"
         Vaciar("config_caja")
     End Sub
 
@@ -165,7 +165,7 @@ Public Class CajaTests
     <Fact>
     Public Sub Notas_pendientes_se_listan_y_la_elegida_pasa_a_la_venta()
         Vaciar("ventadetalle", "venta", "pedidos", "cliente", "forma_pago")
-        Globales.empresa = "3"
+        ModGlobal.Usuario = "3"
         Ejecutar("INSERT INTO ventadetalle VALUES (21,5,?,'PENDIENTE',3,2,10.5),(21,5,?,'PENDIENTE',3,1,4),(22,6,?,'PENDIENTE',4,1,9),(23,7,?,'PAGADA',3,1,9)", hoy, hoy, hoy, hoy)
         Ejecutar("INSERT INTO venta VALUES (21,5,9,'PENDIENTE',3,25)")
         Ejecutar("INSERT INTO pedidos VALUES (5,21,9,1,?,?)", hoy, hoy)
