@@ -44,11 +44,11 @@ Public Class producto_temporal
                 da.Load(rr)
                 ' Totals come from the first returned row, which need not be the line just
                 ' inserted.
-                registro_produccion.total.Text = Format(da.Rows(0)("importe"), Trim(registro_produccion.simbo.Text) + " " & own.formato)
-                registro_produccion.desglose.Text = "Cantidad :" + Format(da.Rows(0)("cantidad"), Trim(registro_produccion.simbo.Text) + " " & own.formato)
+                registro_produccion.total.Text = Format(da.Rows(0)("importe"), Trim(registro_produccion.simbo.Text) + " " & ModGlobal.Formato)
+                registro_produccion.desglose.Text = "Cantidad :" + Format(da.Rows(0)("cantidad"), Trim(registro_produccion.simbo.Text) + " " & ModGlobal.Formato)
                 ' Column 2 is taken by position from SELECT *, so it follows the table's column
                 ' order.
-                cantidad.Text = Format(da.Rows(0)(2), own.formato)
+                cantidad.Text = Format(da.Rows(0)(2), ModGlobal.Formato)
                 registro_produccion.nombre_producto.Text = ""
                 registro_produccion.nombre_producto.Focus()
                 Me.Close()

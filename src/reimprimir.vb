@@ -101,8 +101,8 @@ Public Class reimprimir
 
                     ' Needs at least one det_tickets row; the first row's partidas and nart fill
                     ' the totals.
-                    Me.total.Text = "Nº PARTIDAS: " & Format(table_2.Rows(0)("partidas"), own.formato)
-                    Me.cantidad.Text = Format(table_2.Rows(0)("nart"), own.formato)
+                    Me.total.Text = "Nº PARTIDAS: " & Format(table_2.Rows(0)("partidas"), ModGlobal.Formato)
+                    Me.cantidad.Text = Format(table_2.Rows(0)("nart"), ModGlobal.Formato)
 
                     ' Exit Sub still disposes the connection through Using. When no ticket
                     ' matches, labels keep what the previous lookup set.
