@@ -15,11 +15,12 @@ Public Class CajaTests
     Public Sub New()
         Globales.caja_id = 1
         ModGlobal.Usuario = "ANA"
-        Vaciar("config_caja")
     End Sub
 
+    ''' <summary>Closes what the test opened and empties the settings it laid out (the test database is set by now).</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         reloj.Dispose()
+        Vaciar("config_caja")
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             f.Dispose()
         Next
