@@ -69,7 +69,7 @@ Public Class General
 
     ''' <summary>Shows this till's open sale: its number, lines, pieces and total.</summary>
     Public Sub Cargar()
-        NOM.Text = usuario
+        NOM.Text = Login.LabelLogin.Text
         Using cn As OdbcConnection = BaseDatos.conexion()
             Dim cmd As New OdbcCommand("SELECT MAX(VEN_ID) FROM VENTAS_DETALLE WHERE CAJA=?", cn)
             cmd.Parameters.AddWithValue("?", caja_id)

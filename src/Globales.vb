@@ -2,7 +2,7 @@ Imports System.Data.Odbc
 
 ''' <summary>
 ''' The till's session values the dialogs read: the till number, the ticket being paid off, the
-''' active sale date and the lot's date (the logged-in user and the number format are ModGlobal's);
+''' active sale date and the lot's date (the cashier is Login.LabelLogin; the company and the number format are ModGlobal's);
 ''' and the row of receipt and till settings (table config_caja) the owner screens load.
 ''' </summary>
 Module Globales

@@ -22,8 +22,8 @@ Public Class reimprimir
 
     Private Sub reimprimir_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
-        Me.total.Text = usuario
-        Me.cantidad.Text = usuario
+        Me.total.Text = Login.LabelLogin.Text
+        Me.cantidad.Text = Login.LabelLogin.Text
         Me.nticket.Text = ""
         Using cn As Odbc.OdbcConnection = BaseDatos.conexion()
             Dim sql As New Odbc.OdbcCommand("SELECT nticket,cliente,fecha FROM tickets ORDER  by nticket DESC ", cn)

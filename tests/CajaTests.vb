@@ -14,20 +14,21 @@ Public Class CajaTests
 
     Public Sub New()
         Globales.caja_id = 1
-        ModGlobal.Usuario = "ANA"
+        Global.PelbeTia.My.MyProject.Forms.Login.LabelLogin.Text = "ANA"
     End Sub
 
     ''' <summary>Closes what the test opened and empties the settings it laid out (the test database is set by now).</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         reloj.Dispose()
         Vaciar("config_caja")
+        ModGlobal.Usuario = ""
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             f.Dispose()
         Next
         Dim formas = Global.PelbeTia.My.MyProject.Forms
         formas.General = Nothing : formas.titulos = Nothing : formas.inventario = Nothing
         formas.registro_produccion = Nothing : formas.frmTicketAbono = Nothing : formas.caja = Nothing
-        formas.caja_fuerte_entradas = Nothing : formas.TimbradoLote = Nothing
+        formas.caja_fuerte_entradas = Nothing : formas.TimbradoLote = Nothing : formas.Login = Nothing
     End Sub
 
     Private Sub reloj_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles reloj.Tick
