@@ -480,10 +480,9 @@ CREATE TABLE IF NOT EXISTS cajeros (
   telefono VARCHAR(30)
 ) DEFAULT CHARSET=utf8mb4;
 
-CREATE TABLE IF NOT EXISTS BASN (
-  HABAL VARCHAR(50),
-  CODHEAD VARCHAR(50)
-) DEFAULT CHARSET=utf8mb4;
+-- BASN: the logins (HABAL) and passwords (CODHEAD) that Login checks and cambiar_contrase changes
+-- are the cashiers' nicknames and passwords that the wizard and cajero_agregar store.
+CREATE OR REPLACE VIEW BASN AS SELECT apodo AS HABAL, clave AS CODHEAD FROM cajeros;
 
 CREATE TABLE IF NOT EXISTS c_comun (
   nombre VARCHAR(20) PRIMARY KEY,

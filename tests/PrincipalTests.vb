@@ -5,6 +5,11 @@ Imports System.Reflection
 ''' into the test database.
 ''' </summary>
 Public Class PrincipalTests
+    ''' <summary>The business is set up, so the main window opens without the first-run wizard.</summary>
+    Public Sub New()
+        Ejecutar("UPDATE re_impresion SET nombrec='Tienda Sol'")
+    End Sub
+
     Private Shared Function Abierta(Of T As Form)(ByVal accion As Action) As T
         Dim vista As T = Nothing
         Dim reloj As New Timer With {.Interval = 200}

@@ -148,8 +148,8 @@ Public Class SetupTests
             f.rutad.Text = carpeta
             Assert.Equal({"La base de datos se respaldo con exito"}, Responder(Sub() f.ok.PerformClick()))
         End Using
-        Assert.Contains("INSERT INTO `BASN` VALUES", IO.File.ReadAllText(IO.Path.Combine(carpeta, "base.sql")))
-        Assert.Contains("('RESPALDO','r1')", IO.File.ReadAllText(IO.Path.Combine(carpeta, "base.sql")))
+        Assert.Contains("INSERT INTO `cajeros` VALUES", IO.File.ReadAllText(IO.Path.Combine(carpeta, "base.sql")))
+        Assert.Contains("'RESPALDO','r1'", IO.File.ReadAllText(IO.Path.Combine(carpeta, "base.sql")))
     End Sub
 
     <Fact>
