@@ -80,4 +80,13 @@ Partial Public Class Principal
             grid.DataSource = dt
         End Using
     End Sub
+
+    ' The buttons named after a dialog of the program open it.
+    Private Sub Button34_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button34.Click
+        cajero_agregar.ShowDialog()
+    End Sub
+
+    Private Sub ok_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ok.Click
+        Respaldar_base.ShowDialog()
+    End Sub
 End Class

@@ -429,4 +429,8 @@ Partial Public Class bienvenido
         CheckBox2.Enabled = prapido.Checked
         NumericUpDown1.Enabled = prapido.Checked
     End Sub
+    Private Sub Button34_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button34.Click
+        cajero_agregar.ShowDialog()
+        CargarCajeros()
+    End Sub
 End Class
