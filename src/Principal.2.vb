@@ -13,6 +13,8 @@ Partial Public Class Principal
     ''' </summary>
     Private Sub Principal_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If bienvenido.Pendiente() Then bienvenido.ShowDialog()
+        ' Then the cashier logs in, unless one already has.
+        If Login.LabelLogin.Text = "" AndAlso Login.ShowDialog() <> DialogResult.OK Then Close() : Return
 
         ' Each listed label gets the configured font family at 10 points, regular style.
         Label85.Font = New Font(clave.mifuente, 10, FontStyle.Regular)

@@ -231,9 +231,10 @@ Partial Public Class bienvenido
                           NumericUpDown3, NumericUpDown2, Ticket1, Ticket2, Ticket3, Ticket4, Ticket5, Ticket6, Ticket7}}
     End Function
 
-    ''' <summary>True while nothing has been set up: the settings row that the main window reads has no business name.</summary>
+    ''' <summary>True while nothing has been set up: the settings row that the main window reads has no business name,
+    ''' or there is no cashier to log in with.</summary>
     Public Shared Function Pendiente() As Boolean
-        Using cn As OdbcConnection = BaseDatos.conexion(), cmd As New OdbcCommand("SELECT COUNT(*) FROM re_impresion WHERE nombrec <> ''", cn)
+        Using cn As OdbcConnection = BaseDatos.conexion(), cmd As New OdbcCommand("SELECT (SELECT COUNT(*) FROM re_impresion WHERE nombrec <> '') * (SELECT COUNT(*) FROM cajeros)", cn)
             Return CInt(cmd.ExecuteScalar()) = 0
         End Using
     End Function
