@@ -89,4 +89,50 @@ Partial Public Class Principal
     Private Sub ok_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ok.Click
         Respaldar_base.ShowDialog()
     End Sub
+    Private Sub corte_Click(ByVal sender As Object, ByVal e As EventArgs) Handles corte.Click
+        corte_caja.ShowDialog()
+    End Sub
+
+    Private Sub e_efectivo_Click(ByVal sender As Object, ByVal e As EventArgs) Handles e_efectivo.Click
+        efectivo_ing.ShowDialog()
+    End Sub
+
+    Private Sub s_efectivo_Click(ByVal sender As Object, ByVal e As EventArgs) Handles s_efectivo.Click
+        efectivo_salida.ShowDialog()
+    End Sub
+
+    Private Sub cancelar_ticket_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cancelar_ticket.Click
+        reimprimir.ShowDialog()
+    End Sub
+
+    ' The till's screens that open the rest of its dialogs: the sale being charged (cobrar), the
+    ' dollar rate (dolares), pending notes (ticket_abiertos), extra items (varios), the customer
+    ' (clie_caja), production (producto_temporal) and credit payments (ticket_pendiente).
+    Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button2.Click
+        My.Forms.General.Show()
+    End Sub
+
+    Private Sub Button52_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button52.Click
+        currency.Show()
+    End Sub
+
+    Private Sub Button40_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button40.Click
+        My.Forms.inventario.Show()
+    End Sub
+
+    Private Sub Button12_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button12.Click
+        titulos.Show()
+    End Sub
+
+    Private Sub Button13_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button13.Click
+        caja.Show()
+    End Sub
+
+    Private Sub Button14_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button14.Click
+        registro_produccion.Show()
+    End Sub
+
+    Private Sub abonos_Click(ByVal sender As Object, ByVal e As EventArgs) Handles abonos.Click
+        frmTicketAbono.Show()
+    End Sub
 End Class

@@ -1089,7 +1089,7 @@ Partial Class Principal
         Me.btnDelivery.SetBounds(354, 534, 110, 28)
         Me.btnDelivery.Text = "Entrega (F9)"
         Me.Button14.SetBounds(470, 534, 110, 28)
-        Me.Button14.Text = "Button14"
+        Me.Button14.Text = "Producción"
         Me.lblMensaje.SetBounds(586, 534, 400, 24)
         Me.lblMensaje.Text = ""
         Me.lblMensaje.Visible = False
@@ -1119,19 +1119,19 @@ Partial Class Principal
         '
         Me.GroupBox23.Controls.AddRange(New Control() {Me.Button2, Me.cancelar_ticket, Me.Button52, Me.Button40, Me.Button12, Me.corte, Me.Button13})
         Me.Button2.SetBounds(6, 20, 110, 28)
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Cobrar"
         Me.cancelar_ticket.SetBounds(6, 54, 121, 28)
         Me.cancelar_ticket.Text = "Cancelar ticket"
         Me.Button52.SetBounds(6, 88, 110, 28)
-        Me.Button52.Text = "Button52"
+        Me.Button52.Text = "Tipo de cambio"
         Me.Button40.SetBounds(6, 122, 110, 28)
-        Me.Button40.Text = "Button40"
+        Me.Button40.Text = "Notas pendientes"
         Me.Button12.SetBounds(6, 156, 110, 28)
-        Me.Button12.Text = "Button12"
+        Me.Button12.Text = "Varios"
         Me.corte.SetBounds(6, 190, 110, 28)
         Me.corte.Text = "Corte de caja"
         Me.Button13.SetBounds(6, 224, 110, 28)
-        Me.Button13.Text = "Button13"
+        Me.Button13.Text = "Cliente"
         '
         'Panel4
         '
