@@ -478,10 +478,9 @@ CREATE TABLE IF NOT EXISTS cajeros (
   telefono VARCHAR(30)
 ) DEFAULT CHARSET=utf8mb4;
 
-CREATE TABLE IF NOT EXISTS BASN (
-  HABAL VARCHAR(50),
-  CODHEAD VARCHAR(50)
-) DEFAULT CHARSET=utf8mb4;
+-- BASN: the logins (HABAL) and passwords (CODHEAD) that Login checks and cambiar_contrase changes
+-- are the cashiers' nicknames and passwords that the wizard and cajero_agregar store.
+CREATE OR REPLACE VIEW BASN AS SELECT apodo AS HABAL, clave AS CODHEAD FROM cajeros;
 
 CREATE TABLE IF NOT EXISTS c_comun (
   nombre VARCHAR(20) PRIMARY KEY,
@@ -695,6 +694,24 @@ CREATE TABLE IF NOT EXISTS permisos (
   permiso VARCHAR(40) NOT NULL,
   PRIMARY KEY (codigo, permiso)
 ) DEFAULT CHARSET=utf8mb4;
+
+-- ------------------------------------------------------------------------------------------ caja
+-- The receipt and till settings (one row) that General, titulos, caja_fuerte_entradas, inventario
+-- and registro_produccion load, and cobrar, corte_caja and reimprimir print with.
+CREATE TABLE IF NOT EXISTS config_caja (
+  negocio VARCHAR(100) NOT NULL DEFAULT '', direccion VARCHAR(150) NOT NULL DEFAULT '',
+  rfc VARCHAR(20) NOT NULL DEFAULT '', telefono VARCHAR(30) NOT NULL DEFAULT '',
+  pie1 VARCHAR(100) NOT NULL DEFAULT '', pie2 VARCHAR(100) NOT NULL DEFAULT '', pie3 VARCHAR(100) NOT NULL DEFAULT '',
+  impresora VARCHAR(100) NOT NULL DEFAULT 'NINGUNA', logo VARCHAR(255) NOT NULL DEFAULT '',
+  imprimir_logo INT NOT NULL DEFAULT 0, max_caracteres INT NOT NULL DEFAULT 20, truncar INT NOT NULL DEFAULT 0,
+  cajon INT NOT NULL DEFAULT 0, subtotal INT NOT NULL DEFAULT 0, moneda VARCHAR(5) NOT NULL DEFAULT '$',
+  decimales INT NOT NULL DEFAULT 2, sucursal VARCHAR(50) NOT NULL DEFAULT '', caja INT NOT NULL DEFAULT 1
+) DEFAULT CHARSET=utf8mb4;
+
+-- VENTAS: the sale cobrar charges, one row per sale and till: total (column 0), subtotal (column 1).
+CREATE OR REPLACE VIEW VENTAS AS
+  SELECT SUM(total) AS total, SUM(total) AS subtotal, VEN_ID, CAJA, SUM(total) AS EMP_SINDOLAR
+  FROM VENTAS_DETALLE GROUP BY VEN_ID, CAJA;
 
 -- ------------------------------------------------------------------------------------------ inv
 -- orden_venta lists the order's products (unit, list, code, quantity, cost) from pos_transaction_XY.

@@ -53,7 +53,7 @@ Public Class cambio_caja
             ' must match the column list.
             cmd0 = New OdbcCommand("insert into caja_report (fecha_caja, usuario_caja, cantidad_caja) values (?, ?, ?);", cn)
             cmd0.Parameters.AddWithValue("@fecha", fecha)
-            cmd0.Parameters.AddWithValue("@usuario", usuario)
+            cmd0.Parameters.AddWithValue("@usuario", Login.LabelLogin.Text)
             cmd0.Parameters.AddWithValue("@cantidad", cambio.Value)
             Dim i = cmd0.ExecuteNonQuery
 

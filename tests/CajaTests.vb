@@ -1,0 +1,311 @@
+Imports System.Reflection
+Imports PelbeTia
+
+''' <summary>
+''' The till's dialogs, run through their forms on rows laid out here. Message boxes are answered
+''' with their first button (OK / Sí) and their texts kept in mensajes.
+''' </summary>
+Public Class CajaTests
+    Implements IDisposable
+
+    Private ReadOnly mensajes As New List(Of String)
+    Private WithEvents reloj As New Windows.Forms.Timer With {.Interval = 50, .Enabled = True}
+    Private ReadOnly hoy As String = Date.Today.ToString("yyyy-MM-dd")
+
+    Public Sub New()
+        Globales.caja_id = 1
+        Global.PelbeTia.My.MyProject.Forms.Login.LabelLogin.Text = "ANA"
+    End Sub
+
+    ''' <summary>Closes what the test opened and empties the settings it laid out (the test database is set by now).</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        reloj.Dispose()
+        Vaciar("config_caja")
+        ModGlobal.Usuario = ""
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            f.Dispose()
+        Next
+        Dim formas = Global.PelbeTia.My.MyProject.Forms
+        formas.General = Nothing : formas.titulos = Nothing : formas.inventario = Nothing
+        formas.registro_produccion = Nothing : formas.frmTicketAbono = Nothing : formas.caja = Nothing
+        formas.caja_fuerte_entradas = Nothing : formas.TimbradoLote = Nothing : formas.Login = Nothing
+    End Sub
+
+    Private Sub reloj_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles reloj.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Name = "MessageBoxForm" Then
+                Dim campo = Function(n As String) f.GetType().GetField(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+                mensajes.Add(CStr(campo("msgbox_text")))
+                DirectCast(campo("buttons"), Button())(0).PerformClick()
+            End If
+        Next
+    End Sub
+
+    ''' <summary>A sale of 3 × 25.00 (stocked article A1) and 1 × 12.50 (miscellaneous) on till 1.</summary>
+    Private Sub UnaVenta()
+        Vaciar("VENTAS_DETALLE", "TICKET_CONCEPTOS", "ARTICULOS", "TABLA_MONEDAS")
+        Ejecutar("INSERT INTO ARTICULOS VALUES ('A1','CAFE','BEBIDAS',10,'SI',50)")
+        Ejecutar("INSERT INTO VENTAS_DETALLE (VEN_ID,CAJA,ART_ID,ART_DESCRIPCION,VEN_PRECIOPRODUCTO,VEN_CANTIDADPRODUCTO,total,VEN_IVA) VALUES (7,1,'A1','CAFE',25,3,75,0),(7,1,'VARI1','BOLSA',12.5,1,12.5,0)")
+    End Sub
+
+    Private Function Cobro() As cobrar
+        Dim formas = Global.PelbeTia.My.MyProject.Forms
+        formas.General.Show()
+        Dim f As New cobrar
+        f.Show()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub Cobrar_en_efectivo_guarda_el_ticket_y_da_el_cambio()
+        UnaVenta()
+        Dim f = Cobro()
+        f.efectivo.Focus() : f.efectivo.Checked = True
+        f.pago.Text = "100"
+        Assert.Equal("$12.50", f.cambio.Text)
+        f.OK.PerformClick()
+        Assert.Equal(2L, Valor("SELECT COUNT(*) FROM TICKET_CONCEPTOS WHERE TICKET_FOLIO=1 AND TICKET_TIPO='EFECTIVO' AND TICKET_PAGO=100 AND TICKET_CAMBIO=12.5 AND TICKET_VENDEDOR='ANA'"))
+        Assert.Equal(0L, Valor("SELECT COUNT(*) FROM VENTAS_DETALLE"))
+        Assert.Equal(47D, CDec(Valor("SELECT ART_EXISTENCIA FROM ARTICULOS WHERE ART_ID='A1'")))
+    End Sub
+
+    <Fact>
+    Public Sub Cobrar_menos_que_el_total_no_deja_cobrar()
+        UnaVenta()
+        Dim f = Cobro()
+        f.efectivo.Focus() : f.efectivo.Checked = True
+        f.pago.Text = "80"
+        Assert.False(f.OK.Enabled)
+        Assert.False(f.ok2.Enabled)
+        Assert.Equal("", f.cambio.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Dolares_guarda_el_tipo_de_cambio_y_cobrar_lo_usa()
+        UnaVenta()
+        Dim d As New dolares
+        d.Show()
+        d.cambio.Value = 17.5D
+        d.ok.PerformClick()
+        Assert.Equal(17.5D, CDec(Valor("SELECT cambio FROM TABLA_MONEDAS WHERE MONEDA='USA' AND FECHA=?", hoy)))
+        Dim f = Cobro()
+        Assert.True(f.dolares.Visible)
+        f.dolares.Focus() : f.dolares.Checked = True
+        Assert.Equal(FormatCurrency(5, 2), f.total.Text)
+        f.pago.Text = "10"
+        Assert.Equal("$87.50", f.cambio.Text)
+        f.ok2.PerformClick()
+        Assert.Equal(2L, Valor("SELECT COUNT(*) FROM TICKET_CONCEPTOS WHERE TICKET_TIPO='USD' AND TICKET_PAGO=10 AND TICKET_CAMBIO=87.5"))
+    End Sub
+
+    <Fact>
+    Public Sub Corte_de_caja_suma_lo_del_dia_del_cajero()
+        Vaciar("usuarios", "abono_salida_caja", "cierre", "save", "save_ticket", "resulta_util")
+        Dim c = "ANA LOPEZ RUIZ"
+        Ejecutar("INSERT INTO usuarios VALUES ('Ana','Lopez','Ruiz','ACTIVO')")
+        Ejecutar("INSERT INTO abono_salida_caja (fecha,cajero,tipo,monto,abono) VALUES (?,?,'Entrada',500,300),(?,?,'Salida',200,0)", hoy, c, hoy, c)
+        Ejecutar("INSERT INTO cierre VALUES (?,?,1000)", hoy, c)
+        Ejecutar("INSERT INTO save (folio,fecha,cajero,estado,t_venta,total) VALUES (1,?,?,'ok','Contado',2000),(2,'2001-01-01',?,'ok','Contado',999)", hoy, c, c)
+        Ejecutar("INSERT INTO save_ticket VALUES (?,?,40,10,30,2,2,'cancelado','SI'),(?,?,50,0,20,10,10,'ok','NO')", hoy, c, hoy, c)
+        Dim f As New corte_caja
+        f.Show()
+        f.ffecha.Value = Date.Today
+        f.cajero.Text = "Ana Lopez Ruiz"
+        f.ok.PerformClick()
+        Assert.Equal("Corte de Caja $3,500.00", f.total.Text)
+        Assert.Equal("Utilidad $300.00", f.utilidad.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Cambio_de_caja_guarda_el_efectivo_inicial_y_entra()
+        Vaciar("caja_report")
+        Dim f As New cambio_caja
+        f.Show()
+        f.cambio.Value = 500
+        f.ok.PerformClick()
+        Assert.Equal(500D, CDec(Valor("SELECT cantidad_caja FROM caja_report WHERE fecha_caja=? AND usuario_caja='ANA'", hoy)))
+        Assert.True(Application.OpenForms.OfType(Of ingresar).Any())
+    End Sub
+
+    Private Function Control(Of T As Windows.Forms.Control)(ByVal f As Form, ByVal nombre As String) As T
+        Return DirectCast(f.Controls.Find(nombre, True)(0), T)
+    End Function
+
+    <Fact>
+    Public Sub Entrada_de_efectivo_se_guarda_en_la_caja_fuerte()
+        Vaciar("ingresos_efectivo")
+        Ejecutar("INSERT INTO config_caja (sucursal) VALUES ('CENTRO')")
+        Dim f As New efectivo_ing
+        f.Show()
+        Control(Of NumericUpDown)(f, "cantidad").Value = 250
+        f.comentario.Text = "Fondo"
+        f.ok.PerformClick()
+        Assert.Equal(1L, Valor("SELECT COUNT(*) FROM ingresos_efectivo WHERE fecha=? AND sucursal='CENTRO' AND comentario='Fondo' AND cantidad=250 AND ubicacion='En Tienda'", hoy))
+    End Sub
+
+    <Fact>
+    Public Sub Salida_de_efectivo_se_guarda()
+        Vaciar("efectivo")
+        Dim f As New efectivo_salida
+        f.Show()
+        f.cantidad.Value = 120.5D
+        f.comentario.Text = "Pago proveedor"
+        f.ok.PerformClick()
+        Assert.Equal(1L, Valor("SELECT COUNT(*) FROM efectivo WHERE fecha=? AND ingreso=120.5 AND moneda='$' AND comentario='Pago proveedor'", Date.Today.ToString("dd/MM/yyyy")))
+    End Sub
+
+    <Fact>
+    Public Sub Salida_de_efectivo_en_cero_no_se_guarda()
+        Vaciar("efectivo")
+        Dim f As New efectivo_salida
+        f.Show()
+        f.ok.PerformClick()
+        Assert.Equal(0L, Valor("SELECT COUNT(*) FROM efectivo"))
+        Assert.Equal({"Debe ingresar un importe mayor a cero para continuar"}, mensajes)
+    End Sub
+
+    <Fact>
+    Public Sub Notas_pendientes_se_listan_y_la_elegida_pasa_a_la_venta()
+        Vaciar("ventadetalle", "venta", "pedidos", "cliente", "forma_pago")
+        ModGlobal.Usuario = "3"
+        Ejecutar("INSERT INTO ventadetalle VALUES (21,5,?,'PENDIENTE',3,2,10.5),(21,5,?,'PENDIENTE',3,1,4),(22,6,?,'PENDIENTE',4,1,9),(23,7,?,'PAGADA',3,1,9)", hoy, hoy, hoy, hoy)
+        Ejecutar("INSERT INTO venta VALUES (21,5,9,'PENDIENTE',3,25)")
+        Ejecutar("INSERT INTO pedidos VALUES (5,21,9,1,?,?)", hoy, hoy)
+        Ejecutar("INSERT INTO cliente VALUES (9,'ACME')")
+        Ejecutar("INSERT INTO forma_pago VALUES (1,'EFECTIVO')")
+        Dim f As New ticket_abiertos
+        f.Show()
+        Assert.Equal(1, f.Grid.RowCount)
+        f.buscar.Text = "2"
+        Assert.Equal(21, CInt(f.Grid.Rows(0).Cells(0).Value))
+        f.ok.PerformClick()
+        Dim inv = Global.PelbeTia.My.MyProject.Forms.inventario
+        Assert.Equal("ACME", inv.Grid.Rows(0).Cells("Cliente").Value)
+        Assert.Equal("$25.00", inv.Grid_cantidad.Text)
+        Assert.Equal("EFECTIVO", inv.lbl_forma_pago.Text)
+        Assert.Equal("21", inv.facturaactiva.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Ticket_pendiente_se_autoriza_como_pagado()
+        Vaciar("ticket")
+        Ejecutar("INSERT INTO ticket (num_ticket,pago) VALUES (5,'0'),(6,'0')")
+        Global.PelbeTia.My.MyProject.Forms.frmTicketAbono.Show()
+        Globales.num_ticket = 5
+        Dim f As New ticket_pendiente
+        f.Show()
+        f.nombre.Text = "1234"
+        f.ok.PerformClick()
+        Assert.Equal(1L, Valor("SELECT COUNT(*) FROM ticket WHERE num_ticket=5 AND pago='1' AND clave='1234' AND fecha_Ultimo_abono=?", hoy))
+        Assert.Equal(1L, Valor("SELECT COUNT(*) FROM ticket WHERE pago='0'"))
+    End Sub
+
+    ''' <summary>Ticket 8 (ANA, EFECTIVO): 2 PAN (P1, 10 in stock) and 1 LECHE (P2, 5), shown in reimprimir.</summary>
+    Private Function Reimpresion() As reimprimir
+        Vaciar("tickets", "det_tickets", "devoluciones", "articulos")
+        Ejecutar("INSERT INTO tickets VALUES (?,'10:30','ANA',8,'JUAN','EFECTIVO',30,3)", hoy)
+        Ejecutar("INSERT INTO det_tickets VALUES (8,1,'P1','r','PAN',2,2,'EFECTIVO','JUAN'),(8,2,'P2','r','LECHE',1,1,'EFECTIVO','JUAN')")
+        Ejecutar("INSERT INTO articulos VALUES ('P1',10),('P2',5)")
+        Dim f As New reimprimir
+        f.Show()
+        f.nticket.Text = "8"
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub Devolver_un_ticket_lo_anota_y_regresa_el_stock()
+        Dim f = Reimpresion()
+        Assert.Equal("ANA", f.cajero.Text)
+        f.cancelar.PerformClick()
+        Assert.Equal(1L, Valor("SELECT COUNT(*) FROM devoluciones WHERE ticket=8 AND fecha=?", hoy))
+        Assert.Equal(12D, CDec(Valor("SELECT nart FROM articulos WHERE cart='P1'")))
+        Assert.Equal(6D, CDec(Valor("SELECT nart FROM articulos WHERE cart='P2'")))
+    End Sub
+
+    ''' <summary>Prints through CUPS' PDF queue "PDF" (cups-pdf writes ~/PDF); pdftotext reads the result back.</summary>
+    <Fact>
+    Public Sub Reimprimir_un_ticket_lo_imprime_con_la_cabecera_del_negocio()
+        Ejecutar("INSERT INTO config_caja (negocio,pie1,impresora) VALUES ('PAPELERIA SOL','GRACIAS','PDF')")
+        Dim desde = Date.Now.AddSeconds(-1)
+        Reimpresion().ok.PerformClick()
+        Dim texto = ""
+        Dim carpeta = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        For intento = 1 To 40
+            Threading.Thread.Sleep(500)
+            If Not IO.Directory.Exists(carpeta) Then Continue For
+            For Each pdf In IO.Directory.GetFiles(carpeta, "*.pdf").Where(Function(a) IO.File.GetLastWriteTime(a) >= desde)
+                Dim p = Process.Start(New ProcessStartInfo("pdftotext", """" & pdf & """ -") With {.RedirectStandardOutput = True, .UseShellExecute = False})
+                Dim leido = p.StandardOutput.ReadToEnd()
+                If leido.Contains("TICKET N") Then texto = leido
+            Next
+            If texto <> "" Then Exit For
+        Next
+        Assert.Contains("PAPELERIA SOL", texto)
+        Assert.Contains("TICKET Nº: 8", texto)
+        Assert.Contains("PAN", texto)
+        Assert.Contains("GRACIAS", texto)
+    End Sub
+
+    <Fact>
+    Public Sub Varios_agrega_y_suma_un_articulo_a_la_venta()
+        Vaciar("productos", "ventas")
+        Ejecutar("INSERT INTO productos VALUES ('C1','P9',116,'JUGO','BEB',16,1,'PIEZAS',10,0.16)")
+        For Each cantidad In {2, 1}
+            Dim f As New varios
+            f.Show()
+            f.clav.Text = "P9"
+            f.cantidad.Value = cantidad
+            f.ok.PerformClick()
+        Next
+        Assert.Equal(1L, Valor("SELECT COUNT(*) FROM ventas WHERE cod_b='P9' AND descripcion='JUGO' AND cantexis=3 AND tot_iva=348 AND subtotal=300 AND elide='1' AND fechav=?", hoy))
+        Assert.Equal("348.00", Global.PelbeTia.My.MyProject.Forms.titulos.cantidad.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Comentario_del_lote_se_guarda()
+        Vaciar("inventario")
+        Ejecutar("INSERT INTO inventario (serie,Fecha_entrega) VALUES ('L1',?),('L1','2001-01-01'),('L2',?)", hoy, hoy)
+        Global.PelbeTia.My.MyProject.Forms.TimbradoLote.Show()
+        Dim f As New comentarioss
+        f.Show()
+        f.TextBox1.Text = "Revisar"
+        f.ok.PerformClick()
+        Assert.Equal(1L, Valor("SELECT COUNT(*) FROM inventario WHERE prior='1' AND comentario='Revisar' AND serie='L1' AND Fecha_entrega=?", hoy))
+        Assert.Equal(1L, Valor("SELECT COUNT(*) FROM inventario WHERE prior='1'"))
+    End Sub
+
+    <Fact>
+    Public Sub Producto_temporal_se_agrega_a_la_produccion()
+        Vaciar("produccionproductos")
+        Ejecutar("INSERT INTO config_caja (sucursal) VALUES ('CENTRO')")
+        Dim f As New producto_temporal
+        f.Show()
+        f.cantidad.Value = 3
+        f.precio.Value = 12.5D
+        f.ok.PerformClick()
+        Assert.Equal(1L, Valor("SELECT COUNT(*) FROM produccionproductos WHERE producto='ENTREGA A DOMICILIO' AND cantidad=3 AND unitario=12.5 AND importe=37.5 AND idproduccion='1' AND adcddx='CENTRO'"))
+        Assert.Equal("$ 37.50", Global.PelbeTia.My.MyProject.Forms.registro_produccion.total.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Producto_temporal_sin_precio_no_se_agrega()
+        Vaciar("produccionproductos")
+        Dim f As New producto_temporal
+        f.Show()
+        f.ok.PerformClick()
+        Assert.Equal(0L, Valor("SELECT COUNT(*) FROM produccionproductos"))
+        Assert.Equal({"El precio del producto no puede ser Cero"}, mensajes)
+    End Sub
+
+    <Fact>
+    Public Sub Se_elige_un_cliente_para_la_caja()
+        Vaciar("clientes")
+        Ejecutar("INSERT INTO clientes VALUES ('ANA'),('BETO'),('CARLA')")
+        Dim f As New clie_caja
+        f.Show()
+        f.ncliente.Text = "be"
+        Assert.Equal(1, f.Grid.RowCount)
+        f.ok.PerformClick()
+        Assert.Equal("BETO", Global.PelbeTia.My.MyProject.Forms.caja.cliente.cliente.Text)
+    End Sub
+End Class
