@@ -181,7 +181,10 @@ Public Class InvTests
     <Fact>
     Public Sub ModificarCliente()
         Vaciar("Tclientes")
+        ' The business is set up and a cashier logged in, so the main window opens straight away.
         Ejecutar("UPDATE re_impresion SET nombrec='TIENDA'")
+        Ejecutar("INSERT INTO cajeros (apodo, clave) VALUES ('ANA', '1')")
+        F.Login.LabelLogin.Text = "ANA"
         Ejecutar("INSERT INTO Tclientes VALUES ('ANA RUIZ', 'CENTRO 1', 'RUAA800101', '555', 5000, 3000, 'MORELIA')")
         F.Principal.Show()
         F.Principal.FICHAS.SelectedTab = F.Principal.TabPage4
