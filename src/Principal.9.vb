@@ -135,4 +135,52 @@ Partial Public Class Principal
     Private Sub abonos_Click(ByVal sender As Object, ByVal e As EventArgs) Handles abonos.Click
         frmTicketAbono.Show()
     End Sub
+    ' Inventory, clients and sales: each button opens the screen of its name.
+    Private Sub departamentos_Click(ByVal sender As Object, ByVal e As EventArgs) Handles departamentos.Click
+        My.Forms.departamentos.Show()
+    End Sub
+
+    Private Sub impuesto_Click(ByVal sender As Object, ByVal e As EventArgs) Handles impuesto.Click
+        impuesto_2.Show()
+    End Sub
+
+    Private Sub ajustar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ajustar.Click
+        orden_venta.Show()
+    End Sub
+
+    Private Sub almacenes_Click(ByVal sender As Object, ByVal e As EventArgs) Handles almacenes.Click
+        sucursal1.Show()
+    End Sub
+
+    Private Sub b_producto_Click(ByVal sender As Object, ByVal e As EventArgs) Handles b_producto.Click
+        inv_buscar.ShowDialog()
+    End Sub
+
+    Private Sub inv_importar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles inv_importar.Click
+        inv_inicial.Show()
+    End Sub
+
+    Private Sub precios_Click(ByVal sender As Object, ByVal e As EventArgs) Handles precios.Click
+        ofertas.ShowDialog()
+    End Sub
+
+    Private Sub Button19_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button19.Click
+        ap_entrada.Show()
+    End Sub
+
+    Private Sub cli_modificar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cli_modificar.Click
+        If cliGrid.CurrentRow IsNot Nothing Then clie_modificar.ShowDialog()
+    End Sub
+
+    Private Sub Button39_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button39.Click
+        ventas_departamento_g.Show()
+    End Sub
+
+    Private Sub graf_periodo_Click(ByVal sender As Object, ByVal e As EventArgs) Handles graf_periodo.Click
+        ventas_periodo_g.Show()
+    End Sub
+
+    Private Sub Button50_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button50.Click
+        ventas_cajero_g.Show()
+    End Sub
 End Class

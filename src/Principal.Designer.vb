@@ -144,6 +144,7 @@ Partial Class Principal
         Me.Label35 = New Label()
         Me.Label37 = New Label()
         Me.Button48 = New Button()
+        Me.graf_periodo = New Button()
         Me.GroupBox11 = New GroupBox()
         Me.fcajero2 = New DateTimePicker()
         Me.fcajero1 = New DateTimePicker()
@@ -1461,7 +1462,7 @@ Partial Class Principal
         '
         'GroupBox10
         '
-        Me.GroupBox10.Controls.AddRange(New Control() {Me.Label35, Me.fperiodo1, Me.Label37, Me.fperiodo2, Me.Button48})
+        Me.GroupBox10.Controls.AddRange(New Control() {Me.Label35, Me.fperiodo1, Me.Label37, Me.fperiodo2, Me.Button48, Me.graf_periodo})
         Me.Label35.SetBounds(6, 20, 50, 20)
         Me.Label35.Text = "Desde:"
         Me.fperiodo1.SetBounds(62, 20, 110, 20)
@@ -1472,6 +1473,8 @@ Partial Class Principal
         Me.fperiodo2.Format = DateTimePickerFormat.Short
         Me.Button48.SetBounds(350, 20, 110, 28)
         Me.Button48.Text = "Buscar"
+        Me.graf_periodo.SetBounds(470, 20, 110, 28)
+        Me.graf_periodo.Text = "Gráfica"
         '
         'ven_cajero
         '
@@ -1579,7 +1582,7 @@ Partial Class Principal
         Me.cli_eliminar.SetBounds(238, 6, 110, 28)
         Me.cli_eliminar.Text = "Eliminar"
         Me.Button19.SetBounds(354, 6, 110, 28)
-        Me.Button19.Text = "Button19"
+        Me.Button19.Text = "Importar"
         '
         'mov_clientes
         '
@@ -3006,6 +3009,7 @@ Partial Class Principal
     Friend WithEvents Label35 As System.Windows.Forms.Label
     Friend WithEvents Label37 As System.Windows.Forms.Label
     Friend WithEvents Button48 As System.Windows.Forms.Button
+    Friend WithEvents graf_periodo As System.Windows.Forms.Button
     Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
     Friend WithEvents fcajero2 As System.Windows.Forms.DateTimePicker
     Friend WithEvents fcajero1 As System.Windows.Forms.DateTimePicker

@@ -5,6 +5,7 @@ Public Class BienvenidoTests
     ''' <summary>Opens the wizard on a database where nothing is set up (the rows base.sql lays).</summary>
     Private Function Abrir() As bienvenido
         Ejecutar("UPDATE re_impresion SET nombrec='', rfc='', pais=''")
+        Ejecutar("UPDATE datos_de_emp SET nombre_com=''")
         Vaciar("forma_pago", "permisos", "cajeros")
         Ejecutar("INSERT INTO cajeros (nombre, apodo, clave) VALUES ('Ana Ruiz', 'ana', '1234')")
         Dim f As New bienvenido
