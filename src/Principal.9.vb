@@ -183,4 +183,16 @@ Partial Public Class Principal
     Private Sub Button50_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button50.Click
         ventas_cajero_g.Show()
     End Sub
+    ' The ticket settings page: invoice data, invoice folios and the lot comment (comentarioss).
+    Private Sub Button23_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button23.Click
+        config_factura.ShowDialog()
+    End Sub
+
+    Private Sub Button16_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button16.Click
+        folios.ShowDialog()
+    End Sub
+
+    Private Sub Button27_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button27.Click
+        TimbradoLote.Show()
+    End Sub
 End Class

@@ -1729,11 +1729,11 @@ Partial Class Principal
         Me.Button26.SetBounds(6, 296, 110, 28)
         Me.Button26.Text = "Button26"
         Me.Button23.SetBounds(122, 296, 110, 28)
-        Me.Button23.Text = "Button23"
+        Me.Button23.Text = "Datos de factura"
         Me.Button16.SetBounds(238, 296, 110, 28)
-        Me.Button16.Text = "Button16"
+        Me.Button16.Text = "Folios"
         Me.Button27.SetBounds(354, 296, 110, 28)
-        Me.Button27.Text = "Button27"
+        Me.Button27.Text = "Lotes"
         Me.Button51.SetBounds(470, 296, 110, 28)
         Me.Button51.Text = "Button51"
         '
