@@ -331,11 +331,18 @@ CREATE TABLE IF NOT EXISTS POSCR_TRANSACTION_XCR (
   TRAN_VALOR DECIMAL(14,4),
   TRAN_UNITARIO DECIMAL(12,3),
   TRAN_CONTADOR INT,
-  TRAN_PROD_CODIGO VARCHAR(30)
+  TRAN_PROD_CODIGO VARCHAR(30),
+  -- numbers the rows, so each product's last adjustment can be found (inv_ajustar appends one each time)
+  TRAN_ID INT AUTO_INCREMENT PRIMARY KEY
 ) DEFAULT CHARSET=utf8mb4;
 
+-- orden_venta lists the order's products (unit, list, code, quantity, cost) from pos_transaction_XY.
 CREATE TABLE IF NOT EXISTS pos_transaction_XY (
-  tran_valor DECIMAL(14,4)
+  tran_valor DECIMAL(14,4),
+  tran_unidad VARCHAR(20),
+  tran_lista VARCHAR(30),
+  tran_prod_codigo VARCHAR(30),
+  tran_cantidad DECIMAL(12,3)
 ) DEFAULT CHARSET=utf8mb4;
 
 -- tb_producto: uni_descripcion lives here (inv_buscar reads it from SELECT * FROM tb_producto,
@@ -343,6 +350,7 @@ CREATE TABLE IF NOT EXISTS pos_transaction_XY (
 CREATE TABLE IF NOT EXISTS tb_producto (
   cod_producto VARCHAR(30),
   pro_descripcion VARCHAR(100),
+  pro_fecha DATE NOT NULL DEFAULT (CURRENT_DATE), -- column 2: inv_buscar shows it as the product's date
   id_unidad INT,
   uni_descripcion VARCHAR(50),
   categoria INT,
@@ -447,7 +455,7 @@ CREATE TABLE IF NOT EXISTS caestado (
 CREATE TABLE IF NOT EXISTS dalldremis (
   DEPARTAMENTO VARCHAR(50),
   DEBE DECIMAL(12,2),
-  FECHA VARCHAR(10)
+  FECHA DATE
 ) DEFAULT CHARSET=utf8mb4;
 
 -- docs must not hold fecha/cantidad/precio/costo (the query names them unqualified).
@@ -455,7 +463,7 @@ CREATE TABLE IF NOT EXISTS docs_det (
   Id_Factura INT,
   Id_Sucursal INT,
   Id_Documento INT,
-  Fecha VARCHAR(10),
+  Fecha DATE,
   cantidad DECIMAL(12,3),
   precio DECIMAL(12,2),
   costo DECIMAL(12,2)
@@ -511,7 +519,8 @@ CREATE TABLE IF NOT EXISTS datos_de_emp (
   nombre_com VARCHAR(150) NOT NULL DEFAULT '',
   calle VARCHAR(150) NOT NULL DEFAULT '',
   colonia VARCHAR(100) NOT NULL DEFAULT '',
-  telefono VARCHAR(30) NOT NULL DEFAULT ''
+  telefono VARCHAR(30) NOT NULL DEFAULT '',
+  responsable VARCHAR(150) NOT NULL DEFAULT ''
 ) DEFAULT CHARSET=utf8mb4;
 
 CREATE TABLE IF NOT EXISTS dat_cliente (
@@ -653,21 +662,7 @@ CREATE TABLE IF NOT EXISTS defunciones (
   NETO DECIMAL(12,2)
 ) DEFAULT CHARSET=utf8mb4;
 
-CREATE TABLE IF NOT EXISTS matrimonio (
-  ID INT AUTO_INCREMENT PRIMARY KEY,
-  COD_CENEMP VARCHAR(30),
-  CEDULA VARCHAR(30),
-  NOMBRES VARCHAR(100),
-  APELLIDOS VARCHAR(100),
-  LUGAR VARCHAR(100),
-  ACTA VARCHAR(30),
-  OBSERVACION VARCHAR(255),
-  SALARIO DECIMAL(12,2),
-  FECHBS DATE,
-  DD_QTAXP DECIMAL(12,2),
-  DD_OTROS DECIMAL(12,2),
-  NETO DECIMAL(12,2)
-) DEFAULT CHARSET=utf8mb4;
+CREATE TABLE IF NOT EXISTS matrimonio LIKE defunciones;
 
 CREATE TABLE IF NOT EXISTS tcomodin (
   COD_CENEMP VARCHAR(30),
@@ -686,9 +681,8 @@ INSERT INTO datos_de_emp (nombre_com) SELECT '' FROM DUAL WHERE NOT EXISTS (SELE
 INSERT INTO re_impresion (id) SELECT 1 FROM DUAL WHERE NOT EXISTS (SELECT * FROM re_impresion);
 INSERT INTO Configuracion (Tienda) SELECT '' FROM DUAL WHERE NOT EXISTS (SELECT * FROM Configuracion);
 
--- bienvenido (first-run wizard): the business's person in charge, and each cashier's permissions
+-- bienvenido (first-run wizard): each cashier's permissions
 -- (one row per ticked box of the permisos pages, named after the box: ccorte, cinvagregar, ...).
-ALTER TABLE datos_de_emp ADD COLUMN IF NOT EXISTS responsable VARCHAR(150) NOT NULL DEFAULT '';
 CREATE TABLE IF NOT EXISTS permisos (
   codigo INT NOT NULL,
   permiso VARCHAR(40) NOT NULL,
@@ -712,16 +706,3 @@ CREATE TABLE IF NOT EXISTS config_caja (
 CREATE OR REPLACE VIEW VENTAS AS
   SELECT SUM(total) AS total, SUM(total) AS subtotal, VEN_ID, CAJA, SUM(total) AS EMP_SINDOLAR
   FROM VENTAS_DETALLE GROUP BY VEN_ID, CAJA;
-
--- ------------------------------------------------------------------------------------------ inv
--- orden_venta lists the order's products (unit, list, code, quantity, cost) from pos_transaction_XY.
-ALTER TABLE pos_transaction_XY ADD COLUMN IF NOT EXISTS tran_unidad VARCHAR(20),
-  ADD COLUMN IF NOT EXISTS tran_lista VARCHAR(30), ADD COLUMN IF NOT EXISTS tran_prod_codigo VARCHAR(30),
-  ADD COLUMN IF NOT EXISTS tran_cantidad DECIMAL(12,3);
--- ... with the quantity and cost of each product's last adjustment (inv_ajustar appends one row each time).
-ALTER TABLE POSCR_TRANSACTION_XCR ADD COLUMN IF NOT EXISTS TRAN_ID INT AUTO_INCREMENT PRIMARY KEY;
--- inv_buscar shows column 2 of tb_producto as the product's date (lbl_tinv, dd/MM/yyyy).
-ALTER TABLE tb_producto ADD COLUMN IF NOT EXISTS pro_fecha DATE NOT NULL DEFAULT (CURRENT_DATE) AFTER pro_descripcion;
--- The sales charts compare the date ranges as dates (yyyy-MM-dd), not as dd/MM/yyyy or MM/dd/yyyy text.
-ALTER TABLE dalldremis MODIFY FECHA DATE;
-ALTER TABLE docs_det MODIFY Fecha DATE;
