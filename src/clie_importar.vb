@@ -35,13 +35,8 @@ Public Class clie_importar
             End If
         End With
 
-        ' Any failure building the connection or reading the sheet ends up here, before anything
-        ' is written to the database.
+        ' Any failure reading the sheet ends up here, before anything is written to the database.
         Try
-            Dim cnString As String = "Provider=Microsoft.Jet.OLEDB.4.0; " + _
-                                    "Data Source=" + ruta + _
-                                    ";Extended Properties='Excel 8.0'" 'borré ; al final
-
             Dim dsHojas As New DataSet 'dataset que almacena hojas y deptos de excel
 
             Dim tabla As New DataTable

@@ -49,12 +49,9 @@ Public Class inv_importa
         End With
 
         Try
-            Dim lc_conexion As String
-            ' HDR=Yes makes the first sheet row the column headers, so it is never imported as an
-            ' article.
-            lc_conexion = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" + lc_archivo + ";Extended Properties='Excel 8.0;HDR=Yes'" 'Ahora usas el nombre de la hoja de trabajo antes de utilizar los rangos
             Dim resultado As DataSet = New DataSet
             Dim tablaB As New DataTable
+            ' The first sheet row gives the column headers, so it is never imported as an article.
             resultado.Tables.Add(Microsoft.Office.Interop.Excel.Workbook.ReadSheet(lc_archivo, hoja.Text))
             tablaB = resultado.Tables(0)
 
