@@ -9,6 +9,11 @@ Module BaseDatos
     Public Function conexion() As OdbcConnection
         Dim cn As New OdbcConnection(My.Settings.CadenaConexion)
         cn.Open()
+        ' The logged-in cashier, whom the database stores with each cash in and out (base.sql).
+        Using cmd As New OdbcCommand("SET @cajero = ?", cn)
+            cmd.Parameters.AddWithValue("?", Login.LabelLogin.Text)
+            cmd.ExecuteNonQuery()
+        End Using
         Return cn
     End Function
 End Module

@@ -3,18 +3,20 @@ Imports System.Data.Odbc
 ''' <summary>
 ''' Login of a cashier against BASN (HABAL = login, CODHEAD = password), the table cambiar_contrase
 ''' changes. On success LabelLogin holds the logged-in cashier, which cambiar_contrase and CAJON read,
-''' and the dialog returns OK.
+''' ModGlobal.Usuario the cashier's number (codigo), and the dialog returns OK.
 ''' </summary>
 Public Class Login
 
     Private Sub entrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles entrar.Click
         Using conn As OdbcConnection = BaseDatos.conexion()
-            Dim cmd As New OdbcCommand("SELECT CODHEAD FROM BASN WHERE rtrim(HABAL)=?", conn)
+            Dim cmd As New OdbcCommand("SELECT CODHEAD, codigo FROM BASN WHERE rtrim(HABAL)=?", conn)
             cmd.Parameters.AddWithValue("@habal", Trim(txtLogin.Text).ToUpper)
-            Dim guardada As Object = cmd.ExecuteScalar()
+            Dim guardada As New DataTable
+            guardada.Load(cmd.ExecuteReader())
             ' The password is compared ignoring case, as cambiar_contrase compares it.
-            If guardada IsNot Nothing AndAlso txtPassword.Text.ToUpper = Trim(guardada.ToString.ToUpper) Then
+            If guardada.Rows.Count > 0 AndAlso txtPassword.Text.ToUpper = Trim(guardada.Rows(0)("CODHEAD").ToString.ToUpper) Then
                 LabelLogin.Text = Trim(txtLogin.Text)
+                ModGlobal.Usuario = guardada.Rows(0)("codigo").ToString
                 Me.DialogResult = DialogResult.OK
             Else
                 txtPassword.Text = ""

@@ -1,7 +1,8 @@
 ''' <summary>
 ''' Values of the session that the main window and its dialogs share.
-''' Usuario: the id of the logged-in user / company that the SQL of the till filters by
-''' (Principal.vb's idEmpresa, Principal.4.vb's Usuario and inv_buscar's Principal.id_empresa are this value).
+''' Usuario: the id of the logged-in user / company that the SQL of the till filters by, the number (codigo)
+''' of the cashier that Login lets in (Principal.vb's idEmpresa, Principal.4.vb's Usuario and inv_buscar's
+''' Principal.id_empresa are this value).
 ''' Formato: the number format put after the currency symbol in grids and totals
 ''' (Principal.vb's Dato, Principal.4.vb's cFormato, Principal.5.vb's ConstantesDelSistema.FormatoDecimal and
 ''' Principal.7.vb's Formatos.FormatoNumero are this value).
@@ -17,6 +18,7 @@ End Module
 
 ''' <summary>Printing settings that Principal_Load reads and fills.</summary>
 Public Module clave
+    ''' <summary>The labels' font: the one chosen in the wizard (re_impresion.fuente) once Principal_Load reads it.</summary>
     Public mifuente As String = "Microsoft Sans Serif"
     Public DigitoDescimal As String = "C2"
     Public DesgloseNumeros As String = "10"

@@ -15,6 +15,10 @@ Partial Public Class Principal
         If bienvenido.Pendiente() Then bienvenido.ShowDialog()
         ' Then the cashier logs in, unless one already has.
         If Login.LabelLogin.Text = "" AndAlso Login.ShowDialog() <> DialogResult.OK Then Close() : Return
+        ' The font chosen in the wizard, unless none was stored.
+        Using cn As OdbcConnection = BaseDatos.conexion(), cmd As New OdbcCommand("SELECT fuente FROM re_impresion WHERE fuente <> ''", cn)
+            clave.mifuente = If(cmd.ExecuteScalar(), clave.mifuente)
+        End Using
 
         ' Each listed label gets the configured font family at 10 points, regular style.
         Label85.Font = New Font(clave.mifuente, 10, FontStyle.Regular)
@@ -272,6 +276,21 @@ Partial Public Class Principal
                 TextBox73.Text = dt3.Rows(0).Item("nombrec").ToString.ToUpper
                 TextBox74.Text = dt3.Rows(0).Item("rfc").ToString.ToUpper
             End If
+
+            ' The ticket page shows what btnGuardaDatos and btnCargaLogo saved, from the same columns.
+            Dim dt4 As New DataTable()
+            dt4.Load(New Odbc.OdbcCommand("select * from Configuracion", conn).ExecuteReader)
+            Dim conf As DataRow = dt4.Rows(0)
+            nmupTamLetraTicket.Value = conf("tamletra_ticket")
+            nmupAnchoTicket.Value = Val(conf("product_fullname"))
+            txtCalleEmpresa.Text = conf("exempl_ivainclient_pctdiscount")
+            txtCifEmpresa.Text = conf("codigo_descuento")
+            txtLocalidadEmpresa.Text = conf("license_mode")
+            txtProvinciaEmpresa.Text = conf("Tienda")
+            txtPieTicket.Text = conf("codigo_unidades")
+            txtFrasePieTicket.Text = conf("Localidad")
+            txtUltimaLineaPie.Text = conf("Provincia")
+            txtRutaLogo.Text = conf("Nombre_Propietario")
         Finally
             If (conn IsNot Nothing) Then
                 conn.Dispose()

@@ -151,15 +151,15 @@ Partial Public Class Principal
             Dim RutaDelArchivo As String
             Dim NombreDelArchivo As String
 
-            ' FileName from the dialog is a full path. Splitting at the last backslash turns
-            ' C:\img\logo.png into "C:\img" and "logo.png", and joining them back gives the same
-            ' path.
-            indice = DialogoOpen.FileName.LastIndexOf("\")
+            ' FileName from the dialog is a full path. Splitting at the last separator of this
+            ' system turns C:\img\logo.png into "C:\img" and "logo.png", and joining them back gives
+            ' the same path.
+            indice = DialogoOpen.FileName.LastIndexOf(IO.Path.DirectorySeparatorChar)
             RutaDelArchivo = DialogoOpen.FileName.Remove(indice, DialogoOpen.FileName.Length - indice)
             NombreDelArchivo = DialogoOpen.FileName.Substring(indice + 1)
 
             'Pasamos el logo a la caja de texto
-            txtRutaLogo.Text = RutaDelArchivo & "\" & NombreDelArchivo
+            txtRutaLogo.Text = RutaDelArchivo & IO.Path.DirectorySeparatorChar & NombreDelArchivo
 
             'Pasamos la foto elegida a la caja Picture
             LogoEnPiePic.ImageLocation = txtRutaLogo.Text

@@ -107,7 +107,8 @@ Partial Public Class Principal
 
     ' The till's screens that open the rest of its dialogs: the sale being charged (cobrar), the
     ' dollar rate (dolares), pending notes (ticket_abiertos), extra items (varios), the customer
-    ' (clie_caja), production (producto_temporal) and credit payments (ticket_pendiente).
+    ' (clie_caja), production (producto_temporal) and credit payments (ticket_pendiente); then the
+    ' day's opening cash (cambio_caja) and the drawer (CAJON).
     Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button2.Click
         My.Forms.General.Show()
     End Sub
@@ -134,6 +135,14 @@ Partial Public Class Principal
 
     Private Sub abonos_Click(ByVal sender As Object, ByVal e As EventArgs) Handles abonos.Click
         frmTicketAbono.Show()
+    End Sub
+
+    Private Sub fondo_caja_Click(ByVal sender As Object, ByVal e As EventArgs) Handles fondo_caja.Click
+        cambio_caja.ShowDialog()
+    End Sub
+
+    Private Sub abrir_cajon_Click(ByVal sender As Object, ByVal e As EventArgs) Handles abrir_cajon.Click
+        My.Forms.CAJON.ShowDialog()
     End Sub
     ' Inventory, clients and sales: each button opens the screen of its name.
     Private Sub departamentos_Click(ByVal sender As Object, ByVal e As EventArgs) Handles departamentos.Click
@@ -170,6 +179,15 @@ Partial Public Class Principal
 
     Private Sub cli_modificar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cli_modificar.Click
         If cliGrid.CurrentRow IsNot Nothing Then clie_modificar.ShowDialog()
+    End Sub
+
+    ''' <summary>Invoices the client chosen in the catalogue: facturar bills the client whose number is in nota.</summary>
+    Private Sub cli_facturar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cli_facturar.Click
+        If cliGrid.CurrentRow Is Nothing Then Return
+        Using f As New facturar
+            f.nota.Text = cliGrid.CurrentRow.Cells("id_cliente").Value.ToString
+            f.ShowDialog()
+        End Using
     End Sub
 
     Private Sub Button39_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button39.Click

@@ -381,6 +381,9 @@ Partial Class Principal
         Me.Button12 = New Button()
         Me.corte = New Button()
         Me.Button13 = New Button()
+        Me.fondo_caja = New Button()
+        Me.abrir_cajon = New Button()
+        Me.cli_facturar = New Button()
         Me.devoluciones = New TabPage()
         Me.DEVOLUCION = New DataGridView()
         Me.GroupBox24 = New GroupBox()
@@ -1066,7 +1069,7 @@ Partial Class Principal
         Me.Panel5.SetBounds(6, 62, 700, 46)
         Me.Gridcaja.SetBounds(6, 114, 700, 300)
         Me.Gridcaja.AllowUserToAddRows = False
-        Me.GroupBox23.SetBounds(712, 114, 150, 264)
+        Me.GroupBox23.SetBounds(712, 114, 262, 264)
         Me.GroupBox23.Text = "GroupBox23"
         Me.Panel4.SetBounds(6, 420, 960, 46)
         Me.Label17.SetBounds(6, 472, 111, 20)
@@ -1118,7 +1121,7 @@ Partial Class Principal
         '
         'GroupBox23
         '
-        Me.GroupBox23.Controls.AddRange(New Control() {Me.Button2, Me.cancelar_ticket, Me.Button52, Me.Button40, Me.Button12, Me.corte, Me.Button13})
+        Me.GroupBox23.Controls.AddRange(New Control() {Me.Button2, Me.cancelar_ticket, Me.Button52, Me.Button40, Me.Button12, Me.corte, Me.Button13, Me.fondo_caja, Me.abrir_cajon})
         Me.Button2.SetBounds(6, 20, 110, 28)
         Me.Button2.Text = "Cobrar"
         Me.cancelar_ticket.SetBounds(6, 54, 121, 28)
@@ -1133,6 +1136,10 @@ Partial Class Principal
         Me.corte.Text = "Corte de caja"
         Me.Button13.SetBounds(6, 224, 110, 28)
         Me.Button13.Text = "Cliente"
+        Me.fondo_caja.SetBounds(133, 20, 121, 28)
+        Me.fondo_caja.Text = "Dinero inicial"
+        Me.abrir_cajon.SetBounds(133, 54, 121, 28)
+        Me.abrir_cajon.Text = "Abrir cajón"
         '
         'Panel4
         '
@@ -1574,7 +1581,7 @@ Partial Class Principal
         '
         'Panel10
         '
-        Me.Panel10.Controls.AddRange(New Control() {Me.cli_agregar, Me.cli_modificar, Me.cli_eliminar, Me.Button19})
+        Me.Panel10.Controls.AddRange(New Control() {Me.cli_agregar, Me.cli_modificar, Me.cli_eliminar, Me.Button19, Me.cli_facturar})
         Me.cli_agregar.SetBounds(6, 6, 110, 28)
         Me.cli_agregar.Text = "Agregar"
         Me.cli_modificar.SetBounds(122, 6, 110, 28)
@@ -1583,6 +1590,8 @@ Partial Class Principal
         Me.cli_eliminar.Text = "Eliminar"
         Me.Button19.SetBounds(354, 6, 110, 28)
         Me.Button19.Text = "Importar"
+        Me.cli_facturar.SetBounds(470, 6, 110, 28)
+        Me.cli_facturar.Text = "Facturar"
         '
         'mov_clientes
         '
@@ -3246,6 +3255,7 @@ Partial Class Principal
     Friend WithEvents Button12 As System.Windows.Forms.Button
     Friend WithEvents corte As System.Windows.Forms.Button
     Friend WithEvents Button13 As System.Windows.Forms.Button
+    Friend WithEvents fondo_caja, abrir_cajon, cli_facturar As System.Windows.Forms.Button
     Friend WithEvents devoluciones As System.Windows.Forms.TabPage
     Friend WithEvents DEVOLUCION As System.Windows.Forms.DataGridView
     Friend WithEvents GroupBox24 As System.Windows.Forms.GroupBox

@@ -58,7 +58,8 @@ CREATE TABLE IF NOT EXISTS TICKET_CONCEPTOS (
   TICKET_PAGO DECIMAL(12,2),
   TICKET_TIPO VARCHAR(20),
   TICKET_REFERENCIA VARCHAR(50),
-  TICKET_NOTA VARCHAR(255)
+  TICKET_NOTA VARCHAR(255),
+  TICKET_REGISTRO DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP -- when it was charged: the hour of reprints and cuts
 ) DEFAULT CHARSET=utf8mb4;
 
 CREATE TABLE IF NOT EXISTS CREDITOS (
@@ -100,51 +101,6 @@ CREATE TABLE IF NOT EXISTS productos (
 ) DEFAULT CHARSET=utf8mb4;
 
 -- ------------------------------------------------------------------------ corte_caja (cash cut)
-CREATE TABLE IF NOT EXISTS usuarios (
-  nombre VARCHAR(50),
-  apaterno VARCHAR(50),
-  amaterno VARCHAR(50),
-  estado VARCHAR(20)
-) DEFAULT CHARSET=utf8mb4;
-
-CREATE TABLE IF NOT EXISTS abono_salida_caja (
-  fecha DATE,
-  hora TIME,
-  cajero VARCHAR(150),
-  tipo VARCHAR(10),
-  monto DECIMAL(12,2),
-  abono DECIMAL(12,2)
-) DEFAULT CHARSET=utf8mb4;
-
-CREATE TABLE IF NOT EXISTS cierre (
-  fecha DATE,
-  cajero VARCHAR(150),
-  dinero_inicial DECIMAL(12,2)
-) DEFAULT CHARSET=utf8mb4;
-
-CREATE TABLE IF NOT EXISTS save (
-  folio INT,
-  fecha DATE,
-  hora TIME,
-  cajero VARCHAR(150),
-  estado VARCHAR(20),
-  t_venta VARCHAR(20),
-  total DECIMAL(12,2)
-) DEFAULT CHARSET=utf8mb4;
-
--- save_ticket: C_u unit price, iva unit tax; costo (unit cost) is what utilidad_corte needs.
-CREATE TABLE IF NOT EXISTS save_ticket (
-  fecha DATE,
-  cajero VARCHAR(150),
-  C_u DECIMAL(12,2),
-  iva DECIMAL(12,2),
-  costo DECIMAL(12,2) NOT NULL DEFAULT 0,
-  Cantidad DECIMAL(12,3),
-  cantidad_original DECIMAL(12,3),
-  estado VARCHAR(20),
-  cancel_dev VARCHAR(2)
-) DEFAULT CHARSET=utf8mb4;
-
 -- resulta_util: corte_caja reads column 1 as the profit.
 CREATE TABLE IF NOT EXISTS resulta_util (
   fecha DATE,
@@ -171,14 +127,17 @@ CREATE TABLE IF NOT EXISTS caja_report (
   cantidad_caja DECIMAL(12,2)
 ) DEFAULT CHARSET=utf8mb4;
 
--- ingresos_efectivo: efectivo_ing inserts 6 values by position.
+-- ingresos_efectivo: efectivo_ing inserts 6 values by position (cajero is invisible to that).
+-- Cash in and out keep the cashier of the session who made them (BaseDatos.conexion sets @cajero),
+-- so that cashier's cut counts them.
 CREATE TABLE IF NOT EXISTS ingresos_efectivo (
   fecha DATE,
   hora VARCHAR(20),
   sucursal VARCHAR(50),
   comentario VARCHAR(255),
   cantidad DECIMAL(12,2),
-  ubicacion VARCHAR(20)
+  ubicacion VARCHAR(20),
+  cajero VARCHAR(100) INVISIBLE
 ) DEFAULT CHARSET=utf8mb4;
 
 CREATE TABLE IF NOT EXISTS efectivo (
@@ -187,8 +146,12 @@ CREATE TABLE IF NOT EXISTS efectivo (
   ingreso DECIMAL(12,2),
   moneda VARCHAR(10),
   comentario VARCHAR(255),
-  status VARCHAR(20)
+  status VARCHAR(20),
+  cajero VARCHAR(100)
 ) DEFAULT CHARSET=utf8mb4;
+
+CREATE OR REPLACE TRIGGER ingresos_efectivo_cajero BEFORE INSERT ON ingresos_efectivo FOR EACH ROW SET NEW.cajero = @cajero;
+CREATE OR REPLACE TRIGGER efectivo_cajero BEFORE INSERT ON efectivo FOR EACH ROW SET NEW.cajero = @cajero;
 
 -- bolsa: dolares inserts 2 values by position.
 CREATE TABLE IF NOT EXISTS bolsa (
@@ -205,15 +168,6 @@ CREATE TABLE IF NOT EXISTS ventadetalle (
   idemp INT,
   cantidad DECIMAL(12,3),
   precio DECIMAL(12,2)
-) DEFAULT CHARSET=utf8mb4;
-
-CREATE TABLE IF NOT EXISTS venta (
-  idventa INT,
-  idpedido INT,
-  idcliente INT,
-  estatus VARCHAR(20),
-  idemp INT,
-  total DECIMAL(12,2)
 ) DEFAULT CHARSET=utf8mb4;
 
 CREATE TABLE IF NOT EXISTS pedidos (
@@ -245,30 +199,6 @@ CREATE TABLE IF NOT EXISTS ticket (
 ) DEFAULT CHARSET=utf8mb4;
 
 -- ---------------------------------------------------------------------------------- reimprimir
--- tickets: read by position 0 = fecha, 1 = hora, 2 = cajero; the grid hides columns 6 and 7.
-CREATE TABLE IF NOT EXISTS tickets (
-  fecha DATE,
-  hora VARCHAR(20),
-  cajero VARCHAR(100),
-  nticket INT AUTO_INCREMENT PRIMARY KEY,
-  cliente VARCHAR(50),
-  pay VARCHAR(20),
-  total DECIMAL(12,2),
-  cantidad DECIMAL(12,3)
-) DEFAULT CHARSET=utf8mb4;
-
-CREATE TABLE IF NOT EXISTS det_tickets (
-  ticket INT,
-  partidas INT,
-  arts VARCHAR(30),
-  ref VARCHAR(30),
-  descripcion VARCHAR(100),
-  cantidad DECIMAL(12,3),
-  nart DECIMAL(12,3),
-  pay VARCHAR(20),
-  cliente VARCHAR(50)
-) DEFAULT CHARSET=utf8mb4;
-
 CREATE TABLE IF NOT EXISTS devoluciones (
   ticket INT,
   fecha DATE
@@ -278,11 +208,6 @@ CREATE TABLE IF NOT EXISTS caja (
   id VARCHAR(50),
   num_2 DECIMAL(12,2),
   num_3 DECIMAL(12,2)
-) DEFAULT CHARSET=utf8mb4;
-
-CREATE TABLE IF NOT EXISTS articulos (
-  cart VARCHAR(30) PRIMARY KEY,
-  nart DECIMAL(12,3) NOT NULL DEFAULT 0
 ) DEFAULT CHARSET=utf8mb4;
 
 -- ------------------------------------------------- comentarioss, producto_temporal, clie_caja
@@ -433,7 +358,8 @@ CREATE TABLE IF NOT EXISTS SER_CLI (
   stock DECIMAL(12,2)
 ) DEFAULT CHARSET=utf8mb4;
 
--- Tclientes: clie_modificar reads columns 0..5 by position in this order.
+-- Tclientes: clie_modificar reads columns 0..5 by position in this order; id_cliente is the number
+-- facturar bills the client by.
 CREATE TABLE IF NOT EXISTS Tclientes (
   nombre_cliente VARCHAR(150),
   domicilio VARCHAR(255),
@@ -441,7 +367,8 @@ CREATE TABLE IF NOT EXISTS Tclientes (
   telefono VARCHAR(30),
   maximo_credito DECIMAL(12,2),
   disponible DECIMAL(12,2),
-  ciudad VARCHAR(50)
+  ciudad VARCHAR(50),
+  id_cliente INT AUTO_INCREMENT PRIMARY KEY
 ) DEFAULT CHARSET=utf8mb4;
 
 -- ------------------------------------------------------------------------------------- charts
@@ -487,8 +414,9 @@ CREATE TABLE IF NOT EXISTS cajeros (
 ) DEFAULT CHARSET=utf8mb4;
 
 -- BASN: the logins (HABAL) and passwords (CODHEAD) that Login checks and cambiar_contrase changes
--- are the cashiers' nicknames and passwords that the wizard and cajero_agregar store.
-CREATE OR REPLACE VIEW BASN AS SELECT apodo AS HABAL, clave AS CODHEAD FROM cajeros;
+-- are the cashiers' nicknames and passwords that the wizard and cajero_agregar store; codigo is the
+-- session's id (ModGlobal.Usuario) once one logs in.
+CREATE OR REPLACE VIEW BASN AS SELECT apodo AS HABAL, clave AS CODHEAD, codigo FROM cajeros;
 
 CREATE TABLE IF NOT EXISTS c_comun (
   nombre VARCHAR(20) PRIMARY KEY,
@@ -509,24 +437,12 @@ CREATE TABLE IF NOT EXISTS tbl_folios1 (
   actual INT NOT NULL DEFAULT 0
 ) DEFAULT CHARSET=utf8mb4;
 
-CREATE TABLE IF NOT EXISTS contador (
-  numero_factura INT NOT NULL DEFAULT 0,
-  numero_facturabox INT NOT NULL DEFAULT 0,
-  serie VARCHAR(10) NOT NULL DEFAULT ''
-) DEFAULT CHARSET=utf8mb4;
-
 CREATE TABLE IF NOT EXISTS datos_de_emp (
   nombre_com VARCHAR(150) NOT NULL DEFAULT '',
   calle VARCHAR(150) NOT NULL DEFAULT '',
   colonia VARCHAR(100) NOT NULL DEFAULT '',
   telefono VARCHAR(30) NOT NULL DEFAULT '',
   responsable VARCHAR(150) NOT NULL DEFAULT ''
-) DEFAULT CHARSET=utf8mb4;
-
-CREATE TABLE IF NOT EXISTS dat_cliente (
-  pk_id_cliente INT AUTO_INCREMENT PRIMARY KEY,
-  colonia VARCHAR(100) NOT NULL DEFAULT '',
-  telefono VARCHAR(30) NOT NULL DEFAULT ''
 ) DEFAULT CHARSET=utf8mb4;
 
 -- ------------------------------------------------------------------ Principal.2 (settings load)
@@ -576,7 +492,8 @@ CREATE TABLE IF NOT EXISTS re_impresion (
   numero INT NOT NULL DEFAULT 0,
   empre VARCHAR(255) NOT NULL DEFAULT '',
   nombrec VARCHAR(150) NOT NULL DEFAULT '',
-  rfc VARCHAR(20) NOT NULL DEFAULT ''
+  rfc VARCHAR(20) NOT NULL DEFAULT '',
+  fuente VARCHAR(100) NOT NULL DEFAULT '' -- the wizard's font, clave.mifuente
 ) DEFAULT CHARSET=utf8mb4;
 
 -- ----------------------------------------------------------------- Principal.4 (inventory count)
@@ -675,8 +592,6 @@ CREATE TABLE IF NOT EXISTS tcomodin (
 -- One row each for tables the code reads with Rows(0) or only UPDATEs, and never INSERTs.
 INSERT INTO c_comun (nombre) SELECT 'comun' FROM DUAL WHERE NOT EXISTS (SELECT * FROM c_comun);
 INSERT INTO tbl_folios1 (idfolio1) SELECT 1 FROM DUAL WHERE NOT EXISTS (SELECT * FROM tbl_folios1);
-INSERT INTO contador (numero_factura, numero_facturabox)
-  SELECT 1, 0 FROM DUAL WHERE NOT EXISTS (SELECT * FROM contador);
 INSERT INTO datos_de_emp (nombre_com) SELECT '' FROM DUAL WHERE NOT EXISTS (SELECT * FROM datos_de_emp);
 INSERT INTO re_impresion (id) SELECT 1 FROM DUAL WHERE NOT EXISTS (SELECT * FROM re_impresion);
 INSERT INTO Configuracion (Tienda) SELECT '' FROM DUAL WHERE NOT EXISTS (SELECT * FROM Configuracion);
@@ -690,19 +605,89 @@ CREATE TABLE IF NOT EXISTS permisos (
 ) DEFAULT CHARSET=utf8mb4;
 
 -- ------------------------------------------------------------------------------------------ caja
--- The receipt and till settings (one row) that General, titulos, caja_fuerte_entradas, inventario
--- and registro_produccion load, and cobrar, corte_caja and reimprimir print with.
-CREATE TABLE IF NOT EXISTS config_caja (
-  negocio VARCHAR(100) NOT NULL DEFAULT '', direccion VARCHAR(150) NOT NULL DEFAULT '',
-  rfc VARCHAR(20) NOT NULL DEFAULT '', telefono VARCHAR(30) NOT NULL DEFAULT '',
-  pie1 VARCHAR(100) NOT NULL DEFAULT '', pie2 VARCHAR(100) NOT NULL DEFAULT '', pie3 VARCHAR(100) NOT NULL DEFAULT '',
-  impresora VARCHAR(100) NOT NULL DEFAULT 'NINGUNA', logo VARCHAR(255) NOT NULL DEFAULT '',
-  imprimir_logo INT NOT NULL DEFAULT 0, max_caracteres INT NOT NULL DEFAULT 20, truncar INT NOT NULL DEFAULT 0,
-  cajon INT NOT NULL DEFAULT 0, subtotal INT NOT NULL DEFAULT 0, moneda VARCHAR(5) NOT NULL DEFAULT '$',
-  decimales INT NOT NULL DEFAULT 2, sucursal VARCHAR(50) NOT NULL DEFAULT '', caja INT NOT NULL DEFAULT 1
-) DEFAULT CHARSET=utf8mb4;
-
 -- VENTAS: the sale cobrar charges, one row per sale and till: total (column 0), subtotal (column 1).
 CREATE OR REPLACE VIEW VENTAS AS
   SELECT SUM(total) AS total, SUM(total) AS subtotal, VEN_ID, CAJA, SUM(total) AS EMP_SINDOLAR
   FROM VENTAS_DETALLE GROUP BY VEN_ID, CAJA;
+
+-- ------------------------------------------------ one fact, read under the names the screens use
+-- config_caja: the receipt and till settings that General, titulos, caja_fuerte_entradas, inventario
+-- and registro_produccion load (Globales.Ajustes), and cobrar, corte_caja and reimprimir print with,
+-- are those the wizard and the settings pages save: business name, RFC, logo, printer and decimals in
+-- re_impresion; address and phone in datos_de_emp; the footer lines, the width and the ticket page's
+-- logo in Configuracion.
+CREATE OR REPLACE VIEW config_caja AS
+  SELECT r.nombrec AS negocio, d.calle AS direccion, r.rfc, d.telefono,
+         c.codigo_unidades AS pie1, c.Localidad AS pie2, c.Provincia AS pie3,
+         IF(r.pais = '', 'NINGUNA', r.pais) AS impresora,
+         COALESCE(NULLIF(c.Nombre_Propietario, ''), r.empre) AS logo,
+         COALESCE(NULLIF(c.Nombre_Propietario, ''), r.empre) <> '' AS imprimir_logo,
+         IF(c.product_fullname = '', 20, c.product_fullname + 0) AS max_caracteres,
+         0 AS truncar, 0 AS cajon, 0 AS subtotal, '$' AS moneda, r.numero_incremento AS decimales,
+         '' AS sucursal, 1 AS caja
+  FROM re_impresion r, datos_de_emp d, Configuracion c;
+
+-- The cash cut (corte_caja) of a cashier, by the name the till stores them under (their login):
+-- the cashiers, cash in and out, opening cash, charged tickets and their lines, returns as cancellations.
+CREATE OR REPLACE VIEW usuarios AS
+  SELECT apodo AS nombre, '' AS apaterno, '' AS amaterno, 'ACTIVO' AS estado FROM cajeros;
+
+CREATE OR REPLACE VIEW abono_salida_caja AS
+  SELECT fecha, hora, cajero, 'Entrada' AS tipo, cantidad AS monto, 0 AS abono FROM ingresos_efectivo
+  UNION ALL
+  SELECT STR_TO_DATE(fecha, '%d/%m/%Y'), hora, cajero, 'Salida', ingreso, 0 FROM efectivo;
+
+CREATE OR REPLACE VIEW cierre AS
+  SELECT fecha_caja AS fecha, usuario_caja AS cajero, cantidad_caja AS dinero_inicial FROM caja_report;
+
+-- tickets: the charged tickets as reimprimir lists them; by position 0 = fecha, 1 = hora, 2 = cajero,
+-- and the grid hides columns 6 and 7.
+CREATE OR REPLACE VIEW tickets AS
+  SELECT MAX(TICKET_FECHA) AS fecha, TIME_FORMAT(MAX(TICKET_REGISTRO), '%H:%i') AS hora,
+         MAX(TICKET_VENDEDOR) AS cajero, TICKET_FOLIO AS nticket, MAX(TICKET_CLIENTE) AS cliente,
+         MAX(TICKET_TIPO) AS pay, SUM(TICKET_TOTAL) AS total, SUM(TICKET_CANTIDAD) AS cantidad
+  FROM TICKET_CONCEPTOS GROUP BY TICKET_FOLIO;
+
+-- det_tickets: a ticket's lines; partidas (its number of lines) and nart (its pieces) are the
+-- ticket's, which reimprimir shows from the first line.
+CREATE OR REPLACE VIEW det_tickets AS
+  SELECT t.TICKET_FOLIO AS ticket, n.partidas, t.TICKET_CV AS arts, t.TICKET_REFERENCIA AS ref,
+         t.TICKET_DESCRIPCION AS descripcion, t.TICKET_CANTIDAD AS cantidad, n.nart, t.TICKET_TIPO AS pay,
+         t.TICKET_CLIENTE AS cliente
+  FROM TICKET_CONCEPTOS t
+  JOIN (SELECT TICKET_FOLIO, COUNT(*) AS partidas, SUM(TICKET_CANTIDAD) AS nart FROM TICKET_CONCEPTOS GROUP BY TICKET_FOLIO) n
+    ON n.TICKET_FOLIO = t.TICKET_FOLIO;
+
+-- articulos: a return puts the pieces back into the stock cobrar takes them from.
+CREATE OR REPLACE VIEW articulos AS SELECT ART_ID AS cart, ART_EXISTENCIA AS nart FROM ARTICULOS;
+
+CREATE OR REPLACE VIEW save AS
+  SELECT nticket AS folio, fecha, hora, cajero, 'ok' AS estado,
+         IF(pay = 'CRÉDITO', 'Credito', 'Contado') AS t_venta, total
+  FROM tickets;
+
+-- save_ticket: sold lines on their day; a returned ticket's lines again as cancelled on the day of the return.
+CREATE OR REPLACE VIEW save_ticket AS
+  SELECT TICKET_FECHA AS fecha, TICKET_VENDEDOR AS cajero, TICKET_PRECIO AS C_u, TICKET_IVA AS iva,
+         TICKET_COSTO AS costo, TICKET_CANTIDAD AS Cantidad, TICKET_CANTIDAD AS cantidad_original,
+         'ok' AS estado, 'NO' AS cancel_dev
+  FROM TICKET_CONCEPTOS
+  UNION ALL
+  SELECT d.fecha, t.TICKET_VENDEDOR, t.TICKET_PRECIO, t.TICKET_IVA, t.TICKET_COSTO, t.TICKET_CANTIDAD,
+         t.TICKET_CANTIDAD, 'cancelado', 'SI'
+  FROM TICKET_CONCEPTOS t JOIN (SELECT ticket, MIN(fecha) AS fecha FROM devoluciones GROUP BY ticket) d
+    ON d.ticket = t.TICKET_FOLIO;
+
+-- Invoices (facturar): the clients of the clients page, each client's charged tickets (the client by
+-- name, the seller's cashier number as idemp), and the numbering of the folios form
+-- (numero_facturabox is the next folio, numero_factura the last).
+CREATE OR REPLACE VIEW dat_cliente AS
+  SELECT id_cliente AS pk_id_cliente, domicilio AS colonia, telefono FROM Tclientes;
+
+CREATE OR REPLACE VIEW venta AS
+  SELECT t.nticket AS idventa, t.nticket AS idpedido, c.id_cliente AS idcliente,
+         IF(t.pay = 'CRÉDITO', 'PENDIENTE', 'PAGADA') AS estatus, k.codigo AS idemp, t.total
+  FROM tickets t LEFT JOIN Tclientes c ON c.nombre_cliente = t.cliente LEFT JOIN cajeros k ON k.apodo = t.cajero;
+
+CREATE OR REPLACE VIEW contador AS
+  SELECT rengo AS numero_factura, actual AS numero_facturabox, serie FROM tbl_folios1 WHERE idfolio1 = 1;

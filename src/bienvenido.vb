@@ -219,13 +219,13 @@ Partial Public Class bienvenido
     ''' <summary>
     ''' Where each step's values go, as the rest of the program reads them: the table (one row each,
     ''' laid by base.sql), its columns and the control of each column. re_impresion is the settings
-    ''' row Principal_Load reads (company, RFC, logo in empre, printer in pais, copies); datos_de_emp
+    ''' row Principal_Load reads (company, RFC, logo in empre, printer in pais, copies, font); datos_de_emp
     ''' is what facturar prints; Configuracion takes the ticket lines and sizes in the same columns
     ''' as Principal's btnGuardaDatos.
     ''' </summary>
     Private Function Campos() As Object()()
         Return New Object()() { _
-            New Object() {"re_impresion", "nombrec,rfc,empre,pais,cantidad_copias", NEGOCIO, rfc, logo, imp_instaladas, NumericUpDown5}, _
+            New Object() {"re_impresion", "nombrec,rfc,empre,pais,cantidad_copias,fuente", NEGOCIO, rfc, logo, imp_instaladas, NumericUpDown5, fuentes}, _
             New Object() {"datos_de_emp", "nombre_com,calle,telefono,responsable", NEGOCIO, domicilio, telefono, responsable}, _
             New Object() {"Configuracion", "tamletra_ticket,product_fullname,exempl_ivainclient_pctdiscount,codigo_descuento,license_mode,Tienda,codigo_unidades,Localidad,Provincia", _
                           NumericUpDown3, NumericUpDown2, Ticket1, Ticket2, Ticket3, Ticket4, Ticket5, Ticket6, Ticket7}}

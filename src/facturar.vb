@@ -62,9 +62,9 @@ Public Class facturar
         lafactura.CrystalReportViewer1.ReportSource = reporte
     End Sub
     ''' <summary>
-    ''' Order matters. The counter is advanced first, then the rows are read, then the report is
-    ''' built and shown modally. All queries share one connection, and each reader is drained into a
-    ''' DataTable before the next command runs.
+    ''' Order matters. The rows are read, the report is built, then the counter is advanced (so an
+    ''' invoice that fails uses up no folio) and the report shown modally. All queries share one
+    ''' connection, and each reader is drained into a DataTable before the next command runs.
     ''' </summary>
     Private Sub ok_Click(sender As System.Object, e As System.EventArgs) Handles ok.Click
         espera.Visible = True
@@ -72,11 +72,6 @@ Public Class facturar
         Dim miquery As New StringBuilder
         Dim miAdap As New OleDb.OleDbDataAdapter
         Using conn = BaseDatos.conexion()
-            ' Advances the folio the invoice takes (numero_facturabox, shown in folio) by one.
-            ' Val reads only the leading digits of the text, so a blank folio gives 0 and the
-            ' counter becomes 1.
-            Dim micom As New Odbc.OdbcCommand("update contador set numero_facturabox=" & Val(folio.Text) + 1, conn)
-            Dim sataran As Integer = micom.ExecuteNonQuery
             ' Only this first sale row of the client becomes the report's data source.
             Dim endu As New Odbc.OdbcCommand("select * from venta where idcliente=" & Val(nota.Text) & " limit 1", conn)
             Dim dtr2 As Odbc.OdbcDataReader = endu.ExecuteReader
@@ -208,6 +203,11 @@ Public Class facturar
             ' Set after ReportSource so these values go with the loaded report when the viewer
             ' opens.
             lafactura.CrystalReportViewer1.ParameterFieldInfo = lista_parametros
+            ' Advances the folio the invoice takes (numero_facturabox, shown in folio) by one.
+            ' Val reads only the leading digits of the text, so a blank folio gives 0 and the
+            ' counter becomes 1.
+            Dim micom As New Odbc.OdbcCommand("update contador set numero_facturabox=" & Val(folio.Text) + 1, conn)
+            Dim sataran As Integer = micom.ExecuteNonQuery
         End Using
         ' Modal. The dialog result is not used. One invoice per opening: the folio shown is used.
         Dim dr = lafactura.ShowDialog
@@ -226,6 +226,8 @@ Public Class facturar
             dt2.Load(dtr2)
             elCliente.DataSource = dt2
             elCliente.ValueMember = "pk_id_cliente"
+            ' The client the invoice is for (nota, set by the clients page) is the one chosen.
+            elCliente.SelectedValue = CInt(Val(nota.Text))
             Dim com3 As New Odbc.OdbcCommand("select * from contador limit 1", conn)
             Dim dtr3 As Odbc.OdbcDataReader = com3.ExecuteReader
             Dim dt3 As New DataTable

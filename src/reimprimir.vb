@@ -297,9 +297,9 @@ Public Class reimprimir
 
             Dim can As Integer = sql3.ExecuteNonQuery
 
-            ' pay and cliente are read from the first det_tickets row, not from tickets. Only VALE
-            ' sales ask to settle; answering No still restores stock.
-            If table2.Rows(0)("pay").ToString = "VALE" Then
+            ' pay and cliente are read from the first det_tickets row, not from tickets. Only sales
+            ' paid with vouchers (cobrar's VALES) ask to settle; answering No still restores stock.
+            If table2.Rows(0)("pay").ToString = "VALES" Then
 
 
                 Dim r As DialogResult
@@ -322,11 +322,10 @@ Public Class reimprimir
 
                         Dim pagado
                         Dim restante
-                        ' Column 1 of the ticket row is added to both num_3 and num_2. Example:
-                        ' num_3 = 50, num_2 = 20 and column 1 = 15 write num_3 = 65 and num_2 =
-                        ' 35.
-                        pagado = tab_5.Rows(0)("num_3") + table.Rows(0)(1)
-                        restante = tab_5.Rows(0)("num_2") + table.Rows(0)(1)
+                        ' The ticket's total is added to both num_3 and num_2. Example: num_3 =
+                        ' 50, num_2 = 20 and a total of 15 write num_3 = 65 and num_2 = 35.
+                        pagado = tab_5.Rows(0)("num_3") + table.Rows(0)("total")
+                        restante = tab_5.Rows(0)("num_2") + table.Rows(0)("total")
 
                         Dim sql_0 As New Odbc.OdbcCommand("UPDATE caja SET num_2 = ?,num_3 = ? WHERE id = ?", cn)
                         sql_0.Parameters.AddWithValue("num_2", restante)

@@ -41,6 +41,7 @@ Public Class BienvenidoTests
             f.rfc.Text = "LUAB800101XX1" : f.responsable.Text = "Lupita Ruiz"
             f.impresora.Checked = False
             f.Ticket1.Text = "Gracias" : f.Ticket7.Text = "Vuelva pronto" : f.NumericUpDown2.Value = 32
+            f.fuentes.SelectedIndex = f.fuentes.Items.Count - 1
             f.fichas.SelectedTab = f.cajeros
             Application.DoEvents()
             Assert.Equal("ana", f.cajero.Text)
@@ -56,6 +57,7 @@ Public Class BienvenidoTests
         ' The settings row the main window loads (Principal_Load: select * from re_impresion, Rows(0)).
         Assert.Equal("Abarrotes Lupita", Valor("SELECT nombrec FROM re_impresion"))
         Assert.Equal("LUAB800101XX1", Valor("SELECT rfc FROM re_impresion"))
+        Assert.Equal(Drawing.FontFamily.Families.Last().Name, Valor("SELECT fuente FROM re_impresion"))
         Assert.Equal("NINGUNA", Valor("SELECT pais FROM re_impresion"))
         Assert.Equal("Hidalgo 12|555-0101|Lupita Ruiz", Valor("SELECT CONCAT_WS('|', calle, telefono, responsable) FROM datos_de_emp WHERE nombre_com='Abarrotes Lupita'"))
         Assert.Equal("Gracias|Vuelva pronto|32", Valor("SELECT CONCAT_WS('|', exempl_ivainclient_pctdiscount, Provincia, product_fullname) FROM Configuracion"))

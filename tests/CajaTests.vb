@@ -20,7 +20,7 @@ Public Class CajaTests
     ''' <summary>Closes what the test opened and empties the settings it laid out (the test database is set by now).</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         reloj.Dispose()
-        Vaciar("config_caja")
+        Ejecutar("UPDATE re_impresion SET pais=''")
         ModGlobal.Usuario = ""
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             f.Dispose()
@@ -41,16 +41,45 @@ Public Class CajaTests
         Next
     End Sub
 
-    ''' <summary>A sale of 3 × 25.00 (stocked article A1) and 1 × 12.50 (miscellaneous) on till 1.</summary>
-    Private Sub UnaVenta()
-        Vaciar("VENTAS_DETALLE", "TICKET_CONCEPTOS", "ARTICULOS", "TABLA_MONEDAS")
-        Ejecutar("INSERT INTO ARTICULOS VALUES ('A1','CAFE','BEBIDAS',10,'SI',50)")
-        Ejecutar("INSERT INTO VENTAS_DETALLE (VEN_ID,CAJA,ART_ID,ART_DESCRIPCION,VEN_PRECIOPRODUCTO,VEN_CANTIDADPRODUCTO,total,VEN_IVA) VALUES (7,1,'A1','CAFE',25,3,75,0),(7,1,'VARI1','BOLSA',12.5,1,12.5,0)")
+    ''' <summary>A sale of 3 × 25.00 (stocked article A1) and 1 × 12.50 (miscellaneous) on till 1; the first
+    ''' one of the day empties the tickets and the stock.</summary>
+    Private Sub UnaVenta(Optional ByVal primera As Boolean = True, Optional ByVal varios As Boolean = True)
+        If primera Then
+            Vaciar("VENTAS_DETALLE", "TICKET_CONCEPTOS", "ARTICULOS", "TABLA_MONEDAS", "devoluciones")
+            Ejecutar("INSERT INTO ARTICULOS VALUES ('A1','CAFE','BEBIDAS',10,'SI',50)")
+        End If
+        Ejecutar("INSERT INTO VENTAS_DETALLE (VEN_ID,CAJA,ART_ID,ART_DESCRIPCION,VEN_PRECIOPRODUCTO,VEN_CANTIDADPRODUCTO,total,VEN_IVA) VALUES (7,1,'A1','CAFE',25,3,75,0)")
+        If varios Then Ejecutar("INSERT INTO VENTAS_DETALLE (VEN_ID,CAJA,ART_ID,ART_DESCRIPCION,VEN_PRECIOPRODUCTO,VEN_CANTIDADPRODUCTO,total,VEN_IVA) VALUES (7,1,'VARI1','BOLSA',12.5,1,12.5,0)")
     End Sub
+
+    ''' <summary>Charges the open sale as the cashier does: in cash with this amount, or with vouchers under this reference.</summary>
+    Private Sub Cobrar(ByVal pago As String, Optional ByVal vales As Boolean = False)
+        Dim f = Cobro()
+        Dim forma As RadioButton = If(vales, f.VALES, f.efectivo)
+        forma.Focus() : forma.Checked = True
+        f.pago.Text = pago
+        f.OK.PerformClick()
+    End Sub
+
+    ''' <summary>The text of the ticket printed since desde that holds marca (CUPS' PDF queue "PDF" writes ~/PDF).</summary>
+    Private Function Impreso(ByVal desde As Date, ByVal marca As String) As String
+        Dim carpeta = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        For intento = 1 To 40
+            Threading.Thread.Sleep(500)
+            If Not IO.Directory.Exists(carpeta) Then Continue For
+            For Each pdf In IO.Directory.GetFiles(carpeta, "*.pdf").Where(Function(a) IO.File.GetLastWriteTime(a) >= desde)
+                Dim p = Process.Start(New ProcessStartInfo("pdftotext", """" & pdf & """ -") With {.RedirectStandardOutput = True, .UseShellExecute = False})
+                Dim leido = p.StandardOutput.ReadToEnd()
+                If leido.Contains(marca) Then Return leido
+            Next
+        Next
+        Return ""
+    End Function
 
     Private Function Cobro() As cobrar
         Dim formas = Global.PelbeTia.My.MyProject.Forms
         formas.General.Show()
+        formas.General.Cargar()
         Dim f As New cobrar
         f.Show()
         Return f
@@ -67,6 +96,24 @@ Public Class CajaTests
         Assert.Equal(2L, Valor("SELECT COUNT(*) FROM TICKET_CONCEPTOS WHERE TICKET_FOLIO=1 AND TICKET_TIPO='EFECTIVO' AND TICKET_PAGO=100 AND TICKET_CAMBIO=12.5 AND TICKET_VENDEDOR='ANA'"))
         Assert.Equal(0L, Valor("SELECT COUNT(*) FROM VENTAS_DETALLE"))
         Assert.Equal(47D, CDec(Valor("SELECT ART_EXISTENCIA FROM ARTICULOS WHERE ART_ID='A1'")))
+    End Sub
+
+    <Fact>
+    Public Sub Lo_cobrado_tras_el_asistente_se_imprime_con_los_datos_del_negocio()
+        Using w As New bienvenido
+            w.Show()
+            w.NEGOCIO.Text = "PAPELERIA SOL" : w.domicilio.Text = "HIDALGO 12" : w.Ticket5.Text = "GRACIAS"
+            w.impresora.Checked = True : w.imp_instaladas.SelectedItem = "PDF"
+            w.fichas.SelectedTab = w.listo
+            w.siguiente.PerformClick()
+        End Using
+        UnaVenta()
+        Dim desde = Date.Now.AddSeconds(-1)
+        Cobrar("100")
+        Dim texto = Impreso(desde, "FOLIO: 1")
+        Assert.Contains("PAPELERIA SOL", texto)
+        Assert.Contains("HIDALGO 12", texto)
+        Assert.Contains("GRACIAS", texto)
     End Sub
 
     <Fact>
@@ -98,22 +145,50 @@ Public Class CajaTests
         Assert.Equal(2L, Valor("SELECT COUNT(*) FROM TICKET_CONCEPTOS WHERE TICKET_TIPO='USD' AND TICKET_PAGO=10 AND TICKET_CAMBIO=87.5"))
     End Sub
 
+    ''' <summary>
+    ''' ANA opens the till with 500, charges two sales of 87.50 (A1 costs 10: 45 profit each), takes 250 in
+    ''' and 120.25 out; BETO takes 999 in. ANA's cut counts hers and prints them.
+    ''' </summary>
     <Fact>
-    Public Sub Corte_de_caja_suma_lo_del_dia_del_cajero()
-        Vaciar("usuarios", "abono_salida_caja", "cierre", "save", "save_ticket", "resulta_util")
-        Dim c = "ANA LOPEZ RUIZ"
-        Ejecutar("INSERT INTO usuarios VALUES ('Ana','Lopez','Ruiz','ACTIVO')")
-        Ejecutar("INSERT INTO abono_salida_caja (fecha,cajero,tipo,monto,abono) VALUES (?,?,'Entrada',500,300),(?,?,'Salida',200,0)", hoy, c, hoy, c)
-        Ejecutar("INSERT INTO cierre VALUES (?,?,1000)", hoy, c)
-        Ejecutar("INSERT INTO save (folio,fecha,cajero,estado,t_venta,total) VALUES (1,?,?,'ok','Contado',2000),(2,'2001-01-01',?,'ok','Contado',999)", hoy, c, c)
-        Ejecutar("INSERT INTO save_ticket VALUES (?,?,40,10,30,2,2,'cancelado','SI'),(?,?,50,0,20,10,10,'ok','NO')", hoy, c, hoy, c)
+    Public Sub Corte_de_caja_cuenta_lo_que_hizo_la_caja_en_el_dia_el_cajero()
+        Vaciar("cajeros", "caja_report", "ingresos_efectivo", "efectivo", "resulta_util")
+        Ejecutar("INSERT INTO cajeros (nombre, apodo, clave) VALUES ('Ana Lopez', 'ANA', '1'), ('Beto Diaz', 'BETO', '2')")
+        Ejecutar("UPDATE re_impresion SET pais='PDF'")
+        Dim inicial As New cambio_caja
+        inicial.Show()
+        inicial.cambio.Value = 500
+        inicial.ok.PerformClick()
+        UnaVenta()
+        Cobrar("100")
+        UnaVenta(primera:=False)
+        Cobrar("87.50")
+        Dim entrada As New efectivo_ing
+        entrada.Show()
+        Control(Of NumericUpDown)(entrada, "cantidad").Value = 250
+        entrada.ok.PerformClick()
+        Dim salida As New efectivo_salida
+        salida.Show()
+        salida.cantidad.Value = 120.25D
+        salida.ok.PerformClick()
+        Global.PelbeTia.My.MyProject.Forms.Login.LabelLogin.Text = "BETO"
+        entrada = New efectivo_ing
+        entrada.Show()
+        Control(Of NumericUpDown)(entrada, "cantidad").Value = 999
+        entrada.ok.PerformClick()
+
         Dim f As New corte_caja
         f.Show()
         f.ffecha.Value = Date.Today
-        f.cajero.Text = "Ana Lopez Ruiz"
+        f.cajero.SelectedIndex = 0
         f.ok.PerformClick()
-        Assert.Equal("Corte de Caja $3,500.00", f.total.Text)
-        Assert.Equal("Utilidad $300.00", f.utilidad.Text)
+        Assert.Equal("Entradas a Caja $250.00|Salidas de Caja $120.25|Dinero Inicial $500.00|Ventas Menudeo $175.00|Utilidad $90.00",
+                     String.Join("|", f.entradas.Text, f.salidas.Text, f.dinero_inicial.Text, f.ventas.Text, f.utilidad.Text))
+        Assert.Equal("Corte de Caja $804.75", f.total.Text)
+        Dim desde = Date.Now.AddSeconds(-1)
+        f.imprimir.PerformClick()
+        Dim texto = Impreso(desde, "CORTE DE CAJA")
+        Assert.Contains("Cajero: ANA", texto)
+        Assert.Contains("Corte de Caja $804.75", texto)
     End Sub
 
     <Fact>
@@ -134,13 +209,12 @@ Public Class CajaTests
     <Fact>
     Public Sub Entrada_de_efectivo_se_guarda_en_la_caja_fuerte()
         Vaciar("ingresos_efectivo")
-        Ejecutar("INSERT INTO config_caja (sucursal) VALUES ('CENTRO')")
         Dim f As New efectivo_ing
         f.Show()
         Control(Of NumericUpDown)(f, "cantidad").Value = 250
         f.comentario.Text = "Fondo"
         f.ok.PerformClick()
-        Assert.Equal(1L, Valor("SELECT COUNT(*) FROM ingresos_efectivo WHERE fecha=? AND sucursal='CENTRO' AND comentario='Fondo' AND cantidad=250 AND ubicacion='En Tienda'", hoy))
+        Assert.Equal(1L, Valor("SELECT COUNT(*) FROM ingresos_efectivo WHERE fecha=? AND sucursal='' AND comentario='Fondo' AND cantidad=250 AND ubicacion='En Tienda'", hoy))
     End Sub
 
     <Fact>
@@ -166,11 +240,13 @@ Public Class CajaTests
 
     <Fact>
     Public Sub Notas_pendientes_se_listan_y_la_elegida_pasa_a_la_venta()
-        Vaciar("ventadetalle", "venta", "pedidos", "cliente", "forma_pago")
+        Vaciar("ventadetalle", "TICKET_CONCEPTOS", "cajeros", "pedidos", "cliente", "forma_pago")
         ModGlobal.Usuario = "3"
-        Ejecutar("INSERT INTO ventadetalle VALUES (21,5,?,'PENDIENTE',3,2,10.5),(21,5,?,'PENDIENTE',3,1,4),(22,6,?,'PENDIENTE',4,1,9),(23,7,?,'PAGADA',3,1,9)", hoy, hoy, hoy, hoy)
-        Ejecutar("INSERT INTO venta VALUES (21,5,9,'PENDIENTE',3,25)")
-        Ejecutar("INSERT INTO pedidos VALUES (5,21,9,1,?,?)", hoy, hoy)
+        Ejecutar("INSERT INTO ventadetalle VALUES (21,21,?,'PENDIENTE',3,2,10.5),(21,21,?,'PENDIENTE',3,1,4),(22,22,?,'PENDIENTE',4,1,9),(23,23,?,'PAGADA',3,1,9)", hoy, hoy, hoy, hoy)
+        ' The note's sale (venta) is ticket 21 that cashier 3 charged.
+        Ejecutar("INSERT INTO cajeros (codigo, apodo) VALUES (3, 'ANA')")
+        Ejecutar("INSERT INTO TICKET_CONCEPTOS (TICKET_FOLIO, TICKET_VENDEDOR, TICKET_TOTAL) VALUES (21, 'ANA', 25)")
+        Ejecutar("INSERT INTO pedidos VALUES (21,21,9,1,?,?)", hoy, hoy)
         Ejecutar("INSERT INTO cliente VALUES (9,'ACME')")
         Ejecutar("INSERT INTO forma_pago VALUES (1,'EFECTIVO')")
         Dim f As New ticket_abiertos
@@ -200,49 +276,57 @@ Public Class CajaTests
         Assert.Equal(1L, Valor("SELECT COUNT(*) FROM ticket WHERE pago='0'"))
     End Sub
 
-    ''' <summary>Ticket 8 (ANA, EFECTIVO): 2 PAN (P1, 10 in stock) and 1 LECHE (P2, 5), shown in reimprimir.</summary>
-    Private Function Reimpresion() As reimprimir
-        Vaciar("tickets", "det_tickets", "devoluciones", "articulos")
-        Ejecutar("INSERT INTO tickets VALUES (?,'10:30','ANA',8,'JUAN','EFECTIVO',30,3)", hoy)
-        Ejecutar("INSERT INTO det_tickets VALUES (8,1,'P1','r','PAN',2,2,'EFECTIVO','JUAN'),(8,2,'P2','r','LECHE',1,1,'EFECTIVO','JUAN')")
-        Ejecutar("INSERT INTO articulos VALUES ('P1',10),('P2',5)")
+    ''' <summary>Ticket 1: ANA charges 3 CAFE (A1, 50 in stock) to the client JUAN, in cash or with vouchers; reimprimir shows it.</summary>
+    Private Function Reimpresion(Optional ByVal vales As Boolean = False) As reimprimir
+        UnaVenta(varios:=False)
+        Global.PelbeTia.My.MyProject.Forms.General.C0_CLIENTE.Text = "JUAN"
+        Cobrar(If(vales, "V-17", "100"), vales)
         Dim f As New reimprimir
         f.Show()
-        f.nticket.Text = "8"
+        f.nticket.Text = "1"
         Return f
     End Function
 
     <Fact>
-    Public Sub Devolver_un_ticket_lo_anota_y_regresa_el_stock()
+    Public Sub Devolver_un_ticket_lo_anota_regresa_el_stock_y_lo_descuenta_del_corte()
+        Vaciar("cajeros", "caja_report", "ingresos_efectivo", "efectivo")
+        Ejecutar("INSERT INTO cajeros (apodo, clave) VALUES ('ANA', '1')")
         Dim f = Reimpresion()
-        Assert.Equal("ANA", f.cajero.Text)
+        Assert.Equal("ANA|Pago :EFECTIVO|Nº PARTIDAS: 1.00|3.00", String.Join("|", f.cajero.Text, f.pago.Text, f.total.Text, f.cantidad.Text))
         f.cancelar.PerformClick()
-        Assert.Equal(1L, Valor("SELECT COUNT(*) FROM devoluciones WHERE ticket=8 AND fecha=?", hoy))
-        Assert.Equal(12D, CDec(Valor("SELECT nart FROM articulos WHERE cart='P1'")))
-        Assert.Equal(6D, CDec(Valor("SELECT nart FROM articulos WHERE cart='P2'")))
+        Assert.Equal(1L, Valor("SELECT COUNT(*) FROM devoluciones WHERE ticket=1 AND fecha=?", hoy))
+        Assert.Equal(50D, CDec(Valor("SELECT ART_EXISTENCIA FROM ARTICULOS WHERE ART_ID='A1'")))
+        Dim corte As New corte_caja
+        corte.Show()
+        corte.cajero.SelectedIndex = 0
+        corte.ok.PerformClick()
+        Assert.Equal("Ventas Menudeo $75.00|Corte de Caja $0.00", corte.ventas.Text & "|" & corte.total.Text)
     End Sub
 
-    ''' <summary>Prints through CUPS' PDF queue "PDF" (cups-pdf writes ~/PDF); pdftotext reads the result back.</summary>
+    <Fact>
+    Public Sub Devolver_un_ticket_pagado_con_vales_lo_abona_a_la_cuenta()
+        Vaciar("caja")
+        Ejecutar("INSERT INTO caja VALUES ('JUAN', 20, 50)")
+        Reimpresion(vales:=True).cancelar.PerformClick()
+        Assert.Contains("¿ Dar por liquidado este ticket ?", mensajes)
+        Assert.Equal("95.00|125.00", Valor("SELECT CONCAT(num_2, '|', num_3) FROM caja WHERE id='JUAN'"))
+        Assert.Equal(50D, CDec(Valor("SELECT ART_EXISTENCIA FROM ARTICULOS WHERE ART_ID='A1'")))
+    End Sub
+
     <Fact>
     Public Sub Reimprimir_un_ticket_lo_imprime_con_la_cabecera_del_negocio()
-        Ejecutar("INSERT INTO config_caja (negocio,pie1,impresora) VALUES ('PAPELERIA SOL','GRACIAS','PDF')")
+        Ejecutar("UPDATE re_impresion SET nombrec='PAPELERIA SOL', pais='PDF'")
+        Ejecutar("UPDATE Configuracion SET codigo_unidades='GRACIAS'")
+        Dim f = Reimpresion()
         Dim desde = Date.Now.AddSeconds(-1)
-        Reimpresion().ok.PerformClick()
-        Dim texto = ""
-        Dim carpeta = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        For intento = 1 To 40
-            Threading.Thread.Sleep(500)
-            If Not IO.Directory.Exists(carpeta) Then Continue For
-            For Each pdf In IO.Directory.GetFiles(carpeta, "*.pdf").Where(Function(a) IO.File.GetLastWriteTime(a) >= desde)
-                Dim p = Process.Start(New ProcessStartInfo("pdftotext", """" & pdf & """ -") With {.RedirectStandardOutput = True, .UseShellExecute = False})
-                Dim leido = p.StandardOutput.ReadToEnd()
-                If leido.Contains("TICKET N") Then texto = leido
-            Next
-            If texto <> "" Then Exit For
-        Next
+        f.ok.PerformClick()
+        Dim texto = Impreso(desde, "TICKET N")
         Assert.Contains("PAPELERIA SOL", texto)
-        Assert.Contains("TICKET Nº: 8", texto)
-        Assert.Contains("PAN", texto)
+        Assert.Contains("TICKET Nº: 1", texto)
+        Assert.Contains("ATENDIDO POR: ANA", texto)
+        Assert.Matches("HECHA EL: .* A LAS: \d\d:\d\d", texto)
+        Assert.Contains("Pago :EFECTIVO", texto)
+        Assert.Contains("CAFE", texto)
         Assert.Contains("GRACIAS", texto)
     End Sub
 
@@ -277,13 +361,12 @@ Public Class CajaTests
     <Fact>
     Public Sub Producto_temporal_se_agrega_a_la_produccion()
         Vaciar("produccionproductos")
-        Ejecutar("INSERT INTO config_caja (sucursal) VALUES ('CENTRO')")
         Dim f As New producto_temporal
         f.Show()
         f.cantidad.Value = 3
         f.precio.Value = 12.5D
         f.ok.PerformClick()
-        Assert.Equal(1L, Valor("SELECT COUNT(*) FROM produccionproductos WHERE producto='ENTREGA A DOMICILIO' AND cantidad=3 AND unitario=12.5 AND importe=37.5 AND idproduccion='1' AND adcddx='CENTRO'"))
+        Assert.Equal(1L, Valor("SELECT COUNT(*) FROM produccionproductos WHERE producto='ENTREGA A DOMICILIO' AND cantidad=3 AND unitario=12.5 AND importe=37.5 AND idproduccion='1' AND adcddx=''"))
         Assert.Equal("$ 37.50", Global.PelbeTia.My.MyProject.Forms.registro_produccion.total.Text)
     End Sub
 

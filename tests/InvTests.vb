@@ -185,7 +185,7 @@ Public Class InvTests
         Ejecutar("UPDATE re_impresion SET nombrec='TIENDA'")
         Ejecutar("INSERT INTO cajeros (apodo, clave) VALUES ('ANA', '1')")
         F.Login.LabelLogin.Text = "ANA"
-        Ejecutar("INSERT INTO Tclientes VALUES ('ANA RUIZ', 'CENTRO 1', 'RUAA800101', '555', 5000, 3000, 'MORELIA')")
+        Ejecutar("INSERT INTO Tclientes (nombre_cliente, domicilio, rfc, telefono, maximo_credito, disponible, ciudad) VALUES ('ANA RUIZ', 'CENTRO 1', 'RUAA800101', '555', 5000, 3000, 'MORELIA')")
         F.Principal.Show()
         F.Principal.FICHAS.SelectedTab = F.Principal.TabPage4
         F.clie_modificar.Show()

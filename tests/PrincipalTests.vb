@@ -55,8 +55,15 @@ Public Class PrincipalTests
         Ejecutar("INSERT INTO re_impresion (id, numero_incremento, cantidad_copias, numero_actual, nombrec, rfc) VALUES (7, 3, 2, 41, 'Tienda Sol', 'sol010101aaa')")
         Ejecutar("INSERT INTO bancos (nombre) VALUES ('Banco Norte')")
         Ejecutar("INSERT INTO make_models (Id, Model) VALUES (?, 9)", Date.Now.Month)
+        Dim fuente = Drawing.FontFamily.Families.Last().Name
+        Ejecutar("UPDATE re_impresion SET fuente=?", fuente)
+        Ejecutar("UPDATE Configuracion SET tamletra_ticket=9, product_fullname='32', exempl_ivainclient_pctdiscount='Hidalgo 12', Tienda='Morelia', Provincia='Vuelva pronto', Nombre_Propietario='/tmp/logo.png'")
         Using f As New Principal()
             f.Show()
+            Assert.Equal(fuente, clave.mifuente)
+            Assert.Equal(fuente, f.Label85.Font.Name)
+            Assert.Equal("9|32|Hidalgo 12|Morelia|Vuelva pronto|/tmp/logo.png", String.Join("|", f.nmupTamLetraTicket.Value, f.nmupAnchoTicket.Value,
+                         f.txtCalleEmpresa.Text, f.txtProvinciaEmpresa.Text, f.txtUltimaLineaPie.Text, f.txtRutaLogo.Text))
             Assert.Equal(3D, f.Numero1.Value)
             Assert.Equal("C3", clave.DigitoDescimal)
             Assert.Equal("2", f.TextBox8.Text)

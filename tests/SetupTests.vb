@@ -6,8 +6,8 @@ Imports PelbeTia
 Public Class SetupTests
     ''' <summary>
     ''' Runs a job while answering the windows it opens modally: a message box with the button
-    ''' captioned boton, an error window with Ignore, any other window is closed. Gives the texts of
-    ''' the boxes.
+    ''' captioned boton, an error window with Ignore, an invoice is issued once (facturar's ok), any
+    ''' other window is closed. Gives the texts of the boxes.
     ''' </summary>
     Private Function Responder(ByVal trabajo As Action, Optional ByVal boton As String = "OK") As List(Of String)
         Dim textos As New List(Of String)
@@ -22,6 +22,14 @@ Public Class SetupTests
                                                ' A failure: it shows among the texts, and the program goes on.
                                                textos.Add(f.GetType().Name)
                                                Pulsar(f, "Ignore")
+                                           ElseIf TypeOf f Is facturar AndAlso f.Tag Is Nothing Then
+                                               f.Tag = "emitida"
+                                               ' From a timer of its own: the invoice opens a modal window that this one closes.
+                                               Dim emitir As New Timer With {.Interval = 1, .Enabled = True}
+                                               AddHandler emitir.Tick, Sub()
+                                                                           emitir.Dispose()
+                                                                           CType(f, facturar).ok.PerformClick()
+                                                                       End Sub
                                            Else
                                                f.Close()
                                            End If
@@ -125,6 +133,7 @@ Public Class SetupTests
         login.entrar.PerformClick()
         Assert.Equal(DialogResult.OK, login.DialogResult)
         Assert.Equal("ana", login.LabelLogin.Text)
+        Assert.Equal(CStr(Valor("SELECT codigo FROM cajeros WHERE apodo='ANA'")), ModGlobal.Usuario)
         login.Close()
     End Sub
 
@@ -174,35 +183,48 @@ Public Class SetupTests
         Assert.Equal("1:C:6,2:B:9", Valor("SELECT GROUP_CONCAT(CONCAT_WS(':', idfolio1, serie, actual) ORDER BY idfolio1) FROM tbl_folios1"))
     End Sub
 
-    ''' <summary>Client 7 with a sale of 1234.50, and folios up to (not with) 10.</summary>
-    Private Sub DatosDeFactura(ByVal folio As Integer)
-        Vaciar("contador", "venta", "dat_cliente")
-        Ejecutar("INSERT INTO contador (numero_factura, numero_facturabox, serie) VALUES (10, ?, 'A')", folio)
-        Ejecutar("INSERT INTO dat_cliente (pk_id_cliente, colonia, telefono) VALUES (7, 'Centro', '555-0107')")
-        Ejecutar("INSERT INTO venta (idventa, idcliente, total) VALUES (1, 7, 1234.50)")
-    End Sub
-
+    ''' <summary>
+    ''' Folios 1 to 10 set in the folios form; on the clients page ANA RUIZ, who bought 1234.50, is
+    ''' invoiced twice, then LUIS PEREZ, who bought nothing.
+    ''' </summary>
     <Fact>
-    Public Sub La_factura_toma_el_siguiente_folio()
-        DatosDeFactura(3)
-        Using f As New facturar
+    Public Sub Factura_al_cliente_elegido_con_los_folios_de_su_formulario()
+        Vaciar("Tclientes", "TICKET_CONCEPTOS")
+        Ejecutar("UPDATE re_impresion SET nombrec='Tienda Sol'")
+        Ejecutar("INSERT INTO cajeros (apodo, clave) VALUES ('ANA', '1')")
+        Ventanas.Login.LabelLogin.Text = "ANA"
+        Ejecutar("INSERT INTO Tclientes (nombre_cliente, domicilio, telefono) VALUES ('ANA RUIZ', 'Centro 1', '555-0107'), ('LUIS PEREZ', 'Norte 2', '555-0202')")
+        Ejecutar("INSERT INTO TICKET_CONCEPTOS (TICKET_FOLIO, TICKET_CLIENTE, TICKET_TOTAL) VALUES (1, 'ANA RUIZ', 1234.50)")
+        Using f As New folios
             f.Show()
-            f.nota.Text = "7"
+            f.sicofi.Text = "12" : f.serie.Text = "A" : f.inicio.Text = "1" : f.fin.Text = "10" : f.actual.Text = "1"
             Responder(Sub() f.ok.PerformClick())
         End Using
-        Dim parametros = Ventanas.lafactura.CrystalReportViewer1.ParameterFieldInfo
-        Assert.Equal("3", parametros.First(Function(p) p.ParameterFieldName = "folio").CurrentValues.Single().Value)
-        Assert.Contains("mil doscientos treinta y cuatro pesos 50/100 M.N.", parametros.Select(Function(p) CStr(p.CurrentValues(0).Value)))
-        Assert.Equal(4, Valor("SELECT numero_facturabox FROM contador"))
-        Using f As New facturar
-            f.Show()
-            Assert.Equal("4", f.folio.Text)
-        End Using
+        Dim p = Ventanas.Principal
+        p.Show()
+        p.FICHAS.SelectedTab = p.TabPage4
+        ' The invoice of the client on that row: its parameters, by name (the amount in words has none).
+        Dim factura = Function(fila As Integer)
+                          p.cliGrid.CurrentCell = p.cliGrid.Rows(fila).Cells(0)
+                          Responder(Sub() p.cli_facturar.PerformClick())
+                          Return Ventanas.lafactura.CrystalReportViewer1.ParameterFieldInfo.ToLookup(Function(c) c.ParameterFieldName, Function(c) CStr(c.CurrentValues(0).Value))
+                      End Function
+        Dim primera = factura(0)
+        Assert.Equal("1", primera("folio").Single())
+        Assert.Equal("Centro 1|555-0107|" & CStr(Valor("SELECT id_cliente FROM Tclientes WHERE nombre_cliente='ANA RUIZ'")),
+                     String.Join("|", primera("estado").Single(), primera("telefono").Single(), primera("municipio").Single()))
+        Assert.Contains("mil doscientos treinta y cuatro pesos 50/100 M.N.", primera(""))
+        Assert.Equal("2", factura(0)("folio").Single())
+        p.cliGrid.CurrentCell = p.cliGrid.Rows(1).Cells(0)
+        ' No sale to bill: the invoice fails before it takes a folio.
+        Assert.Throws(Of IndexOutOfRangeException)(Sub() Responder(Sub() p.cli_facturar.PerformClick()))
+        Assert.Equal(3, Valor("SELECT numero_facturabox FROM contador"))
+        p.Close()
     End Sub
 
     <Fact>
     Public Sub Con_la_numeracion_terminada_no_factura()
-        DatosDeFactura(10)
+        Ejecutar("UPDATE tbl_folios1 SET rengo=10, actual=10 WHERE idfolio1=1")
         Using f As New facturar
             Assert.Contains("Se termino la numeración", Assert.Single(Responder(Sub() f.Show())))
             Assert.False(f.Visible)
