@@ -69,17 +69,18 @@ Public Class BienvenidoTests
     <Fact>
     Public Sub Sin_nombre_del_negocio_avisa_y_no_sigue()
         Using f = Abrir(), cierra As New Timer With {.Interval = 300}
-            Dim avisos As Integer = 0
+            ' Each window counted once: a slow run may see a closing box again on the next tick.
+            Dim avisos As New HashSet(Of Form)
             AddHandler cierra.Tick, Sub()
                                         For Each otra In Application.OpenForms.Cast(Of Form)().Where(Function(x) x IsNot f).ToList()
-                                            avisos += 1
+                                            avisos.Add(otra)
                                             otra.Close()
                                         Next
                                     End Sub
             cierra.Start()
             f.fichas.SelectedTab = f.listo
             f.siguiente.PerformClick()
-            Assert.Equal(1, avisos)
+            Assert.Equal(1, avisos.Count)
             Assert.Same(f.datos, f.fichas.SelectedTab)
             Assert.True(bienvenido.Pendiente())
         End Using

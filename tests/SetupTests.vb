@@ -215,11 +215,14 @@ Public Class SetupTests
                      String.Join("|", primera("estado").Single(), primera("telefono").Single(), primera("municipio").Single()))
         Assert.Contains("mil doscientos treinta y cuatro pesos 50/100 M.N.", primera(""))
         Assert.Equal("2", factura(0)("folio").Single())
-        p.cliGrid.CurrentCell = p.cliGrid.Rows(1).Cells(0)
-        ' No sale to bill: the invoice fails before it takes a folio.
-        Assert.Throws(Of IndexOutOfRangeException)(Sub() Responder(Sub() p.cli_facturar.PerformClick()))
-        Assert.Equal(3, Valor("SELECT numero_facturabox FROM contador"))
         p.Close()
+        ' LUIS PEREZ has no sale to bill: the invoice fails before it takes a folio.
+        Using f As New facturar
+            f.nota.Text = CStr(Valor("SELECT id_cliente FROM Tclientes WHERE nombre_cliente='LUIS PEREZ'"))
+            f.Show()
+            Assert.Throws(Of IndexOutOfRangeException)(Sub() f.ok.PerformClick())
+        End Using
+        Assert.Equal(3, Valor("SELECT numero_facturabox FROM contador"))
     End Sub
 
     <Fact>
