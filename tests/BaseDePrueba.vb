@@ -23,6 +23,13 @@ Public Module BaseDePrueba
         End Using
     End Function
 
+    ''' <summary>The business is set up and the cashier ANA logged in, so the main window opens straight away.</summary>
+    Public Sub NegocioAbierto()
+        Ejecutar("UPDATE re_impresion SET nombrec='Tienda Sol'")
+        Ejecutar("INSERT INTO cajeros (apodo, clave) VALUES ('ANA', '1')")
+        Global.PelbeTia.My.MyProject.Forms.Login.LabelLogin.Text = "ANA"
+    End Sub
+
     ''' <summary>Empties the tables a test is about to fill.</summary>
     Public Sub Vaciar(ParamArray tablas() As String)
         For Each t In tablas

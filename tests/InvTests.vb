@@ -181,10 +181,7 @@ Public Class InvTests
     <Fact>
     Public Sub ModificarCliente()
         Vaciar("Tclientes")
-        ' The business is set up and a cashier logged in, so the main window opens straight away.
-        Ejecutar("UPDATE re_impresion SET nombrec='TIENDA'")
-        Ejecutar("INSERT INTO cajeros (apodo, clave) VALUES ('ANA', '1')")
-        F.Login.LabelLogin.Text = "ANA"
+        NegocioAbierto()
         Ejecutar("INSERT INTO Tclientes (nombre_cliente, domicilio, rfc, telefono, maximo_credito, disponible, ciudad) VALUES ('ANA RUIZ', 'CENTRO 1', 'RUAA800101', '555', 5000, 3000, 'MORELIA')")
         F.Principal.Show()
         F.Principal.FICHAS.SelectedTab = F.Principal.TabPage4

@@ -5,11 +5,8 @@ Imports System.Reflection
 ''' into the test database.
 ''' </summary>
 Public Class PrincipalTests
-    ''' <summary>The business is set up and a cashier logged in, so the main window opens straight away.</summary>
     Public Sub New()
-        Ejecutar("UPDATE re_impresion SET nombrec='Tienda Sol'")
-        Ejecutar("INSERT INTO cajeros (apodo, clave) VALUES (?, ?)", "ANA", "1")
-        Global.PelbeTia.My.MyProject.Forms.Login.LabelLogin.Text = "ANA"
+        NegocioAbierto()
     End Sub
 
     Private Shared Function Abierta(Of T As Form)(ByVal accion As Action) As T

@@ -190,9 +190,7 @@ Public Class SetupTests
     <Fact>
     Public Sub Factura_al_cliente_elegido_con_los_folios_de_su_formulario()
         Vaciar("Tclientes", "TICKET_CONCEPTOS")
-        Ejecutar("UPDATE re_impresion SET nombrec='Tienda Sol'")
-        Ejecutar("INSERT INTO cajeros (apodo, clave) VALUES ('ANA', '1')")
-        Ventanas.Login.LabelLogin.Text = "ANA"
+        NegocioAbierto()
         Ejecutar("INSERT INTO Tclientes (nombre_cliente, domicilio, telefono) VALUES ('ANA RUIZ', 'Centro 1', '555-0107'), ('LUIS PEREZ', 'Norte 2', '555-0202')")
         Ejecutar("INSERT INTO TICKET_CONCEPTOS (TICKET_FOLIO, TICKET_CLIENTE, TICKET_TOTAL) VALUES (1, 'ANA RUIZ', 1234.50)")
         Using f As New folios
