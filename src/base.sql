@@ -108,15 +108,16 @@ CREATE TABLE IF NOT EXISTS resulta_util (
   cajero VARCHAR(150)
 ) DEFAULT CHARSET=utf8mb4;
 
--- utilidad_corte('%yyyy-MM-dd%', cashier): profit of that day's sold lines of that cashier.
+-- utilidad_corte('%yyyy-MM-dd%', cashier): profit of that day's sold lines of that cashier, less
+-- that of the lines returned that day.
 DELIMITER //
 CREATE OR REPLACE PROCEDURE utilidad_corte(IN p_fecha VARCHAR(20), IN p_cajero VARCHAR(150))
 BEGIN
   DELETE FROM resulta_util WHERE fecha LIKE p_fecha AND cajero = p_cajero;
   INSERT INTO resulta_util (fecha, utilidad, cajero)
-    SELECT REPLACE(p_fecha, '%', ''), COALESCE(SUM((C_u - costo) * Cantidad), 0), p_cajero
+    SELECT REPLACE(p_fecha, '%', ''), COALESCE(SUM(IF(estado = 'cancelado', -1, 1) * (C_u - costo) * Cantidad), 0), p_cajero
     FROM save_ticket
-    WHERE fecha LIKE p_fecha AND cajero = p_cajero AND COALESCE(estado, '') <> 'cancelado';
+    WHERE fecha LIKE p_fecha AND cajero = p_cajero;
 END //
 DELIMITER ;
 

@@ -300,7 +300,7 @@ Public Class CajaTests
         corte.Show()
         corte.cajero.SelectedIndex = 0
         corte.ok.PerformClick()
-        Assert.Equal("Ventas Menudeo $75.00|Corte de Caja $0.00", corte.ventas.Text & "|" & corte.total.Text)
+        Assert.Equal("Ventas Menudeo $75.00|Corte de Caja $0.00|Utilidad $0.00", corte.ventas.Text & "|" & corte.total.Text & "|" & corte.utilidad.Text)
     End Sub
 
     <Fact>
