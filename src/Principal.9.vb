@@ -173,8 +173,10 @@ Partial Public Class Principal
         ofertas.ShowDialog()
     End Sub
 
+    ''' <summary>Imports clients (ap_entrada); the clients page then lists them.</summary>
     Private Sub Button19_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button19.Click
-        ap_entrada.Show()
+        ap_entrada.ShowDialog()
+        bcliente_TextChanged(sender, e)
     End Sub
 
     Private Sub cli_modificar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cli_modificar.Click

@@ -211,7 +211,7 @@ CREATE TABLE IF NOT EXISTS caja (
   num_3 DECIMAL(12,2)
 ) DEFAULT CHARSET=utf8mb4;
 
--- ------------------------------------------------- comentarioss, producto_temporal, clie_caja
+-- ------------------------------------------------- comentarioss, producto_temporal
 CREATE TABLE IF NOT EXISTS inventario (
   serie VARCHAR(50),
   Fecha_entrega DATE,
@@ -231,11 +231,6 @@ CREATE TABLE IF NOT EXISTS produccionproductos (
   idproduccion VARCHAR(30),
   vigencia VARCHAR(1),
   adcddx VARCHAR(50)
-) DEFAULT CHARSET=utf8mb4;
-
--- clientes: clie_caja takes column 0 as the picked customer.
-CREATE TABLE IF NOT EXISTS clientes (
-  nombre VARCHAR(100)
 ) DEFAULT CHARSET=utf8mb4;
 
 -- ------------------------------------------------------------------------------------- inventory
@@ -349,27 +344,22 @@ CREATE TABLE IF NOT EXISTS impuesto (
 ) DEFAULT CHARSET=utf8mb4;
 
 -- ------------------------------------------------------------------------------------- customers
-CREATE TABLE IF NOT EXISTS SER_CLI (
-  codigo_cli VARCHAR(30),
-  nombres VARCHAR(150),
-  direccion VARCHAR(255),
-  telefono VARCHAR(30),
-  descuento DECIMAL(12,2),
-  saldo DECIMAL(12,2),
-  stock DECIMAL(12,2)
-) DEFAULT CHARSET=utf8mb4;
-
--- Tclientes: clie_modificar reads columns 0..5 by position in this order; id_cliente is the number
--- facturar bills the client by.
+-- Tclientes: clie_modificar reads columns 0..6 by position in this order; id_cliente is the number
+-- facturar bills the client by; the code, discount, balance and stock come from clie_importar. An
+-- imported client gets the least credit clie_modificar takes, all of it available.
 CREATE TABLE IF NOT EXISTS Tclientes (
   nombre_cliente VARCHAR(150),
   domicilio VARCHAR(255),
-  rfc VARCHAR(20),
+  rfc VARCHAR(20) DEFAULT '',
   telefono VARCHAR(30),
-  maximo_credito DECIMAL(12,2),
-  disponible DECIMAL(12,2),
-  ciudad VARCHAR(50),
-  id_cliente INT AUTO_INCREMENT PRIMARY KEY
+  maximo_credito DECIMAL(12,2) DEFAULT 1,
+  disponible DECIMAL(12,2) DEFAULT 1,
+  ciudad VARCHAR(50) DEFAULT '',
+  id_cliente INT AUTO_INCREMENT PRIMARY KEY,
+  codigo_cli VARCHAR(30),
+  descuento DECIMAL(12,2),
+  saldo DECIMAL(12,2),
+  stock DECIMAL(12,2)
 ) DEFAULT CHARSET=utf8mb4;
 
 -- ------------------------------------------------------------------------------------- charts
@@ -682,6 +672,14 @@ CREATE OR REPLACE VIEW save_ticket AS
 -- Invoices (facturar): the clients of the clients page, each client's charged tickets (the client by
 -- name, the seller's cashier number as idemp), and the numbering of the folios form
 -- (numero_facturabox is the next folio, numero_factura the last).
+-- The clients that clie_importar imports (SER_CLI, through which it also reads and updates) and the
+-- till's client picker lists (clientes, column 0 the name) are the clients page's Tclientes.
+CREATE OR REPLACE VIEW SER_CLI AS
+  SELECT codigo_cli, nombre_cliente AS nombres, domicilio AS direccion, telefono, descuento, saldo, stock
+  FROM Tclientes;
+
+CREATE OR REPLACE VIEW clientes AS SELECT nombre_cliente AS nombre FROM Tclientes;
+
 CREATE OR REPLACE VIEW dat_cliente AS
   SELECT id_cliente AS pk_id_cliente, domicilio AS colonia, telefono FROM Tclientes;
 

@@ -1,4 +1,7 @@
-''' <summary>The till's customer box (cliente): BUSCAR opens clie_caja, which writes the picked customer here.</summary>
+''' <summary>
+''' The till's customer box (cliente): BUSCAR opens clie_caja, which writes the picked customer here;
+''' the name goes on to the sale's client (General.C0_CLIENTE), which cobrar stores and prints.
+''' </summary>
 Public Class caja
     Inherits Form
 
@@ -9,6 +12,7 @@ Public Class caja
         cliente = New ClienteCaja With {.Location = New Point(12, 12)}
         buscar = New Button With {.Location = New Point(12, 80), .Size = New Size(120, 28), .Text = "BUSCAR"}
         Controls.AddRange({cliente, buscar})
+        AddHandler cliente.cliente.TextChanged, Sub() General.C0_CLIENTE.Text = cliente.cliente.Text
         ClientSize = New Size(340, 120)
         Text = "Cliente"
     End Sub

@@ -20,6 +20,13 @@ Public Class InvTests
             Dim vista = CType(GetType(FileDialog).GetField("form", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Dialogo), Form)
             If vista.Visible Then Dialogo = Nothing : CType(vista.AcceptButton, Button).PerformClick()
         End If
+        ' An invoice is issued once (from the message loop, as it opens its report modally) and its report closed.
+        For Each factura In Application.OpenForms.OfType(Of facturar)().Where(Function(x) x.Visible AndAlso x.Tag Is Nothing).ToList()
+            factura.Tag = "emitida" : factura.BeginInvoke(New MethodInvoker(AddressOf factura.ok.PerformClick))
+        Next
+        For Each reporte In Application.OpenForms.OfType(Of lafactura)().Where(Function(x) x.Visible).ToList()
+            reporte.Close()
+        Next
         For Each m In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
             Dim texto = m.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Where(Function(c) c.FieldType Is GetType(String)).Select(Function(c) "" & c.GetValue(m))
             Avisos.Add(m.Text & ": " & String.Join("|", texto))
@@ -239,9 +246,14 @@ Public Class InvTests
         F.inv_importa.Close()
     End Sub
 
+    ''' <summary>
+    ''' Clients imported from a sheet (C1 updated, C2 new) reach the clients page, are modified there,
+    ''' picked at the till for a sale of 25.00 and invoiced with the next folio.
+    ''' </summary>
     <Fact>
-    Public Sub ImportarClientesDeUnLibro()
-        Vaciar("SER_CLI")
+    Public Sub LosClientesImportadosSeListanSeVendenYSeFacturan()
+        Vaciar("Tclientes", "VENTAS_DETALLE", "TICKET_CONCEPTOS", "tbl_folios1")
+        NegocioAbierto()
         Ejecutar("INSERT INTO SER_CLI (codigo_cli, nombres, saldo) VALUES ('C1', 'ANA', 50)")
         F.ap_entrada.Show()
         F.clie_importar.Show()
@@ -251,11 +263,43 @@ Public Class InvTests
         F.clie_importar.Button1.PerformClick()
         Assert.Equal(100D, CDec(Valor("SELECT saldo FROM SER_CLI WHERE codigo_cli='C1' AND nombres='ANA RUIZ' AND telefono='555'")))
         Assert.Equal(0D, CDec(Valor("SELECT saldo FROM SER_CLI WHERE codigo_cli='C2' AND nombres='LUIS' AND direccion=''")))
-        Assert.Equal(2, CInt(Valor("SELECT count(*) FROM SER_CLI")))
-        Assert.Equal(2, F.ap_entrada.clientes.Rows.Count)
         Assert.Equal("Total de clientes importados:2.00", F.ap_entrada.TextBox12.Text)
         F.ap_entrada.Close()
+        Dim p = F.Principal
+        p.Show()
+        p.FICHAS.SelectedTab = p.TabPage4
+        Assert.Equal("Clientes: 2", p.TCLIENTES.Text)
+        p.cliGrid.CurrentCell = p.cliGrid.Rows(1).Cells(0)
+        F.clie_modificar.Show()
+        F.clie_modificar.domicilio.Text = "NORTE 2"
+        F.clie_modificar.maximo.Value = 1000
+        F.clie_modificar.ok.PerformClick()
+        Assert.Equal("NORTE 2", p.cliGrid.Rows(1).Cells("domicilio").Value)
+
+        Dim eleccion As New clie_caja
+        eleccion.Show()
+        eleccion.ncliente.Text = "lu"
+        eleccion.ok.PerformClick()
+        Globales.caja_id = 1
+        Ejecutar("INSERT INTO VENTAS_DETALLE (VEN_ID,CAJA,ART_ID,ART_DESCRIPCION,VEN_PRECIOPRODUCTO,VEN_CANTIDADPRODUCTO,total,VEN_IVA) VALUES (7,1,'VARI1','BOLSA',12.5,2,25,0)")
+        F.General.Show()
+        F.General.Cargar()
+        Dim cobro As New cobrar
+        cobro.Show()
+        cobro.efectivo.Focus() : cobro.efectivo.Checked = True
+        cobro.pago.Text = "25"
+        cobro.OK.PerformClick()
+        Assert.Equal("LUIS", Valor("SELECT TICKET_CLIENTE FROM TICKET_CONCEPTOS WHERE TICKET_FOLIO=1"))
+
+        Ejecutar("INSERT INTO tbl_folios1 (idfolio1, sicofi, serie, inicio, rengo, actual) VALUES (1, '12', 'A', 1, 10, 4)")
+        p.cliGrid.CurrentCell = p.cliGrid.Rows(1).Cells(0)
+        p.cli_facturar.PerformClick()
+        Dim valores = F.lafactura.CrystalReportViewer1.ParameterFieldInfo.ToLookup(Function(c) c.ParameterFieldName, Function(c) CStr(c.CurrentValues(0).Value))
+        Assert.Equal("25.00|4", valores("importe").Single() & "|" & valores("folio").Single())
+        F.General.Close()
+        p.Close()
     End Sub
+
     ''' <summary>The points the chart draws, as "x=y" in order.</summary>
     Private Shared Function Puntos(ByVal grafica As DataVisualization.Charting.Chart) As String
         grafica.DataBind()
