@@ -52,15 +52,6 @@ Public Class CajaTests
         If varios Then Ejecutar("INSERT INTO VENTAS_DETALLE (VEN_ID,CAJA,ART_ID,ART_DESCRIPCION,VEN_PRECIOPRODUCTO,VEN_CANTIDADPRODUCTO,total,VEN_IVA) VALUES (7,1,'VARI1','BOLSA',12.5,1,12.5,0)")
     End Sub
 
-    ''' <summary>Charges the open sale as the cashier does: in cash with this amount, or with vouchers under this reference.</summary>
-    Private Sub Cobrar(ByVal pago As String, Optional ByVal vales As Boolean = False)
-        Dim f = Cobro()
-        Dim forma As RadioButton = If(vales, f.VALES, f.efectivo)
-        forma.Focus() : forma.Checked = True
-        f.pago.Text = pago
-        f.OK.PerformClick()
-    End Sub
-
     ''' <summary>The text of the ticket printed since desde that holds marca (CUPS' PDF queue "PDF" writes ~/PDF).</summary>
     Private Function Impreso(ByVal desde As Date, ByVal marca As String) As String
         Dim carpeta = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
@@ -74,15 +65,6 @@ Public Class CajaTests
             Next
         Next
         Return ""
-    End Function
-
-    Private Function Cobro() As cobrar
-        Dim formas = Global.PelbeTia.My.MyProject.Forms
-        formas.General.Show()
-        formas.General.Cargar()
-        Dim f As New cobrar
-        f.Show()
-        Return f
     End Function
 
     <Fact>

@@ -20,13 +20,6 @@ Public Class InvTests
             Dim vista = CType(GetType(FileDialog).GetField("form", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Dialogo), Form)
             If vista.Visible Then Dialogo = Nothing : CType(vista.AcceptButton, Button).PerformClick()
         End If
-        ' An invoice is issued once (from the message loop, as it opens its report modally) and its report closed.
-        For Each factura In Application.OpenForms.OfType(Of facturar)().Where(Function(x) x.Visible AndAlso x.Tag Is Nothing).ToList()
-            factura.Tag = "emitida" : factura.BeginInvoke(New MethodInvoker(AddressOf factura.ok.PerformClick))
-        Next
-        For Each reporte In Application.OpenForms.OfType(Of lafactura)().Where(Function(x) x.Visible).ToList()
-            reporte.Close()
-        Next
         For Each m In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
             Dim texto = m.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Where(Function(c) c.FieldType Is GetType(String)).Select(Function(c) "" & c.GetValue(m))
             Avisos.Add(m.Text & ": " & String.Join("|", texto))
@@ -282,18 +275,12 @@ Public Class InvTests
         eleccion.ok.PerformClick()
         Globales.caja_id = 1
         Ejecutar("INSERT INTO VENTAS_DETALLE (VEN_ID,CAJA,ART_ID,ART_DESCRIPCION,VEN_PRECIOPRODUCTO,VEN_CANTIDADPRODUCTO,total,VEN_IVA) VALUES (7,1,'VARI1','BOLSA',12.5,2,25,0)")
-        F.General.Show()
-        F.General.Cargar()
-        Dim cobro As New cobrar
-        cobro.Show()
-        cobro.efectivo.Focus() : cobro.efectivo.Checked = True
-        cobro.pago.Text = "25"
-        cobro.OK.PerformClick()
+        Cobrar("25")
         Assert.Equal("LUIS", Valor("SELECT TICKET_CLIENTE FROM TICKET_CONCEPTOS WHERE TICKET_FOLIO=1"))
 
         Ejecutar("INSERT INTO tbl_folios1 (idfolio1, sicofi, serie, inicio, rengo, actual) VALUES (1, '12', 'A', 1, 10, 4)")
         p.cliGrid.CurrentCell = p.cliGrid.Rows(1).Cells(0)
-        p.cli_facturar.PerformClick()
+        Responder(Sub() p.cli_facturar.PerformClick())
         Dim valores = F.lafactura.CrystalReportViewer1.ParameterFieldInfo.ToLookup(Function(c) c.ParameterFieldName, Function(c) CStr(c.CurrentValues(0).Value))
         Assert.Equal("25.00|4", valores("importe").Single() & "|" & valores("folio").Single())
         F.General.Close()

@@ -1,45 +1,8 @@
-Imports System.Reflection
 Imports Microsoft.Win32
 Imports PelbeTia
 
 ''' <summary>Licence and trial, login and password, backup, invoice settings, folios and invoicing.</summary>
 Public Class SetupTests
-    ''' <summary>
-    ''' Runs a job while answering the windows it opens modally: a message box with the button
-    ''' captioned boton, an error window with Ignore, an invoice is issued once (facturar's ok), any
-    ''' other window is closed. Gives the texts of the boxes.
-    ''' </summary>
-    Private Function Responder(ByVal trabajo As Action, Optional ByVal boton As String = "OK") As List(Of String)
-        Dim textos As New List(Of String)
-        Using reloj As New Timer With {.Interval = 200}
-            AddHandler reloj.Tick, Sub()
-                                       For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.Visible).ToList()
-                                           Dim texto = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                           If texto IsNot Nothing Then
-                                               textos.Add(CStr(texto.GetValue(f)))
-                                               Pulsar(f, boton)
-                                           ElseIf TypeOf f Is ThreadExceptionDialog Then
-                                               ' A failure: it shows among the texts, and the program goes on.
-                                               textos.Add(f.GetType().Name)
-                                               Pulsar(f, "Ignore")
-                                           ElseIf TypeOf f Is facturar AndAlso f.Tag Is Nothing Then
-                                               f.Tag = "emitida"
-                                               ' From a timer of its own: the invoice opens a modal window that this one closes.
-                                               Dim emitir As New Timer With {.Interval = 1, .Enabled = True}
-                                               AddHandler emitir.Tick, Sub()
-                                                                           emitir.Dispose()
-                                                                           CType(f, facturar).ok.PerformClick()
-                                                                       End Sub
-                                           Else
-                                               f.Close()
-                                           End If
-                                       Next
-                                   End Sub
-            reloj.Start()
-            trabajo()
-        End Using
-        Return textos
-    End Function
 
     ''' <summary>The program's default form instances (My.Forms), the ones its code names.</summary>
     Private Shared ReadOnly Property Ventanas As Global.PelbeTia.My.MyProject.MyForms
@@ -47,10 +10,6 @@ Public Class SetupTests
             Return Global.PelbeTia.My.MyProject.Forms
         End Get
     End Property
-
-    Private Sub Pulsar(ByVal ventana As Form, ByVal boton As String)
-        ventana.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = boton).PerformClick()
-    End Sub
 
     <Fact>
     Public Sub Validar_rechaza_la_clave_hecha_para_otro_disco()
