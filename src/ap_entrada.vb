@@ -16,6 +16,8 @@ Public Class ap_entrada
     End Sub
 
     Private Sub importar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles importar.Click
-        clie_importar.ShowDialog()
+        Using f As New clie_importar
+            f.ShowDialog()
+        End Using
     End Sub
 End Class

@@ -38,8 +38,8 @@ Public Class InvTests
         End Get
     End Property
 
-    ''' <summary>Writes a one-sheet .xlsx (sheet Hoja1) with these rows; Nothing leaves a cell empty.</summary>
-    Private Shared Function Libro(ByVal ParamArray filas()() As Object) As String
+    ''' <summary>Writes a one-sheet .xlsx (the sheet named hojaNombre) with these rows; Nothing leaves a cell empty.</summary>
+    Private Shared Function Libro(ByVal hojaNombre As String, ByVal ParamArray filas()() As Object) As String
         Dim ruta = IO.Path.Combine(IO.Path.GetTempPath(), "inv_prueba.xlsx")
         IO.File.Delete(ruta)
         Dim hoja As New Text.StringBuilder("<worksheet xmlns=""http://schemas.openxmlformats.org/spreadsheetml/2006/main""><sheetData>")
@@ -56,7 +56,7 @@ Public Class InvTests
         Dim partes As New Dictionary(Of String, String) From {
             {"[Content_Types].xml", "<Types xmlns=""http://schemas.openxmlformats.org/package/2006/content-types""><Default Extension=""rels"" ContentType=""application/vnd.openxmlformats-package.relationships+xml""/><Default Extension=""xml"" ContentType=""application/xml""/><Override PartName=""/xl/workbook.xml"" ContentType=""application/vnd.openxmlformats-officedocument.spreadsheetml.sheet.main+xml""/><Override PartName=""/xl/worksheets/sheet1.xml"" ContentType=""application/vnd.openxmlformats-officedocument.spreadsheetml.worksheet+xml""/></Types>"},
             {"_rels/.rels", "<Relationships xmlns=""" & P & """><Relationship Id=""rId1"" Type=""" & R & "/officeDocument"" Target=""xl/workbook.xml""/></Relationships>"},
-            {"xl/workbook.xml", "<workbook xmlns=""http://schemas.openxmlformats.org/spreadsheetml/2006/main"" xmlns:r=""" & R & """><sheets><sheet name=""Hoja1"" sheetId=""1"" r:id=""rId1""/></sheets></workbook>"},
+            {"xl/workbook.xml", "<workbook xmlns=""http://schemas.openxmlformats.org/spreadsheetml/2006/main"" xmlns:r=""" & R & """><sheets><sheet name=""" & hojaNombre & """ sheetId=""1"" r:id=""rId1""/></sheets></workbook>"},
             {"xl/_rels/workbook.xml.rels", "<Relationships xmlns=""" & P & """><Relationship Id=""rId1"" Type=""" & R & "/worksheet"" Target=""worksheets/sheet1.xml""/></Relationships>"},
             {"xl/worksheets/sheet1.xml", hoja.ToString() & "</sheetData></worksheet>"}}
         Using zip = IO.Compression.ZipFile.Open(ruta, IO.Compression.ZipArchiveMode.Create)
@@ -210,7 +210,7 @@ Public Class InvTests
         Dim titulos() As Object = {"CLAVE", "DESCRIPCION", "UNIDAD", "COSTO", "COMPRA", "TEMP", "SAC", "SACAC", "MIN", "MAX", "TAG", "PRECIO"}
         F.inv_inicial.Show()
         F.inv_importa.Show()
-        F.inv_importa.OpenFD.FileName = Libro(titulos, {"A100", "TORNILLO", "PZA", 10, 3, 2, 1.5, 0, 1, "N", "S", 4}, {"A101", Nothing, Nothing, 5, 1, 0, 0, 0, 0, Nothing, Nothing, 2})
+        F.inv_importa.OpenFD.FileName = Libro("Hoja1", titulos, {"A100", "TORNILLO", "PZA", 10, 3, 2, 1.5, 0, 1, "N", "S", 4}, {"A101", Nothing, Nothing, 5, 1, 0, 0, 0, 0, Nothing, Nothing, 2})
         Dialogo = F.inv_importa.OpenFD
         F.inv_importa.Button1.PerformClick()
         Assert.Equal("TORNILLO", Valor("SELECT DES_ART FROM SIC_ARTIC WHERE CVE_ART='A100' AND UME_ART='PZA' AND TEMP_COMP=10 AND ULT_COS=1.5"))
@@ -219,7 +219,7 @@ Public Class InvTests
         Assert.Equal("MATRIZ", F.inv_inicial.Grid1.Rows(0).Cells(0).Value)
         ' Importing the sheet again updates the articles instead of adding them twice.
         F.inv_importa.Show()
-        F.inv_importa.OpenFD.FileName = Libro(titulos, {"A100", "TORNILLO", "PZA", 20, 3, 2, 1.5, 0, 1, "N", "S", 4})
+        F.inv_importa.OpenFD.FileName = Libro("Hoja1", titulos, {"A100", "TORNILLO", "PZA", 20, 3, 2, 1.5, 0, 1, "N", "S", 4})
         Dialogo = F.inv_importa.OpenFD
         F.inv_importa.Button1.PerformClick()
         Assert.Equal(20D, CDec(Valor("SELECT TEMP_COMP FROM SIC_ARTIC WHERE CVE_ART='A100'")))
@@ -231,7 +231,7 @@ Public Class InvTests
     Public Sub UnaHojaDeMenosDeDoceColumnasNoSeImporta()
         Vaciar("SIC_ARTIC")
         F.inv_importa.Show()
-        F.inv_importa.OpenFD.FileName = Libro({"CLAVE", "DESCRIPCION"}, {"A100", "TORNILLO"})
+        F.inv_importa.OpenFD.FileName = Libro("Hoja1", {"CLAVE", "DESCRIPCION"}, {"A100", "TORNILLO"})
         Dialogo = F.inv_importa.OpenFD
         F.inv_importa.Button1.PerformClick()
         Assert.True(F.inv_importa.ESTAMAL.Visible)
@@ -243,25 +243,39 @@ Public Class InvTests
     ''' Clients imported from a sheet (C1 updated, C2 new) reach the clients page, are modified there,
     ''' picked at the till for a sale of 25.00 and invoiced with the next folio.
     ''' </summary>
+    ''' <summary>The clients window's Importar, and in the import window it opens, Importar on this workbook.</summary>
+    Private Sub ImportarClientes(ByVal ruta As String)
+        Dim abierta As New Timer With {.Interval = 100, .Enabled = True}
+        AddHandler abierta.Tick, Sub()
+                                     Dim f = Application.OpenForms.OfType(Of clie_importar)().FirstOrDefault(Function(x) x.Visible)
+                                     If f Is Nothing Then Return
+                                     abierta.Dispose()
+                                     f.OpenFD.FileName = ruta
+                                     Dialogo = f.OpenFD
+                                     f.Button1.PerformClick()
+                                     f.Close()
+                                 End Sub
+        F.ap_entrada.importar.PerformClick()
+    End Sub
+
     <Fact>
     Public Sub LosClientesImportadosSeListanSeVendenYSeFacturan()
         Vaciar("Tclientes", "VENTAS_DETALLE", "TICKET_CONCEPTOS", "tbl_folios1")
         NegocioAbierto()
         Ejecutar("INSERT INTO SER_CLI (codigo_cli, nombres, saldo) VALUES ('C1', 'ANA', 50)")
+        Dim titulos = {"CODIGO", "NOMBRES", "DIRECCION", "TELEFONO", "DESCUENTO", "SALDO", "STOCK"}
         F.ap_entrada.Show()
-        F.clie_importar.Show()
-        F.clie_importar.OpenFD.FileName = Libro({"CODIGO", "NOMBRES", "DIRECCION", "TELEFONO", "DESCUENTO", "SALDO", "STOCK"},
-                                                {"C1", "ANA RUIZ", "CENTRO 1", "555", 5, 100, 1}, {"C2", "LUIS", Nothing, Nothing, Nothing, Nothing, Nothing})
-        Dialogo = F.clie_importar.OpenFD
-        F.clie_importar.Button1.PerformClick()
+        ImportarClientes(Libro("Hoja1", titulos, {"C1", "ANA RUIZ", "CENTRO 1", "555", 5, 100, 1}, {"C2", "LUIS", Nothing, Nothing, Nothing, Nothing, Nothing}))
         Assert.Equal(100D, CDec(Valor("SELECT saldo FROM SER_CLI WHERE codigo_cli='C1' AND nombres='ANA RUIZ' AND telefono='555'")))
         Assert.Equal(0D, CDec(Valor("SELECT saldo FROM SER_CLI WHERE codigo_cli='C2' AND nombres='LUIS' AND direccion=''")))
-        Assert.Equal("Total de clientes importados:2.00", F.ap_entrada.TextBox12.Text)
+        ' A second workbook in the same session, with its own sheet name.
+        ImportarClientes(Libro("Clientes", titulos, {"C3", "ZOE", "SUR 3", "777", 0, 0, 0}))
+        Assert.Equal("Total de clientes importados:3.00", F.ap_entrada.TextBox12.Text)
         F.ap_entrada.Close()
         Dim p = F.Principal
         p.Show()
         p.FICHAS.SelectedTab = p.TabPage4
-        Assert.Equal("Clientes: 2", p.TCLIENTES.Text)
+        Assert.Equal("Clientes: 3", p.TCLIENTES.Text)
         p.cliGrid.CurrentCell = p.cliGrid.Rows(1).Cells(0)
         F.clie_modificar.Show()
         F.clie_modificar.domicilio.Text = "NORTE 2"
