@@ -632,12 +632,18 @@ CREATE OR REPLACE VIEW cierre AS
   SELECT fecha_caja AS fecha, usuario_caja AS cajero, cantidad_caja AS dinero_inicial FROM caja_report;
 
 -- tickets: the charged tickets as reimprimir lists them; by position 0 = fecha, 1 = hora, 2 = cajero,
--- and the grid hides columns 6 and 7.
-CREATE OR REPLACE VIEW tickets AS
+-- and the grid hides columns 6 and 7. The pay of a ticket returned (in devoluciones) reads ANULADO;
+-- the cut and the invoices read the pay it was charged with, from tickets_cobrados.
+CREATE OR REPLACE VIEW tickets_cobrados AS
   SELECT MAX(TICKET_FECHA) AS fecha, TIME_FORMAT(MAX(TICKET_REGISTRO), '%H:%i') AS hora,
          MAX(TICKET_VENDEDOR) AS cajero, TICKET_FOLIO AS nticket, MAX(TICKET_CLIENTE) AS cliente,
          MAX(TICKET_TIPO) AS pay, SUM(TICKET_TOTAL) AS total, SUM(TICKET_CANTIDAD) AS cantidad
   FROM TICKET_CONCEPTOS GROUP BY TICKET_FOLIO;
+
+CREATE OR REPLACE VIEW tickets AS
+  SELECT fecha, hora, cajero, nticket, cliente,
+         IF(nticket IN (SELECT ticket FROM devoluciones), 'ANULADO', pay) AS pay, total, cantidad
+  FROM tickets_cobrados;
 
 -- det_tickets: a ticket's lines; partidas (its number of lines) and nart (its pieces) are the
 -- ticket's, which reimprimir shows from the first line.
@@ -655,7 +661,7 @@ CREATE OR REPLACE VIEW articulos AS SELECT ART_ID AS cart, ART_EXISTENCIA AS nar
 CREATE OR REPLACE VIEW save AS
   SELECT nticket AS folio, fecha, hora, cajero, 'ok' AS estado,
          IF(pay = 'CRÉDITO', 'Credito', 'Contado') AS t_venta, total
-  FROM tickets;
+  FROM tickets_cobrados;
 
 -- save_ticket: sold lines on their day; a returned ticket's lines again as cancelled on the day of the return.
 CREATE OR REPLACE VIEW save_ticket AS
@@ -686,7 +692,7 @@ CREATE OR REPLACE VIEW dat_cliente AS
 CREATE OR REPLACE VIEW venta AS
   SELECT t.nticket AS idventa, t.nticket AS idpedido, c.id_cliente AS idcliente,
          IF(t.pay = 'CRÉDITO', 'PENDIENTE', 'PAGADA') AS estatus, k.codigo AS idemp, t.total
-  FROM tickets t LEFT JOIN Tclientes c ON c.nombre_cliente = t.cliente LEFT JOIN cajeros k ON k.apodo = t.cajero;
+  FROM tickets_cobrados t LEFT JOIN Tclientes c ON c.nombre_cliente = t.cliente LEFT JOIN cajeros k ON k.apodo = t.cajero;
 
 CREATE OR REPLACE VIEW contador AS
   SELECT rengo AS numero_factura, actual AS numero_facturabox, serie FROM tbl_folios1 WHERE idfolio1 = 1;

@@ -274,10 +274,16 @@ Public Class CajaTests
         Vaciar("cajeros", "caja_report", "ingresos_efectivo", "efectivo")
         Ejecutar("INSERT INTO cajeros (apodo, clave) VALUES ('ANA', '1')")
         Dim f = Reimpresion()
-        Assert.Equal("ANA|Pago :EFECTIVO|Nº PARTIDAS: 1.00|3.00", String.Join("|", f.cajero.Text, f.pago.Text, f.total.Text, f.cantidad.Text))
+        Assert.Equal("ANA|Pago :EFECTIVO|Nº PARTIDAS: 1.00|3.00|True|False", String.Join("|", f.cajero.Text, f.pago.Text, f.total.Text, f.cantidad.Text, f.cancelar.Visible, f.leyenda.Visible))
         f.cancelar.PerformClick()
         Assert.Equal(1L, Valor("SELECT COUNT(*) FROM devoluciones WHERE ticket=1 AND fecha=?", hoy))
         Assert.Equal(50D, CDec(Valor("SELECT ART_EXISTENCIA FROM ARTICULOS WHERE ART_ID='A1'")))
+        ' Looked up again, the returned ticket is void and can't be returned a second time.
+        Dim otra As New reimprimir
+        otra.Show()
+        otra.nticket.Text = "1"
+        Assert.Equal("True|False", otra.leyenda.Visible & "|" & otra.cancelar.Visible)
+        otra.Close()
         Dim corte As New corte_caja
         corte.Show()
         corte.cajero.SelectedIndex = 0
