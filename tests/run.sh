@@ -17,5 +17,7 @@ MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/bin/
 # The closing line in the plain form: N passed, N failed, N skipped
 sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' "$out" |
   awk '{print $1-$2-$3-$4 " passed, " $2+$3 " failed, " $4 " skipped"}'
+# A run that ends without its closing line (Mono crashed before it) has not passed.
+grep -q "Total:" "$out" || rc=1
 rm -f "$out"
 exit $rc
