@@ -75,9 +75,10 @@ Public Class reimprimir
                     Me.pago.Text = "Pago :" & table.Rows(0)("pay").ToString
                     Me.cliente.Text = "LEYENDA" & Trim(table.Rows(0)("cliente")).ToString
 
-                    ' A voided ticket only shows the red legend; no buttons are turned on here.
+                    ' A voided ticket shows the red legend and can't be returned again.
                     If table.Rows(0)("pay").ToString = "ANULADO" Then
                         Me.leyenda.Visible = True
+                        Me.cancelar.Visible = False
 
 
                     Else

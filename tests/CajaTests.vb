@@ -278,17 +278,21 @@ Public Class CajaTests
         f.cancelar.PerformClick()
         Assert.Equal(1L, Valor("SELECT COUNT(*) FROM devoluciones WHERE ticket=1 AND fecha=?", hoy))
         Assert.Equal(50D, CDec(Valor("SELECT ART_EXISTENCIA FROM ARTICULOS WHERE ART_ID='A1'")))
-        ' Looked up again, the returned ticket is void and can't be returned a second time.
-        Dim otra As New reimprimir
-        otra.Show()
-        otra.nticket.Text = "1"
-        Assert.Equal("True|False", otra.leyenda.Visible & "|" & otra.cancelar.Visible)
-        otra.Close()
         Dim corte As New corte_caja
         corte.Show()
         corte.cajero.SelectedIndex = 0
         corte.ok.PerformClick()
         Assert.Equal("Ventas Menudeo $75.00|Corte de Caja $0.00|Utilidad $0.00", corte.ventas.Text & "|" & corte.total.Text & "|" & corte.utilidad.Text)
+        ' Looked up again, even straight after a ticket not returned (2), the returned ticket is void and can't be returned a second time.
+        UnaVenta(primera:=False, varios:=False)
+        Cobrar("100")
+        Dim otra As New reimprimir
+        otra.Show()
+        otra.nticket.Text = "2"
+        Assert.Equal("False|True", otra.leyenda.Visible & "|" & otra.cancelar.Visible)
+        otra.nticket.Text = "1"
+        Assert.Equal("True|False", otra.leyenda.Visible & "|" & otra.cancelar.Visible)
+        otra.Close()
     End Sub
 
     <Fact>
