@@ -239,10 +239,6 @@ Public Class InvTests
         F.inv_importa.Close()
     End Sub
 
-    ''' <summary>
-    ''' Clients imported from a sheet (C1 updated, C2 new) reach the clients page, are modified there,
-    ''' picked at the till for a sale of 25.00 and invoiced with the next folio.
-    ''' </summary>
     ''' <summary>The clients window's Importar, and in the import window it opens, Importar on this workbook.</summary>
     Private Sub ImportarClientes(ByVal ruta As String)
         Dim abierta As New Timer With {.Interval = 100, .Enabled = True}
@@ -258,6 +254,10 @@ Public Class InvTests
         F.ap_entrada.importar.PerformClick()
     End Sub
 
+    ''' <summary>
+    ''' Clients imported from a sheet (C1 updated, C2 new), then a second workbook's (C3), reach the clients page, are modified there,
+    ''' picked at the till for a sale of 25.00 and invoiced with the next folio.
+    ''' </summary>
     <Fact>
     Public Sub LosClientesImportadosSeListanSeVendenYSeFacturan()
         Vaciar("Tclientes", "VENTAS_DETALLE", "TICKET_CONCEPTOS", "tbl_folios1")
