@@ -28,8 +28,6 @@ Partial Public Class Principal
         If indice > 0 Then
             Dim result As DialogResult = MessageBox.Show("Está seguro de QUITAR este producto?", "Baja verficación", MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
             If result = DialogResult.OK Then
-                On Error Resume Next
-
                 Dim conexcionSQL As OdbcConnection = BaseDatos.conexion()
                 Dim sqlcmd As OdbcCommand
                 Dim lector As OdbcDataReader
@@ -42,7 +40,7 @@ Partial Public Class Principal
 
                 'Actualización de la tabla principal
                 sqlcmd = New OdbcCommand("SELECT Codigo_Producto,Descrip_Producto,Cantidad,Existencia_Verificado,Diferencia FROM Inventarios_Computadores WHERE Codigo_Producto=? AND ID=?", conexcionSQL)
-                sqlcmd.Parameters.AddWithValue("@Codigo_Producto", txtDescripcion.Text)
+                sqlcmd.Parameters.AddWithValue("@Codigo_Producto", txtCodigoProducto.Text)
                 sqlcmd.Parameters.AddWithValue("@ID", "" & Usuario)
 
                 lector = sqlcmd.ExecuteReader()
@@ -58,21 +56,21 @@ Partial Public Class Principal
 
 
                 sqlcmd = New OdbcCommand("SELECT SUM(Diferencia) FROM Inventarios_Computadores WHERE Codigo_Producto=? AND ID=?", conexcionSQL)
-                sqlcmd.Parameters.AddWithValue("@Codigo_Producto", txtDescripcion.Text)
+                sqlcmd.Parameters.AddWithValue("@Codigo_Producto", txtCodigoProducto.Text)
                 sqlcmd.Parameters.AddWithValue("@ID", "" & Usuario)
 
                 lector = sqlcmd.ExecuteReader()
 
                 dtTable2 = New DataTable()
                 dtTable2.Load(CType(lector, IDataReader))
-                dato = Len(dtTable2.Rows(0)(2).ToString())
+                dato = Len(dtTable2.Rows(0)(0).ToString())
 
 
                 'Fin de la tabla temporal
                 If dtTable.Rows.Count > 0 And dato > 0 Then
-                    txtExistenciaFisica.Text = Format(dtTable.Rows(0)(0), Trim(txtCantidad.Text) & "" & ModGlobal.Formato)
-                    lblCantidadDiferencia.Text = "Cantidad: " & Format(dtTable.Rows(0)(1), Trim(txtCantidad.Text) & "" & ModGlobal.Formato)
-                    lblDiferencia.Text = Format(dtTable.Rows(0)(2), "00")
+                    txtExistenciaFisica.Text = Format(dtTable.Rows(0)(3), Trim(txtCantidad.Text) & "" & ModGlobal.Formato)
+                    lblCantidadDiferencia.Text = "Cantidad: " & Format(dtTable.Rows(0)(2), Trim(txtCantidad.Text) & "" & ModGlobal.Formato)
+                    lblDiferencia.Text = Format(dtTable.Rows(0)(4), "00")
                 Else
                     lblCantidadDiferencia.Text = "Cantidad: " & Trim(txtCantidad.Text) & "."
                     lblDiferencia.Text = "0"

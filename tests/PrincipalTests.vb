@@ -145,6 +145,31 @@ Public Class PrincipalTests
     End Sub
 
     <Fact>
+    Public Sub QuitarUnProductoDelConteoRecargaLasFilasDeSuCodigoConSusCifras()
+        Vaciar("Inventarios_Computadores")
+        Ejecutar("INSERT INTO Inventarios_Computadores (Codigo_Producto, Descrip_Producto, Cantidad, Existencia_Verificado, Diferencia, ID) VALUES " &
+                 "('A1', 'ARROZ', 5, 4, -1, ?), ('A1', 'ARROZ BLANCO', 7, 9, 2, ?)", ModGlobal.Usuario, ModGlobal.Usuario)
+        Using f As New Principal()
+            f.Show()
+            Mostrar(f.btnQuitarProducto)
+            f.txtCodigoProducto.Text = "A1"
+            f.txtDescripcion.Text = "ARROZ"
+            Dim filas As New DataTable()
+            filas.Columns.Add("Codigo_Producto")
+            filas.Rows.Add("A1")
+            f.dgProductos.DataSource = filas
+            Responder(Sub() f.btnQuitarProducto.PerformClick())
+            Assert.Equal("ARROZ BLANCO", f.dgProductos.Rows.Cast(Of DataGridViewRow).Single().Cells("Descrip_Producto").Value)
+            Assert.Equal("9.00|Cantidad: 7.00|02", String.Join("|", f.txtExistenciaFisica.Text, f.lblCantidadDiferencia.Text, f.lblDiferencia.Text))
+            ' A row that can't be removed (none is current) is not reported as removed.
+            f.lblObservaciones.Text = ""
+            f.dgProductos.CurrentCell = Nothing
+            Assert.ThrowsAny(Of Exception)(Sub() Responder(Sub() f.btnQuitarProducto.PerformClick()))
+            Assert.DoesNotContain("QUITADO", f.lblObservaciones.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ElLibroDeVentasDaLoDelTipoYLaUltimaCompraDelPeriodo()
         Vaciar("Caja")
         Ejecutar("INSERT INTO Caja (Codigo_contador, codigo_ticket, Producto, Fecha, id_fecha, Cantidad, Precio, Tipo, importe, importe_tpv) VALUES " &
