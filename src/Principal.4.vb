@@ -237,18 +237,19 @@ Partial Public Class Principal
 
     Private Sub ImprimirCodigoBarra_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        Dim ObjetoSerial As New SerialPort("Com4", 9600, Parity.None, 8, StopBits.One)
+        Using ObjetoSerial As New SerialPort("Com4", 9600, Parity.None, 8, StopBits.One)
 
-        ObjetoSerial.Open()
+            ObjetoSerial.Open()
 
-        ObjetoSerial.WriteLine(Chr(&H1B) & "* 01234567890") 'Imprimir código de barra
-        ObjetoSerial.WriteLine(Chr(&H1B) & "* 01234567890") 'Imprimir código de barra
+            ObjetoSerial.WriteLine(Chr(&H1B) & "* 01234567890") 'Imprimir código de barra
+            ObjetoSerial.WriteLine(Chr(&H1B) & "* 01234567890") 'Imprimir código de barra
 
-        ObjetoSerial.Write(New Byte() {&HA, &HE2, &HFF}, 0, 3)
-        ObjetoSerial.Write(New Byte() {&H1B, &H70, &H0, &H3C, &H78}, 0, 5)
-        ObjetoSerial.Write(New Byte() {&H1B, &H6D, &H0}, 0, 3)
+            ObjetoSerial.Write(New Byte() {&HA, &HE2, &HFF}, 0, 3)
+            ObjetoSerial.Write(New Byte() {&H1B, &H70, &H0, &H3C, &H78}, 0, 5)
+            ObjetoSerial.Write(New Byte() {&H1B, &H6D, &H0}, 0, 3)
 
-        ObjetoSerial.Close()
+            ObjetoSerial.Close()
+        End Using
     End Sub
 
     Private Sub dtgProductosFaltantes_DoubleClick_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtgProductosFaltantes.DoubleClick
