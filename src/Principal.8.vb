@@ -104,7 +104,9 @@ Partial Class Principal
     End Sub
 
     Private Sub CheckBoxGlompsesManuales_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxGlompsesManuales.CheckedChanged
+        ' Asked only when the box gets checked: unchecking it, by hand or by the Cancel below, asks nothing.
         ' The database update runs only on OK. Cancel leaves the box unchecked.
+        If Not CheckBoxGlompsesManuales.Checked Then Exit Sub
         Dim respuesta As DialogResult = MessageBox.Show(Cadenas.Texto(85536), Cadenas.Texto(5079), MessageBoxButtons.OKCancel, MessageBoxIcon.Hand)
         If respuesta = DialogResult.OK Then
             PictureBox3.Visible = True

@@ -202,6 +202,16 @@ Public Class PrincipalTests
     End Sub
 
     <Fact>
+    Public Sub MarcarGlompsesManualesYCancelarPreguntaUnaSolaVezYLaDejaSinMarcar()
+        Using f As New Principal()
+            f.Show()
+            Mostrar(f.CheckBoxGlompsesManuales)
+            Assert.Single(Responder(Sub() f.CheckBoxGlompsesManuales.Checked = True, "Cancel"))
+            Assert.False(f.CheckBoxGlompsesManuales.Checked)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ElBotonAgregarDelInventarioAbreElAltaDeProducto()
         Using f As New Principal()
             f.Show()
