@@ -55,6 +55,7 @@ Partial Class Principal
         e.Graphics.ResetTransform()
         fondo.Dispose()
         pincel.Dispose()
+        formato.Dispose()
     End Sub
 
     ''' <summary>
@@ -91,6 +92,7 @@ Partial Class Principal
         e.Graphics.ResetTransform()
         fondo.Dispose()
         pincel.Dispose()
+        formato.Dispose()
     End Sub
 
     Private Sub Esperar(ByVal segundos As Integer)
