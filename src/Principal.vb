@@ -30,7 +30,7 @@ Partial Public Class Principal
                     txtFac.Focus()
                 End If
 
-                If e.KeyCode = Keys.Add Then
+                If e.KeyCode = Keys.Add And dgFactura.CurrentRow IsNot Nothing Then
                     Dim pox As Double
                     Dim cox As OdbcCommand
                     pox = Val(dgFactura.CurrentRow.Index)
@@ -105,7 +105,7 @@ Partial Public Class Principal
                     txtFac.Focus()
                 End If
 
-                If e.KeyCode = Keys.Subtract Then
+                If e.KeyCode = Keys.Subtract And dgFactura.CurrentRow IsNot Nothing Then
                     Dim pox As Double
                     Dim cox As OdbcCommand
                     pox = Val(dgFactura.CurrentRow.Index)
@@ -214,7 +214,7 @@ Partial Public Class Principal
                 End If
 
                 If e.KeyCode = Keys.Up Then
-                    If Val(dgFactura.CurrentRow.Index - 1) >= 0 Then
+                    If dgFactura.CurrentRow IsNot Nothing AndAlso Val(dgFactura.CurrentRow.Index - 1) >= 0 Then
                         dgFactura.ClearSelection()
                         dgFactura.CurrentCell = dgFactura.Rows(Val(dgFactura.CurrentRow.Index - 1)).Cells(0)
                         dgFactura.Refresh()
@@ -224,7 +224,7 @@ Partial Public Class Principal
                 End If
 
                 If e.KeyCode = Keys.Down Then
-                    If Val(dgFactura.CurrentRow.Index + 1) < dgFactura.RowCount Then
+                    If dgFactura.CurrentRow IsNot Nothing AndAlso Val(dgFactura.CurrentRow.Index + 1) < dgFactura.RowCount Then
                         dgFactura.ClearSelection()
                         dgFactura.CurrentCell = dgFactura.Rows(Val(dgFactura.CurrentRow.Index + 1)).Cells(0)
                         dgFactura.Refresh()
@@ -287,7 +287,7 @@ Partial Public Class Principal
                         End If
 
                     Case Keys.F8
-                        If btnEliminarNC.Enabled = True Then
+                        If btnEliminarNC.Enabled = True And dgFacturas.RowCount > 0 Then
                             Dim xx As DialogResult = MessageBox.Show(mensaje(70650), mensaje(6085), MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
                             If xx = Windows.Forms.DialogResult.OK Then
                                 Dim zz1 = New OdbcCommand(mensaje(70731) & dgFacturas.CurrentRow.Cells(0).Value & mensaje(3110), RegistroOdbc).ExecuteNonQuery
@@ -317,7 +317,7 @@ Partial Public Class Principal
 
                         End If
                     Case Keys.Up
-                        If Val(dgFacturas.CurrentRow.Index - 1) >= 0 Then
+                        If dgFacturas.CurrentRow IsNot Nothing AndAlso Val(dgFacturas.CurrentRow.Index - 1) >= 0 Then
                             dgFacturas.ClearSelection()
                             dgFacturas.CurrentCell = dgFacturas.Rows(Val(dgFacturas.CurrentRow.Index - 1)).Cells(0)
                             dgFacturas.Refresh()
@@ -326,7 +326,7 @@ Partial Public Class Principal
                         End If
 
                     Case Keys.Down
-                        If Val(dgFacturas.CurrentRow.Index + 1) < dgFacturas.RowCount Then
+                        If dgFacturas.CurrentRow IsNot Nothing AndAlso Val(dgFacturas.CurrentRow.Index + 1) < dgFacturas.RowCount Then
                             dgFacturas.ClearSelection()
                             dgFacturas.CurrentCell = dgFacturas.Rows(Val(dgFacturas.CurrentRow.Index + 1)).Cells(0)
                             dgFacturas.Refresh()

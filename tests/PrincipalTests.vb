@@ -88,6 +88,26 @@ Public Class PrincipalTests
     End Sub
 
     <Fact>
+    Public Sub LasTeclasDeLaCajaNoFallanConElTicketVacio()
+        Using f As New Principal()
+            f.Show()
+            For Each tecla In {Keys.Add, Keys.Subtract, Keys.Up, Keys.Down}
+                GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {New KeyEventArgs(tecla)})
+            Next
+            Assert.Equal(0, f.Gridcaja.Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EliminarDelInventarioSinProductosNoPreguntaNiFalla()
+        Using f As New Principal()
+            f.Show()
+            f.FICHAS.SelectedTab = f.F2INVENTARIO
+            Assert.Empty(Responder(Sub() f.e_inventario.PerformClick()))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub LasEstadisticasOrdenanLoVendidoEntreLasFechas()
         Vaciar("TICKET_CONCEPTOS")
         Ejecutar("INSERT INTO TICKET_CONCEPTOS (TICKET_FECHA, TICKET_CV, TICKET_DESCRIPCION, TICKET_CANTIDAD, TICKET_TOTAL) VALUES " &
