@@ -9,18 +9,22 @@ Partial Public Class Principal
 
         Try
             If txtCodigoDeBarraMovimientos.Text <> "" Then
-                Dim cmdSQL As New Odbc.OdbcCommand(Cadenas.Obtener(52273) + txtCodigoDeBarraMovimientos.Text + Cadenas.Obtener(3110), conSQL)
+                Dim cmdSQL As New Odbc.OdbcCommand(Cadenas.Obtener(52273) + "?" + Cadenas.Obtener(3110), conSQL)
+                cmdSQL.Parameters.AddWithValue("?", txtCodigoDeBarraMovimientos.Text)
                 Dim drdDatosSQLIngreso As Odbc.OdbcDataReader = cmdSQL.ExecuteReader
                 Dim datos As New DataTable
                 datos.Load(drdDatosSQLIngreso)
 
-                Dim cmdSQLMaximoMovimiento As New Odbc.OdbcCommand(Cadenas.Obtener(71815) + txtCodigoDeBarraMovimientos.Text + Cadenas.Obtener(3110), conSQL)
+                Dim cmdSQLMaximoMovimiento As New Odbc.OdbcCommand(Cadenas.Obtener(71815) + "?" + Cadenas.Obtener(3110), conSQL)
+                cmdSQLMaximoMovimiento.Parameters.AddWithValue("?", txtCodigoDeBarraMovimientos.Text)
                 Dim drdDatosMaxMov As Odbc.OdbcDataReader = cmdSQLMaximoMovimiento.ExecuteReader
                 Dim datosMovMax As New DataTable
                 datosMovMax.Load(drdDatosMaxMov)
 
                 If datos.Rows(0)(0) > 0 Then
-                    Dim cmdSQLMovimiento As New Odbc.OdbcCommand(Cadenas.Obtener(2912) + cmbMovimientosCorrespondiente.Text + Cadenas.Obtener(3058) + txtCodigoDeBarraMovimientos.Text + Cadenas.Obtener(3085) + ModGlobal.Usuario + Cadenas.Obtener(3110), conSQL)
+                    Dim cmdSQLMovimiento As New Odbc.OdbcCommand(Cadenas.Obtener(2912) + "?" + Cadenas.Obtener(3058) + "?" + Cadenas.Obtener(3085) + ModGlobal.Usuario + Cadenas.Obtener(3110), conSQL)
+                    cmdSQLMovimiento.Parameters.AddWithValue("?", cmbMovimientosCorrespondiente.Text)
+                    cmdSQLMovimiento.Parameters.AddWithValue("?", txtCodigoDeBarraMovimientos.Text)
                     Dim drdDatosMovimientos As Odbc.OdbcDataReader = cmdSQLMovimiento.ExecuteReader
                     Dim datosMovimientos As New DataTable
                     datosMovimientos.Load(drdDatosMovimientos)
@@ -43,8 +47,10 @@ Partial Public Class Principal
 
                         If chkAcumularCantidad.Checked = True And Trim(datosMovMax.Rows(0)(Cadenas.Obtener(23250))) = Cadenas.Obtener(23271) Then
                             If MovNro <= datosMovMax.Rows(0)(Cadenas.Obtener(3233)) Then
-                                Dim CadenaSQL As Object = Cadenas.Obtener(3256) & CostoV & Cadenas.Obtener(3325) & MovNro & Cadenas.Obtener(3348) & NuevaCantidad & Cadenas.Obtener(3365) & cmbMovimientosCorrespondiente.Text & Cadenas.Obtener(3058) & txtCodigoDeBarraMovimientos.Text & Cadenas.Obtener(3085) & ModGlobal.Usuario & Cadenas.Obtener(3110)
+                                Dim CadenaSQL As Object = Cadenas.Obtener(3256) & CostoV & Cadenas.Obtener(3325) & MovNro & Cadenas.Obtener(3348) & NuevaCantidad & Cadenas.Obtener(3365) & "?" & Cadenas.Obtener(3058) & "?" & Cadenas.Obtener(3085) & ModGlobal.Usuario & Cadenas.Obtener(3110)
                                 Dim cmdSQLInsertMovimientos = New Odbc.OdbcCommand(CadenaSQL, conSQL)
+                                cmdSQLInsertMovimientos.Parameters.AddWithValue("?", cmbMovimientosCorrespondiente.Text)
+                                cmdSQLInsertMovimientos.Parameters.AddWithValue("?", txtCodigoDeBarraMovimientos.Text)
                                 Dim intAfectadas As Integer = cmdSQLInsertMovimientos.ExecuteNonQuery()
                                 c = 1
                             Else
@@ -52,16 +58,22 @@ Partial Public Class Principal
                                 MessageBox.Show(Cadenas.Obtener(42848), Cadenas.Obtener(2224), MessageBoxButtons.OK, MessageBoxIcon.Information)
                             End If
                         Else
-                            Dim CadenaSQL As Object = Cadenas.Obtener(3256) & CostoV & Cadenas.Obtener(3325) & MovNro & Cadenas.Obtener(3348) & NuevaCantidad & Cadenas.Obtener(3365) & cmbMovimientosCorrespondiente.Text & Cadenas.Obtener(3058) & txtCodigoDeBarraMovimientos.Text & Cadenas.Obtener(3085) & ModGlobal.Usuario & Cadenas.Obtener(3110)
+                            Dim CadenaSQL As Object = Cadenas.Obtener(3256) & CostoV & Cadenas.Obtener(3325) & MovNro & Cadenas.Obtener(3348) & NuevaCantidad & Cadenas.Obtener(3365) & "?" & Cadenas.Obtener(3058) & "?" & Cadenas.Obtener(3085) & ModGlobal.Usuario & Cadenas.Obtener(3110)
                             Dim cmdSQLInsertMovimientos = New Odbc.OdbcCommand(CadenaSQL, conSQL)
+                            cmdSQLInsertMovimientos.Parameters.AddWithValue("?", cmbMovimientosCorrespondiente.Text)
+                            cmdSQLInsertMovimientos.Parameters.AddWithValue("?", txtCodigoDeBarraMovimientos.Text)
                             Dim intAfectadas As Integer = cmdSQLInsertMovimientos.ExecuteNonQuery()
                             c = 1
                         End If
                     ElseIf chkAcumularCantidad.Checked = True And Trim(datosMovMax.Rows(0)(Cadenas.Obtener(23250))) = Cadenas.Obtener(23271) Then
                         If 1 <= datosMovMax.Rows(0)(Cadenas.Obtener(3233)) Then
                             Dim PrecioSinIva As Double = Val(datosMovMax.Rows(0)(2)) / (1 + Val(datosMovMax.Rows(0)(5)))
-                            Dim CadenaSQL As String = Cadenas.Obtener(3551) & txtCodigoDeBarraMovimientos.Text & Cadenas.Obtener(3797) & Trim(datosMovMax.Rows(0)(3).ToString) & Cadenas.Obtener(72069) & Val(datosMovMax.Rows(0)(2)) & Cadenas.Obtener(3813) & Val(datosMovMax.Rows(0)(2)) & Cadenas.Obtener(3818) & Trim(datosMovMax.Rows(0)(4)) & Cadenas.Obtener(3797) & cmbMovimientosCorrespondiente.Text & Cadenas.Obtener(3825) & PrecioSinIva & Cadenas.Obtener(3813) & Val(datosMovMax.Rows(0)(5)) & Cadenas.Obtener(3818) & ModGlobal.Usuario & Cadenas.Obtener(3838)
+                            Dim CadenaSQL As String = Cadenas.Obtener(3551) & "?" & Cadenas.Obtener(3797) & "?" & Cadenas.Obtener(72069) & Val(datosMovMax.Rows(0)(2)) & Cadenas.Obtener(3813) & Val(datosMovMax.Rows(0)(2)) & Cadenas.Obtener(3818) & "?" & Cadenas.Obtener(3797) & "?" & Cadenas.Obtener(3825) & PrecioSinIva & Cadenas.Obtener(3813) & Val(datosMovMax.Rows(0)(5)) & Cadenas.Obtener(3818) & ModGlobal.Usuario & Cadenas.Obtener(3838)
                             Dim cmdSQLInsertMovimientos = New Odbc.OdbcCommand(CadenaSQL, conSQL)
+                            cmdSQLInsertMovimientos.Parameters.AddWithValue("?", txtCodigoDeBarraMovimientos.Text)
+                            cmdSQLInsertMovimientos.Parameters.AddWithValue("?", Trim(datosMovMax.Rows(0)(3).ToString))
+                            cmdSQLInsertMovimientos.Parameters.AddWithValue("?", Trim(datosMovMax.Rows(0)(4)))
+                            cmdSQLInsertMovimientos.Parameters.AddWithValue("?", cmbMovimientosCorrespondiente.Text)
                             Dim intAfectadas As Integer = cmdSQLInsertMovimientos.ExecuteNonQuery()
 
                             c = 1
@@ -73,18 +85,24 @@ Partial Public Class Principal
                     Else
                         c = 1
                         Dim PrecioSinIva As Double = Val(datosMovMax.Rows(0)(2)) / (1 + Val(datosMovMax.Rows(0)(5)))
-                        Dim CadenaSQL As String = Cadenas.Obtener(3551) & txtCodigoDeBarraMovimientos.Text & Cadenas.Obtener(3797) & Trim(datosMovMax.Rows(0)(3).ToString) & Cadenas.Obtener(72069) & Val(datosMovMax.Rows(0)(2)) & Cadenas.Obtener(3813) & Val(datosMovMax.Rows(0)(2)) & Cadenas.Obtener(3818) & Trim(datosMovMax.Rows(0)(4)) & Cadenas.Obtener(3797) & cmbMovimientosCorrespondiente.Text & Cadenas.Obtener(3825) & PrecioSinIva & Cadenas.Obtener(3813) & Val(datosMovMax.Rows(0)(5)) & Cadenas.Obtener(3818) & ModGlobal.Usuario & Cadenas.Obtener(3838)
+                        Dim CadenaSQL As String = Cadenas.Obtener(3551) & "?" & Cadenas.Obtener(3797) & "?" & Cadenas.Obtener(72069) & Val(datosMovMax.Rows(0)(2)) & Cadenas.Obtener(3813) & Val(datosMovMax.Rows(0)(2)) & Cadenas.Obtener(3818) & "?" & Cadenas.Obtener(3797) & "?" & Cadenas.Obtener(3825) & PrecioSinIva & Cadenas.Obtener(3813) & Val(datosMovMax.Rows(0)(5)) & Cadenas.Obtener(3818) & ModGlobal.Usuario & Cadenas.Obtener(3838)
                         Dim cmdSQLInsertMovimientos = New Odbc.OdbcCommand(CadenaSQL, conSQL)
+                        cmdSQLInsertMovimientos.Parameters.AddWithValue("?", txtCodigoDeBarraMovimientos.Text)
+                        cmdSQLInsertMovimientos.Parameters.AddWithValue("?", Trim(datosMovMax.Rows(0)(3).ToString))
+                        cmdSQLInsertMovimientos.Parameters.AddWithValue("?", Trim(datosMovMax.Rows(0)(4)))
+                        cmdSQLInsertMovimientos.Parameters.AddWithValue("?", cmbMovimientosCorrespondiente.Text)
                         cmdSQLInsertMovimientos.ExecuteNonQuery()
                     End If
                     If c = 1 Then
-                        Dim cmdSQLsoloMovin As New Odbc.OdbcCommand(Cadenas.Obtener(3843) & cmbMovimientosCorrespondiente.Text & Cadenas.Obtener(3085) & ModGlobal.Usuario & Cadenas.Obtener(3110), conSQL)
+                        Dim cmdSQLsoloMovin As New Odbc.OdbcCommand(Cadenas.Obtener(3843) & "?" & Cadenas.Obtener(3085) & ModGlobal.Usuario & Cadenas.Obtener(3110), conSQL)
+                        cmdSQLsoloMovin.Parameters.AddWithValue("?", cmbMovimientosCorrespondiente.Text)
                         Dim drdDatosSoloMovin As Odbc.OdbcDataReader = cmdSQLsoloMovin.ExecuteReader
                         Dim datosMov As New DataTable
                         datosMov.Load(drdDatosSoloMovin)
                         dtgMovimientos.DataSource = datosMov
 
-                        Dim cmdSQLSoloTotales As New Odbc.OdbcCommand(Cadenas.Obtener(4003) & cmbMovimientosCorrespondiente.Text & Cadenas.Obtener(3085) & ModGlobal.Usuario & Cadenas.Obtener(3110), conSQL)
+                        Dim cmdSQLSoloTotales As New Odbc.OdbcCommand(Cadenas.Obtener(4003) & "?" & Cadenas.Obtener(3085) & ModGlobal.Usuario & Cadenas.Obtener(3110), conSQL)
+                        cmdSQLSoloTotales.Parameters.AddWithValue("?", cmbMovimientosCorrespondiente.Text)
                         Dim drdDatosSoloTotales As Odbc.OdbcDataReader = cmdSQLSoloTotales.ExecuteReader
                         Dim datosTotales As New DataTable
                         datosTotales.Load(drdDatosSoloTotales)
@@ -104,7 +122,8 @@ Partial Public Class Principal
                         Dim preclose As Double = Val(txtCodigoDeBarraMovimientos.Text.Substring(casete + 6, 2) & Cadenas.Obtener(72084) & txtCodigoDeBarraMovimientos.Text.Substring(casete + 8, 3))
                         Dim UnidadDeMil As Double = Val(txtCodigoDeBarraMovimientos.Text.Substring(casete + 6, 2) & Cadenas.Obtener(72084) & txtCodigoDeBarraMovimientos.Text.Substring(casete + 8, 3))
 
-                        Dim cmdSQLRibGer As New Odbc.OdbcCommand(Cadenas.Obtener(71815) + geromedio + Cadenas.Obtener(3110), conSQL)
+                        Dim cmdSQLRibGer As New Odbc.OdbcCommand(Cadenas.Obtener(71815) + "?" + Cadenas.Obtener(3110), conSQL)
+                        cmdSQLRibGer.Parameters.AddWithValue("?", geromedio)
                         Dim drdDatosSQLRibGer As Odbc.OdbcDataReader = cmdSQLRibGer.ExecuteReader
                         Dim datosRibGer As New DataTable
                         datosRibGer.Load(drdDatosSQLRibGer)
@@ -124,23 +143,29 @@ Partial Public Class Principal
                                 Dim Cantidad As Double = preclose
                                 Dim PrecioSinIva As Double = Val(datosRibGer.Rows(0)(Cadenas.Obtener(2766)) * preclose) / (1 + Val(datosRibGer.Rows(0)(Cadenas.Obtener(3216))))
                                 Dim Canti As Object = datosRibGer.Rows(0)(Cadenas.Obtener(2766)) * preclose
-                                CadenaSQL = Cadenas.Obtener(3551) & geromedio & Cadenas.Obtener(3797) & Trim(datosRibGer.Rows(0)(3).ToString) & Cadenas.Obtener(72204) & Cantidad & Cadenas.Obtener(3813) & (Val(datosRibGer.Rows(0)(2))) & Cadenas.Obtener(3813) & Canti & Cadenas.Obtener(3818) & Trim(datosRibGer.Rows(0)(4)) & Cadenas.Obtener(3797) & cmbMovimientosCorrespondiente.Text & Cadenas.Obtener(3825) & PrecioSinIva & Cadenas.Obtener(3813) & Val(datosRibGer.Rows(0)(5)) & Cadenas.Obtener(3818) & ModGlobal.Usuario & Cadenas.Obtener(3838)
+                                CadenaSQL = Cadenas.Obtener(3551) & "?" & Cadenas.Obtener(3797) & "?" & Cadenas.Obtener(72204) & Cantidad & Cadenas.Obtener(3813) & (Val(datosRibGer.Rows(0)(2))) & Cadenas.Obtener(3813) & Canti & Cadenas.Obtener(3818) & "?" & Cadenas.Obtener(3797) & "?" & Cadenas.Obtener(3825) & PrecioSinIva & Cadenas.Obtener(3813) & Val(datosRibGer.Rows(0)(5)) & Cadenas.Obtener(3818) & ModGlobal.Usuario & Cadenas.Obtener(3838)
                             Else
                                 Dim Cantidad As Object = UnidadDeMil / datosRibGer.Rows(0)(Cadenas.Obtener(2766))
                                 Dim PrecioSinIva As Double = UnidadDeMil / (1 + Val(datosRibGer.Rows(0)(Cadenas.Obtener(3216))))
                                 Dim Canti As Double = UnidadDeMil
-                                CadenaSQL = Cadenas.Obtener(3551) & geromedio & Cadenas.Obtener(3797) & Trim(datosRibGer.Rows(0)(3).ToString) & Cadenas.Obtener(72204) & Cantidad & Cadenas.Obtener(3813) & (Val(datosRibGer.Rows(0)(2))) & Cadenas.Obtener(3813) & Canti & Cadenas.Obtener(3818) & Trim(datosRibGer.Rows(0)(4)) & Cadenas.Obtener(3797) & cmbMovimientosCorrespondiente.Text & Cadenas.Obtener(3825) & PrecioSinIva & Cadenas.Obtener(3813) & Val(datosRibGer.Rows(0)(5)) & Cadenas.Obtener(3818) & ModGlobal.Usuario & Cadenas.Obtener(3838)
+                                CadenaSQL = Cadenas.Obtener(3551) & "?" & Cadenas.Obtener(3797) & "?" & Cadenas.Obtener(72204) & Cantidad & Cadenas.Obtener(3813) & (Val(datosRibGer.Rows(0)(2))) & Cadenas.Obtener(3813) & Canti & Cadenas.Obtener(3818) & "?" & Cadenas.Obtener(3797) & "?" & Cadenas.Obtener(3825) & PrecioSinIva & Cadenas.Obtener(3813) & Val(datosRibGer.Rows(0)(5)) & Cadenas.Obtener(3818) & ModGlobal.Usuario & Cadenas.Obtener(3838)
                             End If
                             Dim cmdSQLInsertMovimientos2 = New Odbc.OdbcCommand(CadenaSQL, conSQL)
+                            cmdSQLInsertMovimientos2.Parameters.AddWithValue("?", geromedio)
+                            cmdSQLInsertMovimientos2.Parameters.AddWithValue("?", Trim(datosRibGer.Rows(0)(3).ToString))
+                            cmdSQLInsertMovimientos2.Parameters.AddWithValue("?", Trim(datosRibGer.Rows(0)(4)))
+                            cmdSQLInsertMovimientos2.Parameters.AddWithValue("?", cmbMovimientosCorrespondiente.Text)
                             cmdSQLInsertMovimientos2.ExecuteNonQuery()
 
-                            Dim cmdSQLsoloMovin2 As New Odbc.OdbcCommand(Cadenas.Obtener(3843) & cmbMovimientosCorrespondiente.Text & Cadenas.Obtener(3085) & ModGlobal.Usuario & Cadenas.Obtener(3110), conSQL)
+                            Dim cmdSQLsoloMovin2 As New Odbc.OdbcCommand(Cadenas.Obtener(3843) & "?" & Cadenas.Obtener(3085) & ModGlobal.Usuario & Cadenas.Obtener(3110), conSQL)
+                            cmdSQLsoloMovin2.Parameters.AddWithValue("?", cmbMovimientosCorrespondiente.Text)
                             Dim drdDatosSoloMovin2 As Odbc.OdbcDataReader = cmdSQLsoloMovin2.ExecuteReader
                             Dim datosMovSoloTot As New DataTable
                             datosMovSoloTot.Load(drdDatosSoloMovin2)
                             dtgMovimientos.DataSource = datosMovSoloTot
 
-                            Dim cmdSQLSoloTotales2 As New Odbc.OdbcCommand(Cadenas.Obtener(4003) & cmbMovimientosCorrespondiente.Text & Cadenas.Obtener(3085) & ModGlobal.Usuario & Cadenas.Obtener(3110), conSQL)
+                            Dim cmdSQLSoloTotales2 As New Odbc.OdbcCommand(Cadenas.Obtener(4003) & "?" & Cadenas.Obtener(3085) & ModGlobal.Usuario & Cadenas.Obtener(3110), conSQL)
+                            cmdSQLSoloTotales2.Parameters.AddWithValue("?", cmbMovimientosCorrespondiente.Text)
                             Dim drdDatosSoloTotales2 As Odbc.OdbcDataReader = cmdSQLSoloTotales2.ExecuteReader
                             Dim datosTotales2 As New DataTable
                             datosTotales2.Load(drdDatosSoloTotales2)

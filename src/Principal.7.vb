@@ -99,7 +99,8 @@ Partial Public Class Principal
                 If Trim(DgvRegistros.CurrentRow.Cells(0).Value) <> Cadenas.Texto(13617) Then
                     Dim respuesta As DialogResult = MessageBox.Show(Cadenas.Texto(70802) & Trim(DgvRegistros.CurrentRow.Cells(0).Value) & Cadenas.Texto(70837), Cadenas.Texto(6085), MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
                     If respuesta = DialogResult.OK Then
-                        Dim cm2 As New OdbcCommand(Cadenas.Texto(77558) & DgvRegistros.CurrentRow.Cells(0).Value & Cadenas.Texto(3110), Conexion)
+                        Dim cm2 As New OdbcCommand(Cadenas.Texto(77558) & "?" & Cadenas.Texto(3110), Conexion)
+                        cm2.Parameters.AddWithValue("?", DgvRegistros.CurrentRow.Cells(0).Value)
                         Dim n As Integer = cm2.ExecuteNonQuery()
                         Dim cm As New OdbcCommand(Cadenas.Texto(15598), Conexion)
                         Dim dr As OdbcDataReader
@@ -144,7 +145,8 @@ Partial Public Class Principal
             Dim respuesta As DialogResult = MessageBox.Show(Cadenas.Texto(70802) & Trim(DgvItems.CurrentRow.Cells(0).Value) & Cadenas.Texto(70837), Cadenas.Texto(6085), MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
             Using Conexion As OdbcConnection = BaseDatos.conexion()
                 If respuesta = DialogResult.OK Then
-                    Dim cm2 As New OdbcCommand(Cadenas.Texto(70866) & DgvItems.CurrentRow.Cells(0).Value & Cadenas.Texto(3110), Conexion)
+                    Dim cm2 As New OdbcCommand(Cadenas.Texto(70866) & "?" & Cadenas.Texto(3110), Conexion)
+                    cm2.Parameters.AddWithValue("?", DgvItems.CurrentRow.Cells(0).Value)
                     Dim m As Integer = cm2.ExecuteNonQuery()
                     Dim cm As New OdbcCommand(Cadenas.Texto(17258), Conexion)
                     Dim dr As OdbcDataReader
@@ -182,11 +184,12 @@ Partial Public Class Principal
             Dim filtro As String = TxtBuscar.Text & Cadenas.Texto(30785)
             Dim sql As String
             If RbOpcionBusqueda1.Checked Then
-                sql = Cadenas.Texto(77763) & filtro & Cadenas.Texto(3110)
+                sql = Cadenas.Texto(77763) & "?" & Cadenas.Texto(3110)
             Else
-                sql = Cadenas.Texto(78059) & filtro & Cadenas.Texto(3110)
+                sql = Cadenas.Texto(78059) & "?" & Cadenas.Texto(3110)
             End If
             Dim cm As New OdbcCommand(sql, Conexion)
+            cm.Parameters.AddWithValue("?", filtro)
             Dim dr As OdbcDataReader
             Dim dt As New DataTable
             dr = cm.ExecuteReader()

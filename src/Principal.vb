@@ -359,7 +359,8 @@ Partial Public Class Principal
                         Using RegistroOdbc As OdbcConnection = BaseDatos.conexion()
                             If xx = Windows.Forms.DialogResult.OK Then
                                 Dim ec1 As OdbcCommand
-                                ec1 = New OdbcCommand(mensaje(70866) & dgComOtrosGastos.CurrentRow.Cells(0).Value & mensaje(3110), RegistroOdbc)
+                                ec1 = New OdbcCommand(mensaje(70866) & "?" & mensaje(3110), RegistroOdbc)
+                                ec1.Parameters.AddWithValue("?", dgComOtrosGastos.CurrentRow.Cells(0).Value)
                                 ec1.ExecuteNonQuery()
 
                                 '<<<<<<<<<<<<<<<<<<<<Mostrando lo de la lista>>>>>>>>>>>>>>>
