@@ -34,8 +34,8 @@ Partial Public Class Principal
                         My.Forms.frmCantidad.Text = Trim(datosMovMax.Rows(0)(3))
                         My.Forms.frmCantidad.txtCodigoDeBarra.Text = txtCodigoDeBarraMovimientos.Text
                         txtCodigoDeBarraMovimientos.Text = ""
+                        My.Forms.frmCantidad.ActiveControl = My.Forms.frmCantidad.txtCantidad
                         My.Forms.frmCantidad.ShowDialog()
-                        My.Forms.frmCantidad.txtCantidad.Focus()
                         Exit Sub
                     End If
 
@@ -131,8 +131,8 @@ Partial Public Class Principal
                         If datosRibGer.Rows.Count < 1 Then
                             Dim opcion As MsgBoxResult = MsgBox(Cadenas.Obtener(72087), MsgBoxStyle.YesNo, Cadenas.Obtener(2224))
                             If opcion = MsgBoxResult.Yes Then
-                                My.Forms.frmAltaProducto.ShowDialog()
                                 My.Forms.frmAltaProducto.txtCodigoDeBarra.Text = txtCodigoDeBarraMovimientos.Text
+                                My.Forms.frmAltaProducto.ShowDialog()
                             Else
                                 txtCodigoDeBarraMovimientos.Text = ""
                                 txtCodigoDeBarraMovimientos.Focus()
@@ -179,8 +179,8 @@ Partial Public Class Principal
                     Else
                         Dim opcion As MsgBoxResult = MsgBox(Cadenas.Obtener(72087), MsgBoxStyle.YesNo, Cadenas.Obtener(2224))
                         If opcion = MsgBoxResult.Yes Then
-                            My.Forms.frmAltaProducto.ShowDialog()
                             My.Forms.frmAltaProducto.txtCodigoDeBarra.Text = txtCodigoDeBarraMovimientos.Text
+                            My.Forms.frmAltaProducto.ShowDialog()
                         Else
                             txtCodigoDeBarraMovimientos.Text = ""
                             txtCodigoDeBarraMovimientos.Focus()
