@@ -226,10 +226,11 @@ Partial Public Class Principal
             TextBox14.Text = "" & Trim(CStr(dt3.Rows(0).Item("id"))) & clave.DesgloseNumeros
 
             ' Columns are addressed by position, so meses must return at least five columns.
-            ' Column 2 uses the plain format, while columns 3 and 4 prefix it with the id.
+            ' The three amounts take the currency format as it is: with the id before it, "C2"
+            ' would be a custom format with no digits, shown as that text in every cell.
             DataGridView2.Columns(2).DefaultCellStyle.Format = clave.DigitoDescimal
-            DataGridView2.Columns(3).DefaultCellStyle.Format = Trim(CStr(dt3.Rows(0).Item("id"))) & clave.DigitoDescimal
-            DataGridView2.Columns(4).DefaultCellStyle.Format = Trim(CStr(dt3.Rows(0).Item("id"))) & clave.DigitoDescimal
+            DataGridView2.Columns(3).DefaultCellStyle.Format = clave.DigitoDescimal
+            DataGridView2.Columns(4).DefaultCellStyle.Format = clave.DigitoDescimal
             DataGridView2.Columns(2).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
             DataGridView2.Columns(3).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
             DataGridView2.Columns(4).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter

@@ -75,10 +75,9 @@ Partial Public Class Principal
             Dim DT1 As New DataTable
             DT1.Load(DR1)
 
-            ' LIMIT 1 can return no row at all, and then Rows(0) throws before the DBNull check is
-            ' reached. The check only covers a row whose importe+importe_tpv is NULL, which SQL
-            ' gives when either term is NULL.
-            If IsDBNull(DT1.Rows(0)("importe")) Then
+            ' LIMIT 1 returns no row when the period has none of that type, and a row whose
+            ' importe+importe_tpv is NULL when either term is NULL: both show 0.00.
+            If DT1.Rows.Count = 0 OrElse IsDBNull(DT1.Rows(0)("importe")) Then
                 lbImporteVentas.Text = "Total Facturas : " & Trim(txtSimboloDivisa.Text) & " 0.00"
             Else
                 lbImporteVentas.Text = "Total Facturas : " & Format(DT1.Rows(0)("importe"), Trim(txtSimboloDivisa.Text) + " " & ModGlobal.Formato)
@@ -93,7 +92,7 @@ Partial Public Class Principal
             Dim DT2 As New DataTable
             DT2.Load(DR2)
 
-            If IsDBNull(DT2.Rows(0)("importe")) Then
+            If DT2.Rows.Count = 0 OrElse IsDBNull(DT2.Rows(0)("importe")) Then
                 lblBalanceGrid.Text = "Compras : " & Trim(txtSimboloDivisa.Text) & " 0.00"
             Else
                 lblBalanceGrid.Text = "Compras : " & Format(DT2.Rows(0)("importe"), Trim(txtSimboloDivisa.Text) + " " & ModGlobal.Formato)
@@ -132,11 +131,14 @@ Partial Public Class Principal
             End If
 
             Dim ComandoCajaBalance2 As OdbcCommand = New OdbcCommand("" & BalanceDesdeFecha & "' and C.Fecha<='" & BalanceHastaFecha & "';", Conexion)
+            Dim DR2 As OdbcDataReader = ComandoCajaBalance2.ExecuteReader
+            Dim DT2 As New DataTable
+            DT2.Load(DR2)
 
-            If IsDBNull(DT1.Rows(0)("importe")) Then
+            If IsDBNull(DT2.Rows(0)("importe")) Then
                 lbGananciaDiaria.Text = "" & Trim(txtSimboloDivisa.Text) & " 0.00"
             Else
-                lbGananciaDiaria.Text = "" & Format(DT1.Rows(0)("importe"), Trim(txtSimboloDivisa.Text) + " " & ModGlobal.Formato)
+                lbGananciaDiaria.Text = "" & Format(DT2.Rows(0)("importe"), Trim(txtSimboloDivisa.Text) + " " & ModGlobal.Formato)
             End If
         End Using
     End Sub

@@ -146,9 +146,12 @@ Partial Public Class Principal
                 Dim drMatr2 As OdbcDataReader = cmdMatr2.ExecuteReader
                 Dim dtMatr2 As New DataTable
                 dtMatr2.Load(drMatr2)
-                Dim TotalMatr As Object = CType(dtMatr2.Rows(0).Item("SALARIO") - dtMatr2.Rows(0).Item("DD_QTAXP"), Object)
-                Label54.Text = "MONTO: " & Format(dtMatr2.Rows(0).Item("SALARIO"), Trim(tCedu.Text) & "/Defunciones/" & Archivos.fecha_dmy)
-                Label45.Text = "DEDUCCION: " & Format(TotalMatr, Trim(tCedu.Text) & "/Defunciones/" & Archivos.fecha_dmy)
+                ' The codes may have rows in defunciones and none in the range of this table.
+                If dtMatr2.Rows.Count > 0 Then
+                    Dim TotalMatr As Object = CType(dtMatr2.Rows(0).Item("SALARIO") - dtMatr2.Rows(0).Item("DD_QTAXP"), Object)
+                    Label54.Text = "MONTO: " & Format(dtMatr2.Rows(0).Item("SALARIO"), Trim(tCedu.Text) & "/Defunciones/" & Archivos.fecha_dmy)
+                    Label45.Text = "DEDUCCION: " & Format(TotalMatr, Trim(tCedu.Text) & "/Defunciones/" & Archivos.fecha_dmy)
+                End If
             End If
         End Using
     End Sub
@@ -178,9 +181,12 @@ Partial Public Class Principal
                 Dim drTC2 As OdbcDataReader = cmdTC2.ExecuteReader
                 Dim dtTC2 As New DataTable
                 dtTC2.Load(drTC2)
-                Dim TotalTC As Object = CType(dtTC2.Rows(0).Item("VALOR") - dtTC2.Rows(0).Item("DD_DESC"), Object)
-                Label56.Text = "MONTO: " & Format(dtTC2.Rows(0).Item("VALOR"), Trim(tCedu.Text) & "/Defunciones/" & Archivos.fecha_dmy)
-                Label55.Text = "DEDUCCION: " & Format(TotalTC, Trim(tCedu.Text) & "/Defunciones/" & Archivos.fecha_dmy)
+                ' The codes may have rows in defunciones and none in the range of this table.
+                If dtTC2.Rows.Count > 0 Then
+                    Dim TotalTC As Object = CType(dtTC2.Rows(0).Item("VALOR") - dtTC2.Rows(0).Item("DD_DESC"), Object)
+                    Label56.Text = "MONTO: " & Format(dtTC2.Rows(0).Item("VALOR"), Trim(tCedu.Text) & "/Defunciones/" & Archivos.fecha_dmy)
+                    Label55.Text = "DEDUCCION: " & Format(TotalTC, Trim(tCedu.Text) & "/Defunciones/" & Archivos.fecha_dmy)
+                End If
             End If
         End Using
     End Sub

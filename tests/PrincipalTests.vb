@@ -52,6 +52,8 @@ Public Class PrincipalTests
         Ejecutar("INSERT INTO re_impresion (id, numero_incremento, cantidad_copias, numero_actual, nombrec, rfc) VALUES (7, 3, 2, 41, 'Tienda Sol', 'sol010101aaa')")
         Ejecutar("INSERT INTO bancos (nombre) VALUES ('Banco Norte')")
         Ejecutar("INSERT INTO make_models (Id, Model) VALUES (?, 9)", Date.Now.Month)
+        Vaciar("meses")
+        Ejecutar("INSERT INTO meses (Id, Mes, Ventas, Compras, Saldo) VALUES (1, 'ENERO', 50, 20, 30)")
         Dim fuente = Drawing.FontFamily.Families.Last().Name
         Ejecutar("UPDATE re_impresion SET fuente=?", fuente)
         Ejecutar("UPDATE Configuracion SET tamletra_ticket=9, product_fullname='32', exempl_ivainclient_pctdiscount='Hidalgo 12', Tienda='Morelia', Provincia='Vuelva pronto', Nombre_Propietario='/tmp/logo.png'")
@@ -63,6 +65,7 @@ Public Class PrincipalTests
                          f.txtCalleEmpresa.Text, f.txtProvinciaEmpresa.Text, f.txtUltimaLineaPie.Text, f.txtRutaLogo.Text))
             Assert.Equal(3D, f.Numero1.Value)
             Assert.Equal("C3", clave.DigitoDescimal)
+            Assert.Equal({50D, 20D, 30D}.Select(Function(v) v.ToString("C3")), {2, 3, 4}.Select(Function(c) CStr(f.DataGridView2.Rows(0).Cells(c).FormattedValue)))
             Assert.Equal("2", f.TextBox8.Text)
             Assert.Equal(41D, f.numero1_aqui.Value)
             Assert.Equal(9D, f.NumericUpDown12.Value)
@@ -190,6 +193,28 @@ Public Class PrincipalTests
     End Sub
 
     <Fact>
+    Public Sub LasConsultasPorCodigoListanLasDefuncionesAunqueSuOtraTablaNoTengaFilas()
+        Vaciar("defunciones", "matrimonio", "tcomodin")
+        Ejecutar("INSERT INTO defunciones (COD_CENEMP, FECHBS, SALARIO, DD_QTAXP) VALUES ('A1', '2026-03-05', 100, 10)")
+        Using f As New Principal()
+            f.Show()
+            Mostrar(f.CmdConsultaxCedulaBuscarTcomodin)
+            For Each d In {f.DtpConsultaxCedulaTcomodinHasta, f.DtpConsultaxCedulaFechadeDefuncionDesde}
+                d.Value = #3/1/2026#
+            Next
+            For Each d In {f.DtpConsultaxCedulaFechadeTcomodin, f.DtpConsultaxCedulaFechadeDefuncionHasta}
+                d.Value = #3/31/2026#
+            Next
+            f.CmbConsultaxCedulaTcomodin.Text = "A1"
+            f.CmbConsultaxCedulaDefuncionAccidente.Text = "A1"
+            GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.Label29, {EventArgs.Empty})
+            f.CmdConsultaxCedulaBuscarTcomodin.PerformClick()
+            Assert.Equal(1, f.DgvDefuncionConsultaxCedula.Rows.Count)
+            Assert.Equal(1, f.DgvMatrimoniosConsultaxCedula.Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ElLibroDeVentasDaLoDelTipoYLaUltimaCompraDelPeriodo()
         Vaciar("Caja")
         Ejecutar("INSERT INTO Caja (Codigo_contador, codigo_ticket, Producto, Fecha, id_fecha, Cantidad, Precio, Tipo, importe, importe_tpv) VALUES " &
@@ -205,6 +230,11 @@ Public Class PrincipalTests
             Assert.Equal("ARROZ", f.gridLibVentas.Rows(0).Cells("Producto").Value)
             Assert.EndsWith(" 25.00", f.lbImporteVentas.Text)
             Assert.EndsWith(" 30.00", f.lblBalanceGrid.Text)
+            ' A period with no sale and no purchase shows zero on both lines.
+            f.dpkHastaFechaGrid.Value = #3/1/2026#
+            f.btnBuscaLibVenta.PerformClick()
+            Assert.EndsWith(" 0.00", f.lbImporteVentas.Text)
+            Assert.EndsWith(" 0.00", f.lblBalanceGrid.Text)
         End Using
     End Sub
 
