@@ -21,10 +21,16 @@ Public Class Respaldar_base
         ' rutad is disabled, so only the folder dialog fills it; empty text means no folder was
         ' chosen.
         If Len(rutad.Text) > 0 Then
-            ' An earlier base.sql in that folder is replaced instead of raising an error.
-            Dim volcado As Process = Process.Start(New ProcessStartInfo("mariadb-dump", String.Format("--host={0} --user={1} --password={2} --result-file=""{3}"" {4}", cadena("Server"), cadena("User"), cadena("Password"), IO.Path.Combine(rutad.Text, "base.sql"), cadena("Database"))) With {.UseShellExecute = False})
-            volcado.WaitForExit()
-            If volcado.ExitCode <> 0 Then Throw New IO.IOException("mariadb-dump: " & volcado.ExitCode)
+            ' An earlier base.sql in that folder is replaced instead of raising an error. A dump
+            ' that fails (a folder it cannot write, no database) is reported and the form stays open.
+            Try
+                Dim volcado As Process = Process.Start(New ProcessStartInfo("mariadb-dump", String.Format("--host={0} --user={1} --password={2} --result-file=""{3}"" {4}", cadena("Server"), cadena("User"), cadena("Password"), IO.Path.Combine(rutad.Text, "base.sql"), cadena("Database"))) With {.UseShellExecute = False})
+                volcado.WaitForExit()
+                If volcado.ExitCode <> 0 Then Throw New IO.IOException("mariadb-dump: " & volcado.ExitCode)
+            Catch ex As Exception
+                MessageBox.Show("No se pudo respaldar la base de datos: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Return
+            End Try
             Dim resp As DialogResult
             resp = MessageBox.Show("La base de datos se respaldo con exito", "Información", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Me.Close()

@@ -113,6 +113,10 @@ Public Class SetupTests
         IO.File.Delete(IO.Path.Combine(carpeta, "base.sql"))
         Using f As New Respaldar_base
             f.Show()
+            ' A folder the dump cannot write to: the failure is told and the form stays open.
+            f.rutad.Text = IO.Path.Combine(carpeta, "no_existe")
+            Assert.StartsWith("No se pudo respaldar", Assert.Single(Responder(Sub() f.ok.PerformClick())))
+            Assert.True(f.Visible)
             f.rutad.Text = carpeta
             Assert.Equal({"La base de datos se respaldo con exito"}, Responder(Sub() f.ok.PerformClick()))
         End Using
