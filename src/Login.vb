@@ -13,8 +13,8 @@ Public Class Login
             cmd.Parameters.AddWithValue("@habal", Trim(txtLogin.Text).ToUpper)
             Dim guardada As New DataTable
             guardada.Load(cmd.ExecuteReader())
-            ' The password is compared ignoring case, as cambiar_contrase compares it.
-            If guardada.Rows.Count > 0 AndAlso txtPassword.Text.ToUpper = Trim(guardada.Rows(0)("CODHEAD").ToString.ToUpper) Then
+            ' The password is compared as it was typed, case included, as cambiar_contrase compares it.
+            If guardada.Rows.Count > 0 AndAlso txtPassword.Text = Trim(guardada.Rows(0)("CODHEAD").ToString) Then
                 LabelLogin.Text = Trim(txtLogin.Text)
                 ModGlobal.Usuario = guardada.Rows(0)("codigo").ToString
                 Me.DialogResult = DialogResult.OK

@@ -21,7 +21,7 @@ Public Class cambiar_contrase
             Dim lalee As OdbcDataReader = corre.ExecuteReader
             Dim dt As New DataTable
             dt.Load(lalee)
-            If vieja.Text.ToUpper = Trim(dt.Rows(0).Item(0).ToString.ToUpper) Then
+            If dt.Rows.Count > 0 AndAlso vieja.Text = Trim(dt.Rows(0).Item(0).ToString) Then
                 Select Case True
                     Case True
 

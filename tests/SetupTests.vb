@@ -84,11 +84,15 @@ Public Class SetupTests
 
     <Fact>
     Public Sub Cambia_la_clave_y_se_entra_con_la_nueva()
-        Assert.Equal({"La clave ha cambiado."}, CambioDeClave("VIEJA1", "nueva2"))
+        Assert.Equal({"La clave ha cambiado."}, CambioDeClave("vieja1", "nueva2"))
         Assert.Equal("nueva2", Valor("SELECT CODHEAD FROM BASN WHERE HABAL='ANA'"))
         Dim login = Ventanas.Login
         Assert.Equal("nueva2", login.txtPassword.Text)
         login.Show()
+        ' The password is the one typed, case included.
+        login.txtPassword.Text = "NUEVA2"
+        Assert.Equal({"Usuario o clave incorrectos"}, Responder(Sub() login.entrar.PerformClick()))
+        login.txtPassword.Text = "nueva2"
         login.entrar.PerformClick()
         Assert.Equal(DialogResult.OK, login.DialogResult)
         Assert.Equal("ana", login.LabelLogin.Text)
@@ -99,6 +103,7 @@ Public Class SetupTests
     <Fact>
     Public Sub Con_la_clave_anterior_equivocada_no_cambia()
         Assert.Equal({"La clave anterior no coincide"}, CambioDeClave("otra", "nueva2"))
+        Assert.Equal({"La clave anterior no coincide"}, CambioDeClave("VIEJA1", "nueva2"))
         Assert.Equal("vieja1", Valor("SELECT CODHEAD FROM BASN WHERE HABAL='ANA'"))
         Assert.Equal("", Ventanas.cambiar_contrase.vieja.Text)
         Ventanas.cambiar_contrase.Close()
