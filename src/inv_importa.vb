@@ -29,22 +29,30 @@ Public Class inv_importa
             If .ShowDialog = Windows.Forms.DialogResult.OK Then
                 lc_archivo = .FileName 'Obtiene ruta para trabajar con Excel
                 Dim oExcel As New Microsoft.Office.Interop.Excel.Application
-                Dim oBooK As Microsoft.Office.Interop.Excel.Workbook = oExcel.Workbooks.Open(lc_archivo)
-                Dim oSheet As Microsoft.Office.Interop.Excel.Worksheet
-                hoja.Items.Clear()
-                For Each oSheet In oBooK.Worksheets
-                    hoja.Items.Add(oSheet.Name)
-                Next
-                ' The first sheet is always used, since the hoja list is hidden from the user.
-                hoja.Text = hoja.Items.Item(0)
-                ' The workbook is closed and Excel quit before the OLE DB connection below opens
-                ' the same file.
-                oBooK.Close()
-                oBooK = Nothing
-                oExcel.Quit()
-                oExcel = Nothing
+                Try
+                    Dim oBooK As Microsoft.Office.Interop.Excel.Workbook = oExcel.Workbooks.Open(lc_archivo)
+                    Dim oSheet As Microsoft.Office.Interop.Excel.Worksheet
+                    hoja.Items.Clear()
+                    For Each oSheet In oBooK.Worksheets
+                        hoja.Items.Add(oSheet.Name)
+                    Next
+                    ' The first sheet is always used, since the hoja list is hidden from the user.
+                    hoja.Text = hoja.Items.Item(0)
+                    ' The workbook is closed and Excel quit before the sheet is read below from
+                    ' the same file.
+                    oBooK.Close()
+                    oBooK = Nothing
+                Catch ex As Exception
+                    ' A workbook that cannot be opened (locked, corrupt) is reported and nothing is imported.
+                    MsgBox(ex.Message, MsgBoxStyle.Critical, "RENRETRO")
+                    Exit Sub
+                Finally
+                    oExcel.Quit()
+                    oExcel = Nothing
+                End Try
             Else
                 lc_archivo = Nothing
+                Exit Sub
             End If
         End With
 
@@ -62,8 +70,8 @@ Public Class inv_importa
             hoja.Text = ""
         End Try
 
-        ' If reading failed or was cancelled, the grid still holds the four SIC_ORGANI columns, so
-        ' this check stops the import.
+        ' If reading failed, the grid still holds the four SIC_ORGANI columns, so this check stops
+        ' the import.
         If Grid1.Columns.Count < 12 Then
             MessageBox.Show("La cantidad de columnas en la hoja de excel no son las correctas.", "Excel Inv. Inicial", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             ESTAMAL.Visible = True
@@ -77,7 +85,7 @@ Public Class inv_importa
             For i As Integer = 0 To Grid1.Rows.Count - 1
                 Dim LNTOT As Double = Val(Grid1.Rows.Count)
                 barra.Value = ((100 * i) / LNTOT)
-                Label1.Text = "Cantidad de registros importados =" & ((100 * i) / LNTOT)
+                Label1.Text = "Cantidad de registros importados =" & i
                 ' Cells are read by position 0 to 11, not by header name. Empty cells get
                 ' defaults, and Val turns non-numeric text into 0.
                 If IsDBNull(Grid1.Rows(i).Cells(0).Value) Then LPROD = "" Else LPROD = Trim(Grid1.Rows(i).Cells(0).Value.ToString)
@@ -140,9 +148,8 @@ Public Class inv_importa
                 End Using
             End Using
 
-            ' The count covers every article with SAL_INI > 0, not only this import, and both
-            ' labels show it.
-            Using cnn = Conexion(), cmd As New Odbc.OdbcCommand("SELECT Count(SIC_ARTIC.CVE_ART) as REGISTROS FROM SIC_ARTIC WHERE SAL_INI > 0", cnn)
+            ' The counts cover every article, not only this import: with SAL_INI > 0, and without.
+            Using cnn = Conexion(), cmd As New Odbc.OdbcCommand("SELECT Count(SIC_ARTIC.CVE_ART) as REGISTROS, (SELECT Count(CVE_ART) FROM SIC_ARTIC WHERE SAL_INI <= 0) as SIN_EXISTENCIA FROM SIC_ARTIC WHERE SAL_INI > 0", cnn)
                 Using reader As Odbc.OdbcDataReader = cmd.ExecuteReader
                     Dim dt As New DataTable
                     dt.Load(reader)
@@ -150,7 +157,7 @@ Public Class inv_importa
                     ' is empty.
                     If dt.Rows(0).Item("REGISTROS") > 0 Then
                         My.Forms.inv_inicial.Label5.Text = "Registros en existencia " & Format(dt.Rows(0).Item("REGISTROS"), "#,0")
-                        My.Forms.inv_inicial.Label4.Text = "Registros sin existencia " & Format(dt.Rows(0).Item("REGISTROS"), "#,0")
+                        My.Forms.inv_inicial.Label4.Text = "Registros sin existencia " & Format(dt.Rows(0).Item("SIN_EXISTENCIA"), "#,0")
                     Else
 
                         My.Forms.inv_inicial.Label5.Text = "Hay 0 registros importados"
