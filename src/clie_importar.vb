@@ -16,22 +16,30 @@ Public Class clie_importar
             .InitialDirectory = My.Computer.FileSystem.SpecialDirectories.Desktop
             If .ShowDialog = Windows.Forms.DialogResult.OK Then
                 ruta = .FileName ' Si se eligió algún archivo, asignar la ruta a la variable ruta
-                ' Excel is used only to list the sheet names. It is closed before Jet opens the
-                ' same file.
+                ' Excel is used only to list the sheet names. It is closed before the sheet is
+                ' read below from the same file.
                 excelApp = New Excel.Application
-                libro = excelApp.Workbooks.Open(ruta) 'abro el libro de excel
-                Dim wo As Excel.Worksheet
-                For Each wo In libro.Worksheets 'carga de hojas al combo
-                    hoja.Items.Add(wo.Name)
-                Next
-                ' The combo is hidden, so the first sheet listed is the one that gets read.
-                hoja.Text = hoja.Items(0)
-                libro.Close() 'cierro el libro
-                libro = Nothing
-                excelApp.Quit() 'cierro la aplicacion
-                excelApp = Nothing
+                Try
+                    libro = excelApp.Workbooks.Open(ruta) 'abro el libro de excel
+                    Dim wo As Excel.Worksheet
+                    hoja.Items.Clear() 'solo las hojas de este libro
+                    For Each wo In libro.Worksheets 'carga de hojas al combo
+                        hoja.Items.Add(wo.Name)
+                    Next
+                    ' The combo is hidden, so the first sheet listed is the one that gets read.
+                    hoja.Text = hoja.Items(0)
+                    libro.Close() 'cierro el libro
+                    libro = Nothing
+                Catch ex As Exception
+                    MsgBox(ex.Message, MsgBoxStyle.Critical, "error al cargar hoja") 'el libro no se pudo abrir
+                    Exit Sub
+                Finally
+                    excelApp.Quit() 'cierro la aplicacion
+                    excelApp = Nothing
+                End Try
             Else
                 ruta = Nothing
+                Exit Sub
             End If
         End With
 
@@ -79,9 +87,9 @@ Public Class clie_importar
                 Using conECEXCEL As OdbcConnection = BaseDatos.conexion()
 
                     Dim cmAgregar As New OdbcCommand("SELECT * FROM SER_CLI WHERE codigo_cli=?", conECEXCEL)
-                    ' The lookup matches on the upper-cased code, while the update and insert
-                    ' below use the code as read from the sheet.
-                    cmAgregar.Parameters.AddWithValue("@codigo", codigo.ToUpper)
+                    ' The lookup, the update and the insert below all use the code as read from
+                    ' the sheet.
+                    cmAgregar.Parameters.AddWithValue("@codigo", codigo)
                     Dim drLista As OdbcDataReader = cmAgregar.ExecuteReader
                     Dim dtLista As New DataTable
                     dtLista.Load(drLista)
