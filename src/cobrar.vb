@@ -133,7 +133,7 @@ Public Class cobrar
             ok2.Enabled = False
             referencia = "USD"
             TIPO_CAMBIO.Visible = True
-            TIPO_CAMBIO.Text = "DOLARES A ENTREGAR " + Format(dt.Rows(0).Item("cambio"), Trim(General.tot.Text) + "0.00")
+            If dt.Rows.Count > 0 Then TIPO_CAMBIO.Text = "DOLARES A ENTREGAR " + Format(dt.Rows(0).Item("cambio"), Trim(General.tot.Text) + "0.00")
             Dim cmd2 As New OdbcCommand("SELECT * FROM VENTAS WHERE VEN_ID=? AND CAJA=?", con2)
             cmd2.Parameters.AddWithValue("?", General.lbl_number.Text)
             cmd2.Parameters.AddWithValue("?", caja_id)
@@ -173,7 +173,7 @@ Public Class cobrar
     Private Sub pago_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles pago.KeyUp
         If e.KeyCode = Keys.Right Then
 
-            Select Case Panel1.Focus
+            Select Case True
                 Case efectivo.Checked
                     VALES.Focus()
                 Case VALES.Checked
@@ -198,7 +198,7 @@ Public Class cobrar
 
         End If
         If e.KeyCode = Keys.Left Then
-            Select Case Panel1.Focus
+            Select Case True
                 Case efectivo.Checked
                     If credito.Visible = True Then
                         credito.Focus()
@@ -348,11 +348,12 @@ Public Class cobrar
                 Dim r10 As Integer = cmd10.ExecuteNonQuery()
                 Dim fechacredito As String = Now.ToString("yyyy-MM-dd")
                 Dim horacredito As String = TimeOfDay.ToShortTimeString()
-                Dim cmd11 As New OdbcCommand("INSERT INTO CREDITOS (CRE_CLIENTE,CRE_NOMBRE,CRE_FECHA,CRE_HORA,CRE_IMPORTE) VALUES (?,?,?,?," & Val(pago.Text) & ")", con)
+                Dim cmd11 As New OdbcCommand("INSERT INTO CREDITOS (CRE_CLIENTE,CRE_NOMBRE,CRE_FECHA,CRE_HORA,CRE_IMPORTE) VALUES (?,?,?,?,?)", con)
                 cmd11.Parameters.AddWithValue("?", Trim(cliente.Text))
                 cmd11.Parameters.AddWithValue("?", General.C0_CLIENTE.Text)
                 cmd11.Parameters.AddWithValue("?", fechacredito)
                 cmd11.Parameters.AddWithValue("?", horacredito)
+                cmd11.Parameters.AddWithValue("?", dt8.Rows(0)(0))
                 Dim r11 As Integer = cmd11.ExecuteNonQuery()
             End If
             Dim cmd12 As New OdbcCommand("DELETE FROM VENTAS_DETALLE WHERE VEN_ID=? AND CAJA=?", con)
@@ -514,6 +515,8 @@ Public Class cobrar
                     ok2.Enabled = True
                 Else
                     cambio.Text = Trim(General.tot.Text) + "0.00"
+                    OK.Enabled = False
+                    ok2.Enabled = False
                 End If
             End If
 
@@ -722,11 +725,12 @@ Public Class cobrar
                 Dim r10 As Integer = cmd10.ExecuteNonQuery()
                 Dim fechacredito As String = Now.ToString("yyyy-MM-dd")
                 Dim horacredito As String = TimeOfDay.ToShortTimeString()
-                Dim cmd11 As New OdbcCommand("INSERT INTO CREDITOS (CRE_CLIENTE,CRE_NOMBRE,CRE_FECHA,CRE_HORA,CRE_IMPORTE) VALUES (?,?,?,?," & Val(pago.Text) & ")", con)
+                Dim cmd11 As New OdbcCommand("INSERT INTO CREDITOS (CRE_CLIENTE,CRE_NOMBRE,CRE_FECHA,CRE_HORA,CRE_IMPORTE) VALUES (?,?,?,?,?)", con)
                 cmd11.Parameters.AddWithValue("?", Trim(cliente.Text))
                 cmd11.Parameters.AddWithValue("?", General.C0_CLIENTE.Text)
                 cmd11.Parameters.AddWithValue("?", fechacredito)
                 cmd11.Parameters.AddWithValue("?", horacredito)
+                cmd11.Parameters.AddWithValue("?", dt8.Rows(0)(0))
                 Dim r11 As Integer = cmd11.ExecuteNonQuery()
             End If
             Dim cmd12 As New OdbcCommand("DELETE FROM VENTAS_DETALLE WHERE VEN_ID=? AND CAJA=?", con)

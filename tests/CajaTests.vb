@@ -127,6 +127,28 @@ Public Class CajaTests
         Assert.Equal(2L, Valor("SELECT COUNT(*) FROM TICKET_CONCEPTOS WHERE TICKET_TIPO='USD' AND TICKET_PAGO=10 AND TICKET_CAMBIO=87.5"))
     End Sub
 
+    ''' <summary>The employee E1 (500 of credit) takes the sale of 87.50 on credit; ANA's cut counts no cash for it.</summary>
+    <Fact>
+    Public Sub Cobrar_a_credito_lo_carga_al_empleado_y_no_al_efectivo_del_corte()
+        Vaciar("EMPLEADOS", "CREDITOS", "cajeros", "caja_report", "ingresos_efectivo", "efectivo")
+        Ejecutar("INSERT INTO cajeros (apodo, clave) VALUES ('ANA', '1')")
+        Ejecutar("INSERT INTO EMPLEADOS VALUES ('E1', 500, 0)")
+        UnaVenta()
+        Global.PelbeTia.My.MyProject.Forms.General.USD.Text = "E1"
+        Dim f = Cobro()
+        f.credito.Focus() : f.credito.Checked = True
+        f.pago.Text = "100"
+        Assert.False(f.OK.Enabled)
+        f.pago.Text = "#****#"
+        f.OK.PerformClick()
+        Assert.Equal("87.50|87.50", Valor("SELECT CONCAT(EMP_ADEUDO, '|', (SELECT CRE_IMPORTE FROM CREDITOS WHERE CRE_CLIENTE='E1')) FROM EMPLEADOS"))
+        Dim corte As New corte_caja
+        corte.Show()
+        corte.cajero.SelectedIndex = 0
+        corte.ok.PerformClick()
+        Assert.Equal("Corte de Caja $0.00|1", corte.total.Text & "|" & corte.Grid2.RowCount)
+    End Sub
+
     ''' <summary>
     ''' ANA opens the till with 500, charges two sales of 87.50 (A1 costs 10: 45 profit each), takes 250 in
     ''' and 120.25 out; BETO takes 999 in. ANA's cut counts hers and prints them.
