@@ -134,7 +134,7 @@ Public Class corte_caja
             End If
 
             'venta menudeo
-            Dim cmd5 As New Odbc.OdbcCommand("SELECT SUM(total) as save_totales FROM save where estado='ok' and fecha LIKE ? and cajero=?", conex)
+            Dim cmd5 As New Odbc.OdbcCommand("SELECT SUM(if(t_venta='Contado',total,0)) as save_totales FROM save where estado='ok' and fecha LIKE ? and cajero=?", conex)
             cmd5.Parameters.AddWithValue("@fecha", "%" + frm + "%")
             cmd5.Parameters.AddWithValue("@cajero", Trim(cajero.Text.ToUpper()))
             Dim dr5 As Odbc.OdbcDataReader = cmd5.ExecuteReader
