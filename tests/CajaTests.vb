@@ -278,6 +278,12 @@ Public Class CajaTests
         f.ok.PerformClick()
         Assert.Equal(1L, Valor("SELECT COUNT(*) FROM ticket WHERE num_ticket=5 AND pago='1' AND clave='1234' AND fecha_Ultimo_abono=?", hoy))
         Assert.Equal(1L, Valor("SELECT COUNT(*) FROM ticket WHERE pago='0'"))
+        ' A second ticket confirmed from the same list is dated today as well.
+        Globales.num_ticket = 6
+        f = New ticket_pendiente
+        f.Show()
+        f.ok.PerformClick()
+        Assert.Equal(1L, Valor("SELECT COUNT(*) FROM ticket WHERE num_ticket=6 AND pago='1' AND fecha_Ultimo_abono=?", hoy))
     End Sub
 
     ''' <summary>Ticket 1: ANA charges 3 CAFE (A1, 50 in stock) to the client JUAN, in cash or with vouchers; reimprimir shows it.</summary>
