@@ -100,9 +100,8 @@ Public Class varios
                         End If
                     Else
                         If titulos.por_cada1.Checked = True And Trim(ydt.Rows(0).Item("tipo")) = "PIEZAS" Then
-                            ' For a new line only cada1 >= 1 is tested; the entered quantity is
-                            ' not compared with it.
-                            If 1 <= ydt.Rows(0).Item("cada1") Then
+                            ' A new line's entered quantity must stay within cada1.
+                            If cantidad.Value <= ydt.Rows(0).Item("cada1") Then
                                 Dim c
                                 ' Here iva is added to 1 directly, for example precio 116,
                                 ' quantity 1, iva 0.16 gives 100.

@@ -366,6 +366,20 @@ Public Class CajaTests
     End Sub
 
     <Fact>
+    Public Sub Varios_no_pasa_del_limite_por_articulo()
+        Vaciar("productos", "ventas")
+        Ejecutar("INSERT INTO productos VALUES ('C1','P9',116,'JUGO','BEB',16,1,'PIEZAS',10,0.16)")
+        Global.PelbeTia.My.MyProject.Forms.titulos.por_cada1.Checked = True
+        Dim f As New varios
+        f.Show()
+        f.clav.Text = "P9"
+        f.cantidad.Value = 12
+        f.ok.PerformClick()
+        Assert.Equal(0L, Valor("SELECT COUNT(*) FROM ventas"))
+        Assert.Equal({"Solo a habiertas"}, mensajes)
+    End Sub
+
+    <Fact>
     Public Sub Comentario_del_lote_se_guarda()
         Vaciar("inventario")
         Ejecutar("INSERT INTO inventario (serie,Fecha_entrega) VALUES ('L1',?),('L1','2001-01-01'),('L2',?)", hoy, hoy)
