@@ -8,11 +8,11 @@ Public Class producto_temporal
         ' Precio has no minimum set, so it rests at 0; only a positive price gets past this check.
         If precio.Value > 0 Then
             Using cn As Odbc.OdbcConnection = BaseDatos.conexion()
-                Dim x As Single = Rnd() * 100
-                Dim s As String = x.ToString
-                ' Builds an id from "50" plus the first two characters of a random 0–100 value,
-                ' e.g. 37.5 gives "5037" and 4.25 gives "504.".
-                Dim idp As String = "50" & s.Substring(0, 2)
+                Randomize()
+                Dim x As Integer = CInt(Int(Rnd() * 1000000))
+                Dim s As String = x.ToString("000000")
+                ' Builds an id from "50" plus six random digits, e.g. 37512 gives "50037512".
+                Dim idp As String = "50" & s
 
                 ' Line amount, e.g. 3 × 12.50 = 37.50, stored as both importe and total.
                 Dim t As Decimal = cantidad.Value * precio.Value
@@ -42,10 +42,9 @@ Public Class producto_temporal
                 Dim rr As Odbc.OdbcDataReader = a.ExecuteReader
                 Dim da As New DataTable
                 da.Load(rr)
-                ' Totals come from the first returned row, which need not be the line just
-                ' inserted.
-                registro_produccion.total.Text = Format(da.Rows(0)("importe"), Trim(registro_produccion.simbo.Text) + " " & ModGlobal.Formato)
-                registro_produccion.desglose.Text = "Cantidad :" + Format(da.Rows(0)("cantidad"), Trim(registro_produccion.simbo.Text) + " " & ModGlobal.Formato)
+                ' Totals are the sums over the production's lines.
+                registro_produccion.total.Text = Format(da.Compute("SUM(importe)", ""), Trim(registro_produccion.simbo.Text) + " " & ModGlobal.Formato)
+                registro_produccion.desglose.Text = "Cantidad :" + Format(da.Compute("SUM(cantidad)", ""), Trim(registro_produccion.simbo.Text) + " " & ModGlobal.Formato)
                 ' Column 2 is taken by position from SELECT *, so it follows the table's column
                 ' order.
                 cantidad.Text = Format(da.Rows(0)(2), ModGlobal.Formato)

@@ -405,6 +405,20 @@ Public Class CajaTests
     End Sub
 
     <Fact>
+    Public Sub Productos_temporales_tienen_cada_uno_su_clave_y_se_suman()
+        Vaciar("produccionproductos")
+        For i = 1 To 20
+            Dim f As New producto_temporal
+            f.Show()
+            f.precio.Value = 12.5D
+            f.ok.PerformClick()
+        Next
+        Assert.Equal(20L, Valor("SELECT COUNT(DISTINCT idproducto) FROM produccionproductos WHERE idproducto REGEXP '^[0-9]+$'"))
+        Dim r = Global.PelbeTia.My.MyProject.Forms.registro_produccion
+        Assert.Equal("$ 250.00|Cantidad :$ 20.00", r.total.Text & "|" & r.desglose.Text)
+    End Sub
+
+    <Fact>
     Public Sub Producto_temporal_sin_precio_no_se_agrega()
         Vaciar("produccionproductos")
         Dim f As New producto_temporal
