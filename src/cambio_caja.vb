@@ -14,7 +14,7 @@ Public Class cambio_caja
 
             Dim cmd As OdbcCommand
 
-            cmd = New OdbcCommand("select * from caja_report where fecha_caja = ?;", cn)
+            cmd = New OdbcCommand("select fecha_caja, SUM(cantidad_caja) AS cantidad_caja from caja_report where fecha_caja = ? GROUP BY fecha_caja;", cn)
             cmd.Parameters.AddWithValue("@fecha", fecha)
             Dim dr As OdbcDataReader = cmd.ExecuteReader
             Dim dt As DataTable = New DataTable
@@ -59,7 +59,7 @@ Public Class cambio_caja
 
             'consulta
 
-            cmd = New OdbcCommand("select * from caja_report where fecha_caja = ?;", cn)
+            cmd = New OdbcCommand("select fecha_caja, SUM(cantidad_caja) AS cantidad_caja from caja_report where fecha_caja = ? GROUP BY fecha_caja;", cn)
             cmd.Parameters.AddWithValue("@fecha", fecha)
             dr = cmd.ExecuteReader
             dt = New DataTable
@@ -67,8 +67,8 @@ Public Class cambio_caja
 
             If dt.Rows.Count > 0 Then
 
-                ' Each confirm adds another row for the date, and only the first row returned
-                ' decides: above zero opens sales, zero opens cash opening.
+                ' Each confirm adds another row for the date, and their sum decides (as the cash
+                ' cut adds them): above zero opens sales, zero opens cash opening.
                 If dt.Rows(0)("cantidad_caja") > 0 Then
                     ingresar.Show()
                     Me.Close()

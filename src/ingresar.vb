@@ -1,4 +1,4 @@
-''' <summary>What cambio_caja opens when the day's first opening cash is above zero; nothing reads or fills it.</summary>
+''' <summary>What cambio_caja opens when the day's opening cash is above zero; nothing reads or fills it.</summary>
 Public Class ingresar
     Inherits Form
 
