@@ -75,10 +75,12 @@ Public Class reimprimir
                     Me.pago.Text = "Pago :" & table.Rows(0)("pay").ToString
                     Me.cliente.Text = "LEYENDA" & Trim(table.Rows(0)("cliente")).ToString
 
-                    ' A voided ticket shows the red legend and can't be returned again.
+                    ' A voided ticket shows the red legend and can't be returned, invoiced or printed again.
                     If table.Rows(0)("pay").ToString = "ANULADO" Then
                         Me.leyenda.Visible = True
                         Me.cancelar.Visible = False
+                        Me.factura.Visible = False
+                        Me.ok.Visible = False
 
 
                     Else
@@ -105,9 +107,24 @@ Public Class reimprimir
                     Me.total.Text = "Nº PARTIDAS: " & Format(table_2.Rows(0)("partidas"), ModGlobal.Formato)
                     Me.cantidad.Text = Format(table_2.Rows(0)("nart"), ModGlobal.Formato)
 
-                    ' Exit Sub still disposes the connection through Using. When no ticket
-                    ' matches, labels keep what the previous lookup set.
+                    ' Exit Sub still disposes the connection through Using.
                     Exit Sub
+
+                Else
+
+                    ' No ticket matches: put every label and button back to its designer default,
+                    ' as for an empty box.
+                    Me.cliente.Text = "LEYENDA"
+                    Me.cancelar.Visible = False
+                    Me.leyenda.Visible = False
+                    Me.fecha.Text = "Fecha : "
+                    Me.hora.Text = "Hora :"
+                    Me.cajero.Text = "Nombre del Cajero "
+                    Me.total.Text = "Nº PRODUCTOS: "
+                    Me.cantidad.Text = "#"
+                    Me.pago.Text = "Pago :"
+                    Me.factura.Visible = False
+                    Me.ok.Visible = False
 
                 End If
 

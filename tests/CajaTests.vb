@@ -303,6 +303,10 @@ Public Class CajaTests
         Ejecutar("INSERT INTO cajeros (apodo, clave) VALUES ('ANA', '1')")
         Dim f = Reimpresion()
         Assert.Equal("ANA|Pago :EFECTIVO|Nº PARTIDAS: 1.00|3.00|True|False", String.Join("|", f.cajero.Text, f.pago.Text, f.total.Text, f.cantidad.Text, f.cancelar.Visible, f.leyenda.Visible))
+        ' Typed on to 12, a number with no ticket: nothing of ticket 1 is left shown, nor a button to return, invoice or print it.
+        f.nticket.Text = "12"
+        Assert.Equal("Fecha : |Pago :|#|False|False|False", String.Join("|", f.fecha.Text, f.pago.Text, f.cantidad.Text, f.cancelar.Visible, f.factura.Visible, f.ok.Visible))
+        f.nticket.Text = "1"
         f.cancelar.PerformClick()
         Assert.Equal(1L, Valor("SELECT COUNT(*) FROM devoluciones WHERE ticket=1 AND fecha=?", hoy))
         Assert.Equal(50D, CDec(Valor("SELECT ART_EXISTENCIA FROM ARTICULOS WHERE ART_ID='A1'")))
@@ -311,7 +315,7 @@ Public Class CajaTests
         corte.cajero.SelectedIndex = 0
         corte.ok.PerformClick()
         Assert.Equal("Ventas Menudeo $75.00|Corte de Caja $0.00|Utilidad $0.00", corte.ventas.Text & "|" & corte.total.Text & "|" & corte.utilidad.Text)
-        ' Looked up again, even straight after a ticket not returned (2), the returned ticket is void and can't be returned a second time.
+        ' Looked up again, even straight after a ticket not returned (2), the returned ticket is void and can't be returned, invoiced or printed a second time.
         UnaVenta(primera:=False, varios:=False)
         Cobrar("100")
         Dim otra As New reimprimir
@@ -319,7 +323,7 @@ Public Class CajaTests
         otra.nticket.Text = "2"
         Assert.Equal("False|True", otra.leyenda.Visible & "|" & otra.cancelar.Visible)
         otra.nticket.Text = "1"
-        Assert.Equal("True|False", otra.leyenda.Visible & "|" & otra.cancelar.Visible)
+        Assert.Equal("True|False|False|False", String.Join("|", otra.leyenda.Visible, otra.cancelar.Visible, otra.factura.Visible, otra.ok.Visible))
         otra.Close()
     End Sub
 
