@@ -388,8 +388,9 @@ Public Class reimprimir
                 table_4.Load(leer_4)
 
                 Dim stock
-                ' Example: 7 units in stock and a line of 2 gives nart = 9.
-                stock = table_3.Rows(0)("nart") + table_4.Rows(0)("cantidad")
+                ' Example: 7 units in stock and a line of 2 gives nart = 9. The quantity is this
+                ' line's, as an article may have more than one line on the ticket.
+                stock = table_3.Rows(0)("nart") + table2.Rows(table2.Rows.Count - 1 - i)("cantidad")
 
                 Dim as1 As New Odbc.OdbcCommand("UPDATE articulos SET nart = ? WHERE cart = ?", cn)
                 as1.Parameters.AddWithValue("nart", stock)

@@ -317,14 +317,19 @@ Public Class CajaTests
         Assert.Equal("Ventas Menudeo $75.00|Corte de Caja $0.00|Utilidad $0.00", corte.ventas.Text & "|" & corte.total.Text & "|" & corte.utilidad.Text)
         ' Looked up again, even straight after a ticket not returned (2), the returned ticket is void and can't be returned, invoiced or printed a second time.
         UnaVenta(primera:=False, varios:=False)
-        Cobrar("100")
+        Ejecutar("INSERT INTO VENTAS_DETALLE (VEN_ID,CAJA,ART_ID,ART_DESCRIPCION,VEN_PRECIOPRODUCTO,VEN_CANTIDADPRODUCTO,total,VEN_IVA) VALUES (7,1,'A1','CAFE',25,2,50,0)")
+        Cobrar("200")
         Dim otra As New reimprimir
         otra.Show()
         otra.nticket.Text = "2"
         Assert.Equal("False|True", otra.leyenda.Visible & "|" & otra.cancelar.Visible)
         otra.nticket.Text = "1"
         Assert.Equal("True|False|False|False", String.Join("|", otra.leyenda.Visible, otra.cancelar.Visible, otra.factura.Visible, otra.ok.Visible))
-        otra.Close()
+        ' Ticket 2 sold A1 on two lines (3 and 2): its return puts back each line's pieces.
+        otra.nticket.Text = "2"
+        Dim antes = CDec(Valor("SELECT ART_EXISTENCIA FROM ARTICULOS WHERE ART_ID='A1'"))
+        otra.cancelar.PerformClick()
+        Assert.Equal(antes + 5D, CDec(Valor("SELECT ART_EXISTENCIA FROM ARTICULOS WHERE ART_ID='A1'")))
     End Sub
 
     <Fact>
