@@ -170,16 +170,14 @@ Public Class reimprimir
         ' set by a lookup; ok only becomes visible after one.
         If Me.cantidad.Text > 0 Then
 
-            ' This tests General.c0_impre, the same text later passed to ImprimeTicket, not the pay
-            ' of the ticket shown.
-            If Not General.c0_impre.Text = "ANULADO" Then
+            ' A ticket shown as voided is not printed.
+            If Not Me.pago.Text = "Pago :ANULADO" Then
 
                 Using cn As Odbc.OdbcConnection = BaseDatos.conexion()
 
                     Dim sql As New Odbc.OdbcCommand("SELECT *  FROM det_tickets WHERE ticket = ?", cn)
-                    ' The ticket number goes in as the raw text, not through Val as in the lookup
-                    ' queries.
-                    sql.Parameters.AddWithValue("ticket", Me.nticket.Text)
+                    ' The ticket number goes in through Val, as in the lookup that showed it.
+                    sql.Parameters.AddWithValue("ticket", Val(Me.nticket.Text))
 
                     Dim leer As Odbc.OdbcDataReader
                     leer = sql.ExecuteReader
