@@ -20,8 +20,9 @@ Public Class clie_modificar
 
         If (Not Principal.cliGrid.CurrentRow Is Nothing) Then
             Using cn2 As OdbcConnection = BaseDatos.conexion()
-                ' The test is strict, so a limit equal to Cells(5) is rejected.
-                If maximo.Value > Principal.cliGrid.CurrentRow.Cells(5).Value Then
+                ' The new limit must cover what is owed, the old limit Cells(4) less the available
+                ' Cells(5); a limit equal to it leaves nothing available.
+                If maximo.Value >= Principal.cliGrid.CurrentRow.Cells(4).Value - Principal.cliGrid.CurrentRow.Cells(5).Value Then
                     Dim saldonuevo As Object
                     ' Cells(4) holds the limit loaded into maximo; its excess over Cells(5) is
                     ' taken from the new limit, e.g. 5000 - (3000 - 1000) = 3000.
@@ -52,7 +53,7 @@ Public Class clie_modificar
                     Principal.cliGrid.Columns(4).DefaultCellStyle.Format = "#,##0.00"
                 Else
                     maximo.Focus()
-                    MessageBox.Show("El maximo de credito no puede ser menor al saldo adeudado de la cuenta " & Principal.cliGrid.CurrentRow.Cells(5).Value.ToString, "Priberel", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    MessageBox.Show("El maximo de credito no puede ser menor al saldo adeudado de la cuenta " & (Principal.cliGrid.CurrentRow.Cells(4).Value - Principal.cliGrid.CurrentRow.Cells(5).Value).ToString, "Priberel", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     ' Keeps the dialog open so the limit can be corrected.
                     Exit Sub
                 End If

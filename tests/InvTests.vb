@@ -194,12 +194,17 @@ Public Class InvTests
         Assert.Equal(6000D, CDec(Valor("SELECT disponible FROM Tclientes WHERE telefono='444' AND maximo_credito=8000")))
         Assert.Equal("MORELIA", Valor("SELECT ciudad FROM Tclientes"))
         Assert.Equal(6000D, CDec(F.Principal.cliGrid.Rows(0).Cells("disponible").Value))
-        ' A limit not above the available credit is refused and nothing changes.
+        ' A limit down to the debt is taken even below the available credit: 6000 - 2000 available.
         F.clie_modificar.Show()
         F.clie_modificar.maximo.Value = 6000
         F.clie_modificar.ok.PerformClick()
-        Assert.Contains(Avisos, Function(a) a.Contains("El maximo de credito no puede ser menor"))
-        Assert.Equal(8000D, CDec(Valor("SELECT maximo_credito FROM Tclientes")))
+        Assert.Equal(4000D, CDec(Valor("SELECT disponible FROM Tclientes WHERE maximo_credito=6000")))
+        ' A limit below the debt is refused and nothing changes.
+        F.clie_modificar.Show()
+        F.clie_modificar.maximo.Value = 1500
+        F.clie_modificar.ok.PerformClick()
+        Assert.Contains(Avisos, Function(a) a.Contains("El maximo de credito no puede ser menor al saldo adeudado de la cuenta 2000"))
+        Assert.Equal(6000D, CDec(Valor("SELECT maximo_credito FROM Tclientes")))
         F.clie_modificar.Close()
         F.Principal.Close()
     End Sub
