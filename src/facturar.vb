@@ -68,147 +68,152 @@ Public Class facturar
     ''' </summary>
     Private Sub ok_Click(sender As System.Object, e As System.EventArgs) Handles ok.Click
         espera.Visible = True
-        Dim Dt As New DataTable
-        Dim miquery As New StringBuilder
-        Dim miAdap As New OleDb.OleDbDataAdapter
-        Using conn = BaseDatos.conexion()
-            ' Only this first sale row of the client becomes the report's data source.
-            Dim endu As New Odbc.OdbcCommand("select * from venta where idcliente=" & Val(nota.Text) & " limit 1", conn)
-            Dim dtr2 As Odbc.OdbcDataReader = endu.ExecuteReader
-            Dim dt2 As New DataTable
-            dt2.Load(dtr2)
-            Dim endu2 As New Odbc.OdbcCommand("select * from venta where idcliente=" & Val(nota.Text), conn)
-            Dim dtr24 As Odbc.OdbcDataReader = endu2.ExecuteReader
-            Dim dt25 As New DataTable
-            dt25.Load(dtr24)
-            ' Rows(0) requires at least one sale for the client; with none, this line throws.
-            Dim total As Object = dt25.Rows(0).Item("total")
-            ' A total of 1234.5 gives "$1,234.50".
-            Dim subtot As String = Format(dt25.Rows(0).Item("total"), "$#,##0.00")
-            Dim sust As String = Format(dt25.Rows(0).Item("total") - dt25.Rows(0).Item("total"), "$#,##0.00")
-            ' Worked example with total = 1234.5: the padded text is "00001234.50", so cdt is 11.
-            ' Mid from position 9 gives ".50". This assumes exactly two decimal places.
-            Dim cdt As Integer = Len(Format(CDbl(total), "00000000.00"))
-            Dim cdecimales1 As String = Mid(Format(CDbl(total), "00000000.00"), cdt - 2)
-            ' Continuing the example: 1234.5 - ".50" is 1234, and Mid(".50", 2) is "50". The
-            ' result reads "mil doscientos treinta y cuatro pesos 50/100 M.N.".
-            Dim ct As String = "" + Num2Text(total - cdecimales1) + " pesos " + Mid(cdecimales1, Len(cdecimales1) - 1) + "/100 M.N."
-            Dim endu4 As New Odbc.OdbcCommand("select * from datos_de_emp ", conn)
-            Dim dtr26 As Odbc.OdbcDataReader = endu4.ExecuteReader
-            Dim dt26 As New DataTable
-            dt26.Load(dtr26)
-            ' ODBC binds "?" markers by position, so the name given to AddWithValue does not
-            ' select the marker.
-            Dim com As New Odbc.OdbcCommand("select * from dat_cliente where pk_id_cliente=?", conn)
-            com.Parameters.AddWithValue("?", Trim(elCliente.Text))
-            Dim dtr2345 As Odbc.OdbcDataReader = com.ExecuteReader
-            Dim dt2345 As New DataTable
-            dt2345.Load(dtr2345)
+        Try
+            Dim Dt As New DataTable
+            Dim miquery As New StringBuilder
+            Dim miAdap As New OleDb.OleDbDataAdapter
+            Using conn = BaseDatos.conexion()
+                ' Only this first sale row of the client becomes the report's data source.
+                Dim endu As New Odbc.OdbcCommand("select * from venta where idcliente=" & Val(nota.Text) & " limit 1", conn)
+                Dim dtr2 As Odbc.OdbcDataReader = endu.ExecuteReader
+                Dim dt2 As New DataTable
+                dt2.Load(dtr2)
+                Dim endu2 As New Odbc.OdbcCommand("select * from venta where idcliente=" & Val(nota.Text), conn)
+                Dim dtr24 As Odbc.OdbcDataReader = endu2.ExecuteReader
+                Dim dt25 As New DataTable
+                dt25.Load(dtr24)
+                ' Rows(0) requires at least one sale for the client; with none, this line throws.
+                Dim total As Object = dt25.Rows(0).Item("total")
+                ' A total of 1234.5 gives "$1,234.50".
+                Dim subtot As String = Format(dt25.Rows(0).Item("total"), "$#,##0.00")
+                Dim sust As String = Format(dt25.Rows(0).Item("total") - dt25.Rows(0).Item("total"), "$#,##0.00")
+                ' Worked example with total = 1234.5: the padded text is "00001234.50", so cdt is 11.
+                ' Mid from position 9 gives ".50". This assumes exactly two decimal places.
+                Dim cdt As Integer = Len(Format(CDbl(total), "00000000.00"))
+                Dim cdecimales1 As String = Mid(Format(CDbl(total), "00000000.00"), cdt - 2)
+                ' Continuing the example: 1234.5 - ".50" is 1234, and Mid(".50", 2) is "50". The
+                ' result reads "mil doscientos treinta y cuatro pesos 50/100 M.N.".
+                Dim ct As String = "" + Num2Text(total - cdecimales1) + " pesos " + Mid(cdecimales1, Len(cdecimales1) - 1) + "/100 M.N."
+                Dim endu4 As New Odbc.OdbcCommand("select * from datos_de_emp ", conn)
+                Dim dtr26 As Odbc.OdbcDataReader = endu4.ExecuteReader
+                Dim dt26 As New DataTable
+                dt26.Load(dtr26)
+                ' ODBC binds "?" markers by position, so the name given to AddWithValue does not
+                ' select the marker.
+                Dim com As New Odbc.OdbcCommand("select * from dat_cliente where pk_id_cliente=?", conn)
+                com.Parameters.AddWithValue("?", Trim(elCliente.Text))
+                Dim dtr2345 As Odbc.OdbcDataReader = com.ExecuteReader
+                Dim dt2345 As New DataTable
+                dt2345.Load(dtr2345)
 
 
 
-            Dim cr As New CrystalDecisions.CrystalReports.Engine.ReportDocument
-            ' The template is loaded from a template folder next to the executable.
-            cr.Load(Application.StartupPath & "/template/factura.rpt")
-            cr.SetDataSource(dt2)
-            lafactura.CrystalReportViewer1.ShowRefreshButton = False
-            lafactura.CrystalReportViewer1.ShowCloseButton = False
-            lafactura.CrystalReportViewer1.ShowGroupTreeButton = False
-            lafactura.CrystalReportViewer1.ReportSource = cr
-            ' Each ParameterFieldName must match a parameter defined in factura.rpt, or the value
-            ' does not reach the report.
-            parametro1.ParameterFieldName = "nombre_com"
-            valorDiscreto1.Value = Trim(dt26.Rows(0).Item("nombre_com"))
-            parametro2.ParameterFieldName = "calle"
-            valorDiscreto2.Value = Trim(dt26.Rows(0).Item("calle"))
-            parametro3.ParameterFieldName = "colonia"
-            valorDiscreto3.Value = Trim(dt26.Rows(0).Item("colonia"))
-            parametro4.ParameterFieldName = "importe"
-            valorDiscreto4.Value = total
-            parametro5.ParameterFieldName = "localidad"
-            ' The report's localidad slot carries the payment method, and municipio carries the
-            ' selected client text.
-            valorDiscreto5.Value = Trim(pago.Text)
-            parametro6.ParameterFieldName = "municipio"
-            valorDiscreto6.Value = Trim(elCliente.Text)
-            parametro7.ParameterFieldName = "estado"
-            valorDiscreto7.Value = Trim(dt2345.Rows(0).Item("colonia"))
-            parametro8.ParameterFieldName = "telefono"
-            valorDiscreto8.Value = Trim(dt2345.Rows(0).Item("telefono"))
-            parametro9.ParameterFieldName = ""
-            valorDiscreto9.Value = ""
-            parametro10.ParameterFieldName = ""
-            valorDiscreto10.Value = ""
-            parametro11.ParameterFieldName = "serie"
-            valorDiscreto11.Value = Trim(serie.Text)
-            parametro12.ParameterFieldName = "folio"
-            valorDiscreto12.Value = Trim(folio.Text)
-            parametro13.ParameterFieldName = ""
-            valorDiscreto13.Value = Trim(ct)
-            parametro14.ParameterFieldName = ""
-            valorDiscreto14.Value = Trim(Trim("" + total.ToString()))
-            parametro15.ParameterFieldName = ""
-            valorDiscreto15.Value = Trim(Trim("" + subtot.ToString()))
-            parametro16.ParameterFieldName = ""
-            valorDiscreto16.Value = Trim(Trim("" + sust.ToString()))
-            parametro17.ParameterFieldName = ""
-            valorDiscreto17.Value = Trim(dt26.Rows(0).Item("telefono"))
-            parametro18.ParameterFieldName = ""
-            valorDiscreto18.Value = ""
-            parametro19.ParameterFieldName = ""
-            valorDiscreto19.Value = ""
-            parametro20.ParameterFieldName = ""
-            valorDiscreto20.Value = ""
-            ' Each field gets its value before it is added to the list assigned to the viewer.
-            parametro1.CurrentValues.Add(valorDiscreto1)
-            parametro2.CurrentValues.Add(valorDiscreto2)
-            parametro3.CurrentValues.Add(valorDiscreto3)
-            parametro4.CurrentValues.Add(valorDiscreto4)
-            parametro5.CurrentValues.Add(valorDiscreto5)
-            parametro6.CurrentValues.Add(valorDiscreto6)
-            parametro7.CurrentValues.Add(valorDiscreto7)
-            parametro8.CurrentValues.Add(valorDiscreto8)
-            parametro9.CurrentValues.Add(valorDiscreto9)
-            parametro10.CurrentValues.Add(valorDiscreto10)
-            parametro11.CurrentValues.Add(valorDiscreto11)
-            parametro12.CurrentValues.Add(valorDiscreto12)
-            parametro13.CurrentValues.Add(valorDiscreto13)
-            parametro14.CurrentValues.Add(valorDiscreto14)
-            parametro15.CurrentValues.Add(valorDiscreto15)
-            parametro16.CurrentValues.Add(valorDiscreto16)
-            parametro17.CurrentValues.Add(valorDiscreto17)
-            parametro18.CurrentValues.Add(valorDiscreto18)
-            parametro19.CurrentValues.Add(valorDiscreto19)
-            parametro20.CurrentValues.Add(valorDiscreto20)
-            lista_parametros.Add((parametro1))
-            lista_parametros.Add((parametro2))
-            lista_parametros.Add((parametro3))
-            lista_parametros.Add((parametro4))
-            lista_parametros.Add((parametro5))
-            lista_parametros.Add((parametro6))
-            lista_parametros.Add((parametro7))
-            lista_parametros.Add((parametro8))
-            lista_parametros.Add((parametro9))
-            lista_parametros.Add((parametro10))
-            lista_parametros.Add((parametro11))
-            lista_parametros.Add((parametro12))
-            lista_parametros.Add((parametro13))
-            lista_parametros.Add((parametro14))
-            lista_parametros.Add((parametro15))
-            lista_parametros.Add((parametro16))
-            lista_parametros.Add((parametro17))
-            lista_parametros.Add((parametro18))
-            lista_parametros.Add((parametro19))
-            lista_parametros.Add((parametro20))
-            ' Set after ReportSource so these values go with the loaded report when the viewer
-            ' opens.
-            lafactura.CrystalReportViewer1.ParameterFieldInfo = lista_parametros
-            ' Advances the folio the invoice takes (numero_facturabox, shown in folio) by one.
-            ' Val reads only the leading digits of the text, so a blank folio gives 0 and the
-            ' counter becomes 1.
-            Dim micom As New Odbc.OdbcCommand("update contador set numero_facturabox=" & Val(folio.Text) + 1, conn)
-            Dim sataran As Integer = micom.ExecuteNonQuery
-        End Using
+                Dim cr As New CrystalDecisions.CrystalReports.Engine.ReportDocument
+                ' The template is loaded from a template folder next to the executable.
+                cr.Load(Application.StartupPath & "/template/factura.rpt")
+                cr.SetDataSource(dt2)
+                lafactura.CrystalReportViewer1.ShowRefreshButton = False
+                lafactura.CrystalReportViewer1.ShowCloseButton = False
+                lafactura.CrystalReportViewer1.ShowGroupTreeButton = False
+                lafactura.CrystalReportViewer1.ReportSource = cr
+                ' Each ParameterFieldName must match a parameter defined in factura.rpt, or the value
+                ' does not reach the report.
+                parametro1.ParameterFieldName = "nombre_com"
+                valorDiscreto1.Value = Trim(dt26.Rows(0).Item("nombre_com"))
+                parametro2.ParameterFieldName = "calle"
+                valorDiscreto2.Value = Trim(dt26.Rows(0).Item("calle"))
+                parametro3.ParameterFieldName = "colonia"
+                valorDiscreto3.Value = Trim(dt26.Rows(0).Item("colonia"))
+                parametro4.ParameterFieldName = "importe"
+                valorDiscreto4.Value = total
+                parametro5.ParameterFieldName = "localidad"
+                ' The report's localidad slot carries the payment method, and municipio carries the
+                ' selected client text.
+                valorDiscreto5.Value = Trim(pago.Text)
+                parametro6.ParameterFieldName = "municipio"
+                valorDiscreto6.Value = Trim(elCliente.Text)
+                parametro7.ParameterFieldName = "estado"
+                valorDiscreto7.Value = Trim(dt2345.Rows(0).Item("colonia"))
+                parametro8.ParameterFieldName = "telefono"
+                valorDiscreto8.Value = Trim(dt2345.Rows(0).Item("telefono"))
+                parametro9.ParameterFieldName = ""
+                valorDiscreto9.Value = ""
+                parametro10.ParameterFieldName = ""
+                valorDiscreto10.Value = ""
+                parametro11.ParameterFieldName = "serie"
+                valorDiscreto11.Value = Trim(serie.Text)
+                parametro12.ParameterFieldName = "folio"
+                valorDiscreto12.Value = Trim(folio.Text)
+                parametro13.ParameterFieldName = ""
+                valorDiscreto13.Value = Trim(ct)
+                parametro14.ParameterFieldName = ""
+                valorDiscreto14.Value = Trim(Trim("" + total.ToString()))
+                parametro15.ParameterFieldName = ""
+                valorDiscreto15.Value = Trim(Trim("" + subtot.ToString()))
+                parametro16.ParameterFieldName = ""
+                valorDiscreto16.Value = Trim(Trim("" + sust.ToString()))
+                parametro17.ParameterFieldName = ""
+                valorDiscreto17.Value = Trim(dt26.Rows(0).Item("telefono"))
+                parametro18.ParameterFieldName = ""
+                valorDiscreto18.Value = ""
+                parametro19.ParameterFieldName = ""
+                valorDiscreto19.Value = ""
+                parametro20.ParameterFieldName = ""
+                valorDiscreto20.Value = ""
+                ' Each field gets its value before it is added to the list assigned to the viewer.
+                parametro1.CurrentValues.Add(valorDiscreto1)
+                parametro2.CurrentValues.Add(valorDiscreto2)
+                parametro3.CurrentValues.Add(valorDiscreto3)
+                parametro4.CurrentValues.Add(valorDiscreto4)
+                parametro5.CurrentValues.Add(valorDiscreto5)
+                parametro6.CurrentValues.Add(valorDiscreto6)
+                parametro7.CurrentValues.Add(valorDiscreto7)
+                parametro8.CurrentValues.Add(valorDiscreto8)
+                parametro9.CurrentValues.Add(valorDiscreto9)
+                parametro10.CurrentValues.Add(valorDiscreto10)
+                parametro11.CurrentValues.Add(valorDiscreto11)
+                parametro12.CurrentValues.Add(valorDiscreto12)
+                parametro13.CurrentValues.Add(valorDiscreto13)
+                parametro14.CurrentValues.Add(valorDiscreto14)
+                parametro15.CurrentValues.Add(valorDiscreto15)
+                parametro16.CurrentValues.Add(valorDiscreto16)
+                parametro17.CurrentValues.Add(valorDiscreto17)
+                parametro18.CurrentValues.Add(valorDiscreto18)
+                parametro19.CurrentValues.Add(valorDiscreto19)
+                parametro20.CurrentValues.Add(valorDiscreto20)
+                lista_parametros.Add((parametro1))
+                lista_parametros.Add((parametro2))
+                lista_parametros.Add((parametro3))
+                lista_parametros.Add((parametro4))
+                lista_parametros.Add((parametro5))
+                lista_parametros.Add((parametro6))
+                lista_parametros.Add((parametro7))
+                lista_parametros.Add((parametro8))
+                lista_parametros.Add((parametro9))
+                lista_parametros.Add((parametro10))
+                lista_parametros.Add((parametro11))
+                lista_parametros.Add((parametro12))
+                lista_parametros.Add((parametro13))
+                lista_parametros.Add((parametro14))
+                lista_parametros.Add((parametro15))
+                lista_parametros.Add((parametro16))
+                lista_parametros.Add((parametro17))
+                lista_parametros.Add((parametro18))
+                lista_parametros.Add((parametro19))
+                lista_parametros.Add((parametro20))
+                ' Set after ReportSource so these values go with the loaded report when the viewer
+                ' opens.
+                lafactura.CrystalReportViewer1.ParameterFieldInfo = lista_parametros
+                ' Advances the folio the invoice takes (numero_facturabox, shown in folio) by one.
+                ' Val reads only the leading digits of the text, so a blank folio gives 0 and the
+                ' counter becomes 1.
+                Dim micom As New Odbc.OdbcCommand("update contador set numero_facturabox=" & Val(folio.Text) + 1, conn)
+                Dim sataran As Integer = micom.ExecuteNonQuery
+            End Using
+        Finally
+            ' The wait sign goes once the invoice is built, or its building has failed.
+            espera.Visible = False
+        End Try
         ' Modal. The dialog result is not used. One invoice per opening: the folio shown is used.
         Dim dr = lafactura.ShowDialog
         Me.Close()
