@@ -31,8 +31,7 @@ Public Class inv_buscar
 
 
     ''' <summary>
-    ''' Grid_DoubleClick repeats this logic with one difference in the price-lock test. A change
-    ''' here normally needs the same change there.
+    ''' Grid_DoubleClick repeats this logic. A change here normally needs the same change there.
     ''' </summary>
     Private Sub ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ok.Click
         Dim exe As Object
@@ -45,9 +44,9 @@ Public Class inv_buscar
                 Dim dataReader4 As OdbcDataReader = command4.ExecuteReader()
                 Dim dt4 As DataTable = New DataTable()
                 dt4.Load(dataReader4)
-                ' This lookup is not filtered by branch or company. pro_control, cat_producto1,
-                ' pro_tentrada and pro_codigobarra therefore come from the first matching row the
-                ' driver returns.
+                ' This lookup is not filtered by branch or company. pro_control (and, when the branch
+                ' has no row, cat_producto1 and pro_tentrada) therefore come from the first matching
+                ' row the driver returns.
                 tipo = Trim(dt4.Rows(0).Item("pro_control").ToString)
 
                 If tipo = "m" Then
@@ -71,21 +70,24 @@ Public Class inv_buscar
                         ' pro_precio 12.5.
                         nvo_stock = dt3.Rows(0).Item("pro_nstock") + 1
                         last_stock = (Val(nvo_stock) * dt3.Rows(0).Item("pro_valor"))
-                        stock_total = dt4.Rows(0).Item("pro_codigobarra")
+                        stock_total = dt3.Rows(0).Item("pro_codigobarra")
                         nuevostock = last_stock / (1 + stock_total)
 
 
                         ' Both the fijar_precio check and cat_producto1 = "SI" are needed to apply
                         ' the pro_tentrada limit. Otherwise the update runs unconditionally.
-                        If sucursal1.fijar_precio.Checked = True And Trim(dt4.Rows(0).Item("cat_producto1")) = "SI" Then
+                        If sucursal1.fijar_precio.Checked = True And Trim(dt3.Rows(0).Item("cat_producto1")) = "SI" Then
                             ' If nvo_stock exceeds pro_tentrada, only a warning is shown and exe
                             ' stays 0, so nothing is written and sucursal1 is not refreshed.
-                            If nvo_stock <= dt4.Rows(0).Item("pro_tentrada") Then
+                            If nvo_stock <= dt3.Rows(0).Item("pro_tentrada") Then
 
-                                ' ODBC "?" markers are positional. The three parameters must be
-                                ' added in the order alm_id, cod_producto, id_empresa to match
-                                ' this WHERE clause.
-                                Dim UPDATE As New OdbcCommand("update tb_producto set pro_nstock=" & Val(nuevostock) & ", pro_pventa='" & Val(nvo_stock) & "',pro_precio='" & Val(last_stock) & "' where pro_control='m' and  alm_id=? and cod_producto=? and id_empresa=?;", conn)
+                                ' ODBC "?" markers are positional. The parameters must be added in
+                                ' the order of the three values, then alm_id, cod_producto,
+                                ' id_empresa to match this WHERE clause.
+                                Dim UPDATE As New OdbcCommand("update tb_producto set pro_nstock=?, pro_pventa=?,pro_precio=? where pro_control='m' and  alm_id=? and cod_producto=? and id_empresa=?;", conn)
+                                UPDATE.Parameters.AddWithValue("?", Val(nuevostock))
+                                UPDATE.Parameters.AddWithValue("?", Val(nvo_stock))
+                                UPDATE.Parameters.AddWithValue("?", Val(last_stock))
                                 UPDATE.Parameters.AddWithValue("?", sucursal1.cmb_sucursal1.Text)
                                 UPDATE.Parameters.AddWithValue("?", "" & Me.Grid.CurrentRow.Cells.Item(0).Value)
                                 UPDATE.Parameters.AddWithValue("?", "" & Principal.id_empresa)
@@ -96,7 +98,10 @@ Public Class inv_buscar
                                 exe = 0
                             End If
                         Else
-                            Dim UPDATE As New OdbcCommand("update tb_producto set pro_nstock=" & Val(nuevostock) & ", pro_pventa='" & Val(nvo_stock) & "',pro_precio='" & Val(last_stock) & "' where pro_control='m' and  alm_id=? and cod_producto=? and id_empresa=?;", conn)
+                            Dim UPDATE As New OdbcCommand("update tb_producto set pro_nstock=?, pro_pventa=?,pro_precio=? where pro_control='m' and  alm_id=? and cod_producto=? and id_empresa=?;", conn)
+                            UPDATE.Parameters.AddWithValue("?", Val(nuevostock))
+                            UPDATE.Parameters.AddWithValue("?", Val(nvo_stock))
+                            UPDATE.Parameters.AddWithValue("?", Val(last_stock))
                             UPDATE.Parameters.AddWithValue("?", sucursal1.cmb_sucursal1.Text)
                             UPDATE.Parameters.AddWithValue("?", "" & Me.Grid.CurrentRow.Cells.Item(0).Value)
                             UPDATE.Parameters.AddWithValue("?", "" & Principal.id_empresa)
@@ -107,10 +112,12 @@ Public Class inv_buscar
                     ElseIf sucursal1.fijar_precio.Checked = True And Trim(dt4.Rows(0).Item("cat_producto1")) = "SI" Then
                         If 1 <= dt4.Rows(0).Item("pro_tentrada") Then
 
-                            ' This WHERE clause orders the markers alm_id, id_empresa,
+                            ' With no row of its own in the branch, the product gets one with 1 in
+                            ' stock. The markers come in the order alm_id, id_empresa,
                             ' cod_producto, which differs from the update above. The parameter
                             ' order follows it.
-                            Dim UPDATE As New OdbcCommand("update tb_producto set pro_nstock=1 where pro_control='m' and  alm_id=? and id_empresa=? and cod_producto=?;", conn)
+                            Dim UPDATE As New OdbcCommand("insert into tb_producto (cod_producto, pro_descripcion, id_unidad, uni_descripcion, categoria, pro_control, alm_id, id_empresa, pro_nstock, pro_valor, pro_codigobarra, cat_producto1, pro_tentrada, pro_pventa, pro_precio) " & _
+                                                          "select cod_producto, pro_descripcion, id_unidad, uni_descripcion, categoria, pro_control, ?, ?, 1, pro_valor, pro_codigobarra, cat_producto1, pro_tentrada, pro_pventa, pro_precio from tb_producto where pro_control='m' and cod_producto=? limit 1;", conn)
                             UPDATE.Parameters.AddWithValue("?", sucursal1.cmb_sucursal1.Text)
                             UPDATE.Parameters.AddWithValue("?", "" & Principal.id_empresa)
                             UPDATE.Parameters.AddWithValue("?", Trim(Me.Grid.CurrentRow.Cells.Item(0).Value))
@@ -121,7 +128,8 @@ Public Class inv_buscar
                             exe = 0
                         End If
                     Else
-                        Dim UPDATE As New OdbcCommand("update tb_producto set pro_nstock=1 where pro_control='m' and  alm_id=? and id_empresa=? and cod_producto=?;", conn)
+                        Dim UPDATE As New OdbcCommand("insert into tb_producto (cod_producto, pro_descripcion, id_unidad, uni_descripcion, categoria, pro_control, alm_id, id_empresa, pro_nstock, pro_valor, pro_codigobarra, cat_producto1, pro_tentrada, pro_pventa, pro_precio) " & _
+                                                          "select cod_producto, pro_descripcion, id_unidad, uni_descripcion, categoria, pro_control, ?, ?, 1, pro_valor, pro_codigobarra, cat_producto1, pro_tentrada, pro_pventa, pro_precio from tb_producto where pro_control='m' and cod_producto=? limit 1;", conn)
                         UPDATE.Parameters.AddWithValue("?", sucursal1.cmb_sucursal1.Text)
                         UPDATE.Parameters.AddWithValue("?", "" & Principal.id_empresa)
                         UPDATE.Parameters.AddWithValue("?", "" & Me.Grid.CurrentRow.Cells.Item(0).Value)
@@ -129,7 +137,7 @@ Public Class inv_buscar
                         exe = 1
                     End If
 
-                    ' The sales screen is refreshed only after one of the updates ran. After a
+                    ' The sales screen is refreshed only after one of the writes ran. After a
                     ' warning, sucursal1 keeps its current data.
                     If exe = 1 Then
                         Dim command As New OdbcCommand("SELECT * FROM tb_producto where alm_id=? and id_empresa=?;", conn)
@@ -140,9 +148,10 @@ Public Class inv_buscar
                         Dim dt As DataTable = New DataTable()
                         dt.Load(dataReader)
                         sucursal1.Grid.DataSource = dt
-                        Dim command1 As New OdbcCommand("SELECT * FROM tb_producto where alm_id=? and id_empresa=?;", conn)
+                        Dim command1 As New OdbcCommand("SELECT * FROM tb_producto where alm_id=? and id_empresa=? and cod_producto=?;", conn)
                         command1.Parameters.AddWithValue("?", sucursal1.cmb_sucursal1.Text)
                         command1.Parameters.AddWithValue("?", "" & Principal.id_empresa)
+                        command1.Parameters.AddWithValue("?", "" & Me.Grid.CurrentRow.Cells.Item(0).Value)
 
                         Dim dataReader1 As OdbcDataReader = command1.ExecuteReader()
                         Dim dt1 As DataTable = New DataTable()
@@ -241,7 +250,7 @@ Public Class inv_buscar
 
 
     ''' <summary>
-    ''' Same flow as ok_Click, except for the fijar_precio test below.
+    ''' Same flow as ok_Click.
     ''' </summary>
     Private Sub Grid_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Grid.DoubleClick
         Dim exe As Object
@@ -272,20 +281,20 @@ Public Class inv_buscar
                         Dim nuevostock As Object
                         nvo_stock = dt3.Rows(0).Item("pro_nstock") + 1
                         last_stock = (Val(nvo_stock) * dt3.Rows(0).Item("pro_valor"))
-                        stock_total = dt4.Rows(0).Item("pro_codigobarra")
+                        stock_total = dt3.Rows(0).Item("pro_codigobarra")
                         nuevostock = last_stock / (1 + stock_total)
 
-                        ' Here the "SI" test sits inside the fijar_precio branch. When the box is
-                        ' checked and cat_producto1 is not "SI", the warning is shown and nothing
-                        ' is written, whereas ok_Click updates in that case.
-                        If sucursal1.fijar_precio.Checked = True Then
-                            If nvo_stock <= dt4.Rows(0).Item("pro_tentrada") And Trim(dt4.Rows(0).Item("cat_producto1")) = "SI" Then
+                        If sucursal1.fijar_precio.Checked = True And Trim(dt3.Rows(0).Item("cat_producto1")) = "SI" Then
+                            If nvo_stock <= dt3.Rows(0).Item("pro_tentrada") Then
 
-                                Dim UPDATE As New OdbcCommand("update tb_producto set pro_nstock=" & Val(nuevostock) & "," & _
-                                                              "pro_pventa='" & Val(nvo_stock) & "',pro_precio='" & Val(last_stock) & "'" & _
+                                Dim UPDATE As New OdbcCommand("update tb_producto set pro_nstock=?," & _
+                                                              "pro_pventa=?,pro_precio=?" & _
                                                               " where pro_control='m' and  alm_id=? and " & _
                                                               "cod_producto=? and id_empresa=?;", conn)
-                                ' Positional markers: alm_id, cod_producto, id_empresa.
+                                ' Positional markers: the three values, alm_id, cod_producto, id_empresa.
+                                UPDATE.Parameters.AddWithValue("?", Val(nuevostock))
+                                UPDATE.Parameters.AddWithValue("?", Val(nvo_stock))
+                                UPDATE.Parameters.AddWithValue("?", Val(last_stock))
                                 UPDATE.Parameters.AddWithValue("?", sucursal1.cmb_sucursal1.Text)
                                 UPDATE.Parameters.AddWithValue("?", "" & Me.Grid.CurrentRow.Cells.Item(0).Value)
                                 UPDATE.Parameters.AddWithValue("?", "" & Principal.id_empresa)
@@ -296,10 +305,13 @@ Public Class inv_buscar
                                 exe = 0
                             End If
                         Else
-                            Dim UPDATE As New OdbcCommand("update tb_producto set pro_nstock=" & Val(nuevostock) & "," & _
-                                                          "pro_pventa='" & Val(nvo_stock) & "',pro_precio='" & Val(last_stock) & "'" & _
+                            Dim UPDATE As New OdbcCommand("update tb_producto set pro_nstock=?," & _
+                                                          "pro_pventa=?,pro_precio=?" & _
                                                           " where pro_control='m' and  alm_id=? and " & _
                                                           "cod_producto=? and id_empresa=?;", conn)
+                            UPDATE.Parameters.AddWithValue("?", Val(nuevostock))
+                            UPDATE.Parameters.AddWithValue("?", Val(nvo_stock))
+                            UPDATE.Parameters.AddWithValue("?", Val(last_stock))
                             UPDATE.Parameters.AddWithValue("?", sucursal1.cmb_sucursal1.Text)
                             UPDATE.Parameters.AddWithValue("?", "" & Me.Grid.CurrentRow.Cells.Item(0).Value)
                             UPDATE.Parameters.AddWithValue("?", "" & Principal.id_empresa)
@@ -310,9 +322,8 @@ Public Class inv_buscar
                     ElseIf sucursal1.fijar_precio.Checked = True And Trim(dt4.Rows(0).Item("cat_producto1")) = "SI" Then
                         If 1 <= dt4.Rows(0).Item("pro_tentrada") Then
 
-                            Dim UPDATE As New OdbcCommand("update tb_producto set pro_nstock=1 where " & _
-                                                  "pro_control='m' and  alm_id=? and " & _
-                                                  "id_empresa=? and cod_producto=?;", conn)
+                            Dim UPDATE As New OdbcCommand("insert into tb_producto (cod_producto, pro_descripcion, id_unidad, uni_descripcion, categoria, pro_control, alm_id, id_empresa, pro_nstock, pro_valor, pro_codigobarra, cat_producto1, pro_tentrada, pro_pventa, pro_precio) " & _
+                                                          "select cod_producto, pro_descripcion, id_unidad, uni_descripcion, categoria, pro_control, ?, ?, 1, pro_valor, pro_codigobarra, cat_producto1, pro_tentrada, pro_pventa, pro_precio from tb_producto where pro_control='m' and cod_producto=? limit 1;", conn)
                             ' Positional markers: alm_id, id_empresa, cod_producto.
                             UPDATE.Parameters.AddWithValue("?", sucursal1.cmb_sucursal1.Text)
                             UPDATE.Parameters.AddWithValue("?", "" & Principal.id_empresa)
@@ -324,9 +335,8 @@ Public Class inv_buscar
                             exe = 0
                         End If
                     Else
-                        Dim UPDATE As New OdbcCommand("update tb_producto set pro_nstock=1 where " & _
-                                   "pro_control='m' and  alm_id=? and " & _
-                                   "id_empresa=?  and cod_producto=?;", conn)
+                        Dim UPDATE As New OdbcCommand("insert into tb_producto (cod_producto, pro_descripcion, id_unidad, uni_descripcion, categoria, pro_control, alm_id, id_empresa, pro_nstock, pro_valor, pro_codigobarra, cat_producto1, pro_tentrada, pro_pventa, pro_precio) " & _
+                                                          "select cod_producto, pro_descripcion, id_unidad, uni_descripcion, categoria, pro_control, ?, ?, 1, pro_valor, pro_codigobarra, cat_producto1, pro_tentrada, pro_pventa, pro_precio from tb_producto where pro_control='m' and cod_producto=? limit 1;", conn)
                         UPDATE.Parameters.AddWithValue("?", sucursal1.cmb_sucursal1.Text)
                         UPDATE.Parameters.AddWithValue("?", "" & Principal.id_empresa)
                         UPDATE.Parameters.AddWithValue("?", "" & Me.Grid.CurrentRow.Cells.Item(0).Value)
@@ -343,9 +353,10 @@ Public Class inv_buscar
                         Dim dt As DataTable = New DataTable()
                         dt.Load(dataReader)
                         sucursal1.Grid.DataSource = dt
-                        Dim command1 As New OdbcCommand("SELECT * FROM tb_producto where alm_id=? and id_empresa=?;", conn)
+                        Dim command1 As New OdbcCommand("SELECT * FROM tb_producto where alm_id=? and id_empresa=? and cod_producto=?;", conn)
                         command1.Parameters.AddWithValue("?", sucursal1.cmb_sucursal1.Text)
                         command1.Parameters.AddWithValue("?", "" & Principal.id_empresa)
+                        command1.Parameters.AddWithValue("?", "" & Me.Grid.CurrentRow.Cells.Item(0).Value)
 
                         Dim dataReader1 As OdbcDataReader = command1.ExecuteReader()
                         Dim dt1 As DataTable = New DataTable()

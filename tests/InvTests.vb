@@ -142,17 +142,52 @@ Public Class InvTests
         Vaciar("tb_producto", "tb_unidad")
         ModGlobal.Usuario = "1"
         Ejecutar("INSERT INTO tb_unidad (id_unidad) VALUES (1)")
-        Ejecutar("INSERT INTO tb_producto (cod_producto, pro_descripcion, id_unidad, uni_descripcion, pro_control, alm_id, id_empresa, pro_nstock, pro_valor, pro_codigobarra, cat_producto1, pro_tentrada) VALUES ('P2', 'FRIJOL', 1, 'KG', 'm', 'CENTRO', 1, 4, 2.5, 0.25, 'NO', 10)")
+        ' FRIJOL is also in NORTE, with another rate; ARROZ comes first in CENTRO; SAL is only in NORTE.
+        Ejecutar("INSERT INTO tb_producto (cod_producto, pro_descripcion, id_unidad, uni_descripcion, pro_control, alm_id, id_empresa, pro_nstock, pro_valor, pro_codigobarra, cat_producto1, pro_tentrada) VALUES " &
+                 "('P2', 'FRIJOL', 1, 'KG', 'm', 'NORTE', 1, 0, 2.5, 1.5, 'NO', 10), ('P1', 'ARROZ', 1, 'KG', 'm', 'CENTRO', 1, 7, 3, 0, 'NO', 10), " &
+                 "('P2', 'FRIJOL', 1, 'KG', 'm', 'CENTRO', 1, 4, 2.5, 0.25, 'NO', 10), ('P3', 'SAL', 1, 'KG', 'm', 'NORTE', 1, 0, 9, 0, 'NO', 10)")
         F.sucursal1.Show()
         F.inv_buscar.Show()
+        F.inv_buscar.producto.Text = "frijol"
         F.inv_buscar.ok.PerformClick()
-        ' Stock 4 + 1 = 5 at 2.50 is 12.50, which is 10 before the 25 % of pro_codigobarra.
-        Assert.Equal(10D, CDec(Valor("SELECT pro_nstock FROM tb_producto WHERE cod_producto='P2'")))
-        Assert.Equal(12.5D, CDec(Valor("SELECT pro_precio FROM tb_producto WHERE cod_producto='P2'")))
+        ' Stock 4 + 1 = 5 at 2.50 is 12.50, which is 10 before the 25 % of CENTRO's pro_codigobarra.
+        Assert.Equal(10D, CDec(Valor("SELECT pro_nstock FROM tb_producto WHERE cod_producto='P2' AND alm_id='CENTRO'")))
+        Assert.Equal(12.5D, CDec(Valor("SELECT pro_precio FROM tb_producto WHERE cod_producto='P2' AND alm_id='CENTRO'")))
+        ' The labels show FRIJOL, not the branch's first product.
         Assert.Equal("10.00", F.sucursal1.stock_producto.Text)
         Assert.Equal("UNIDAD MEDIDA :KG", F.sucursal1.cboUnidad.Text)
         Assert.Equal(Date.Today.ToString("dd/MM/yyyy"), F.sucursal1.lbl_tinv.Text)
-        Assert.Equal(10D, CDec(F.sucursal1.Grid.Rows(0).Cells("pro_nstock").Value))
+        Assert.Equal(10D, CDec(F.sucursal1.Grid.Rows(1).Cells("pro_nstock").Value))
+        ' SAL has no row in CENTRO: picking it there gives it one, with 1 in stock.
+        F.inv_buscar.Show()
+        F.inv_buscar.producto.Text = "sal"
+        F.inv_buscar.ok.PerformClick()
+        Assert.Equal(1D, CDec(Valor("SELECT pro_nstock FROM tb_producto WHERE cod_producto='P3' AND alm_id='CENTRO' AND id_empresa=1")))
+        Assert.Equal("1.00", F.sucursal1.stock_producto.Text)
+        F.sucursal1.Close()
+    End Sub
+
+    ''' <summary>A double click with the price fixed, on a product whose category flag is not SI, on a machine writing 12,5 for 12.5.</summary>
+    <Fact>
+    Public Sub DobleClicConPrecioFijoSubeLaExistencia()
+        Vaciar("tb_producto", "tb_unidad")
+        ModGlobal.Usuario = "1"
+        Ejecutar("INSERT INTO tb_unidad (id_unidad) VALUES (1)")
+        Ejecutar("INSERT INTO tb_producto (cod_producto, pro_descripcion, id_unidad, uni_descripcion, pro_control, alm_id, id_empresa, pro_nstock, pro_valor, pro_codigobarra, cat_producto1, pro_tentrada) VALUES ('P2', 'FRIJOL', 1, 'KG', 'm', 'CENTRO', 1, 4, 2.5, 0.25, 'NO', 10)")
+        Dim cultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-ES")
+        Try
+            F.sucursal1.Show()
+            F.sucursal1.fijar_precio.Checked = True
+            F.inv_buscar.Show()
+            GetType(inv_buscar).GetMethod("Grid_DoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(F.inv_buscar, {F.inv_buscar.Grid, EventArgs.Empty})
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = cultura
+        End Try
+        ' As with Aceptar: no warning, and the update runs, with 12.5 whole.
+        Assert.Empty(Avisos)
+        Assert.Equal(10D, CDec(Valor("SELECT pro_nstock FROM tb_producto WHERE cod_producto='P2'")))
+        Assert.Equal(12.5D, CDec(Valor("SELECT pro_precio FROM tb_producto WHERE cod_producto='P2'")))
         F.sucursal1.Close()
     End Sub
 
