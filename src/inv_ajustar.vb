@@ -52,7 +52,9 @@ Public Class inv_ajustar
             insertar.Parameters.AddWithValue("@hora", a)
             insertar.Parameters.AddWithValue("@tipo", tipoTrans)
             okk = insertar.ExecuteNonQuery
-            Dim selecordenada As New OdbcCommand("Select * from POSCR_FECHAK_XCR", conn)
+            ' The products again, each with the quantity and cost of its last adjustment, as orden_venta lists them.
+            Dim selecordenada As New OdbcCommand("SELECT p.tran_unidad, p.tran_lista, p.tran_prod_codigo, coalesce(x.TRAN_UNITARIO, p.tran_cantidad) AS tran_cantidad, coalesce(x.TRAN_VALOR, p.tran_valor) AS tran_valor " &
+                                                 "FROM pos_transaction_XY p LEFT JOIN POSCR_TRANSACTION_XCR x ON x.TRAN_ID = (SELECT max(TRAN_ID) FROM POSCR_TRANSACTION_XCR WHERE TRAN_PROD_CODIGO = p.tran_prod_codigo)", conn)
             Dim tventas As OdbcDataReader = selecordenada.ExecuteReader
             Dim datatablevent As New DataTable
             datatablevent.Load(tventas)

@@ -27,7 +27,7 @@ Public Class orden_venta
     Private Sub ajustar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ajustar.Click
         If productos.CurrentRow Is Nothing Then Exit Sub
         inv_ajustar.ShowDialog()
-        ' inv_ajustar leaves the movement log in the grid: the products come back for the next adjustment.
+        ' The list and totals are read again, after Cancelar too.
         cargar()
     End Sub
 End Class

@@ -110,10 +110,8 @@ Public Class InvTests
         Assert.Equal(15D, CDec(Valor("SELECT TRAN_UNITARIO FROM POSCR_TRANSACTION_XCR WHERE TRAN_PROD_CODIGO='A1'")))
         Assert.Equal("ADJUST +", Valor("SELECT TRAN_TIPO FROM POSCR_FECHAK_XCR WHERE TRAN_PROD_CODIGO='A1' AND TRAN_NUMERO_DOCUMENT='R-7' AND TRAN_CANTIDAD=5"))
         Assert.Equal("Valor: $ 5.00", F.orden_venta.valor.Text)
-        F.orden_venta.Close()
-        ' The list shows the adjusted stock and cost; taking 3 out keeps the cost.
-        F.orden_venta.Show()
-        Assert.Equal(15D, CDec(F.orden_venta.productos.Rows(0).Cells(3).Value))
+        ' The list shows the product with its adjusted stock and cost; taking 3 out keeps the cost.
+        Assert.Equal("A1 15.000", F.orden_venta.productos.Rows(0).Cells(2).Value & " " & F.orden_venta.productos.Rows(0).Cells(3).Value)
         F.inv_ajustar.Show()
         F.inv_ajustar.cantidad.Value = -3
         F.inv_ajustar.ok.PerformClick()
