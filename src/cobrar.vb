@@ -298,7 +298,7 @@ Public Class cobrar
                     depto = dt4.Rows(0)("ART_DEPARTAMENTO").ToString()
                     costo = dt4.Rows(0)("ART_COSTO").ToString()
                     If Trim(dt4.Rows(0)("ART_INVENTARIO").ToString()) = "SI" Then
-                        existencia = dt4.Rows(0)("ART_EXISTENCIA") - dt5.Rows(0)("VEN_CANTIDADPRODUCTO")
+                        existencia = dt4.Rows(0)("ART_EXISTENCIA") - dt3.Rows(dt3.Rows.Count - i)("VEN_CANTIDADPRODUCTO")
                         Dim cmd6 As New OdbcCommand("UPDATE ARTICULOS SET ART_EXISTENCIA='" & Val(existencia) & "' WHERE ART_ID=?", con)
                         cmd6.Parameters.AddWithValue("?", clave)
                         Dim r6 As Integer = cmd6.ExecuteNonQuery()
@@ -675,7 +675,7 @@ Public Class cobrar
                     depto = dt4.Rows(0)("ART_DEPARTAMENTO").ToString()
                     costo = dt4.Rows(0)("ART_COSTO").ToString()
                     If Trim(dt4.Rows(0)("ART_INVENTARIO").ToString()) = "SI" Then
-                        existencia = dt4.Rows(0)("ART_EXISTENCIA") - dt5.Rows(0)("VEN_CANTIDADPRODUCTO")
+                        existencia = dt4.Rows(0)("ART_EXISTENCIA") - dt3.Rows(dt3.Rows.Count - i)("VEN_CANTIDADPRODUCTO")
                         Dim cmd6 As New OdbcCommand("UPDATE ARTICULOS SET ART_EXISTENCIA='" & Val(existencia) & "' WHERE ART_ID=?", con)
                         cmd6.Parameters.AddWithValue("?", clave)
                         Dim r6 As Integer = cmd6.ExecuteNonQuery()

@@ -319,17 +319,17 @@ Public Class CajaTests
         UnaVenta(primera:=False, varios:=False)
         Ejecutar("INSERT INTO VENTAS_DETALLE (VEN_ID,CAJA,ART_ID,ART_DESCRIPCION,VEN_PRECIOPRODUCTO,VEN_CANTIDADPRODUCTO,total,VEN_IVA) VALUES (7,1,'A1','CAFE',25,2,50,0)")
         Cobrar("200")
+        ' Ticket 2 sold A1 on two lines (3 and 2): the charge takes each line's pieces, and its return puts them back.
+        Assert.Equal(45D, CDec(Valor("SELECT ART_EXISTENCIA FROM ARTICULOS WHERE ART_ID='A1'")))
         Dim otra As New reimprimir
         otra.Show()
         otra.nticket.Text = "2"
         Assert.Equal("False|True", otra.leyenda.Visible & "|" & otra.cancelar.Visible)
         otra.nticket.Text = "1"
         Assert.Equal("True|False|False|False", String.Join("|", otra.leyenda.Visible, otra.cancelar.Visible, otra.factura.Visible, otra.ok.Visible))
-        ' Ticket 2 sold A1 on two lines (3 and 2): its return puts back each line's pieces.
         otra.nticket.Text = "2"
-        Dim antes = CDec(Valor("SELECT ART_EXISTENCIA FROM ARTICULOS WHERE ART_ID='A1'"))
         otra.cancelar.PerformClick()
-        Assert.Equal(antes + 5D, CDec(Valor("SELECT ART_EXISTENCIA FROM ARTICULOS WHERE ART_ID='A1'")))
+        Assert.Equal(50D, CDec(Valor("SELECT ART_EXISTENCIA FROM ARTICULOS WHERE ART_ID='A1'")))
     End Sub
 
     <Fact>
