@@ -82,7 +82,11 @@ Public Class facturar
                 Dim dtr24 As Odbc.OdbcDataReader = endu2.ExecuteReader
                 Dim dt25 As New DataTable
                 dt25.Load(dtr24)
-                ' Rows(0) requires at least one sale for the client; with none, this line throws.
+                ' A client with no sale has nothing to bill: the form stays open and no folio is taken.
+                If dt25.Rows.Count = 0 Then
+                    MessageBox.Show("El cliente no tiene ventas que facturar", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    Exit Sub
+                End If
                 Dim total As Object = dt25.Rows(0).Item("total")
                 ' A total of 1234.5 gives "$1,234.50".
                 Dim subtot As String = Format(dt25.Rows(0).Item("total"), "$#,##0.00")

@@ -182,11 +182,11 @@ Public Class SetupTests
         Assert.Contains("mil doscientos treinta y cuatro pesos 50/100 M.N.", primera(""))
         Assert.Equal("2", factura(0)("folio").Single())
         p.Close()
-        ' LUIS PEREZ has no sale to bill: the invoice fails before it takes a folio.
+        ' LUIS PEREZ has no sale to bill: the invoice is refused with a notice and takes no folio.
         Using f As New facturar
             f.nota.Text = CStr(Valor("SELECT id_cliente FROM Tclientes WHERE nombre_cliente='LUIS PEREZ'"))
             f.Show()
-            Assert.Throws(Of IndexOutOfRangeException)(Sub() f.ok.PerformClick())
+            Assert.Equal({"El cliente no tiene ventas que facturar"}, Responder(Sub() f.ok.PerformClick()))
         End Using
         Assert.Equal(3, Valor("SELECT numero_facturabox FROM contador"))
     End Sub
