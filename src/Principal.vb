@@ -8,7 +8,9 @@ Partial Public Class Principal
                 If e.KeyCode = Keys.F11 Then
                     Dim zzx = MessageBox.Show(mensaje(69446), mensaje(6085), MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
                     If zzx = Windows.Forms.DialogResult.OK Then
-                        Dim zz1 = New OdbcCommand(mensaje(69511) & txtSerieDsc.Text & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc).ExecuteNonQuery
+                        Dim zc1 As New OdbcCommand(mensaje(69511) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
+                        zc1.Parameters.AddWithValue("?", txtSerieDsc.Text)
+                        Dim zz1 = zc1.ExecuteNonQuery
                         Dim zz2 = New OdbcCommand(mensaje(69592), RegistroOdbc).ExecuteReader
                         Dim zz3 As New DataTable
                         zz3.Load(zz2)
@@ -34,14 +36,17 @@ Partial Public Class Principal
                     Dim pox As Double
                     Dim cox As OdbcCommand
                     pox = Val(dgFactura.CurrentRow.Index)
-                    cox = New OdbcCommand(mensaje(69853) & txtSerieDsc.Text & mensaje(3058) & dgFactura.CurrentRow.Cells(0).Value & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
+                    cox = New OdbcCommand(mensaje(69853) & "?" & mensaje(3058) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
+                    cox.Parameters.AddWithValue("?", txtSerieDsc.Text)
+                    cox.Parameters.AddWithValue("?", dgFactura.CurrentRow.Cells(0).Value)
                     Dim dar1 As OdbcDataReader
                     dar1 = cox.ExecuteReader
                     Dim table1 As New DataTable
                     table1.Load(dar1)
 
                     Dim cox2 As OdbcCommand
-                    cox2 = New OdbcCommand(mensaje(69991) & dgFactura.CurrentRow.Cells(0).Value & mensaje(3110), RegistroOdbc)
+                    cox2 = New OdbcCommand(mensaje(69991) & "?" & mensaje(3110), RegistroOdbc)
+                    cox2.Parameters.AddWithValue("?", dgFactura.CurrentRow.Cells(0).Value)
                     Dim dar2 As OdbcDataReader
                     dar2 = cox2.ExecuteReader
                     Dim table2 As New DataTable
@@ -57,14 +62,18 @@ Partial Public Class Principal
                     'Solo Calculando
                     If chkInclIGV.Checked = False Then
                         Dim cox3 As OdbcCommand
-                        cox3 = New OdbcCommand(mensaje(3256) & Val(valorProx) & mensaje(3325) & Val(valorPre) & mensaje(3348) & Val(valorMax) & mensaje(3365) & txtSerieDsc.Text & mensaje(3058) & dgFactura.CurrentRow.Cells(0).Value & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
+                        cox3 = New OdbcCommand(mensaje(3256) & Val(valorProx) & mensaje(3325) & Val(valorPre) & mensaje(3348) & Val(valorMax) & mensaje(3365) & "?" & mensaje(3058) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
+                        cox3.Parameters.AddWithValue("?", txtSerieDsc.Text)
+                        cox3.Parameters.AddWithValue("?", dgFactura.CurrentRow.Cells(0).Value)
                         Dim n3 As Integer
                         n3 = cox3.ExecuteNonQuery
                     Else
                         'Edita para guardar numero de factura, Nuevo Tipo de Cambio, Minimo Tipo de Cambio, Nuevo Minimo
                         If valorPre <= table2.Rows(0).Item(0) Then
                             Dim cox3 As OdbcCommand
-                            cox3 = New OdbcCommand(mensaje(3256) & Val(valorProx) & mensaje(3325) & Val(valorPre) & mensaje(3348) & Val(valorMax) & mensaje(3365) & txtSerieDsc.Text & mensaje(3058) & dgFactura.CurrentRow.Cells(0).Value & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
+                            cox3 = New OdbcCommand(mensaje(3256) & Val(valorProx) & mensaje(3325) & Val(valorPre) & mensaje(3348) & Val(valorMax) & mensaje(3365) & "?" & mensaje(3058) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
+                            cox3.Parameters.AddWithValue("?", txtSerieDsc.Text)
+                            cox3.Parameters.AddWithValue("?", dgFactura.CurrentRow.Cells(0).Value)
                             Dim n3 As Integer
                             n3 = cox3.ExecuteNonQuery
                         Else
@@ -74,7 +83,8 @@ Partial Public Class Principal
                     End If
 
                     Dim cox1 As OdbcCommand
-                    cox1 = New OdbcCommand(mensaje(3843) & txtSerieDsc.Text & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
+                    cox1 = New OdbcCommand(mensaje(3843) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
+                    cox1.Parameters.AddWithValue("?", txtSerieDsc.Text)
                     Dim dar4 As OdbcDataReader
                     dar4 = cox1.ExecuteReader
                     Dim table As New DataTable
@@ -91,7 +101,8 @@ Partial Public Class Principal
                     dgFactura.Columns(4).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
 
                     Dim cox4 As OdbcCommand
-                    cox4 = New OdbcCommand(mensaje(4003) & txtSerieDsc.Text & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
+                    cox4 = New OdbcCommand(mensaje(4003) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
+                    cox4.Parameters.AddWithValue("?", txtSerieDsc.Text)
                     Dim dar5 As OdbcDataReader
                     dar5 = cox4.ExecuteReader
                     Dim table4 As New DataTable
@@ -109,7 +120,9 @@ Partial Public Class Principal
                     Dim pox As Double
                     Dim cox As OdbcCommand
                     pox = Val(dgFactura.CurrentRow.Index)
-                    cox = New OdbcCommand(mensaje(70243) & txtSerieDsc.Text & mensaje(3058) & dgFactura.CurrentRow.Cells(0).Value & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
+                    cox = New OdbcCommand(mensaje(70243) & "?" & mensaje(3058) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
+                    cox.Parameters.AddWithValue("?", txtSerieDsc.Text)
+                    cox.Parameters.AddWithValue("?", dgFactura.CurrentRow.Cells(0).Value)
                     Dim dar1 As OdbcDataReader
                     dar1 = cox.ExecuteReader
                     Dim table1 As New DataTable
@@ -125,12 +138,15 @@ Partial Public Class Principal
                     'Operación solo es aplicable cuando puede retroceder
                     If table1.Rows(0).Item(0) > 1 Then
                         Dim cox1 As OdbcCommand
-                        cox1 = New OdbcCommand(mensaje(3256) & Val(valorProx) & mensaje(3325) & Val(valorPre) & mensaje(3348) & Val(valorMax) & mensaje(3365) & txtSerieDsc.Text & mensaje(3058) & dgFactura.CurrentRow.Cells(0).Value & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
+                        cox1 = New OdbcCommand(mensaje(3256) & Val(valorProx) & mensaje(3325) & Val(valorPre) & mensaje(3348) & Val(valorMax) & mensaje(3365) & "?" & mensaje(3058) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
+                        cox1.Parameters.AddWithValue("?", txtSerieDsc.Text)
+                        cox1.Parameters.AddWithValue("?", dgFactura.CurrentRow.Cells(0).Value)
                         Dim n2 As Integer
                         n2 = cox1.ExecuteNonQuery
 
                         Dim ssql2 As OdbcCommand
-                        ssql2 = New OdbcCommand(mensaje(3843) & txtSerieDsc.Text & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
+                        ssql2 = New OdbcCommand(mensaje(3843) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
+                        ssql2.Parameters.AddWithValue("?", txtSerieDsc.Text)
                         dgFactura.DataSource = Nothing
                         Dim dar3 As OdbcDataReader
                         dar3 = ssql2.ExecuteReader
@@ -148,7 +164,8 @@ Partial Public Class Principal
                         dgFactura.Columns(4).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
 
                         Dim cox2 As OdbcCommand
-                        cox2 = New OdbcCommand(mensaje(4003) & txtSerieDsc.Text & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
+                        cox2 = New OdbcCommand(mensaje(4003) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
+                        cox2.Parameters.AddWithValue("?", txtSerieDsc.Text)
                         Dim dar5 As OdbcDataReader
                         dar5 = cox2.ExecuteReader
                         Dim table4 As New DataTable
@@ -172,11 +189,14 @@ Partial Public Class Principal
                         If cox = Windows.Forms.DialogResult.OK Then
                             If dgFactura.RowCount > 0 Then
                                 Dim rc1 As OdbcCommand
-                                rc1 = New OdbcCommand(mensaje(70498) & dgFactura.CurrentRow.Cells(0).Value & mensaje(42790) & txtSerieDsc.Text & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
+                                rc1 = New OdbcCommand(mensaje(70498) & "?" & mensaje(42790) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
+                                rc1.Parameters.AddWithValue("?", dgFactura.CurrentRow.Cells(0).Value)
+                                rc1.Parameters.AddWithValue("?", txtSerieDsc.Text)
                                 Dim rr1 As Integer
                                 rr1 = rc1.ExecuteNonQuery
                                 Dim cox1 As OdbcCommand
-                                cox1 = New OdbcCommand(mensaje(3843) & txtSerieDsc.Text & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
+                                cox1 = New OdbcCommand(mensaje(3843) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
+                                cox1.Parameters.AddWithValue("?", txtSerieDsc.Text)
                                 Dim dar2 As OdbcDataReader
                                 dar2 = cox1.ExecuteReader
                                 Dim table1 As New DataTable
@@ -187,7 +207,8 @@ Partial Public Class Principal
                                 dgFactura.Columns(4).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & ModGlobal.Formato
 
                                 Dim cox2 As OdbcCommand
-                                cox2 = New OdbcCommand(mensaje(4003) & txtSerieDsc.Text & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
+                                cox2 = New OdbcCommand(mensaje(4003) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
+                                cox2.Parameters.AddWithValue("?", txtSerieDsc.Text)
                                 Dim dar3 As OdbcDataReader
                                 dar3 = cox2.ExecuteReader
                                 Dim table2 As New DataTable
@@ -290,7 +311,9 @@ Partial Public Class Principal
                         If btnEliminarNC.Enabled = True And dgFacturas.RowCount > 0 Then
                             Dim xx As DialogResult = MessageBox.Show(mensaje(70650), mensaje(6085), MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
                             If xx = Windows.Forms.DialogResult.OK Then
-                                Dim zz1 = New OdbcCommand(mensaje(70731) & dgFacturas.CurrentRow.Cells(0).Value & mensaje(3110), RegistroOdbc).ExecuteNonQuery
+                                Dim zc1 As New OdbcCommand(mensaje(70731) & "?" & mensaje(3110), RegistroOdbc)
+                                zc1.Parameters.AddWithValue("?", dgFacturas.CurrentRow.Cells(0).Value)
+                                Dim zz1 = zc1.ExecuteNonQuery
                                 Dim cxc As OdbcCommand
                                 cxc = New OdbcCommand(mensaje(41009), RegistroOdbc)
                                 Dim dar1 As OdbcDataReader
