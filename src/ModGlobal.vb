@@ -1,11 +1,8 @@
 ''' <summary>
 ''' Values of the session that the main window and its dialogs share.
 ''' Usuario: the id of the logged-in user / company that the SQL of the till filters by, the number (codigo)
-''' of the cashier that Login lets in (Principal.vb's idEmpresa, Principal.4.vb's Usuario and inv_buscar's
-''' Principal.id_empresa are this value).
-''' Formato: the number format put after the currency symbol in grids and totals
-''' (Principal.vb's Dato, Principal.4.vb's cFormato, Principal.5.vb's ConstantesDelSistema.FormatoDecimal and
-''' Principal.7.vb's Formatos.FormatoNumero are this value).
+''' of the cashier that Login lets in (inv_buscar's Principal.id_empresa is this value).
+''' Formato: the number format put after the currency symbol in grids and totals.
 ''' </summary>
 Public Module ModGlobal
     Public Usuario As String = ""
@@ -24,7 +21,7 @@ Public Module clave
     Public DesgloseNumeros As String = "10"
 End Module
 
-''' <summary>Date format of the registry queries of Principal.6.vb.</summary>
+''' <summary>Date format of the registry queries of Principal.ConsultaCedula.vb.</summary>
 Public Module Archivos
     Public fecha_dmy As String = "dd/MM/yyyy"
 End Module

@@ -436,8 +436,8 @@ CREATE TABLE IF NOT EXISTS datos_de_emp (
   responsable VARCHAR(150) NOT NULL DEFAULT ''
 ) DEFAULT CHARSET=utf8mb4;
 
--- ------------------------------------------------------------------ Principal.2 (settings load)
--- meses: Principal.2 formats grid columns 2..4, so it needs five columns.
+-- -------------------------------------------------------------- Principal.Carga (settings load)
+-- meses: Principal.Carga formats grid columns 2..4, so it needs five columns.
 CREATE TABLE IF NOT EXISTS meses (
   Id INT PRIMARY KEY,
   Mes VARCHAR(20),
@@ -487,7 +487,7 @@ CREATE TABLE IF NOT EXISTS re_impresion (
   fuente VARCHAR(100) NOT NULL DEFAULT '' -- the wizard's font, clave.mifuente
 ) DEFAULT CHARSET=utf8mb4;
 
--- ----------------------------------------------------------------- Principal.4 (inventory count)
+-- --------------------------------------------------------- Principal.Inventario (inventory count)
 CREATE TABLE IF NOT EXISTS Inventarios_Computadores (
   Codigo_Producto VARCHAR(30),
   Descrip_Producto VARCHAR(100),
@@ -518,7 +518,7 @@ CREATE TABLE IF NOT EXISTS Requision (
   Importe DECIMAL(12,2)
 ) DEFAULT CHARSET=utf8mb4;
 
--- ------------------------------------------------------------ Principal.5 (cash book, settings)
+-- ------------------------------------------------------- Principal.Ventas (cash book, settings)
 CREATE TABLE IF NOT EXISTS Caja (
   Codigo_Caja INT AUTO_INCREMENT PRIMARY KEY,
   Codigo_contador INT,
@@ -546,13 +546,13 @@ CREATE TABLE IF NOT EXISTS Configuracion (
   Nombre_Propietario VARCHAR(255) NOT NULL DEFAULT ''
 ) DEFAULT CHARSET=utf8mb4;
 
--- ------------------------------------------------------------ Principal.6 (civil registry)
+-- -------------------------------------------------- Principal.ConsultaCedula (civil registry)
 CREATE TABLE IF NOT EXISTS consulta (
   CONSULTA VARCHAR(100),
   coduse VARCHAR(30)
 ) DEFAULT CHARSET=utf8mb4;
 
--- defunciones/matrimonio: Principal.6 formats grid columns 8..12, so they need 13 columns;
+-- defunciones/matrimonio: Principal.ConsultaCedula formats grid columns 8..12, so they need 13 columns;
 -- only COD_CENEMP, FECHBS, SALARIO and DD_QTAXP are named by the code.
 CREATE TABLE IF NOT EXISTS defunciones (
   ID INT AUTO_INCREMENT PRIMARY KEY,
