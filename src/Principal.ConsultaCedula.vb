@@ -49,7 +49,7 @@ Partial Public Class Principal
                     Me.dgvConsultaCedula.DataSource = dt23
                     Label67.Text = "Se Consultaron : " & Trim(tCedu.Text) & " Datos"
                     Label66.Text = Trim(tCedu.Text) & " Datos"
-                    rCedu.Text = CStr(0)
+                    rCedu.Text = "0"
                     ' Label57 supplies the CONSULTA value for the delete, so a later click matches
                     ' rows against this fixed text.
                     Label57.Text = "MTS. Asegurados Buscados"
@@ -102,7 +102,7 @@ Partial Public Class Principal
             ' Indexes 8 to 12 need a result with at least thirteen columns. The grid creates its
             ' columns when DataSource is set, so these lines must stay after that assignment.
             Me.DgvTcomodinConsultaxCedula.Columns(8).DefaultCellStyle.Format = Trim(tCedu.Text) & "/Defunciones/" & Archivos.fecha_dmy
-            Me.DgvTcomodinConsultaxCedula.Columns(9).DefaultCellStyle.Format = CStr(Archivos.fecha_dmy)
+            Me.DgvTcomodinConsultaxCedula.Columns(9).DefaultCellStyle.Format = Archivos.fecha_dmy
             Me.DgvTcomodinConsultaxCedula.Columns(10).DefaultCellStyle.Format = Trim(tCedu.Text) & "/Defunciones/" & Archivos.fecha_dmy
             Me.DgvTcomodinConsultaxCedula.Columns(11).DefaultCellStyle.Format = Trim(tCedu.Text) & "/Defunciones/" & Archivos.fecha_dmy
             Me.DgvTcomodinConsultaxCedula.Columns(12).DefaultCellStyle.Format = Trim(tCedu.Text) & "/Defunciones/" & Archivos.fecha_dmy
@@ -115,7 +115,7 @@ Partial Public Class Principal
                 dtDef2.Load(drDef2)
                 ' Only the first row feeds the labels, which is the earliest FECHBS because of the
                 ' ORDER BY. The subtraction is late-bound on the two field values.
-                Dim TotalDef As Object = CType(dtDef2.Rows(0).Item("SALARIO") - dtDef2.Rows(0).Item("DD_QTAXP"), Object)
+                Dim TotalDef As Object = dtDef2.Rows(0).Item("SALARIO") - dtDef2.Rows(0).Item("DD_QTAXP")
                 Label44.Text = "SALARIO: " & Format(dtDef2.Rows(0).Item("SALARIO"), Trim(tCedu.Text) & "/Defunciones/" & Archivos.fecha_dmy)
                 Label43.Text = "DED P: " & Format(TotalDef, Trim(tCedu.Text) & "/Defunciones/" & Archivos.fecha_dmy)
             End If
@@ -135,7 +135,7 @@ Partial Public Class Principal
             dtMatr.Load(drMatr)
             Me.DgvDefuncionConsultaxCedula.DataSource = dtMatr
             Me.DgvDefuncionConsultaxCedula.Columns(8).DefaultCellStyle.Format = Trim(tCedu.Text) & "/Defunciones/" & Archivos.fecha_dmy
-            Me.DgvDefuncionConsultaxCedula.Columns(9).DefaultCellStyle.Format = CStr(Archivos.fecha_dmy)
+            Me.DgvDefuncionConsultaxCedula.Columns(9).DefaultCellStyle.Format = Archivos.fecha_dmy
             Me.DgvDefuncionConsultaxCedula.Columns(10).DefaultCellStyle.Format = Trim(tCedu.Text) & "/Defunciones/" & Archivos.fecha_dmy
             Me.DgvDefuncionConsultaxCedula.Columns(11).DefaultCellStyle.Format = Trim(tCedu.Text) & "/Defunciones/" & Archivos.fecha_dmy
             Me.DgvDefuncionConsultaxCedula.Columns(12).DefaultCellStyle.Format = Trim(tCedu.Text) & "/Defunciones/" & Archivos.fecha_dmy
@@ -148,7 +148,7 @@ Partial Public Class Principal
                 dtMatr2.Load(drMatr2)
                 ' The codes may have rows in defunciones and none in the range of this table.
                 If dtMatr2.Rows.Count > 0 Then
-                    Dim TotalMatr As Object = CType(dtMatr2.Rows(0).Item("SALARIO") - dtMatr2.Rows(0).Item("DD_QTAXP"), Object)
+                    Dim TotalMatr As Object = dtMatr2.Rows(0).Item("SALARIO") - dtMatr2.Rows(0).Item("DD_QTAXP")
                     Label54.Text = "MONTO: " & Format(dtMatr2.Rows(0).Item("SALARIO"), Trim(tCedu.Text) & "/Defunciones/" & Archivos.fecha_dmy)
                     Label45.Text = "DEDUCCION: " & Format(TotalMatr, Trim(tCedu.Text) & "/Defunciones/" & Archivos.fecha_dmy)
                 End If
@@ -170,7 +170,7 @@ Partial Public Class Principal
             dtTC.Load(drTC)
             Me.DgvMatrimoniosConsultaxCedula.DataSource = dtTC
             Me.DgvMatrimoniosConsultaxCedula.Columns(8).DefaultCellStyle.Format = Trim(tCedu.Text) & "/Defunciones/" & Archivos.fecha_dmy
-            Me.DgvMatrimoniosConsultaxCedula.Columns(9).DefaultCellStyle.Format = CStr(Archivos.fecha_dmy)
+            Me.DgvMatrimoniosConsultaxCedula.Columns(9).DefaultCellStyle.Format = Archivos.fecha_dmy
             Me.DgvMatrimoniosConsultaxCedula.Columns(10).DefaultCellStyle.Format = Trim(tCedu.Text) & "/Defunciones/" & Archivos.fecha_dmy
             Me.DgvMatrimoniosConsultaxCedula.Columns(11).DefaultCellStyle.Format = Trim(tCedu.Text) & "/Defunciones/" & Archivos.fecha_dmy
             Me.DgvMatrimoniosConsultaxCedula.Columns(12).DefaultCellStyle.Format = Trim(tCedu.Text) & "/Defunciones/" & Archivos.fecha_dmy
@@ -183,7 +183,7 @@ Partial Public Class Principal
                 dtTC2.Load(drTC2)
                 ' The codes may have rows in defunciones and none in the range of this table.
                 If dtTC2.Rows.Count > 0 Then
-                    Dim TotalTC As Object = CType(dtTC2.Rows(0).Item("VALOR") - dtTC2.Rows(0).Item("DD_DESC"), Object)
+                    Dim TotalTC As Object = dtTC2.Rows(0).Item("VALOR") - dtTC2.Rows(0).Item("DD_DESC")
                     Label56.Text = "MONTO: " & Format(dtTC2.Rows(0).Item("VALOR"), Trim(tCedu.Text) & "/Defunciones/" & Archivos.fecha_dmy)
                     Label55.Text = "DEDUCCION: " & Format(TotalTC, Trim(tCedu.Text) & "/Defunciones/" & Archivos.fecha_dmy)
                 End If
