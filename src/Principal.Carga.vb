@@ -121,7 +121,7 @@ Partial Public Class Principal
             Try
                 CheckBox17.Checked = dt5.Rows(0).Item("estado")
             Catch
-                CheckBox17.Checked = 0
+                CheckBox17.Checked = False
             End Try
 
 

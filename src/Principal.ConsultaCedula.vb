@@ -27,8 +27,8 @@ Partial Public Class Principal
 
         ' With an empty grid no prompt appears and nothing is deleted.
         If Me.dgvConsultaCedula.RowCount > 0 Then
-            ' Chr(13) starts the message with a line break.
-            Dim result As DialogResult = MessageBox.Show(Chr(13) & "Datos Consultado Cedula", "Consulta", MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
+            ' vbCr starts the message with a line break.
+            Dim result As DialogResult = MessageBox.Show(vbCr & "Datos Consultado Cedula", "Consulta", MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
             Using conCD1 As OdbcConnection = BaseDatos.conexion()
                 ' Cancel skips the delete, but focus still moves to TextBox15 at the end.
                 If result = DialogResult.OK Then
