@@ -36,15 +36,10 @@ Partial Public Class Principal
         Label95.Font = New Font(clave.mifuente, 10, FontStyle.Regular)
         Label96.Font = New Font(clave.mifuente, 10, FontStyle.Regular)
 
-        Dim newprnDoc As New PrintDocument
-        Dim defprintname As String = newprnDoc.PrinterSettings.PrinterName
         Dim printers As String
         For Each printers In PrinterSettings.InstalledPrinters
             ComboBox1.Items.Add(printers.ToString)
         Next
-
-        ' creating an object of this class
-        Dim MyFonts As System.Drawing.Text.InstalledFontCollection = New System.Drawing.Text.InstalledFontCollection()
 
         ' we need the font family
         ' of each font
@@ -61,7 +56,6 @@ Partial Public Class Principal
         TextBox7.Focus()
 
         '//////MESES
-        Dim ds As New DataSet
         ' Each reader below is loaded fully into a DataTable before the next command runs on this
         ' same connection.
         Dim conn As Odbc.OdbcConnection = BaseDatos.conexion()
