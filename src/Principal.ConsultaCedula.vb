@@ -39,7 +39,7 @@ Partial Public Class Principal
                     cmd.Parameters.AddWithValue("@CONSULTA", Me.Label57.Text)
                     cmd.Parameters.AddWithValue("@coduse", ModGlobal.Usuario)
 
-                    Dim p As Integer = cmd.ExecuteNonQuery()
+                    cmd.ExecuteNonQuery()
                     ' Reloads the whole table, not only this user's rows, so the grid shows every
                     ' row left after the delete.
                     Dim Correcto As OdbcCommand = New OdbcCommand("select * from consulta", conCD1)

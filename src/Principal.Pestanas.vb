@@ -120,7 +120,7 @@ Partial Class Principal
             ' Keeps PictureBox3 visible for about 2 seconds before the final notice appears.
             Esperar(2)
             PictureBox3.Visible = False
-            Dim aviso As DialogResult = MessageBox.Show(Cadenas.Texto(85932), Cadenas.Texto(5079), MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+            MessageBox.Show(Cadenas.Texto(85932), Cadenas.Texto(5079), MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         Else
             CheckBoxGlompsesManuales.Checked = False
         End If
@@ -129,7 +129,7 @@ Partial Class Principal
     Private Sub CheckBoxOcultaPestana_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxOcultaPestana.CheckedChanged
         Using conexion As OdbcConnection = BaseDatos.conexion()
             Dim comando As OdbcCommand = New OdbcCommand(Cadenas.Texto(86037), conexion)
-            Dim filas As Integer = comando.ExecuteNonQuery()
+            comando.ExecuteNonQuery()
         End Using
         ' Clearing Parent removes TabPage11 from its tab control. It stays hidden until it is
         ' added back.
@@ -153,12 +153,12 @@ Partial Class Principal
         Using conexion As OdbcConnection = BaseDatos.conexion()
             ' The stored value is always 1 or 0, appended to the command text.
             Dim comando As OdbcCommand = New OdbcCommand(Cadenas.Texto(86100) & valor, conexion)
-            Dim filas As Integer = comando.ExecuteNonQuery()
+            comando.ExecuteNonQuery()
         End Using
     End Sub
 
     Private Sub MostrarConfiguracion_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim resultado As DialogResult = My.Forms.FormConfiguracion.ShowDialog()
+        My.Forms.FormConfiguracion.ShowDialog()
     End Sub
 
     Private Sub CheckBoxPesosH_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxPesosH.CheckedChanged
@@ -175,11 +175,11 @@ Partial Class Principal
     End Sub
 
     Private Sub MostrarResponsables_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim resultado As DialogResult = My.Forms.FormResponsables.ShowDialog()
+        My.Forms.FormResponsables.ShowDialog()
     End Sub
 
     Private Sub MostrarPesos_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim resultado As DialogResult = My.Forms.FormPesos.ShowDialog()
+        My.Forms.FormPesos.ShowDialog()
     End Sub
 
     Private Sub DataGridView1_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick

@@ -173,7 +173,7 @@ Partial Public Class Principal
                 ' Grabamos la ruta del logo en la base de datos
                 Dim Comando As OdbcCommand = New OdbcCommand("UPDATE Configuracion SET Nombre_Propietario = ?;", Conexion)
                 Comando.Parameters.AddWithValue("?", txtRutaLogo.Text)
-                Dim cantidadDeFilasInsertadas As Integer = Comando.ExecuteNonQuery
+                Comando.ExecuteNonQuery
             End Using
             MessageBox.Show("Logo cargado con éxito", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
@@ -211,7 +211,7 @@ Partial Public Class Principal
             ComandoGuardaDatos.ExecuteNonQuery()
         End Using
 
-        Dim dlgresult As DialogResult = MessageBox.Show("Los Datos han sido modificados", "Aviso")
+        MessageBox.Show("Los Datos han sido modificados", "Aviso")
 
     End Sub
 
@@ -263,7 +263,7 @@ Partial Public Class Principal
 
             UnTicket.ImprimeTicket(cboImpresoraTicket.Text)
         Else
-            Dim dlgresult As DialogResult = MessageBox.Show("No ha sido encontrado su tipo de impresora, ahora se va a configurar esto, debe rellenar los campos del Ticket abajo, cuando haya terminado vuelva e imprima una factura de prueba, ¡recuerda! debe estar copnfigurador el Ticket previamente. En caso de no estar configurado, ve a Herramientas-Configuración del Ticket para hacerlo", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show("No ha sido encontrado su tipo de impresora, ahora se va a configurar esto, debe rellenar los campos del Ticket abajo, cuando haya terminado vuelva e imprima una factura de prueba, ¡recuerda! debe estar copnfigurador el Ticket previamente. En caso de no estar configurado, ve a Herramientas-Configuración del Ticket para hacerlo", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
 
     End Sub
@@ -272,11 +272,11 @@ Partial Public Class Principal
         ' The details form opens only when the search grid has rows. ShowDialog blocks until that
         ' form is closed.
         If gridBuscaTickets.RowCount > 0 Then
-            Dim dlgresult As DialogResult = My.Forms.PantallaDeInformacion.ShowDialog()
+            My.Forms.PantallaDeInformacion.ShowDialog()
         Else
             ' With an empty grid, focus goes back to the search box so a ticket number can be
             ' typed.
-            Dim enfocado As Boolean = txtBuscaTicket.Focus()
+            txtBuscaTicket.Focus()
         End If
 
     End Sub
