@@ -42,11 +42,11 @@ Partial Public Class Principal
                     cmd.ExecuteNonQuery()
                     ' Reloads the whole table, not only this user's rows, so the grid shows every
                     ' row left after the delete.
-                    Dim Correcto As OdbcCommand = New OdbcCommand("select * from consulta", conCD1)
-                    Dim dr23 As OdbcDataReader = Correcto.ExecuteReader
-                    Dim dt23 As New DataTable
-                    dt23.Load(dr23)
-                    Me.dgvConsultaCedula.DataSource = dt23
+                    Dim cmdConsulta As OdbcCommand = New OdbcCommand("select * from consulta", conCD1)
+                    Dim drConsulta As OdbcDataReader = cmdConsulta.ExecuteReader
+                    Dim dtConsulta As New DataTable
+                    dtConsulta.Load(drConsulta)
+                    Me.dgvConsultaCedula.DataSource = dtConsulta
                     Label67.Text = "Se Consultaron : " & Trim(tCedu.Text) & " Datos"
                     Label66.Text = Trim(tCedu.Text) & " Datos"
                     rCedu.Text = "0"
