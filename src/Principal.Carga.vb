@@ -38,7 +38,7 @@ Partial Public Class Principal
 
         Dim printers As String
         For Each printers In PrinterSettings.InstalledPrinters
-            ComboBox1.Items.Add(printers.ToString)
+            ComboBox1.Items.Add(printers)
         Next
 
         ' we need the font family
