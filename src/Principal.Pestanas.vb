@@ -187,7 +187,7 @@ Partial Class Principal
 
     Private Sub GuardarResponsable_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         Using conexion As OdbcConnection = BaseDatos.conexion()
-            Dim estado As Object
+            Dim estado As String
             ' The status is one of two fixed texts, chosen by the radio button.
             If RadioButtonNResponsable.Checked Then
                 estado = Cadenas.Texto(86210)
@@ -197,8 +197,8 @@ Partial Class Principal
             Dim comando As OdbcCommand
             ' The name is trimmed and each single quote is doubled, so it stays inside one SQL
             ' string literal. For example, a'b is sent as a''b.
-            Dim sql As Object = Cadenas.Texto(86219) & Replace(Trim(TextBoxNResponsable.Text), "'", "''") & Cadenas.Texto(86296) & estado & Cadenas.Texto(3110)
-            comando = New OdbcCommand(CStr(sql), conexion)
+            Dim sql As String = Cadenas.Texto(86219) & Replace(Trim(TextBoxNResponsable.Text), "'", "''") & Cadenas.Texto(86296) & estado & Cadenas.Texto(3110)
+            comando = New OdbcCommand(sql, conexion)
             comando.ExecuteNonQuery()
             MessageBox.Show(Cadenas.Texto(38386), Cadenas.Texto(2224), MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         End Using
