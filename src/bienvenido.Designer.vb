@@ -1,84 +1,9 @@
 Partial Class bienvenido
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents c65a0a41022d3c7b6040e116be201cace As System.Windows.Forms.CheckBox
-    Friend WithEvents c689704a96df640563528e9e22d93abea As System.Windows.Forms.GroupBox
-    Friend WithEvents c200b073f87b5cbd7dac798b985a1c5d8 As System.Windows.Forms.CheckBox
-    Friend WithEvents c2572029b53f51464da77caa13d2f1c57 As System.Windows.Forms.CheckBox
-    Friend WithEvents ce55c2369a0396ff2f9e5f9fac350d486 As System.Windows.Forms.CheckBox
-    Friend WithEvents c9c109fa5443dbd17159ab5f6914910b3 As System.Windows.Forms.CheckBox
-    Friend WithEvents c482e51218ce3da8917e7a9e82900dab3 As System.Windows.Forms.CheckBox
-    Friend WithEvents c5b52747ed186c8b17aff3a56b7191bc7 As System.Windows.Forms.CheckBox
-    Friend WithEvents c0bbbd5c3bbc2a807aa2a4e644bc1efdb As System.Windows.Forms.CheckBox
-    Friend WithEvents c799a5306c055bc77487325a47d2c6624 As System.Windows.Forms.CheckBox
-    Friend WithEvents ceeaedaeb30f09c209b236ececed175ed As System.Windows.Forms.CheckBox
-    Friend WithEvents cf837b54fb49361e62d93ff1365fa9baa As System.Windows.Forms.PictureBox
-    Friend WithEvents cc55542b6e03c2bb4e6f77812a14317fb As System.Windows.Forms.GroupBox
-    Friend WithEvents ca4eb78c095006915d8a28bfc3ae8d2ca As System.Windows.Forms.CheckBox
-    Friend WithEvents c73f927a5d9b73c76f88b2808ca1d008e As System.Windows.Forms.CheckBox
-    Friend WithEvents c3785b3f180139ddace28dab1cf22accc As System.Windows.Forms.CheckBox
-    Friend WithEvents cf0d7e488a0602d57adabb077d68e43f8 As System.Windows.Forms.CheckBox
-    Friend WithEvents c2db98362cf4894a525a70c3d43318c9f As System.Windows.Forms.CheckBox
-    Friend WithEvents cae57a3f72a58434a20d5049a48d2da0f As System.Windows.Forms.CheckBox
-    Friend WithEvents c7cf5f32978cb75685d0c8f8298b6b8e0 As System.Windows.Forms.CheckBox
-    Friend WithEvents cd7463bed0bd6b1ef4acd0a1225689151 As System.Windows.Forms.CheckBox
-    Friend WithEvents c51b6d9def71b9a12b2be077bd5b29ab8 As System.Windows.Forms.CheckBox
-    Friend WithEvents c71cd86d0743f16b1ff363b47ff90e6df As System.Windows.Forms.GroupBox
-    Friend WithEvents c337f4b185d60dd45a56e897e79792277 As System.Windows.Forms.CheckBox
-    Friend WithEvents c27da5cfd6adc78735933de976ccbfb70 As System.Windows.Forms.CheckBox
-    Friend WithEvents c73a2e844653ec73968e1e9dc6b3df753 As System.Windows.Forms.CheckBox
-    Friend WithEvents cef114588821410e37d8b1330e685e52b As System.Windows.Forms.CheckBox
-    Friend WithEvents ce575bafd479e78c433ff4bcdee58a0ff As System.Windows.Forms.CheckBox
-    Friend WithEvents c03f5a2c533273bb60a78dde58d492577 As System.Windows.Forms.CheckBox
-    Friend WithEvents cc0159cfc46a58e3b8560041582f0a20c As System.Windows.Forms.GroupBox
-    Friend WithEvents c8f179faeec49946208faeaf9067a68dd As System.Windows.Forms.CheckBox
-    Friend WithEvents cdfa3cd4512e2da45536b3cbb687e51e0 As System.Windows.Forms.CheckBox
-    Friend WithEvents cc3049f784163e8c13c01bc1cc9cf0290 As System.Windows.Forms.CheckBox
-    Friend WithEvents cf54031a28e062b83bf4bc859e662313c As System.Windows.Forms.CheckBox
-    Friend WithEvents c48976fa3a7ad4507d9fcddb81615fa0e As System.Windows.Forms.CheckBox
-    Friend WithEvents c6d2be4c3d8804845ba053fd67d4d2784 As System.Windows.Forms.CheckBox
-    Friend WithEvents cfc5163b6ba09158bfdcb7ea0a276c3bf As System.Windows.Forms.CheckBox
-    Friend WithEvents cef71633e987aaabd99e159e5a4f748e2 As System.Windows.Forms.PictureBox
-    Friend WithEvents ca8d6f1874b5a73dedf22e34962957ad5 As System.Windows.Forms.PictureBox
-    Friend WithEvents c6ce8bfc7bfecb66ece800c5cfe50be45 As System.Windows.Forms.PictureBox
-    Friend WithEvents cdc54e3b6a238ac96d54a3b48fc7d35a8 As System.Windows.Forms.PictureBox
-    Friend WithEvents c677da7c6d8520e246eb6f1aef86c293c As System.Windows.Forms.Label
-    Friend WithEvents cb1c6f17d08ff4bef6b033d2f03d39bcf As System.Windows.Forms.Label
-    Friend WithEvents c45b809582c2b7193469e3dca57be0cdb As System.Windows.Forms.Label
-    Friend WithEvents c5128654bff0dc7be4d17fe68ca522a99 As System.Windows.Forms.Label
-    Friend WithEvents cdd01585fea9f4a28f0003e5688343fb7 As System.Windows.Forms.GroupBox
-    Friend WithEvents c9d64657150ec29abe04e1cfa9de1b805 As System.Windows.Forms.GroupBox
-    Friend WithEvents c7da127599acd8034dbe8a736c9735dcf As System.Windows.Forms.CheckBox
-    Friend WithEvents c0c876b604ebd07faa53f13a29215f3c3 As System.Windows.Forms.CheckBox
-    Friend WithEvents cb35b45f1f2f49a7ce0cbd27263eb35b5 As System.Windows.Forms.CheckBox
-    Friend WithEvents c6d9fc7ea9ed36eb787ad34fb91ea24fa As System.Windows.Forms.CheckBox
-    Friend WithEvents c15b5c39560f616904caa162f3c8ba415 As System.Windows.Forms.CheckBox
-    Friend WithEvents cdceabc0593d257389ceb17855e5852ae As System.Windows.Forms.CheckBox
-    Friend WithEvents c7f07ea393fa6c4ea186a7563a3d7537b As System.Windows.Forms.CheckBox
-    Friend WithEvents ca76c66a20f2fabfa0ea8ed42925ec679 As System.Windows.Forms.CheckBox
-    Friend WithEvents cedd2465a6690e2801ec696143f9a7778 As System.Windows.Forms.NumericUpDown
-    Friend WithEvents c31fc19c633782b7fe0c7b881237b3435 As System.Windows.Forms.Label
-    Friend WithEvents c526790f6fcb4609d826923f8b33cc17f As System.Windows.Forms.Label
-    Friend WithEvents c576dcc3c8996a289353e39319b01aac6 As System.Windows.Forms.Label
-    Friend WithEvents ca642f1e1fd6e8f0b291ba4b5c2f3208e As System.Windows.Forms.Button
-    Friend WithEvents c9ae0a22152ad44ad92cbac4023cdc292 As System.Windows.Forms.Button
-    Friend WithEvents c54b304a603f4fefebed786d71fde1ca1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
-    Friend WithEvents c6f00b774bf2de8ec9ca7e36f9d60b9c4 As Microsoft.VisualBasic.PowerPacks.LineShape
-    Friend WithEvents cae5cba780389ac21f3677870ce645efb As System.Windows.Forms.TextBox
-    Friend WithEvents c0051f46d01a470bf9dc7ecacb066e164 As System.Windows.Forms.Button
-    Friend WithEvents c17a59f22130eb6fa93db0036775a3b9c As System.Windows.Forms.PictureBox
-    Friend WithEvents c48467e8432fb11b23fed9c8fa3609705 As System.Windows.Forms.PictureBox
-    Friend WithEvents c7c6b23b08984d0b8be6c6ddb0726002e As System.Windows.Forms.Label
-    Friend WithEvents c4f42029c9d7e8a62b16fe5f96a52e3a4 As System.Windows.Forms.ComboBox
-    Friend WithEvents c2e9235ce0eff9ec94b0916cacdced549 As System.Windows.Forms.Label
-    Friend WithEvents c614b1106743a3097b1e461113d4989b5 As System.Windows.Forms.ComboBox
-    Friend WithEvents ccfa44e5582757b0669ec86604584fa7d As System.Windows.Forms.Label
-    Friend WithEvents cf029d3ec66d76c6256f519ea977a0c7a As System.Windows.Forms.Label
-
     ''' <summary>
     ''' Creates the wizard: the outer pages of fichas (gracias, datos, ticket, cajeros, otros, listo)
-    ''' with their controls, the nested permisos pages, and the buttons below. Each hashed field is
-    ''' given the same control as its named twin, so a Handles clause on either name fires.
+    ''' with their controls, the nested permisos pages, and the buttons below.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
@@ -236,86 +161,12 @@ Partial Class bienvenido
         MaximizeBox = False
         StartPosition = FormStartPosition.CenterScreen
         Text = "Bienvenido a PelbeTia"
-        ' Each control takes the name of its field (the hashed twins excepted), as the designer would
-        ' give it; the permissions are stored under these names.
+        ' Each control takes the name of its field, as the designer would give it; the permissions
+        ' are stored under these names.
         For Each campo As Reflection.FieldInfo In GetType(bienvenido).GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
             Dim control As Control = TryCast(campo.GetValue(Me), Control)
-            If control IsNot Nothing AndAlso campo.Name.Length < 30 Then control.Name = campo.Name.TrimStart("_"c)
+            If control IsNot Nothing Then control.Name = campo.Name.TrimStart("_"c)
         Next
-
-        c65a0a41022d3c7b6040e116be201cace = centradas
-        c689704a96df640563528e9e22d93abea = cinventario
-        c200b073f87b5cbd7dac798b985a1c5d8 = cinv_bajo
-        c2572029b53f51464da77caa13d2f1c57 = modulo_inventario
-        ce55c2369a0396ff2f9e5f9fac350d486 = cajustes
-        c9c109fa5443dbd17159ab5f6914910b3 = ctranspasos
-        c482e51218ce3da8917e7a9e82900dab3 = cdepartamentos
-        c5b52747ed186c8b17aff3a56b7191bc7 = cimpuestos
-        c0bbbd5c3bbc2a807aa2a4e644bc1efdb = cinveliminar
-        c799a5306c055bc77487325a47d2c6624 = cinvmodificar
-        ceeaedaeb30f09c209b236ececed175ed = cinvagregar
-        cf837b54fb49361e62d93ff1365fa9baa = PictureBox4
-        cc55542b6e03c2bb4e6f77812a14317fb = cventas
-        ca4eb78c095006915d8a28bfc3ae8d2ca = cvenperiodo
-        c73f927a5d9b73c76f88b2808ca1d008e = cventicket
-        c3785b3f180139ddace28dab1cf22accc = modulo_ventas
-        cf0d7e488a0602d57adabb077d68e43f8 = centsalid
-        c2db98362cf4894a525a70c3d43318c9f = cvencajero
-        cae57a3f72a58434a20d5049a48d2da0f = cvenproducto
-        c7cf5f32978cb75685d0c8f8298b6b8e0 = cvendepartamento
-        cd7463bed0bd6b1ef4acd0a1225689151 = cvencliente
-        c51b6d9def71b9a12b2be077bd5b29ab8 = cvenhistorico
-        c71cd86d0743f16b1ff363b47ff90e6df = cclientes
-        c337f4b185d60dd45a56e897e79792277 = modulo_clientes
-        c27da5cfd6adc78735933de976ccbfb70 = cmovperiodo
-        c73a2e844653ec73968e1e9dc6b3df753 = cmovcliente
-        cef114588821410e37d8b1330e685e52b = cclieeliminar
-        ce575bafd479e78c433ff4bcdee58a0ff = ccliemodificar
-        c03f5a2c533273bb60a78dde58d492577 = ccliagregar
-        cc0159cfc46a58e3b8560041582f0a20c = cconfiguracion
-        c8f179faeec49946208faeaf9067a68dd = crecargas
-        cdfa3cd4512e2da45536b3cbb687e51e0 = cotros
-        cc3049f784163e8c13c01bc1cc9cf0290 = cbase
-        cf54031a28e062b83bf4bc859e662313c = ccajeros
-        c48976fa3a7ad4507d9fcddb81615fa0e = cticket
-        c6d2be4c3d8804845ba053fd67d4d2784 = cgenerales
-        cfc5163b6ba09158bfdcb7ea0a276c3bf = modulo_configuracion
-        cef71633e987aaabd99e159e5a4f748e2 = PictureBox5
-        ca8d6f1874b5a73dedf22e34962957ad5 = PictureBox6
-        c6ce8bfc7bfecb66ece800c5cfe50be45 = PictureBox2
-        cdc54e3b6a238ac96d54a3b48fc7d35a8 = PictureBox7
-        c677da7c6d8520e246eb6f1aef86c293c = Label14
-        cb1c6f17d08ff4bef6b033d2f03d39bcf = Label12
-        c45b809582c2b7193469e3dca57be0cdb = Label13
-        c5128654bff0dc7be4d17fe68ca522a99 = Label15
-        cdd01585fea9f4a28f0003e5688343fb7 = GroupBox1
-        c9d64657150ec29abe04e1cfa9de1b805 = GroupBox2
-        c7da127599acd8034dbe8a736c9735dcf = dolares
-        c0c876b604ebd07faa53f13a29215f3c3 = credito
-        cb35b45f1f2f49a7ce0cbd27263eb35b5 = vales
-        c6d9fc7ea9ed36eb787ad34fb91ea24fa = tarjeta
-        c15b5c39560f616904caa162f3c8ba415 = efectivo
-        cdceabc0593d257389ceb17855e5852ae = prapido
-        c7f07ea393fa6c4ea186a7563a3d7537b = CheckBox2
-        ca76c66a20f2fabfa0ea8ed42925ec679 = CheckBox1
-        cedd2465a6690e2801ec696143f9a7778 = NumericUpDown1
-        c31fc19c633782b7fe0c7b881237b3435 = Label17
-        c526790f6fcb4609d826923f8b33cc17f = Label18
-        c576dcc3c8996a289353e39319b01aac6 = Label16
-        ca642f1e1fd6e8f0b291ba4b5c2f3208e = siguiente
-        c9ae0a22152ad44ad92cbac4023cdc292 = atras
-        c54b304a603f4fefebed786d71fde1ca1 = ShapeContainer1
-        c6f00b774bf2de8ec9ca7e36f9d60b9c4 = LineShape3
-        cae5cba780389ac21f3677870ce645efb = logo
-        c0051f46d01a470bf9dc7ecacb066e164 = Button37
-        c17a59f22130eb6fa93db0036775a3b9c = P8
-        c48467e8432fb11b23fed9c8fa3609705 = P9
-        c7c6b23b08984d0b8be6c6ddb0726002e = Label57
-        c4f42029c9d7e8a62b16fe5f96a52e3a4 = fuentes
-        c2e9235ce0eff9ec94b0916cacdced549 = Label56
-        c614b1106743a3097b1e461113d4989b5 = imp_instaladas
-        ccfa44e5582757b0669ec86604584fa7d = todos
-        cf029d3ec66d76c6256f519ea977a0c7a = cajero
     End Sub
 
     Private Sub Poner(ByVal padre As Control, ByVal control As Control, ByVal x As Integer, ByVal y As Integer, ByVal ancho As Integer, ByVal alto As Integer, Optional ByVal texto As String = Nothing)
