@@ -1,8 +1,8 @@
 Imports PelbeTia
 Imports System.Data.ODBC
 Namespace Global.A
-Module c09310f479b4379bbf124c02842e37b0c
-    Public Function cdc2f59e33a7636e4310ee1e4d6663a1b() As OdbcConnection
+Module DataFileConnection
+    Public Function OpenConnection() As OdbcConnection
         ' The database file is expected in the executable's startup folder.
         Dim dataPath As String = Application.StartupPath & ce677e37de8b9677b91f60f6017c1a86b.c2a639fbd3cfadb1b94b116977443b1e4(26006)
 
