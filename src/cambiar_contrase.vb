@@ -14,7 +14,6 @@ Public Class cambiar_contrase
 
         Using conn As OdbcConnection = BaseDatos.conexion()
 
-            Dim vl_clveVieja As String = vieja.Text
             Dim vl_login As String = Trim(Login.LabelLogin.Text).ToUpper
             Dim corre As OdbcCommand = New OdbcCommand("SELECT CODHEAD from BASN WHERE rtrim(habal)=?", conn)
             corre.Parameters.AddWithValue("@habal", vl_login)
@@ -29,17 +28,17 @@ Public Class cambiar_contrase
                         Dim comando As OdbcCommand = New OdbcCommand("UPDATE BASN set CODHEAD = ? WHERE rtrim(HABAL)=?", conn)
                         comando.Parameters.AddWithValue("@codhead", nueva.Text)
                         comando.Parameters.AddWithValue("@habal", vl_login)
-                        Dim qleio As Integer = comando.ExecuteNonQuery
+                        comando.ExecuteNonQuery()
 
                         Login.txtPassword.Text = nueva.Text
                         Me.Close()
-                        Dim mensaje As DialogResult = MessageBox.Show("La clave ha cambiado.", "Exito", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        MessageBox.Show("La clave ha cambiado.", "Exito", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End Select
 
             Else
                 vieja.Text = ""
-                Dim curpo As Boolean = vieja.Focus
-                Dim mensaje As DialogResult = MessageBox.Show("La clave anterior no coincide", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                vieja.Focus()
+                MessageBox.Show("La clave anterior no coincide", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
 
         End Using
