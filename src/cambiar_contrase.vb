@@ -21,19 +21,14 @@ Public Class cambiar_contrase
             Dim dt As New DataTable
             dt.Load(lalee)
             If dt.Rows.Count > 0 AndAlso vieja.Text = Trim(dt.Rows(0).Item(0).ToString) Then
-                Select Case True
-                    Case True
+                Dim comando As OdbcCommand = New OdbcCommand("UPDATE BASN set CODHEAD = ? WHERE rtrim(HABAL)=?", conn)
+                comando.Parameters.AddWithValue("@codhead", nueva.Text)
+                comando.Parameters.AddWithValue("@habal", vl_login)
+                comando.ExecuteNonQuery()
 
-
-                        Dim comando As OdbcCommand = New OdbcCommand("UPDATE BASN set CODHEAD = ? WHERE rtrim(HABAL)=?", conn)
-                        comando.Parameters.AddWithValue("@codhead", nueva.Text)
-                        comando.Parameters.AddWithValue("@habal", vl_login)
-                        comando.ExecuteNonQuery()
-
-                        Login.txtPassword.Text = nueva.Text
-                        Me.Close()
-                        MessageBox.Show("La clave ha cambiado.", "Exito", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                End Select
+                Login.txtPassword.Text = nueva.Text
+                Me.Close()
+                MessageBox.Show("La clave ha cambiado.", "Exito", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
             Else
                 vieja.Text = ""
