@@ -8,7 +8,6 @@ Public Class Respaldar_base
         dr = rutab.ShowDialog()
         If dr = Windows.Forms.DialogResult.OK Then
             rutad.Text = Me.rutab.SelectedPath
-            Dim ubicar = rutab.RootFolder
         End If
 
     End Sub
@@ -31,12 +30,10 @@ Public Class Respaldar_base
                 MessageBox.Show("No se pudo respaldar la base de datos: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return
             End Try
-            Dim resp As DialogResult
-            resp = MessageBox.Show("La base de datos se respaldo con exito", "Información", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show("La base de datos se respaldo con exito", "Información", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Me.Close()
         Else
-            Dim valida As DialogResult
-            valida = MessageBox.Show("No eligio una carpeta de destino", "Información", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show("No eligio una carpeta de destino", "Información", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
 
     End Sub
