@@ -5,14 +5,13 @@ Public Class config_factura
 
     Private Sub ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ok.Click
         Using mysql As OdbcConnection = BaseDatos.conexion()
-            Dim mydr As OdbcDataReader
             Dim cm As OdbcCommand = New OdbcCommand("UPDATE c_comun SET regimen=?,logo=?,cbb=? WHERE nombre='comun'", mysql)
             ' ODBC binds "?" placeholders by position, not by name, so these parameters must stay
             ' in the same order as the columns in the UPDATE.
             cm.Parameters.AddWithValue("ReguFiscal", Trim(regimen.Text))
             cm.Parameters.AddWithValue("RutaImg", Trim(logo.Text))
             cm.Parameters.AddWithValue("cbb", Trim(cbb.Text))
-            mydr = cm.ExecuteReader
+            cm.ExecuteReader()
         End Using
         MessageBox.Show("Cambios Agregados Correctamente", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Me.Close()
@@ -38,9 +37,8 @@ Public Class config_factura
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        Dim f As DialogResult
         ' Modal, so this window waits until the other one closes.
-        f = cbb_online.ShowDialog
+        cbb_online.ShowDialog()
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
