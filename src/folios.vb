@@ -46,7 +46,6 @@ Public Class folios
 
                             Using conda As Odbc.OdbcConnection = BaseDatos.conexion()
 
-                                Dim query As Odbc.OdbcDataReader
                                 Dim consulta As New Odbc.OdbcCommand("update tbl_folios1 set sicofi = ?, fecha = ?, serie = ?, inicio = ?, rengo = ?, actual = ? where idfolio1 = 1", conda)
                                 ' OdbcCommand binds "?" markers by position and ignores the names,
                                 ' so these Add calls must stay in the same order as the columns in
@@ -59,32 +58,32 @@ Public Class folios
                                 consulta.Parameters.AddWithValue("@inicio", CStr(Val(inicio.Text)))
                                 consulta.Parameters.AddWithValue("@rengo", CStr(Val(fin.Text)))
                                 consulta.Parameters.AddWithValue("@actual", CStr(Val(actual.Text)))
-                                query = consulta.ExecuteReader
+                                consulta.ExecuteReader()
 
                             End Using
 
-                            Dim result As DialogResult = MessageBox.Show("Serie de folios del programa 1 actualizado exitosamente", "Información", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                            MessageBox.Show("Serie de folios del programa 1 actualizado exitosamente", "Información", MessageBoxButtons.OK, MessageBoxIcon.Information)
                             Me.Close()
 
                         Else
 
-                            Dim result As DialogResult = MessageBox.Show("Folio incorrecto ingrese un folio menor que el renglon fin", "Información", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                            MessageBox.Show("Folio incorrecto ingrese un folio menor que el renglon fin", "Información", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                         End If
 
                     Else
 
-                        Dim result As DialogResult = MessageBox.Show("Folio incorrecto ingrese un numero por favor", "Información", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        MessageBox.Show("Folio incorrecto ingrese un numero por favor", "Información", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                     End If
 
                 Else
 
-                    Dim result As DialogResult = MessageBox.Show("Renglon de fin invalido, por favor ingrese un rango mayor a un solo folio", "Información", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    MessageBox.Show("Renglon de fin invalido, por favor ingrese un rango mayor a un solo folio", "Información", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                 End If
             Else
-                Dim result As DialogResult = MessageBox.Show("Serie incorrecta por favor ingrese un numero mayor que 0", "Información", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                MessageBox.Show("Serie incorrecta por favor ingrese un numero mayor que 0", "Información", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
         Else
             MessageBox.Show("Numero SICOFI invalido por favor ingrese un numero mayor que 0", "Información", MessageBoxButtons.OK, MessageBoxIcon.Information)
