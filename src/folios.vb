@@ -1,5 +1,3 @@
-Imports PelbeTia.database
-
 Public Class folios
 
     Private Sub cancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cancelar.Click
