@@ -866,27 +866,6 @@ Partial Class Principal
         Me.TextBox76 = New TextBox()
         Me.TextBox79 = New TextBox()
         'Los otros nombres que el código usa para el mismo control
-        Me.cboFacturas = Me.FICHAS
-        Me.dgFactura = Me.Gridcaja
-        Me.txtFac = Me.clav
-        Me.txtSerieDsc = Me.ticket_activo
-        Me.lblMoneda = Me.moneda
-        Me.pnlAviso = Me.lblMensaje
-        Me.chkInclIGV = Me.suficiente
-        Me.txtTotalImporte = Me.subtot_caja
-        Me.lblTotalImporte = Me.total_venta
-        Me.dgFacturas = Me.inventario
-        Me.txtNC = Me.bproducto
-        Me.btnNuevoNC = Me.a_inventario
-        Me.btnInventario = Me.m_inventario
-        Me.btnEliminarNC = Me.e_inventario
-        Me.dgtrasnportista = Me.hventas
-        Me.dgComOtrosGastos = Me.cliGrid
-        Me.txtGastos = Me.bcliente
-        Me.lblTotalGastos = Me.TCLIENTES
-        Me.btnComCompras = Me.cli_agregar
-        Me.btnComOtrosGastos = Me.cli_modificar
-        Me.btnEliminarFac = Me.cli_eliminar
         Me.cmdPasoAMovimientos = Me.ok_caja
         Me.txtCodigoDeBarraMovimientos = Me.clav
         Me.dtgMovimientos = Me.Gridcaja
@@ -3302,30 +3281,9 @@ Partial Class Principal
     Friend WithEvents Label105 As System.Windows.Forms.Label
     Friend WithEvents Label104 As System.Windows.Forms.Label
     'Controles que usan Principal*.vb y ningún diseñador declaraba
-    Friend WithEvents cboFacturas As System.Windows.Forms.TabControl
-    Friend WithEvents dgFactura As System.Windows.Forms.DataGridView
-    Friend WithEvents txtFac As System.Windows.Forms.TextBox
-    Friend WithEvents txtSerieDsc As System.Windows.Forms.Label
-    Friend WithEvents lblMoneda As System.Windows.Forms.TextBox
-    Friend WithEvents pnlAviso As System.Windows.Forms.Label
-    Friend WithEvents chkInclIGV As System.Windows.Forms.CheckBox
-    Friend WithEvents txtTotalImporte As System.Windows.Forms.Label
-    Friend WithEvents lblTotalImporte As System.Windows.Forms.Label
     Friend WithEvents txtNro As System.Windows.Forms.Label
-    Friend WithEvents dgFacturas As System.Windows.Forms.DataGridView
-    Friend WithEvents txtNC As System.Windows.Forms.TextBox
-    Friend WithEvents btnNuevoNC As System.Windows.Forms.Button
-    Friend WithEvents btnInventario As System.Windows.Forms.Button
-    Friend WithEvents btnEliminarNC As System.Windows.Forms.Button
     Friend WithEvents btnEmitidas As System.Windows.Forms.Button
     Friend WithEvents btnRecibidas As System.Windows.Forms.Button
-    Friend WithEvents dgtrasnportista As System.Windows.Forms.DataGridView
-    Friend WithEvents dgComOtrosGastos As System.Windows.Forms.DataGridView
-    Friend WithEvents txtGastos As System.Windows.Forms.TextBox
-    Friend WithEvents lblTotalGastos As System.Windows.Forms.Label
-    Friend WithEvents btnComCompras As System.Windows.Forms.Button
-    Friend WithEvents btnComOtrosGastos As System.Windows.Forms.Button
-    Friend WithEvents btnEliminarFac As System.Windows.Forms.Button
     Friend WithEvents btnNuevo As System.Windows.Forms.Button
     Friend WithEvents btnTablas As System.Windows.Forms.Button
     Friend WithEvents btnImprimir As System.Windows.Forms.Button

@@ -3,42 +3,42 @@ Partial Public Class Principal
     Inherits System.Windows.Forms.Form
 
     Private Sub eventGridViral(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
-        If cboFacturas.SelectedIndex = 0 Then
+        If FICHAS.SelectedIndex = 0 Then
             Using RegistroOdbc As OdbcConnection = BaseDatos.conexion()
                 If e.KeyCode = Keys.F11 Then
                     Dim zzx = MessageBox.Show(mensaje(69446), mensaje(6085), MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
                     If zzx = Windows.Forms.DialogResult.OK Then
                         Dim zc1 As New OdbcCommand(mensaje(69511) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
-                        zc1.Parameters.AddWithValue("?", txtSerieDsc.Text)
+                        zc1.Parameters.AddWithValue("?", ticket_activo.Text)
                         Dim zz1 = zc1.ExecuteNonQuery
                         Dim zz2 = New OdbcCommand(mensaje(69592), RegistroOdbc).ExecuteReader
                         Dim zz3 As New DataTable
                         zz3.Load(zz2)
-                        dgFactura.DataSource = zz3
-                        dgFactura.Columns(2).DefaultCellStyle.Format = mensaje(69758)
-                        dgFactura.Columns(3).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & ModGlobal.Formato
-                        dgFactura.Columns(4).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & ModGlobal.Formato
-                        lblTotalImporte.Text = mensaje(69763) & Trim(lblMoneda.Text) & mensaje(24401)
-                        txtTotalImporte.Text = Trim(lblMoneda.Text) & mensaje(24401)
+                        Gridcaja.DataSource = zz3
+                        Gridcaja.Columns(2).DefaultCellStyle.Format = mensaje(69758)
+                        Gridcaja.Columns(3).DefaultCellStyle.Format = Trim(moneda.Text) & mensaje(14672) & ModGlobal.Formato
+                        Gridcaja.Columns(4).DefaultCellStyle.Format = Trim(moneda.Text) & mensaje(14672) & ModGlobal.Formato
+                        total_venta.Text = mensaje(69763) & Trim(moneda.Text) & mensaje(24401)
+                        subtot_caja.Text = Trim(moneda.Text) & mensaje(24401)
                         txtNro.Text = 0
-                        txtSerieDsc.Text = mensaje(53439)
-                        pnlAviso.BackColor = Color.Red
-                        pnlAviso.ForeColor = Color.White
-                        pnlAviso.Text = mensaje(69784)
-                        pnlAviso.Visible = True
+                        ticket_activo.Text = mensaje(53439)
+                        lblMensaje.BackColor = Color.Red
+                        lblMensaje.ForeColor = Color.White
+                        lblMensaje.Text = mensaje(69784)
+                        lblMensaje.Visible = True
                         Esperar(1)
-                        pnlAviso.Visible = False
+                        lblMensaje.Visible = False
                     End If
-                    txtFac.Focus()
+                    clav.Focus()
                 End If
 
-                If e.KeyCode = Keys.Add And dgFactura.CurrentRow IsNot Nothing Then
+                If e.KeyCode = Keys.Add And Gridcaja.CurrentRow IsNot Nothing Then
                     Dim pox As Double
                     Dim cox As OdbcCommand
-                    pox = Val(dgFactura.CurrentRow.Index)
+                    pox = Val(Gridcaja.CurrentRow.Index)
                     cox = New OdbcCommand(mensaje(69853) & "?" & mensaje(3058) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
-                    cox.Parameters.AddWithValue("?", txtSerieDsc.Text)
-                    cox.Parameters.AddWithValue("?", dgFactura.CurrentRow.Cells(0).Value)
+                    cox.Parameters.AddWithValue("?", ticket_activo.Text)
+                    cox.Parameters.AddWithValue("?", Gridcaja.CurrentRow.Cells(0).Value)
                     Dim dar1 As OdbcDataReader
                     dar1 = cox.ExecuteReader
                     Dim table1 As New DataTable
@@ -46,7 +46,7 @@ Partial Public Class Principal
 
                     Dim cox2 As OdbcCommand
                     cox2 = New OdbcCommand(mensaje(69991) & "?" & mensaje(3110), RegistroOdbc)
-                    cox2.Parameters.AddWithValue("?", dgFactura.CurrentRow.Cells(0).Value)
+                    cox2.Parameters.AddWithValue("?", Gridcaja.CurrentRow.Cells(0).Value)
                     Dim dar2 As OdbcDataReader
                     dar2 = cox2.ExecuteReader
                     Dim table2 As New DataTable
@@ -60,11 +60,11 @@ Partial Public Class Principal
                     valorProxTxt = valorMax / (1 + table2.Rows(0).Item(mensaje(70108)))
                     valorProx = Format(valorProxTxt, mensaje(70125))
                     'Solo Calculando
-                    If chkInclIGV.Checked = False Then
+                    If suficiente.Checked = False Then
                         Dim cox3 As OdbcCommand
                         cox3 = New OdbcCommand(mensaje(3256) & Val(valorProx) & mensaje(3325) & Val(valorPre) & mensaje(3348) & Val(valorMax) & mensaje(3365) & "?" & mensaje(3058) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
-                        cox3.Parameters.AddWithValue("?", txtSerieDsc.Text)
-                        cox3.Parameters.AddWithValue("?", dgFactura.CurrentRow.Cells(0).Value)
+                        cox3.Parameters.AddWithValue("?", ticket_activo.Text)
+                        cox3.Parameters.AddWithValue("?", Gridcaja.CurrentRow.Cells(0).Value)
                         Dim n3 As Integer
                         n3 = cox3.ExecuteNonQuery
                     Else
@@ -72,8 +72,8 @@ Partial Public Class Principal
                         If valorPre <= table2.Rows(0).Item(0) Then
                             Dim cox3 As OdbcCommand
                             cox3 = New OdbcCommand(mensaje(3256) & Val(valorProx) & mensaje(3325) & Val(valorPre) & mensaje(3348) & Val(valorMax) & mensaje(3365) & "?" & mensaje(3058) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
-                            cox3.Parameters.AddWithValue("?", txtSerieDsc.Text)
-                            cox3.Parameters.AddWithValue("?", dgFactura.CurrentRow.Cells(0).Value)
+                            cox3.Parameters.AddWithValue("?", ticket_activo.Text)
+                            cox3.Parameters.AddWithValue("?", Gridcaja.CurrentRow.Cells(0).Value)
                             Dim n3 As Integer
                             n3 = cox3.ExecuteNonQuery
                         Else
@@ -84,45 +84,45 @@ Partial Public Class Principal
 
                     Dim cox1 As OdbcCommand
                     cox1 = New OdbcCommand(mensaje(3843) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
-                    cox1.Parameters.AddWithValue("?", txtSerieDsc.Text)
+                    cox1.Parameters.AddWithValue("?", ticket_activo.Text)
                     Dim dar4 As OdbcDataReader
                     dar4 = cox1.ExecuteReader
                     Dim table As New DataTable
                     table.Load(dar4)
 
-                    dgFactura.DataSource = table
+                    Gridcaja.DataSource = table
 
-                    dgFactura.Columns(2).DefaultCellStyle.Format = ModGlobal.Formato
-                    dgFactura.Columns(3).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & ModGlobal.Formato
-                    dgFactura.Columns(4).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & ModGlobal.Formato
+                    Gridcaja.Columns(2).DefaultCellStyle.Format = ModGlobal.Formato
+                    Gridcaja.Columns(3).DefaultCellStyle.Format = Trim(moneda.Text) & mensaje(14672) & ModGlobal.Formato
+                    Gridcaja.Columns(4).DefaultCellStyle.Format = Trim(moneda.Text) & mensaje(14672) & ModGlobal.Formato
 
-                    dgFactura.Columns(2).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-                    dgFactura.Columns(3).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-                    dgFactura.Columns(4).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+                    Gridcaja.Columns(2).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+                    Gridcaja.Columns(3).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+                    Gridcaja.Columns(4).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
 
                     Dim cox4 As OdbcCommand
                     cox4 = New OdbcCommand(mensaje(4003) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
-                    cox4.Parameters.AddWithValue("?", txtSerieDsc.Text)
+                    cox4.Parameters.AddWithValue("?", ticket_activo.Text)
                     Dim dar5 As OdbcDataReader
                     dar5 = cox4.ExecuteReader
                     Dim table4 As New DataTable
                     table4.Load(dar5)
 
-                    txtTotalImporte.Text = Format(table4.Rows(0).Item(0), Trim(lblMoneda.Text) & mensaje(14672) & ModGlobal.Formato)
-                    lblTotalImporte.Text = mensaje(15276) & Format(table4.Rows(0).Item(1), Trim(lblMoneda.Text) & mensaje(14672) & ModGlobal.Formato)
+                    subtot_caja.Text = Format(table4.Rows(0).Item(0), Trim(moneda.Text) & mensaje(14672) & ModGlobal.Formato)
+                    total_venta.Text = mensaje(15276) & Format(table4.Rows(0).Item(1), Trim(moneda.Text) & mensaje(14672) & ModGlobal.Formato)
                     txtNro.Text = Format(table4.Rows(0).Item(2), mensaje(4301))
-                    dgFactura.CurrentCell = dgFactura.Rows(pox).Cells(0)
-                    txtFac.Text = ""
-                    txtFac.Focus()
+                    Gridcaja.CurrentCell = Gridcaja.Rows(pox).Cells(0)
+                    clav.Text = ""
+                    clav.Focus()
                 End If
 
-                If e.KeyCode = Keys.Subtract And dgFactura.CurrentRow IsNot Nothing Then
+                If e.KeyCode = Keys.Subtract And Gridcaja.CurrentRow IsNot Nothing Then
                     Dim pox As Double
                     Dim cox As OdbcCommand
-                    pox = Val(dgFactura.CurrentRow.Index)
+                    pox = Val(Gridcaja.CurrentRow.Index)
                     cox = New OdbcCommand(mensaje(70243) & "?" & mensaje(3058) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
-                    cox.Parameters.AddWithValue("?", txtSerieDsc.Text)
-                    cox.Parameters.AddWithValue("?", dgFactura.CurrentRow.Cells(0).Value)
+                    cox.Parameters.AddWithValue("?", ticket_activo.Text)
+                    cox.Parameters.AddWithValue("?", Gridcaja.CurrentRow.Cells(0).Value)
                     Dim dar1 As OdbcDataReader
                     dar1 = cox.ExecuteReader
                     Dim table1 As New DataTable
@@ -139,116 +139,116 @@ Partial Public Class Principal
                     If table1.Rows(0).Item(0) > 1 Then
                         Dim cox1 As OdbcCommand
                         cox1 = New OdbcCommand(mensaje(3256) & Val(valorProx) & mensaje(3325) & Val(valorPre) & mensaje(3348) & Val(valorMax) & mensaje(3365) & "?" & mensaje(3058) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
-                        cox1.Parameters.AddWithValue("?", txtSerieDsc.Text)
-                        cox1.Parameters.AddWithValue("?", dgFactura.CurrentRow.Cells(0).Value)
+                        cox1.Parameters.AddWithValue("?", ticket_activo.Text)
+                        cox1.Parameters.AddWithValue("?", Gridcaja.CurrentRow.Cells(0).Value)
                         Dim n2 As Integer
                         n2 = cox1.ExecuteNonQuery
 
                         Dim ssql2 As OdbcCommand
                         ssql2 = New OdbcCommand(mensaje(3843) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
-                        ssql2.Parameters.AddWithValue("?", txtSerieDsc.Text)
-                        dgFactura.DataSource = Nothing
+                        ssql2.Parameters.AddWithValue("?", ticket_activo.Text)
+                        Gridcaja.DataSource = Nothing
                         Dim dar3 As OdbcDataReader
                         dar3 = ssql2.ExecuteReader
                         Dim table2 As New DataTable
                         table2.Load(dar3)
 
-                        dgFactura.DataSource = table2
+                        Gridcaja.DataSource = table2
 
-                        dgFactura.Columns(2).DefaultCellStyle.Format = ModGlobal.Formato
-                        dgFactura.Columns(3).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & ModGlobal.Formato
-                        dgFactura.Columns(4).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & ModGlobal.Formato
+                        Gridcaja.Columns(2).DefaultCellStyle.Format = ModGlobal.Formato
+                        Gridcaja.Columns(3).DefaultCellStyle.Format = Trim(moneda.Text) & mensaje(14672) & ModGlobal.Formato
+                        Gridcaja.Columns(4).DefaultCellStyle.Format = Trim(moneda.Text) & mensaje(14672) & ModGlobal.Formato
 
-                        dgFactura.Columns(2).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-                        dgFactura.Columns(3).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-                        dgFactura.Columns(4).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+                        Gridcaja.Columns(2).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+                        Gridcaja.Columns(3).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+                        Gridcaja.Columns(4).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
 
                         Dim cox2 As OdbcCommand
                         cox2 = New OdbcCommand(mensaje(4003) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
-                        cox2.Parameters.AddWithValue("?", txtSerieDsc.Text)
+                        cox2.Parameters.AddWithValue("?", ticket_activo.Text)
                         Dim dar5 As OdbcDataReader
                         dar5 = cox2.ExecuteReader
                         Dim table4 As New DataTable
                         table4.Load(dar5)
 
-                        txtTotalImporte.Text = Format(table4.Rows(0).Item(0), Trim(lblMoneda.Text) & mensaje(14672) & ModGlobal.Formato)
-                        lblTotalImporte.Text = mensaje(43890) & Format(table4.Rows(0).Item(1), Trim(lblMoneda.Text) & mensaje(14672) & ModGlobal.Formato)
+                        subtot_caja.Text = Format(table4.Rows(0).Item(0), Trim(moneda.Text) & mensaje(14672) & ModGlobal.Formato)
+                        total_venta.Text = mensaje(43890) & Format(table4.Rows(0).Item(1), Trim(moneda.Text) & mensaje(14672) & ModGlobal.Formato)
                         txtNro.Text = Format(table4.Rows(0).Item(2), mensaje(4301))
 
-                        dgFactura.CurrentCell = dgFactura.Rows(pox).Cells(0)
+                        Gridcaja.CurrentCell = Gridcaja.Rows(pox).Cells(0)
                     End If
 
-                    txtFac.Text = ""
-                    txtFac.Focus()
+                    clav.Text = ""
+                    clav.Focus()
                 End If
 
                 If e.KeyCode = Keys.Delete Then
-                    If dgFactura.CurrentRow IsNot Nothing Then
+                    If Gridcaja.CurrentRow IsNot Nothing Then
                         Dim cox As DialogResult
                         cox = MessageBox.Show(mensaje(70379), mensaje(6085), MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
                         If cox = Windows.Forms.DialogResult.OK Then
-                            If dgFactura.RowCount > 0 Then
+                            If Gridcaja.RowCount > 0 Then
                                 Dim rc1 As OdbcCommand
                                 rc1 = New OdbcCommand(mensaje(70498) & "?" & mensaje(42790) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
-                                rc1.Parameters.AddWithValue("?", dgFactura.CurrentRow.Cells(0).Value)
-                                rc1.Parameters.AddWithValue("?", txtSerieDsc.Text)
+                                rc1.Parameters.AddWithValue("?", Gridcaja.CurrentRow.Cells(0).Value)
+                                rc1.Parameters.AddWithValue("?", ticket_activo.Text)
                                 Dim rr1 As Integer
                                 rr1 = rc1.ExecuteNonQuery
                                 Dim cox1 As OdbcCommand
                                 cox1 = New OdbcCommand(mensaje(3843) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
-                                cox1.Parameters.AddWithValue("?", txtSerieDsc.Text)
+                                cox1.Parameters.AddWithValue("?", ticket_activo.Text)
                                 Dim dar2 As OdbcDataReader
                                 dar2 = cox1.ExecuteReader
                                 Dim table1 As New DataTable
                                 table1.Load(dar2)
-                                dgFactura.DataSource = table1
-                                dgFactura.Columns(2).DefaultCellStyle.Format = ModGlobal.Formato
-                                dgFactura.Columns(3).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & ModGlobal.Formato
-                                dgFactura.Columns(4).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & ModGlobal.Formato
+                                Gridcaja.DataSource = table1
+                                Gridcaja.Columns(2).DefaultCellStyle.Format = ModGlobal.Formato
+                                Gridcaja.Columns(3).DefaultCellStyle.Format = Trim(moneda.Text) & mensaje(14672) & ModGlobal.Formato
+                                Gridcaja.Columns(4).DefaultCellStyle.Format = Trim(moneda.Text) & mensaje(14672) & ModGlobal.Formato
 
                                 Dim cox2 As OdbcCommand
                                 cox2 = New OdbcCommand(mensaje(4003) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
-                                cox2.Parameters.AddWithValue("?", txtSerieDsc.Text)
+                                cox2.Parameters.AddWithValue("?", ticket_activo.Text)
                                 Dim dar3 As OdbcDataReader
                                 dar3 = cox2.ExecuteReader
                                 Dim table2 As New DataTable
                                 table2.Load(dar3)
 
-                                If dgFactura.RowCount > 0 Then
-                                    txtTotalImporte.Text = Format(table2.Rows(0).Item(mensaje(4205)), Trim(lblMoneda.Text) & mensaje(14672) & ModGlobal.Formato)
-                                    lblTotalImporte.Text = mensaje(15276) & Format(table2.Rows(0).Item(mensaje(4256)), Trim(lblMoneda.Text) & mensaje(14672) & ModGlobal.Formato)
+                                If Gridcaja.RowCount > 0 Then
+                                    subtot_caja.Text = Format(table2.Rows(0).Item(mensaje(4205)), Trim(moneda.Text) & mensaje(14672) & ModGlobal.Formato)
+                                    total_venta.Text = mensaje(15276) & Format(table2.Rows(0).Item(mensaje(4256)), Trim(moneda.Text) & mensaje(14672) & ModGlobal.Formato)
                                     txtNro.Text = Format(table2.Rows(0).Item(mensaje(4286)), mensaje(42358))
                                 Else
-                                    lblTotalImporte.Text = mensaje(15276) & Trim(lblMoneda.Text) & mensaje(24401)
+                                    total_venta.Text = mensaje(15276) & Trim(moneda.Text) & mensaje(24401)
                                     txtNro.Text = mensaje(24114)
-                                    txtTotalImporte.Text = Trim(lblMoneda.Text) & mensaje(24401)
+                                    subtot_caja.Text = Trim(moneda.Text) & mensaje(24401)
                                 End If
 
-                                pnlAviso.Text = mensaje(70577)
-                                pnlAviso.Visible = True
+                                lblMensaje.Text = mensaje(70577)
+                                lblMensaje.Visible = True
                                 Esperar(1)
-                                pnlAviso.Visible = False
-                                txtFac.Focus()
+                                lblMensaje.Visible = False
+                                clav.Focus()
                             End If
                         End If
                     End If
                 End If
 
                 If e.KeyCode = Keys.Up Then
-                    If dgFactura.CurrentRow IsNot Nothing AndAlso Val(dgFactura.CurrentRow.Index - 1) >= 0 Then
-                        dgFactura.ClearSelection()
-                        dgFactura.CurrentCell = dgFactura.Rows(Val(dgFactura.CurrentRow.Index - 1)).Cells(0)
-                        dgFactura.Refresh()
+                    If Gridcaja.CurrentRow IsNot Nothing AndAlso Val(Gridcaja.CurrentRow.Index - 1) >= 0 Then
+                        Gridcaja.ClearSelection()
+                        Gridcaja.CurrentCell = Gridcaja.Rows(Val(Gridcaja.CurrentRow.Index - 1)).Cells(0)
+                        Gridcaja.Refresh()
                     Else
                         Beep()
                     End If
                 End If
 
                 If e.KeyCode = Keys.Down Then
-                    If dgFactura.CurrentRow IsNot Nothing AndAlso Val(dgFactura.CurrentRow.Index + 1) < dgFactura.RowCount Then
-                        dgFactura.ClearSelection()
-                        dgFactura.CurrentCell = dgFactura.Rows(Val(dgFactura.CurrentRow.Index + 1)).Cells(0)
-                        dgFactura.Refresh()
+                    If Gridcaja.CurrentRow IsNot Nothing AndAlso Val(Gridcaja.CurrentRow.Index + 1) < Gridcaja.RowCount Then
+                        Gridcaja.ClearSelection()
+                        Gridcaja.CurrentCell = Gridcaja.Rows(Val(Gridcaja.CurrentRow.Index + 1)).Cells(0)
+                        Gridcaja.Refresh()
                     Else
                         Beep()
                     End If
@@ -266,7 +266,7 @@ Partial Public Class Principal
                             i = frmTablas.ShowDialog()
                         End If
                     Case Keys.F8
-                        If dgFactura.RowCount > 0 And btnImprimir.Enabled = True Then
+                        If Gridcaja.RowCount > 0 And btnImprimir.Enabled = True Then
                             Dim i As DialogResult
                             i = frmListadoFacturas.ShowDialog()
                         End If
@@ -279,7 +279,7 @@ Partial Public Class Principal
                         i = frmLibroRepLibroCV.ShowDialog()
                     Case Keys.F11
                     Case Keys.F12
-                        If dgFactura.RowCount > 0 Then
+                        If Gridcaja.RowCount > 0 Then
                             Dim i As DialogResult
                             i = frmRegistroFacturas.ShowDialog()
                         End If
@@ -289,30 +289,30 @@ Partial Public Class Principal
 
         End If '=======================================FIN DE FACTURAS===========================================================================
         '=======================================INICIO DE NOTAS CREDITO===========================================================================
-        If cboFacturas.SelectedIndex = 1 Then
+        If FICHAS.SelectedIndex = 1 Then
             Using RegistroOdbc As OdbcConnection = BaseDatos.conexion()
                 Select Case e.KeyCode
 
                     Case Keys.F6
-                        If btnNuevoNC.Enabled = True Then
+                        If a_inventario.Enabled = True Then
                             Dim i As DialogResult
                             i = frmVentaNC.ShowDialog()
 
                         End If
 
                     Case Keys.F7
-                        If btnInventario.Enabled = True Then
+                        If m_inventario.Enabled = True Then
                             Dim i As DialogResult
                             i = frmInventario.ShowDialog()
 
                         End If
 
                     Case Keys.F8
-                        If btnEliminarNC.Enabled = True And dgFacturas.RowCount > 0 Then
+                        If e_inventario.Enabled = True And inventario.RowCount > 0 Then
                             Dim xx As DialogResult = MessageBox.Show(mensaje(70650), mensaje(6085), MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
                             If xx = Windows.Forms.DialogResult.OK Then
                                 Dim zc1 As New OdbcCommand(mensaje(70731) & "?" & mensaje(3110), RegistroOdbc)
-                                zc1.Parameters.AddWithValue("?", dgFacturas.CurrentRow.Cells(0).Value)
+                                zc1.Parameters.AddWithValue("?", inventario.CurrentRow.Cells(0).Value)
                                 Dim zz1 = zc1.ExecuteNonQuery
                                 Dim cxc As OdbcCommand
                                 cxc = New OdbcCommand(mensaje(41009), RegistroOdbc)
@@ -320,11 +320,11 @@ Partial Public Class Principal
                                 dar1 = cxc.ExecuteReader
                                 Dim table14 As New DataTable
                                 table14.Load(dar1)
-                                dgFacturas.DataSource = table14
+                                inventario.DataSource = table14
                             End If
                         End If
 
-                        dgFacturas.Focus()
+                        inventario.Focus()
 
                     Case Keys.F9
                         If btnEmitidas.Enabled = True Then
@@ -340,19 +340,19 @@ Partial Public Class Principal
 
                         End If
                     Case Keys.Up
-                        If dgFacturas.CurrentRow IsNot Nothing AndAlso Val(dgFacturas.CurrentRow.Index - 1) >= 0 Then
-                            dgFacturas.ClearSelection()
-                            dgFacturas.CurrentCell = dgFacturas.Rows(Val(dgFacturas.CurrentRow.Index - 1)).Cells(0)
-                            dgFacturas.Refresh()
+                        If inventario.CurrentRow IsNot Nothing AndAlso Val(inventario.CurrentRow.Index - 1) >= 0 Then
+                            inventario.ClearSelection()
+                            inventario.CurrentCell = inventario.Rows(Val(inventario.CurrentRow.Index - 1)).Cells(0)
+                            inventario.Refresh()
                         Else
                             Beep()
                         End If
 
                     Case Keys.Down
-                        If dgFacturas.CurrentRow IsNot Nothing AndAlso Val(dgFacturas.CurrentRow.Index + 1) < dgFacturas.RowCount Then
-                            dgFacturas.ClearSelection()
-                            dgFacturas.CurrentCell = dgFacturas.Rows(Val(dgFacturas.CurrentRow.Index + 1)).Cells(0)
-                            dgFacturas.Refresh()
+                        If inventario.CurrentRow IsNot Nothing AndAlso Val(inventario.CurrentRow.Index + 1) < inventario.RowCount Then
+                            inventario.ClearSelection()
+                            inventario.CurrentCell = inventario.Rows(Val(inventario.CurrentRow.Index + 1)).Cells(0)
+                            inventario.Refresh()
                         Else
                             Beep()
                         End If
@@ -361,29 +361,29 @@ Partial Public Class Principal
             End Using
         End If
         '=======================================INCIO DE COMPRAS===========================================================================
-        If cboFacturas.SelectedIndex = 3 Then
+        If FICHAS.SelectedIndex = 3 Then
             Select Case e.KeyCode
                 Case Keys.F6
-                    If btnComCompras.Enabled = True Then
+                    If cli_agregar.Enabled = True Then
                         Dim i As DialogResult
                         i = frmCompras.ShowDialog()
 
                     End If
 
                 Case Keys.F7
-                    If btnComOtrosGastos.Enabled = True And dgComOtrosGastos.RowCount > 0 Then
+                    If cli_modificar.Enabled = True And cliGrid.RowCount > 0 Then
                         Dim i As DialogResult
                         i = frmRegistroOtrosGastos.ShowDialog
                     End If
 
                 Case Keys.F8
-                    If btnEliminarFac.Enabled = True And dgComOtrosGastos.RowCount > 0 Then
-                        Dim xx As DialogResult = MessageBox.Show(mensaje(70802) & Trim(dgComOtrosGastos.CurrentRow.Cells(0).Value) & mensaje(70837), mensaje(6085), MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
+                    If cli_eliminar.Enabled = True And cliGrid.RowCount > 0 Then
+                        Dim xx As DialogResult = MessageBox.Show(mensaje(70802) & Trim(cliGrid.CurrentRow.Cells(0).Value) & mensaje(70837), mensaje(6085), MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
                         Using RegistroOdbc As OdbcConnection = BaseDatos.conexion()
                             If xx = Windows.Forms.DialogResult.OK Then
                                 Dim ec1 As OdbcCommand
                                 ec1 = New OdbcCommand(mensaje(70866) & "?" & mensaje(3110), RegistroOdbc)
-                                ec1.Parameters.AddWithValue("?", dgComOtrosGastos.CurrentRow.Cells(0).Value)
+                                ec1.Parameters.AddWithValue("?", cliGrid.CurrentRow.Cells(0).Value)
                                 ec1.ExecuteNonQuery()
 
                                 '<<<<<<<<<<<<<<<<<<<<Mostrando lo de la lista>>>>>>>>>>>>>>>
@@ -396,11 +396,11 @@ Partial Public Class Principal
                                 Dim table0 As New DataTable
                                 table0.Load(dar0)
 
-                                dgComOtrosGastos.DataSource = table0
+                                cliGrid.DataSource = table0
 
-                                dgComOtrosGastos.Columns(6).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & ModGlobal.Formato
-                                dgComOtrosGastos.Columns(5).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & ModGlobal.Formato
-                                dgComOtrosGastos.Columns(4).DefaultCellStyle.Format = Trim(lblMoneda.Text) & mensaje(14672) & ModGlobal.Formato
+                                cliGrid.Columns(6).DefaultCellStyle.Format = Trim(moneda.Text) & mensaje(14672) & ModGlobal.Formato
+                                cliGrid.Columns(5).DefaultCellStyle.Format = Trim(moneda.Text) & mensaje(14672) & ModGlobal.Formato
+                                cliGrid.Columns(4).DefaultCellStyle.Format = Trim(moneda.Text) & mensaje(14672) & ModGlobal.Formato
 
                                 Dim eso0 As OdbcCommand
                                 eso0 = New OdbcCommand(mensaje(18988), RegistroOdbc)
@@ -410,11 +410,11 @@ Partial Public Class Principal
                                 Dim teso0 As New DataTable
                                 teso0.Load(seso0)
 
-                                lblTotalGastos.Text = mensaje(19057) & Format(teso0.Rows(0).Item(mensaje(19090)), mensaje(4301))
+                                TCLIENTES.Text = mensaje(19057) & Format(teso0.Rows(0).Item(mensaje(19090)), mensaje(4301))
                             End If
 
                         End Using
-                        txtGastos.Focus()
+                        bcliente.Focus()
 
                     End If
 
@@ -426,20 +426,20 @@ Partial Public Class Principal
 
         Select Case e.KeyCode
             Case Keys.F1
-                cboFacturas.SelectedIndex = 0
-                txtFac.Focus()
+                FICHAS.SelectedIndex = 0
+                clav.Focus()
             Case Keys.F2
-                txtNC.Focus()
-                cboFacturas.SelectedIndex = 1
-                txtNC.Focus()
+                bproducto.Focus()
+                FICHAS.SelectedIndex = 1
+                bproducto.Focus()
             Case Keys.F3
-                cboFacturas.SelectedIndex = 2
-                dgtrasnportista.Focus()
+                FICHAS.SelectedIndex = 2
+                hventas.Focus()
             Case Keys.F4
-                cboFacturas.SelectedIndex = 3
-                dgComOtrosGastos.Focus()
+                FICHAS.SelectedIndex = 3
+                cliGrid.Focus()
             Case Keys.F5
-                cboFacturas.SelectedIndex = 4
+                FICHAS.SelectedIndex = 4
         End Select
 
     End Sub
