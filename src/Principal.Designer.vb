@@ -866,17 +866,6 @@ Partial Class Principal
         Me.TextBox76 = New TextBox()
         Me.TextBox79 = New TextBox()
         'Los otros nombres que el código usa para el mismo control
-        Me.cmdPasoAMovimientos = Me.ok_caja
-        Me.txtCodigoDeBarraMovimientos = Me.clav
-        Me.dtgMovimientos = Me.Gridcaja
-        Me.cmbMovimientosCorrespondiente = Me.ticket_activo
-        Me.txtBuscarmovimientos = Me.iniciales
-        Me.txtDecimales = Me.moneda
-        Me.chkAcumularCantidad = Me.suficiente
-        Me.chkUnidadDeMedida = Me.bascula_peso
-        Me.LblNro = Me.subtot_caja
-        Me.lblTotalPrecio = Me.total_venta
-        Me.txtTotalCosto = Me.txtNro
         Me.dgvInventario = Me.inventario
         Me.BtnBuscarNumero = Me.Button46
         Me.BtnBuscarFechas = Me.Button48
@@ -3288,17 +3277,6 @@ Partial Class Principal
     Friend WithEvents btnTablas As System.Windows.Forms.Button
     Friend WithEvents btnImprimir As System.Windows.Forms.Button
     Friend WithEvents btnDelivery As System.Windows.Forms.Button
-    Friend WithEvents cmdPasoAMovimientos As System.Windows.Forms.Button
-    Friend WithEvents txtCodigoDeBarraMovimientos As System.Windows.Forms.TextBox
-    Friend WithEvents dtgMovimientos As System.Windows.Forms.DataGridView
-    Friend WithEvents cmbMovimientosCorrespondiente As System.Windows.Forms.Label
-    Friend WithEvents txtBuscarmovimientos As System.Windows.Forms.TextBox
-    Friend WithEvents txtDecimales As System.Windows.Forms.TextBox
-    Friend WithEvents chkAcumularCantidad As System.Windows.Forms.CheckBox
-    Friend WithEvents chkUnidadDeMedida As System.Windows.Forms.RadioButton
-    Friend WithEvents LblNro As System.Windows.Forms.Label
-    Friend WithEvents lblTotalPrecio As System.Windows.Forms.Label
-    Friend WithEvents txtTotalCosto As System.Windows.Forms.Label
     Friend WithEvents btnQuitarProducto As System.Windows.Forms.Button
     Friend WithEvents btnActualizarRegistro As System.Windows.Forms.Button
     Friend WithEvents btnModificarDatos As System.Windows.Forms.Button
