@@ -866,7 +866,6 @@ Partial Class Principal
         Me.TextBox76 = New TextBox()
         Me.TextBox79 = New TextBox()
         'Los otros nombres que el código usa para el mismo control
-        Me.dgvInventario = Me.inventario
         Me.BtnBuscarNumero = Me.Button46
         Me.BtnBuscarFechas = Me.Button48
         Me.BtnEliminarItem = Me.cli_eliminar
@@ -3290,7 +3289,6 @@ Partial Class Principal
     Friend WithEvents BuscarProductoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ReportesPendientesMas As System.Windows.Forms.Button
     Friend WithEvents dgProductos As System.Windows.Forms.DataGridView
-    Friend WithEvents dgvInventario As System.Windows.Forms.DataGridView
     Friend WithEvents dtgProductosFaltantes As System.Windows.Forms.DataGridView
     Friend WithEvents dtgRegistro As System.Windows.Forms.DataGridView
     Friend WithEvents dtgReporteRequisicion As System.Windows.Forms.DataGridView

@@ -119,8 +119,8 @@ Partial Public Class Principal
         End Using
     End Sub
 
-    Private Sub dgvInventario_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvInventario.DoubleClick
-        If dgvInventario.RowCount > 0 Then
+    Private Sub inventario_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles inventario.DoubleClick
+        If inventario.RowCount > 0 Then
             Dim result1 As DialogResult
             result1 = frmReporteInventario.ShowDialog()
         End If
