@@ -137,13 +137,13 @@ Partial Class Principal
         Me.GroupBox9 = New GroupBox()
         Me.Label34 = New Label()
         Me.vticket = New TextBox()
-        Me.Button46 = New Button()
+        Me.BtnBuscarNumero = New Button()
         Me.GroupBox10 = New GroupBox()
         Me.fperiodo2 = New DateTimePicker()
         Me.fperiodo1 = New DateTimePicker()
         Me.Label35 = New Label()
         Me.Label37 = New Label()
-        Me.Button48 = New Button()
+        Me.BtnBuscarFechas = New Button()
         Me.graf_periodo = New Button()
         Me.GroupBox11 = New GroupBox()
         Me.fcajero2 = New DateTimePicker()
@@ -249,7 +249,7 @@ Partial Class Principal
         Me.Button27 = New Button()
         Me.Timer1 = New Timer(Me.components)
         Me.Button51 = New Button()
-        Me.Timer2 = New Timer(Me.components)
+        Me.TmrParpadeo = New Timer(Me.components)
         Me.PictureBox1 = New PictureBox()
         Me.precargada = New CheckBox()
         Me.suficiente = New CheckBox()
@@ -866,8 +866,6 @@ Partial Class Principal
         Me.TextBox76 = New TextBox()
         Me.TextBox79 = New TextBox()
         'Los otros nombres que el código usa para el mismo control
-        Me.BtnBuscarNumero = Me.Button46
-        Me.BtnBuscarFechas = Me.Button48
         Me.BtnEliminarItem = Me.cli_eliminar
         Me.TxtNumero = Me.vticket
         Me.TxtMoneda = Me.moneda
@@ -883,7 +881,6 @@ Partial Class Principal
         Me.LblTotalItems = Me.TCLIENTES
         Me.DtpDesde = Me.fperiodo1
         Me.DtpHasta = Me.fperiodo2
-        Me.TmrParpadeo = Me.Timer2
         Me.ChkMostrar = Me.CheckBox4
         Me.CtlOpcional1 = Me.Label2bascula
         Me.CtlOpcional2 = Me.puertos
@@ -1303,12 +1300,12 @@ Partial Class Principal
         '
         'GroupBox9
         '
-        Me.GroupBox9.Controls.AddRange(New Control() {Me.Label34, Me.vticket, Me.Button46})
+        Me.GroupBox9.Controls.AddRange(New Control() {Me.Label34, Me.vticket, Me.BtnBuscarNumero})
         Me.Label34.SetBounds(6, 20, 55, 20)
         Me.Label34.Text = "Ticket:"
         Me.vticket.SetBounds(67, 20, 150, 20)
-        Me.Button46.SetBounds(223, 20, 110, 28)
-        Me.Button46.Text = "Buscar"
+        Me.BtnBuscarNumero.SetBounds(223, 20, 110, 28)
+        Me.BtnBuscarNumero.Text = "Buscar"
         '
         'ven_periodo
         '
@@ -1324,7 +1321,7 @@ Partial Class Principal
         '
         'GroupBox10
         '
-        Me.GroupBox10.Controls.AddRange(New Control() {Me.Label35, Me.fperiodo1, Me.Label37, Me.fperiodo2, Me.Button48, Me.graf_periodo})
+        Me.GroupBox10.Controls.AddRange(New Control() {Me.Label35, Me.fperiodo1, Me.Label37, Me.fperiodo2, Me.BtnBuscarFechas, Me.graf_periodo})
         Me.Label35.SetBounds(6, 20, 50, 20)
         Me.Label35.Text = "Desde:"
         Me.fperiodo1.SetBounds(62, 20, 110, 20)
@@ -1333,8 +1330,8 @@ Partial Class Principal
         Me.Label37.Text = "Hasta:"
         Me.fperiodo2.SetBounds(234, 20, 110, 20)
         Me.fperiodo2.Format = DateTimePickerFormat.Short
-        Me.Button48.SetBounds(350, 20, 110, 28)
-        Me.Button48.Text = "Buscar"
+        Me.BtnBuscarFechas.SetBounds(350, 20, 110, 28)
+        Me.BtnBuscarFechas.Text = "Buscar"
         Me.graf_periodo.SetBounds(470, 20, 110, 28)
         Me.graf_periodo.Text = "Gráfica"
         '
@@ -2866,13 +2863,13 @@ Partial Class Principal
     Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
     Friend WithEvents Label34 As System.Windows.Forms.Label
     Friend WithEvents vticket As System.Windows.Forms.TextBox
-    Friend WithEvents Button46 As System.Windows.Forms.Button
+    Friend WithEvents BtnBuscarNumero As System.Windows.Forms.Button
     Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
     Friend WithEvents fperiodo2 As System.Windows.Forms.DateTimePicker
     Friend WithEvents fperiodo1 As System.Windows.Forms.DateTimePicker
     Friend WithEvents Label35 As System.Windows.Forms.Label
     Friend WithEvents Label37 As System.Windows.Forms.Label
-    Friend WithEvents Button48 As System.Windows.Forms.Button
+    Friend WithEvents BtnBuscarFechas As System.Windows.Forms.Button
     Friend WithEvents graf_periodo As System.Windows.Forms.Button
     Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
     Friend WithEvents fcajero2 As System.Windows.Forms.DateTimePicker
@@ -2978,7 +2975,7 @@ Partial Class Principal
     Friend WithEvents Button27 As System.Windows.Forms.Button
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents Button51 As System.Windows.Forms.Button
-    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents TmrParpadeo As System.Windows.Forms.Timer
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents precargada As System.Windows.Forms.CheckBox
     Friend WithEvents suficiente As System.Windows.Forms.CheckBox
@@ -3326,8 +3323,6 @@ Partial Class Principal
     Friend WithEvents btnImprimePrueba1 As System.Windows.Forms.Button
     Friend WithEvents btnBuscarTicket1 As System.Windows.Forms.Button
     Friend WithEvents CmdConsultaxCedulaBuscarTcomodin As System.Windows.Forms.Button
-    Friend WithEvents BtnBuscarNumero As System.Windows.Forms.Button
-    Friend WithEvents BtnBuscarFechas As System.Windows.Forms.Button
     Friend WithEvents BtnEliminarRegistro As System.Windows.Forms.Button
     Friend WithEvents BtnAbrirSecundario As System.Windows.Forms.Button
     Friend WithEvents BtnAbrirAuxiliar As System.Windows.Forms.Button
@@ -3348,7 +3343,6 @@ Partial Class Principal
     Friend WithEvents LblTotalItems As System.Windows.Forms.Label
     Friend WithEvents DtpDesde As System.Windows.Forms.DateTimePicker
     Friend WithEvents DtpHasta As System.Windows.Forms.DateTimePicker
-    Friend WithEvents TmrParpadeo As System.Windows.Forms.Timer
     Friend WithEvents CmbSeleccion As System.Windows.Forms.ComboBox
     Friend WithEvents ChkMostrar As System.Windows.Forms.CheckBox
     Friend WithEvents CtlOpcional1 As System.Windows.Forms.Control
