@@ -8,34 +8,34 @@ Partial Public Class Principal
     Private Sub BtnBuscarNumero_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnBuscarNumero.Click
         Using Conexion As OdbcConnection = BaseDatos.conexion()
 
-            If Len(TxtNumero.Text) > 0 Then
-                Dim cm As New OdbcCommand(Cadenas.Texto(76409) & Val(TxtNumero.Text), Conexion)
+            If Len(vticket.Text) > 0 Then
+                Dim cm As New OdbcCommand(Cadenas.Texto(76409) & Val(vticket.Text), Conexion)
                 Dim dr As OdbcDataReader
                 Dim dt As New DataTable
                 dr = cm.ExecuteReader()
                 dt.Load(dr)
-                DgvDetalleNumero.DataSource = dt
-                DgvDetalleNumero.Columns(8).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
-                DgvDetalleNumero.Columns(9).DefaultCellStyle.Format = ModGlobal.Formato
-                DgvDetalleNumero.Columns(10).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
+                tventa.DataSource = dt
+                tventa.Columns(8).DefaultCellStyle.Format = Trim(moneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
+                tventa.Columns(9).DefaultCellStyle.Format = ModGlobal.Formato
+                tventa.Columns(10).DefaultCellStyle.Format = Trim(moneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
 
-                DgvDetalleNumero.Columns(11).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
+                tventa.Columns(11).DefaultCellStyle.Format = Trim(moneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
 
-                DgvDetalleNumero.Columns(12).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
+                tventa.Columns(12).DefaultCellStyle.Format = Trim(moneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
 
                 If dt.Rows.Count > 0 Then
-                    Dim cm5 As New OdbcCommand(Cadenas.Texto(76773) & Val(TxtNumero.Text), Conexion)
+                    Dim cm5 As New OdbcCommand(Cadenas.Texto(76773) & Val(vticket.Text), Conexion)
                     Dim dr5 As OdbcDataReader
                     Dim dt5 As New DataTable
                     Dim total As Object
                     dr5 = cm5.ExecuteReader()
                     dt5.Load(dr5)
                     total = (dt5.Rows(0)(Cadenas.Texto(75898)) - dt5.Rows(0)(Cadenas.Texto(75903)))
-                    LblTotalNumero.Text = Cadenas.Texto(76167) & Format(dt5.Rows(0)(Cadenas.Texto(75898)), Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato)
-                    LblSaldoNumero.Text = Cadenas.Texto(76194) & Format(total, Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato)
+                    vttotal.Text = Cadenas.Texto(76167) & Format(dt5.Rows(0)(Cadenas.Texto(75898)), Trim(moneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato)
+                    uttotal.Text = Cadenas.Texto(76194) & Format(total, Trim(moneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato)
                 Else
-                    LblTotalNumero.Text = Cadenas.Texto(76167) & Trim(TxtMoneda.Text) & Cadenas.Texto(24401)
-                    LblSaldoNumero.Text = Cadenas.Texto(76194) & Trim(TxtMoneda.Text) & Cadenas.Texto(24401)
+                    vttotal.Text = Cadenas.Texto(76167) & Trim(moneda.Text) & Cadenas.Texto(24401)
+                    uttotal.Text = Cadenas.Texto(76194) & Trim(moneda.Text) & Cadenas.Texto(24401)
                 End If
             End If
         End Using
@@ -44,11 +44,11 @@ Partial Public Class Principal
     Private Sub BtnBuscarFechas_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnBuscarFechas.Click
         Using Conexion As OdbcConnection = BaseDatos.conexion()
             Dim tr, ta As Date
-            tr = CDate(DtpDesde.Text)
+            tr = CDate(fperiodo1.Text)
 
             Dim rr As String = tr.ToString(Cadenas.Texto(16765))
 
-            ta = CDate(DtpHasta.Text)
+            ta = CDate(fperiodo2.Text)
 
             Dim ra As String = ta.ToString(Cadenas.Texto(16765))
             Dim cm1 As New OdbcCommand(Cadenas.Texto(76927) & rr & Cadenas.Texto(73173) & ra & Cadenas.Texto(3110), Conexion)
@@ -56,17 +56,17 @@ Partial Public Class Principal
             Dim dt1 As New DataTable
             dr1 = cm1.ExecuteReader()
             dt1.Load(dr1)
-            DgvFechas.DataSource = dt1
+            vperiodo.DataSource = dt1
 
-            DgvFechas.Columns(8).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
-            DgvFechas.Columns(9).DefaultCellStyle.Format = ModGlobal.Formato
-            DgvFechas.Columns(10).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
-            DgvFechas.Columns(11).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
-            DgvFechas.Columns(12).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
+            vperiodo.Columns(8).DefaultCellStyle.Format = Trim(moneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
+            vperiodo.Columns(9).DefaultCellStyle.Format = ModGlobal.Formato
+            vperiodo.Columns(10).DefaultCellStyle.Format = Trim(moneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
+            vperiodo.Columns(11).DefaultCellStyle.Format = Trim(moneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
+            vperiodo.Columns(12).DefaultCellStyle.Format = Trim(moneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
 
-            DgvFechas.Columns(13).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
+            vperiodo.Columns(13).DefaultCellStyle.Format = Trim(moneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
 
-            DgvFechas.Columns(14).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
+            vperiodo.Columns(14).DefaultCellStyle.Format = Trim(moneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
 
             If dt1.Rows.Count > 0 Then
                 Dim cm5 As New OdbcCommand(Cadenas.Texto(77309) & rr & Cadenas.Texto(73173) & ra & Cadenas.Texto(3110), Conexion)
@@ -77,7 +77,7 @@ Partial Public Class Principal
                 dt5.Load(dr5)
                 total = (dt5.Rows(0)(Cadenas.Texto(75898)) - dt5.Rows(0)(Cadenas.Texto(75903)))
 
-                LblTotalFechas.Text = Cadenas.Texto(77529) & Format(dt5.Rows(0)(Cadenas.Texto(75898)), Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato)
+                vpptotal.Text = Cadenas.Texto(77529) & Format(dt5.Rows(0)(Cadenas.Texto(75898)), Trim(moneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato)
 
             End If
         End Using
@@ -127,37 +127,37 @@ Partial Public Class Principal
         End Using
     End Sub
 
-    Private Sub ChkMostrar_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ChkMostrar.CheckedChanged
-        If ChkMostrar.Checked Then
-            CtlOpcional1.Visible = True
-            CtlOpcional2.Visible = True
+    Private Sub CheckBox4_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox4.CheckedChanged
+        If CheckBox4.Checked Then
+            Label2bascula.Visible = True
+            puertos.Visible = True
         Else
-            CtlOpcional1.Visible = False
-            CtlOpcional2.Visible = False
+            Label2bascula.Visible = False
+            puertos.Visible = False
         End If
     End Sub
     Private Sub BtnAbrirAuxiliar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnAbrirAuxiliar.Click
         Dim dialog As DialogResult = My.Forms.FrmAuxiliar.ShowDialog()
     End Sub
 
-    Private Sub BtnEliminarItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnEliminarItem.Click
-        If DgvItems.RowCount > 0 Then
-            Dim respuesta As DialogResult = MessageBox.Show(Cadenas.Texto(70802) & Trim(DgvItems.CurrentRow.Cells(0).Value) & Cadenas.Texto(70837), Cadenas.Texto(6085), MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
+    Private Sub cli_eliminar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cli_eliminar.Click
+        If cliGrid.RowCount > 0 Then
+            Dim respuesta As DialogResult = MessageBox.Show(Cadenas.Texto(70802) & Trim(cliGrid.CurrentRow.Cells(0).Value) & Cadenas.Texto(70837), Cadenas.Texto(6085), MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
             Using Conexion As OdbcConnection = BaseDatos.conexion()
                 If respuesta = DialogResult.OK Then
                     Dim cm2 As New OdbcCommand(Cadenas.Texto(70866) & "?" & Cadenas.Texto(3110), Conexion)
-                    cm2.Parameters.AddWithValue("?", DgvItems.CurrentRow.Cells(0).Value)
+                    cm2.Parameters.AddWithValue("?", cliGrid.CurrentRow.Cells(0).Value)
                     Dim m As Integer = cm2.ExecuteNonQuery()
                     Dim cm As New OdbcCommand(Cadenas.Texto(17258), Conexion)
                     Dim dr As OdbcDataReader
                     Dim dt As New DataTable
                     dr = cm.ExecuteReader()
                     dt.Load(dr)
-                    DgvItems.DataSource = dt
+                    cliGrid.DataSource = dt
 
-                    DgvItems.Columns(6).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
-                    DgvItems.Columns(5).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
-                    DgvItems.Columns(4).DefaultCellStyle.Format = Trim(TxtMoneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
+                    cliGrid.Columns(6).DefaultCellStyle.Format = Trim(moneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
+                    cliGrid.Columns(5).DefaultCellStyle.Format = Trim(moneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
+                    cliGrid.Columns(4).DefaultCellStyle.Format = Trim(moneda.Text) & Cadenas.Texto(14672) & ModGlobal.Formato
 
                     Dim cm1 As New OdbcCommand(Cadenas.Texto(18988), Conexion)
                     Dim dr1 As OdbcDataReader
@@ -165,25 +165,25 @@ Partial Public Class Principal
                     dr1 = cm1.ExecuteReader()
                     dt1.Load(dr1)
 
-                    LblTotalItems.Text = Cadenas.Texto(19057) & Format(dt1.Rows(0)(Cadenas.Texto(19090)), Cadenas.Texto(4301))
+                    TCLIENTES.Text = Cadenas.Texto(19057) & Format(dt1.Rows(0)(Cadenas.Texto(19090)), Cadenas.Texto(4301))
                 End If
             End Using
         End If
-        TxtEntrada.Focus()
+        bcliente.Focus()
     End Sub
 
-    Private Sub TxtBuscar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TxtBuscar.Click
+    Private Sub bproducto_Click(ByVal sender As Object, ByVal e As EventArgs) Handles bproducto.Click
     End Sub
 
-    Private Sub TxtBuscar_GotFocus(ByVal sender As Object, ByVal e As EventArgs) Handles TxtBuscar.GotFocus
-        TxtBuscar.Text = ""
+    Private Sub bproducto_GotFocus(ByVal sender As Object, ByVal e As EventArgs) Handles bproducto.GotFocus
+        bproducto.Text = ""
     End Sub
 
-    Private Sub TxtBuscar_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TxtBuscar.TextChanged
+    Private Sub bproducto_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles bproducto.TextChanged
         Using Conexion As OdbcConnection = BaseDatos.conexion()
-            Dim filtro As String = TxtBuscar.Text & Cadenas.Texto(30785)
+            Dim filtro As String = bproducto.Text & Cadenas.Texto(30785)
             Dim sql As String
-            If RbOpcionBusqueda1.Checked Then
+            If por_nombre.Checked Then
                 sql = Cadenas.Texto(77763) & "?" & Cadenas.Texto(3110)
             Else
                 sql = Cadenas.Texto(78059) & "?" & Cadenas.Texto(3110)
@@ -194,20 +194,20 @@ Partial Public Class Principal
             Dim dt As New DataTable
             dr = cm.ExecuteReader()
             dt.Load(dr)
-            DgvBusqueda.DataSource = dt
+            inventario.DataSource = dt
         End Using
     End Sub
 
-    Private Sub RbOpcionBusqueda2_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RbOpcionBusqueda2.CheckedChanged
-        TxtBuscar.Focus()
+    Private Sub por_clave_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles por_clave.CheckedChanged
+        bproducto.Focus()
     End Sub
 
-    Private Sub DgvBusqueda_GotFocus(ByVal sender As Object, ByVal e As EventArgs) Handles DgvBusqueda.GotFocus
+    Private Sub inventario_GotFocus(ByVal sender As Object, ByVal e As EventArgs) Handles inventario.GotFocus
 
     End Sub
 
-    Private Sub DgvItems_GotFocus(ByVal sender As Object, ByVal e As EventArgs) Handles DgvItems.GotFocus
-        TxtEntrada.Focus()
+    Private Sub cliGrid_GotFocus(ByVal sender As Object, ByVal e As EventArgs) Handles cliGrid.GotFocus
+        bcliente.Focus()
     End Sub
 
 End Class

@@ -866,26 +866,6 @@ Partial Class Principal
         Me.TextBox76 = New TextBox()
         Me.TextBox79 = New TextBox()
         'Los otros nombres que el código usa para el mismo control
-        Me.BtnEliminarItem = Me.cli_eliminar
-        Me.TxtNumero = Me.vticket
-        Me.TxtMoneda = Me.moneda
-        Me.TxtEntrada = Me.bcliente
-        Me.TxtBuscar = Me.bproducto
-        Me.DgvDetalleNumero = Me.tventa
-        Me.DgvFechas = Me.vperiodo
-        Me.DgvItems = Me.cliGrid
-        Me.DgvBusqueda = Me.inventario
-        Me.LblTotalNumero = Me.vttotal
-        Me.LblSaldoNumero = Me.uttotal
-        Me.LblTotalFechas = Me.vpptotal
-        Me.LblTotalItems = Me.TCLIENTES
-        Me.DtpDesde = Me.fperiodo1
-        Me.DtpHasta = Me.fperiodo2
-        Me.ChkMostrar = Me.CheckBox4
-        Me.CtlOpcional1 = Me.Label2bascula
-        Me.CtlOpcional2 = Me.puertos
-        Me.RbOpcionBusqueda1 = Me.por_nombre
-        Me.RbOpcionBusqueda2 = Me.por_clave
         Me.CheckBoxPesosH = Me.suficiente
         Me.SuspendLayout()
         Me.Timer1.Interval = 1000
@@ -3326,29 +3306,9 @@ Partial Class Principal
     Friend WithEvents BtnEliminarRegistro As System.Windows.Forms.Button
     Friend WithEvents BtnAbrirSecundario As System.Windows.Forms.Button
     Friend WithEvents BtnAbrirAuxiliar As System.Windows.Forms.Button
-    Friend WithEvents BtnEliminarItem As System.Windows.Forms.Button
-    Friend WithEvents TxtNumero As System.Windows.Forms.TextBox
-    Friend WithEvents TxtMoneda As System.Windows.Forms.TextBox
-    Friend WithEvents TxtEntrada As System.Windows.Forms.TextBox
-    Friend WithEvents TxtBuscar As System.Windows.Forms.TextBox
-    Friend WithEvents DgvDetalleNumero As System.Windows.Forms.DataGridView
-    Friend WithEvents DgvFechas As System.Windows.Forms.DataGridView
-    Friend WithEvents DgvItems As System.Windows.Forms.DataGridView
-    Friend WithEvents DgvBusqueda As System.Windows.Forms.DataGridView
-    Friend WithEvents LblTotalNumero As System.Windows.Forms.Label
-    Friend WithEvents LblSaldoNumero As System.Windows.Forms.Label
-    Friend WithEvents LblTotalFechas As System.Windows.Forms.Label
     Friend WithEvents LblAviso1 As System.Windows.Forms.Label
     Friend WithEvents LblAviso2 As System.Windows.Forms.Label
-    Friend WithEvents LblTotalItems As System.Windows.Forms.Label
-    Friend WithEvents DtpDesde As System.Windows.Forms.DateTimePicker
-    Friend WithEvents DtpHasta As System.Windows.Forms.DateTimePicker
     Friend WithEvents CmbSeleccion As System.Windows.Forms.ComboBox
-    Friend WithEvents ChkMostrar As System.Windows.Forms.CheckBox
-    Friend WithEvents CtlOpcional1 As System.Windows.Forms.Control
-    Friend WithEvents CtlOpcional2 As System.Windows.Forms.Control
-    Friend WithEvents RbOpcionBusqueda1 As System.Windows.Forms.RadioButton
-    Friend WithEvents RbOpcionBusqueda2 As System.Windows.Forms.RadioButton
     Friend WithEvents CheckBoxOcultaPestana As System.Windows.Forms.CheckBox
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
     Friend WithEvents CheckBox7 As System.Windows.Forms.CheckBox
