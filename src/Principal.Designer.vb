@@ -865,8 +865,6 @@ Partial Class Principal
         Me.TextBox75 = New TextBox()
         Me.TextBox76 = New TextBox()
         Me.TextBox79 = New TextBox()
-        'Los otros nombres que el código usa para el mismo control
-        Me.CheckBoxPesosH = Me.suficiente
         Me.SuspendLayout()
         Me.Timer1.Interval = 1000
         Me.Timer1.Enabled = True

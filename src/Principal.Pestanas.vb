@@ -8,7 +8,6 @@ Partial Class Principal
     Friend WithEvents CheckBoxGlompsesManuales As System.Windows.Forms.CheckBox
     Friend WithEvents TabPage11 As System.Windows.Forms.TabPage
     Friend WithEvents CheckBoxNoRedondeaCero As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBoxPesosH As System.Windows.Forms.CheckBox
     Friend WithEvents TextBoxNResponsable As System.Windows.Forms.TextBox
     Friend WithEvents RadioButtonNResponsable As System.Windows.Forms.RadioButton
 
@@ -161,9 +160,9 @@ Partial Class Principal
         My.Forms.FormConfiguracion.ShowDialog()
     End Sub
 
-    Private Sub CheckBoxPesosH_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxPesosH.CheckedChanged
+    Private Sub suficiente_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles suficiente.CheckedChanged
         Dim valor As Object
-        If CheckBoxPesosH.Checked Then
+        If suficiente.Checked Then
             valor = 1
         Else
             valor = 0
