@@ -48,7 +48,7 @@ Partial Public Class Principal
                 Dim dtTable As DataTable
 
                 dtTable = New DataTable()
-                dtTable.Load(CType(lector, IDataReader))
+                dtTable.Load(lector)
                 dgProductos.DataSource = dtTable
                 Dim dtTable2 As DataTable
                 Dim dato As Integer
@@ -62,7 +62,7 @@ Partial Public Class Principal
                 lector = sqlcmd.ExecuteReader()
 
                 dtTable2 = New DataTable()
-                dtTable2.Load(CType(lector, IDataReader))
+                dtTable2.Load(lector)
                 dato = Len(dtTable2.Rows(0)(0).ToString())
 
 
@@ -148,7 +148,7 @@ Partial Public Class Principal
             Dim dtTable As DataTable
 
             dtTable = New DataTable()
-            dtTable.Load(CType(lector, IDataReader))
+            dtTable.Load(lector)
             dtgRegistro.DataSource = dtTable
             dtgRegistro.Columns(5).DefaultCellStyle.Format = Trim(txtCantidad.Text) & "" & ModGlobal.Formato
             If dtTable.Rows.Count > 0 Then
@@ -164,7 +164,7 @@ Partial Public Class Principal
                 sqlcmd2 = New OdbcCommand("SELECT SUM(Existencia_Verificado) FROM Registros WHERE Fecha BETWEEN '" & inicio & "' AND '" & fin & "'", conexcionSQL)
                 lector3 = sqlcmd2.ExecuteReader()
                 dtTable3 = New DataTable()
-                dtTable3.Load(CType(lector3, IDataReader))
+                dtTable3.Load(lector3)
                 If Not IsDBNull(dtTable3.Rows(0)(0)) Then
                     lblExistenciaFisicaVerificado.Text = "Existencia física verificado: " & Format(dtTable3.Rows(0)(0), Trim(txtCantidad.Text) & "" & ModGlobal.Formato)
                 Else
@@ -174,7 +174,7 @@ Partial Public Class Principal
                 sqlcmd = New OdbcCommand("SELECT SUM(Diferencia) FROM Registros WHERE Fecha BETWEEN '" & inicio & "' AND '" & fin & "'", conexcionSQL)
                 lector4 = sqlcmd.ExecuteReader()
                 dtTable4 = New DataTable()
-                dtTable4.Load(CType(lector4, IDataReader))
+                dtTable4.Load(lector4)
                 If Not IsDBNull(dtTable4.Rows(0)(0)) Then
                     lblDiferenciaGeneral2.Text = "Diferencia: " & Format(dtTable4.Rows(0)(0), Trim(txtCantidad.Text) & "" & ModGlobal.Formato)
                 Else
@@ -225,7 +225,7 @@ Partial Public Class Principal
             Dim dtTable As DataTable
 
             dtTable = New DataTable()
-            dtTable.Load(CType(lector, IDataReader))
+            dtTable.Load(lector)
 
             dtgReporteRequisicion.DataSource = dtTable
             dtgReporteRequisicion.Columns(6).DefaultCellStyle.Format = ModGlobal.Formato
