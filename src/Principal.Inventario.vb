@@ -152,12 +152,9 @@ Partial Public Class Principal
             dtgRegistro.DataSource = dtTable
             dtgRegistro.Columns(5).DefaultCellStyle.Format = Trim(txtCantidad.Text) & "" & ModGlobal.Formato
             If dtTable.Rows.Count > 0 Then
-                Dim lector2 As OdbcDataReader
-
                 Dim sqlcmd2 As OdbcCommand
                 Dim lector3 As OdbcDataReader
                 Dim lector4 As OdbcDataReader
-                Dim dtTable2 As DataTable
                 Dim dtTable3 As DataTable
                 Dim dtTable4 As DataTable
 
