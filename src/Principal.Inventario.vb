@@ -92,8 +92,8 @@ Partial Public Class Principal
 
     Private Sub BuscarProductoToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BuscarProductoToolStripMenuItem.Click
 
-        Dim skinAndSpacing As DialogResult
-        skinAndSpacing = frmInventarioMostrarProducto.ShowDialog()
+        Dim result As DialogResult
+        result = frmInventarioMostrarProducto.ShowDialog()
 
     End Sub
 
@@ -127,8 +127,8 @@ Partial Public Class Principal
     End Sub
 
     Private Sub btnAplicarAjusteInventario_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAplicarAjusteInventario.Click
-        Dim skinAndSpacing As DialogResult
-        skinAndSpacing = frmBuscarAjuste.ShowDialog()
+        Dim result As DialogResult
+        result = frmBuscarAjuste.ShowDialog()
     End Sub
 
     Private Sub btnBuscarDiferenciaFecha_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnBuscarDiferenciaFecha.Click
@@ -184,20 +184,20 @@ Partial Public Class Principal
 
     Private Sub btnDevolucionesCliente_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDevolucionesCliente.Click
         If lblTipoNotaVenta.Text <> NotaCredito Then
-            Dim skinAndSpacing As DialogResult
-            skinAndSpacing = frmVerNotaVentaDevolucionesRealizados.ShowDialog()
+            Dim result As DialogResult
+            result = frmVerNotaVentaDevolucionesRealizados.ShowDialog()
         End If
     End Sub
 
     Private Sub btnImprimirComprasClientes_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnImprimirComprasClientes.Click
-        Dim skinAndSpacing As DialogResult
-        skinAndSpacing = frmCompraClienteReporte.ShowDialog()
+        Dim result As DialogResult
+        result = frmCompraClienteReporte.ShowDialog()
     End Sub
 
 
     Private Sub btnListaPrecioVentaImprimir_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnListaPrecioVentaImprimir.Click
-        Dim skinAndSpacing As DialogResult
-        skinAndSpacing = frmBuscarListaCliente.ShowDialog()
+        Dim result As DialogResult
+        result = frmBuscarListaCliente.ShowDialog()
     End Sub
 
 
@@ -252,8 +252,8 @@ Partial Public Class Principal
     Private Sub dtgProductosFaltantes_DoubleClick_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtgProductosFaltantes.DoubleClick
         If ReportesPendientesMas.Enabled Then
             If dtgProductosFaltantes.CurrentRow IsNot Nothing Then
-                Dim skinAndSpacing As DialogResult
-                skinAndSpacing = frmEliminarPendiente.ShowDialog()
+                Dim result As DialogResult
+                result = frmEliminarPendiente.ShowDialog()
             End If
         Else
             Dim result As DialogResult
