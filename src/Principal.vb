@@ -35,7 +35,7 @@ Partial Public Class Principal
                 If e.KeyCode = Keys.Add And Gridcaja.CurrentRow IsNot Nothing Then
                     Dim pox As Double
                     Dim cox As OdbcCommand
-                    pox = Val(Gridcaja.CurrentRow.Index)
+                    pox = Gridcaja.CurrentRow.Index
                     cox = New OdbcCommand(mensaje(69853) & "?" & mensaje(3058) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
                     cox.Parameters.AddWithValue("?", ticket_activo.Text)
                     cox.Parameters.AddWithValue("?", Gridcaja.CurrentRow.Cells(0).Value)
@@ -119,7 +119,7 @@ Partial Public Class Principal
                 If e.KeyCode = Keys.Subtract And Gridcaja.CurrentRow IsNot Nothing Then
                     Dim pox As Double
                     Dim cox As OdbcCommand
-                    pox = Val(Gridcaja.CurrentRow.Index)
+                    pox = Gridcaja.CurrentRow.Index
                     cox = New OdbcCommand(mensaje(70243) & "?" & mensaje(3058) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
                     cox.Parameters.AddWithValue("?", ticket_activo.Text)
                     cox.Parameters.AddWithValue("?", Gridcaja.CurrentRow.Cells(0).Value)
@@ -235,9 +235,9 @@ Partial Public Class Principal
                 End If
 
                 If e.KeyCode = Keys.Up Then
-                    If Gridcaja.CurrentRow IsNot Nothing AndAlso Val(Gridcaja.CurrentRow.Index - 1) >= 0 Then
+                    If Gridcaja.CurrentRow IsNot Nothing AndAlso Gridcaja.CurrentRow.Index - 1 >= 0 Then
                         Gridcaja.ClearSelection()
-                        Gridcaja.CurrentCell = Gridcaja.Rows(Val(Gridcaja.CurrentRow.Index - 1)).Cells(0)
+                        Gridcaja.CurrentCell = Gridcaja.Rows(Gridcaja.CurrentRow.Index - 1).Cells(0)
                         Gridcaja.Refresh()
                     Else
                         Beep()
@@ -245,9 +245,9 @@ Partial Public Class Principal
                 End If
 
                 If e.KeyCode = Keys.Down Then
-                    If Gridcaja.CurrentRow IsNot Nothing AndAlso Val(Gridcaja.CurrentRow.Index + 1) < Gridcaja.RowCount Then
+                    If Gridcaja.CurrentRow IsNot Nothing AndAlso Gridcaja.CurrentRow.Index + 1 < Gridcaja.RowCount Then
                         Gridcaja.ClearSelection()
-                        Gridcaja.CurrentCell = Gridcaja.Rows(Val(Gridcaja.CurrentRow.Index + 1)).Cells(0)
+                        Gridcaja.CurrentCell = Gridcaja.Rows(Gridcaja.CurrentRow.Index + 1).Cells(0)
                         Gridcaja.Refresh()
                     Else
                         Beep()
@@ -340,18 +340,18 @@ Partial Public Class Principal
 
                         End If
                     Case Keys.Up
-                        If inventario.CurrentRow IsNot Nothing AndAlso Val(inventario.CurrentRow.Index - 1) >= 0 Then
+                        If inventario.CurrentRow IsNot Nothing AndAlso inventario.CurrentRow.Index - 1 >= 0 Then
                             inventario.ClearSelection()
-                            inventario.CurrentCell = inventario.Rows(Val(inventario.CurrentRow.Index - 1)).Cells(0)
+                            inventario.CurrentCell = inventario.Rows(inventario.CurrentRow.Index - 1).Cells(0)
                             inventario.Refresh()
                         Else
                             Beep()
                         End If
 
                     Case Keys.Down
-                        If inventario.CurrentRow IsNot Nothing AndAlso Val(inventario.CurrentRow.Index + 1) < inventario.RowCount Then
+                        If inventario.CurrentRow IsNot Nothing AndAlso inventario.CurrentRow.Index + 1 < inventario.RowCount Then
                             inventario.ClearSelection()
-                            inventario.CurrentCell = inventario.Rows(Val(inventario.CurrentRow.Index + 1)).Cells(0)
+                            inventario.CurrentCell = inventario.Rows(inventario.CurrentRow.Index + 1).Cells(0)
                             inventario.Refresh()
                         Else
                             Beep()
