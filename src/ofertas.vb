@@ -2,7 +2,7 @@ Imports System.Data.Odbc
 
 Public Class ofertas
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ofertas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         clave.Text = ""
         Descripcion.Text = ""
         precio.Value = 0

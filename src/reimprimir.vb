@@ -48,7 +48,7 @@ Public Class reimprimir
     ''' Runs on every keystroke. Val keeps only the leading number, so "12a" searches 12 and
     ''' non-numeric text searches 0.
     ''' </summary>
-    Private Sub ok3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nticket.TextChanged
+    Private Sub nticket_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nticket.TextChanged
         Using cn As Odbc.OdbcConnection = BaseDatos.conexion()
 
             If Len(Me.nticket.Text) > 0 Then
@@ -266,10 +266,7 @@ Public Class reimprimir
         End If
     End Sub
 
-    ''' <summary>
-    ''' Handles CellContentClick despite its name.
-    ''' </summary>
-    Private Sub grid_DoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grid.CellContentClick
+    Private Sub grid_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grid.CellContentClick
         Dim foco As Boolean
         foco = Me.nticket.Focus()
 

@@ -14,7 +14,7 @@ Public Class ticket_abiertos
     ''' Hooked to Disposed, not FormClosed, so focus returns to the product field on every way the
     ''' dialog goes away, including the close box.
     ''' </summary>
-    Private Sub ticket_abiertos_FormClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Disposed
+    Private Sub ticket_abiertos_Disposed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Disposed
         inventario.txt_producto.Focus()
     End Sub
     Private Sub ticket_abiertos_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
