@@ -383,10 +383,10 @@ Public Class cobrar
                     If General.C0_imagen.Checked Then
                         t.HeaderImage = General.C0_LOGO.Image
                     End If
-                    t.AnadirLineaCabeza(Trim(General.lblrazon.Text).ToString())
-                    t.AnadirLineaCabeza(Trim(General.C0_direccion.Text).ToString())
-                    t.AnadirLineaCabeza(Trim(General.C0_RFC.Text).ToString())
-                    t.AnadirLineaCabeza(Trim(General.C0_telefono.Text).ToString())
+                    t.AnadirLineaCabeza(Trim(General.lblrazon.Text))
+                    t.AnadirLineaCabeza(Trim(General.C0_direccion.Text))
+                    t.AnadirLineaCabeza(Trim(General.C0_RFC.Text))
+                    t.AnadirLineaCabeza(Trim(General.C0_telefono.Text))
 
                     t.AnadirLineaSubcabeza("FOLIO: " & folio)
                     t.AnadirLineaSubcabeza("CLIENTE: " + General.C0_CLIENTE.Text)
@@ -394,9 +394,9 @@ Public Class cobrar
 
                     For j As Integer = 1 To dt3.Rows.Count
 
-                        Dim campo1 As String = Format(dt3.Rows(dt3.Rows.Count - j)("VEN_CANTIDADPRODUCTO"), "0000.00").ToString
+                        Dim campo1 As String = Format(dt3.Rows(dt3.Rows.Count - j)("VEN_CANTIDADPRODUCTO"), "0000.00")
                         Dim campo2 As String = dt3.Rows(dt3.Rows.Count - j)("ART_DESCRIPCION").ToString
-                        Dim campo3 As String = Format(dt3.Rows(dt3.Rows.Count - j)("total"), "0000.00").ToString
+                        Dim campo3 As String = Format(dt3.Rows(dt3.Rows.Count - j)("total"), "0000.00")
 
                         Dim lontexto As Object
                         If Len(campo2) > General.numcar.Value Then
@@ -417,18 +417,18 @@ Public Class cobrar
                     SUB1 = Format(vtotal - subtotal, "#,##0.00")
 
                     If General.c0_subto.Checked Then
-                        t.AnadirTotal("SUBTOTAL: ", Trim(General.tot.Text) + Format(subtotal, "#,##0.00").ToString)
-                        t.AnadirTotal("ENVIO A DOMICILIO: ", "$" + SUB1.ToString())
+                        t.AnadirTotal("SUBTOTAL: ", Trim(General.tot.Text) + Format(subtotal, "#,##0.00"))
+                        t.AnadirTotal("ENVIO A DOMICILIO: ", "$" + SUB1)
                     End If
-                    t.AnadirTotal("TOTAL: ", Trim(General.tot.Text) + Format(vtotal, "0000.00").ToString)
+                    t.AnadirTotal("TOTAL: ", Trim(General.tot.Text) + Format(vtotal, "0000.00"))
                     t.AnadirTotal("", "")
                     t.AnadirTotal("¿CUANTO RECIBE?: ", Trim(General.tot.Text) + pago.Text)
                     t.AnadirTotal("CAMBIO: ", Trim(General.tot.Text) & vcambio)
                     t.AnadirTotal("", "")
 
-                    t.AnadeLineaAlPie(Trim(General.C0_MES1.Text).ToString())
-                    t.AnadeLineaAlPie(Trim(General.C0_MES2.Text).ToString())
-                    t.AnadeLineaAlPie(Trim(General.C0_MES3.Text).ToString())
+                    t.AnadeLineaAlPie(Trim(General.C0_MES1.Text))
+                    t.AnadeLineaAlPie(Trim(General.C0_MES2.Text))
+                    t.AnadeLineaAlPie(Trim(General.C0_MES3.Text))
                     If dt3.Rows(0)("VEN_INSTRUCCIONES") = 1 Then
                         t.AnadeLineaAlPie("  -  ")
                         t.AnadeLineaAlPie(Trim(dt3.Rows(0)("VEN_COMENTARIO").ToString()))
@@ -561,10 +561,10 @@ Public Class cobrar
                     If General.C0_imagen.Checked Then
                         t.HeaderImage = General.C0_LOGO.Image
                     End If
-                    t.AnadirLineaCabeza(Trim(General.lblrazon.Text).ToString())
-                    t.AnadirLineaCabeza(Trim(General.C0_direccion.Text).ToString())
-                    t.AnadirLineaCabeza(Trim(General.C0_RFC.Text).ToString())
-                    t.AnadirLineaCabeza(Trim(General.C0_telefono.Text).ToString())
+                    t.AnadirLineaCabeza(Trim(General.lblrazon.Text))
+                    t.AnadirLineaCabeza(Trim(General.C0_direccion.Text))
+                    t.AnadirLineaCabeza(Trim(General.C0_RFC.Text))
+                    t.AnadirLineaCabeza(Trim(General.C0_telefono.Text))
 
                     t.AnadirLineaSubcabeza("COTIZACIÓN")
                     t.AnadirLineaSubcabeza("CLIENTE: " + General.C0_CLIENTE.Text)
@@ -572,9 +572,9 @@ Public Class cobrar
 
                     For i As Integer = 1 To dt2.Rows.Count
 
-                        Dim campo1 As String = Format(dt2.Rows(dt2.Rows.Count - i)("VEN_CANTIDADPRODUCTO"), "0000.00").ToString
-                        Dim campo2 As String = Trim(dt2.Rows(dt2.Rows.Count - i)("ART_DESCRIPCION")).ToString
-                        Dim campo3 As String = Format(dt2.Rows(dt2.Rows.Count - i)("VEN_PRECIOPRODUCTO"), "0000.00").ToString
+                        Dim campo1 As String = Format(dt2.Rows(dt2.Rows.Count - i)("VEN_CANTIDADPRODUCTO"), "0000.00")
+                        Dim campo2 As String = Trim(dt2.Rows(dt2.Rows.Count - i)("ART_DESCRIPCION"))
+                        Dim campo3 As String = Format(dt2.Rows(dt2.Rows.Count - i)("VEN_PRECIOPRODUCTO"), "0000.00")
 
                         Dim lontexto As Object
                         If Len(campo2) > General.numcar.Value Then
@@ -592,9 +592,9 @@ Public Class cobrar
                     Next
 
                     t.AnadirTotal("TOTAL COTIZADO: ", CStr(totalcot))
-                    t.AnadeLineaAlPie(Trim(General.C0_MES1.Text).ToString())
-                    t.AnadeLineaAlPie(Trim(General.C0_MES2.Text).ToString())
-                    t.AnadeLineaAlPie(Trim(General.C0_MES3.Text).ToString())
+                    t.AnadeLineaAlPie(Trim(General.C0_MES1.Text))
+                    t.AnadeLineaAlPie(Trim(General.C0_MES2.Text))
+                    t.AnadeLineaAlPie(Trim(General.C0_MES3.Text))
                     If dt2.Rows(0)("VEN_INSTRUCCIONES") = 1 Then
                         t.AnadeLineaAlPie("  -  ")
                         t.AnadeLineaAlPie(Trim(dt2.Rows(0)("VEN_COMENTARIO").ToString()))

@@ -215,10 +215,10 @@ Public Class corte_caja
                 If General.C0_imagen.Checked Then
                     tk.HeaderImage = General.C0_LOGO.Image
                 End If
-                tk.AnadirLineaCabeza(Trim(General.lblrazon.Text).ToString())
-                tk.AnadirLineaCabeza(Trim(General.C0_direccion.Text).ToString())
-                tk.AnadirLineaCabeza(Trim(General.C0_RFC.Text).ToString())
-                tk.AnadirLineaCabeza(Trim(General.C0_telefono.Text).ToString())
+                tk.AnadirLineaCabeza(Trim(General.lblrazon.Text))
+                tk.AnadirLineaCabeza(Trim(General.C0_direccion.Text))
+                tk.AnadirLineaCabeza(Trim(General.C0_RFC.Text))
+                tk.AnadirLineaCabeza(Trim(General.C0_telefono.Text))
                 tk.AnadirLineaSubcabeza("CORTE DE CAJA")
                 tk.AnadirLineaSubcabeza("Cajero: " + cajero.Text)
                 ' Stamps the print time, not the closing date that was chosen.

@@ -73,7 +73,7 @@ Public Class reimprimir
                     Me.cajero.Text = grid.CurrentRow.Cells(2).Value
                     Me.hora.Text = grid.CurrentRow.Cells(1).Value
                     Me.pago.Text = "Pago :" & table.Rows(0)("pay").ToString
-                    Me.cliente.Text = "LEYENDA" & Trim(table.Rows(0)("cliente")).ToString
+                    Me.cliente.Text = "LEYENDA" & Trim(table.Rows(0)("cliente"))
 
                     ' A voided ticket shows the red legend and can't be returned, invoiced or printed again.
                     If table.Rows(0)("pay").ToString = "ANULADO" Then
@@ -209,8 +209,8 @@ Public Class reimprimir
                     'imprimir body ticket
                     For i = 1 To table.Rows.Count
 
-                        rec = Trim(table.Rows(table.Rows.Count - i)("cantidad")).ToString
-                        det = Trim(table.Rows(table.Rows.Count - i)("descripcion")).ToString
+                        rec = Trim(table.Rows(table.Rows.Count - i)("cantidad"))
+                        det = Trim(table.Rows(table.Rows.Count - i)("descripcion"))
                         Dim sh
                         Dim hgf As String
 
@@ -322,7 +322,7 @@ Public Class reimprimir
 
 
                     Dim exd_0 As New Odbc.OdbcCommand("SELECT * FROM caja WHERE id = ?", cn)
-                    exd_0.Parameters.AddWithValue("id", Trim(table2.Rows(0)("cliente")).ToString)
+                    exd_0.Parameters.AddWithValue("id", Trim(table2.Rows(0)("cliente")))
 
 
                     Dim lea_5 As Odbc.OdbcDataReader

@@ -11,7 +11,7 @@ Public Class ticket_pendiente
             'CONTINUAR ABONO
             Dim comando As New OdbcCommand( _
           "update ticket SET pago='1',clave=?,fecha_Ultimo_abono=? where num_ticket=?", conexion)
-            comando.Parameters.AddWithValue("@clave", CStr(nombre.Text))
+            comando.Parameters.AddWithValue("@clave", nombre.Text)
             comando.Parameters.AddWithValue("@fecha_Ultimo_abono", Date.Today.ToString("yyyy-MM-dd"))
             comando.Parameters.AddWithValue("@num_ticket", num_ticket)
 
