@@ -224,7 +224,7 @@ Public Class cobrar
     End Sub
 
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
-        Dim vcambio, nu, subtotal, vtotal, folio As Object
+        Dim vcambio, subtotal, vtotal, folio As Object
         Dim gaveta As String
         Dim cve, cant, costo, nota, depto, descripcion, precio, iva, importe As Object
         Dim prefijo, existencia As Object
@@ -236,11 +236,6 @@ Public Class cobrar
                 Dim pid As Integer = Shell(gaveta, AppWinStyle.Hide)
             Catch ex As FileNotFoundException
             End Try
-        End If
-        If Len(pago.Text) > 0 Then
-            nu = Val(pago.Text)
-        Else
-            nu = 0
         End If
         Using con As OdbcConnection = BaseDatos.conexion()
             Dim cmd As New OdbcCommand("SELECT * FROM VENTAS WHERE VEN_ID=? AND CAJA=?", con)
