@@ -408,12 +408,12 @@ Public Class cobrar
 
                     Next
 
-                    Dim SUB1 As String
-                    SUB1 = Format(vtotal - subtotal, "#,##0.00")
+                    Dim envio As String
+                    envio = Format(vtotal - subtotal, "#,##0.00")
 
                     If General.c0_subto.Checked Then
                         t.AnadirTotal("SUBTOTAL: ", Trim(General.tot.Text) + Format(subtotal, "#,##0.00"))
-                        t.AnadirTotal("ENVIO A DOMICILIO: ", "$" + SUB1)
+                        t.AnadirTotal("ENVIO A DOMICILIO: ", "$" + envio)
                     End If
                     t.AnadirTotal("TOTAL: ", Trim(General.tot.Text) + Format(vtotal, "0000.00"))
                     t.AnadirTotal("", "")
@@ -463,9 +463,9 @@ Public Class cobrar
                 Dim dr As OdbcDataReader = cmd.ExecuteReader
                 Dim dt As New DataTable
                 dt.Load(dr)
-                Dim vals2 As Object
-                vals2 = dt3.Rows(0).Item("total") / dt.Rows(0).Item("cambio")
-                If vals2 <= Val(pago.Text) Then
+                Dim totusd As Object
+                totusd = dt3.Rows(0).Item("total") / dt.Rows(0).Item("cambio")
+                If totusd <= Val(pago.Text) Then
                     Dim CAMBOS_USD As Object
                     CAMBOS_USD = (Val(pago.Text) * dt.Rows(0).Item("cambio")) - dt3.Rows(0).Item("total")
                     cambio.Text = Format(CAMBOS_USD, Trim(General.tot.Text) + "0.00")
