@@ -211,31 +211,31 @@ Public Class reimprimir
 
                         rec = Trim(table.Rows(table.Rows.Count - i)("cantidad"))
                         det = Trim(table.Rows(table.Rows.Count - i)("descripcion"))
-                        Dim sh
-                        Dim hgf As String
+                        Dim lontexto
+                        Dim partidas As String
 
-                        hgf = table.Rows(table.Rows.Count - i)("partidas").ToString
+                        partidas = table.Rows(table.Rows.Count - i)("partidas").ToString
 
-                        ' sh caps the printed description at maxcaracteres. With a limit of 20, a
-                        ' 32-character description prints its first 20, and a shorter one keeps
+                        ' lontexto caps the printed description at maxcaracteres. With a limit of 20,
+                        ' a 32-character description prints its first 20, and a shorter one keeps
                         ' its full length so Substring never runs past the end.
                         If Len(det) > General.numcar.Value Then
 
-                            sh = General.numcar.Value
+                            lontexto = General.numcar.Value
 
                         Else
 
-                            sh = Len(det)
+                            lontexto = Len(det)
 
                         End If
 
                         If General.chaaa.Checked = True Then
 
-                            lista.AnadirElemento(rec, det.Substring(0, sh), hgf)
+                            lista.AnadirElemento(rec, det.Substring(0, lontexto), partidas)
 
                         Else
 
-                            lista.AnadirElemento(rec, Trim(det), hgf)
+                            lista.AnadirElemento(rec, Trim(det), partidas)
 
                         End If
 
@@ -284,8 +284,8 @@ Public Class reimprimir
             ' SQL literal, so it must hold a date set by a lookup.
             Dim fechaCambio_1 As DateTime = fecha.Text
 
-            Dim vdire As String
-            vdire = fechaCambio_1.ToString("yyyy-MM-dd")
+            Dim fechadevolucion As String
+            fechadevolucion = fechaCambio_1.ToString("yyyy-MM-dd")
 
             Dim sql As New Odbc.OdbcCommand("SELECT * FROM tickets WHERE nticket = " & Val(Me.nticket.Text), cn)
 
@@ -306,7 +306,7 @@ Public Class reimprimir
 
             ' The devoluciones row is written before the voucher prompt and the stock loop, so it
             ' exists even if a later step throws.
-            Dim sql3 As New Odbc.OdbcCommand("INSERT INTO devoluciones (ticket,fecha) VALUES (" & Val(Me.nticket.Text) & ",'" & vdire & "')", cn)
+            Dim sql3 As New Odbc.OdbcCommand("INSERT INTO devoluciones (ticket,fecha) VALUES (" & Val(Me.nticket.Text) & ",'" & fechadevolucion & "')", cn)
 
             Dim can As Integer = sql3.ExecuteNonQuery
 
