@@ -56,14 +56,14 @@ Public Class varios
                         ' New line quantity is the stored quantity plus the entered one, for
                         ' example 2 + 3 = 5.
                         cant0 = Val(dt3.Rows(0).Item(0) + cantidad.Value)
-                        Dim cant
-                        cant = Val(cant0) * dt3.Rows(0).Item(1) ' precio con iva y sin dto
-                        Dim cant1 As Double
-                        cant1 = Val(dt3.Rows(0).Item(3))
-                        Dim cant2 As Double
+                        Dim tot_iva
+                        tot_iva = Val(cant0) * dt3.Rows(0).Item(1) ' precio con iva y sin dto
+                        Dim imp_porc As Double
+                        imp_porc = Val(dt3.Rows(0).Item(3))
+                        Dim subtotal As Double
                         ' Net subtotal removes the tax percentage, for example 116 / (1 + 16/100)
                         ' = 100.
-                        cant2 = Val(cant / (1 + (cant1 / 100)))
+                        subtotal = Val(tot_iva / (1 + (imp_porc / 100)))
                         ' The per-product limit applies only when the main screen option is
                         ' checked and the product type is PIEZAS. Otherwise no limit is checked.
                         If titulos.por_cada1.Checked = True And Trim(ydt.Rows(0).Item("tipo")) = "PIEZAS" Then
@@ -71,9 +71,9 @@ Public Class varios
                             ' cada1.
                             If cant0 <= ydt.Rows(0).Item("cada1") Then
                                 Dim comando As OdbcCommand = New OdbcCommand("update ventas set subtotal=?,cantexis=?,tot_iva=? where elide=? and cod_b=? and fechav=?", cn)
-                                comando.Parameters.AddWithValue("@subtotal", cant2)
+                                comando.Parameters.AddWithValue("@subtotal", subtotal)
                                 comando.Parameters.AddWithValue("@cantexis", cant0)
-                                comando.Parameters.AddWithValue("@tot_iva", cant)
+                                comando.Parameters.AddWithValue("@tot_iva", tot_iva)
                                 comando.Parameters.AddWithValue("@elide", titulos.MR.Text)
                                 comando.Parameters.AddWithValue("@cod_b", clav.Text)
                                 comando.Parameters.AddWithValue("@fechav", fecha_Activa)
@@ -87,9 +87,9 @@ Public Class varios
                             End If
                         Else
                             Dim comando As OdbcCommand = New OdbcCommand("update ventas set subtotal=?,cantexis=?,tot_iva=? where elide=? and cod_b=? and fechav=?", cn)
-                            comando.Parameters.AddWithValue("@subtotal", cant2)
+                            comando.Parameters.AddWithValue("@subtotal", subtotal)
                             comando.Parameters.AddWithValue("@cantexis", cant0)
-                            comando.Parameters.AddWithValue("@tot_iva", cant)
+                            comando.Parameters.AddWithValue("@tot_iva", tot_iva)
                             comando.Parameters.AddWithValue("@elide", titulos.MR.Text)
                             comando.Parameters.AddWithValue("@cod_b", clav.Text)
                             comando.Parameters.AddWithValue("@fechav", fecha_Activa)
