@@ -6,9 +6,9 @@ Public Class CAJON
 
     Private Sub AbrirCajon()
         Try
-            Dim esstr11 As String = "\\" & My.Settings.ServidorCajon & "\Compartido\CajonMonetario_7a8.exe " & My.Computer.Name & " " & Trim(Login.LabelLogin.Text)
-            Dim esta As Integer = Shell("TaskKill /F /IM CajonMonetario_7a8.exe ", AppWinStyle.Hide, False, -1)
-            Dim esta2 As Integer = Shell(esstr11, AppWinStyle.Hide, False, -1)
+            Dim comando As String = "\\" & My.Settings.ServidorCajon & "\Compartido\CajonMonetario_7a8.exe " & My.Computer.Name & " " & Trim(Login.LabelLogin.Text)
+            Shell("TaskKill /F /IM CajonMonetario_7a8.exe ", AppWinStyle.Hide, False, -1)
+            Shell(comando, AppWinStyle.Hide, False, -1)
 
         Catch t As IO.FileNotFoundException
         End Try

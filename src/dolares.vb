@@ -19,7 +19,7 @@ Public Class dolares
             ' the rate.
             com2.Parameters.AddWithValue("@fecha", fec)
             com2.Parameters.AddWithValue("@cambio", cambio.Value)
-            Dim lectora As Integer = com2.ExecuteNonQuery()
+            com2.ExecuteNonQuery()
         End Using
 
         currency.Show()
