@@ -113,9 +113,7 @@ Public Class cobrar
 
     Private Sub dolares_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles dolares.GotFocus
         Using con2 As OdbcConnection = BaseDatos.conexion()
-            Dim d As Date
-            d = Date.Today
-            Dim fecha2 As String = d.ToString("yyyy-MM-dd")
+            Dim fecha2 As String = Date.Today.ToString("yyyy-MM-dd")
             Dim cmd As New OdbcCommand("SELECT * FROM TABLA_MONEDAS WHERE MONEDA='USA' AND FECHA='" + fecha2 + "'", con2)
             Dim dr As OdbcDataReader = cmd.ExecuteReader
             Dim dt As New DataTable

@@ -21,9 +21,8 @@ Public Class efectivo_ing
 
     Private Sub ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ok.Click
         If cantidad.Value > 0 Then
-            Dim elija As DateTime = DateTime.Now
             ' The "/" in this format becomes the current culture's date separator.
-            Dim fe_insert As String = elija.ToString("yyyy/MM/dd")
+            Dim fe_insert As String = DateTime.Now.ToString("yyyy/MM/dd")
             Dim ho_insert As String = TimeOfDay.ToShortTimeString
             Dim suc_insert As String = caja_fuerte_entradas.sucursal.Text
             Using cn As OdbcConnection = BaseDatos.conexion()
