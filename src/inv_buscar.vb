@@ -91,10 +91,10 @@ Public Class inv_buscar
                                 UPDATE.Parameters.AddWithValue("?", sucursal1.cmb_sucursal1.Text)
                                 UPDATE.Parameters.AddWithValue("?", "" & Me.Grid.CurrentRow.Cells.Item(0).Value)
                                 UPDATE.Parameters.AddWithValue("?", "" & Principal.id_empresa)
-                                Dim rr As Integer = UPDATE.ExecuteNonQuery()
+                                UPDATE.ExecuteNonQuery()
                                 exe = 1
                             Else
-                                Dim W = MessageBox.Show("Error, el item tiene entradas en fecha superiores a la actual", "CUIDADO!!!", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                                MessageBox.Show("Error, el item tiene entradas en fecha superiores a la actual", "CUIDADO!!!", MessageBoxButtons.OK, MessageBoxIcon.Information)
                                 exe = 0
                             End If
                         Else
@@ -105,7 +105,7 @@ Public Class inv_buscar
                             UPDATE.Parameters.AddWithValue("?", sucursal1.cmb_sucursal1.Text)
                             UPDATE.Parameters.AddWithValue("?", "" & Me.Grid.CurrentRow.Cells.Item(0).Value)
                             UPDATE.Parameters.AddWithValue("?", "" & Principal.id_empresa)
-                            Dim rr As Integer = UPDATE.ExecuteNonQuery()
+                            UPDATE.ExecuteNonQuery()
                             exe = 1
                         End If
 
@@ -121,10 +121,10 @@ Public Class inv_buscar
                             UPDATE.Parameters.AddWithValue("?", sucursal1.cmb_sucursal1.Text)
                             UPDATE.Parameters.AddWithValue("?", "" & Principal.id_empresa)
                             UPDATE.Parameters.AddWithValue("?", Trim(Me.Grid.CurrentRow.Cells.Item(0).Value))
-                            Dim rr As Integer = UPDATE.ExecuteNonQuery()
+                            UPDATE.ExecuteNonQuery()
                             exe = 1
                         Else
-                            Dim WQ = MessageBox.Show("Error, el item tiene entradas en fecha superiores a la actual", "CUIDADO!!!", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                            MessageBox.Show("Error, el item tiene entradas en fecha superiores a la actual", "CUIDADO!!!", MessageBoxButtons.OK, MessageBoxIcon.Information)
                             exe = 0
                         End If
                     Else
@@ -133,7 +133,7 @@ Public Class inv_buscar
                         UPDATE.Parameters.AddWithValue("?", sucursal1.cmb_sucursal1.Text)
                         UPDATE.Parameters.AddWithValue("?", "" & Principal.id_empresa)
                         UPDATE.Parameters.AddWithValue("?", "" & Me.Grid.CurrentRow.Cells.Item(0).Value)
-                        Dim rr As Integer = UPDATE.ExecuteNonQuery()
+                        UPDATE.ExecuteNonQuery()
                         exe = 1
                     End If
 
@@ -183,7 +183,7 @@ Public Class inv_buscar
 
         ' Both focus calls run, so cantidad_p ends up with the focus.
         sucursal1.txt_buscar_producto.Focus()
-        Dim foco = sucursal1.cantidad_p.Focus()
+        sucursal1.cantidad_p.Focus()
 
     End Sub
 
@@ -244,7 +244,7 @@ Public Class inv_buscar
     ''' losing the selected row.
     ''' </summary>
     Private Sub Grid_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Grid.CellClick
-        Dim ok = producto.Focus()
+        producto.Focus()
 
     End Sub
 
@@ -298,7 +298,7 @@ Public Class inv_buscar
                                 UPDATE.Parameters.AddWithValue("?", sucursal1.cmb_sucursal1.Text)
                                 UPDATE.Parameters.AddWithValue("?", "" & Me.Grid.CurrentRow.Cells.Item(0).Value)
                                 UPDATE.Parameters.AddWithValue("?", "" & Principal.id_empresa)
-                                Dim rr As Integer = UPDATE.ExecuteNonQuery()
+                                UPDATE.ExecuteNonQuery()
                                 exe = 1
                             Else
                                 MessageBox.Show("Error, el item tiene entradas en fecha superiores a la actual", "CUIDADO!!!", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -315,7 +315,7 @@ Public Class inv_buscar
                             UPDATE.Parameters.AddWithValue("?", sucursal1.cmb_sucursal1.Text)
                             UPDATE.Parameters.AddWithValue("?", "" & Me.Grid.CurrentRow.Cells.Item(0).Value)
                             UPDATE.Parameters.AddWithValue("?", "" & Principal.id_empresa)
-                            Dim rr As Integer = UPDATE.ExecuteNonQuery()
+                            UPDATE.ExecuteNonQuery()
                             exe = 1
                         End If
 
@@ -328,10 +328,10 @@ Public Class inv_buscar
                             UPDATE.Parameters.AddWithValue("?", sucursal1.cmb_sucursal1.Text)
                             UPDATE.Parameters.AddWithValue("?", "" & Principal.id_empresa)
                             UPDATE.Parameters.AddWithValue("?", Trim(Me.Grid.CurrentRow.Cells.Item(0).Value))
-                            Dim rr As Integer = UPDATE.ExecuteNonQuery()
+                            UPDATE.ExecuteNonQuery()
                             exe = 1
                         Else
-                            Dim WQ = MessageBox.Show("Error, el item tiene entradas en fecha superiores a la actual", "CUIDADO!!!", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                            MessageBox.Show("Error, el item tiene entradas en fecha superiores a la actual", "CUIDADO!!!", MessageBoxButtons.OK, MessageBoxIcon.Information)
                             exe = 0
                         End If
                     Else
@@ -340,7 +340,7 @@ Public Class inv_buscar
                         UPDATE.Parameters.AddWithValue("?", sucursal1.cmb_sucursal1.Text)
                         UPDATE.Parameters.AddWithValue("?", "" & Principal.id_empresa)
                         UPDATE.Parameters.AddWithValue("?", "" & Me.Grid.CurrentRow.Cells.Item(0).Value)
-                        Dim rr As Integer = UPDATE.ExecuteNonQuery()
+                        UPDATE.ExecuteNonQuery()
                         exe = 1
                     End If
 
@@ -388,8 +388,8 @@ Public Class inv_buscar
         Close()
 
         ' The second focus call wins, leaving cantidad_p focused.
-        Dim foco1 = sucursal1.txt_buscar_producto.Focus()
-        Dim foco2 = sucursal1.cantidad_p.Focus()
+        sucursal1.txt_buscar_producto.Focus()
+        sucursal1.cantidad_p.Focus()
 
     End Sub
 
@@ -400,9 +400,9 @@ Public Class inv_buscar
     ''' </summary>
     Private Sub cancelar_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cancelar.Disposed
         If sucursal1.cmb_buscar.SelectedIndex = 0 Then
-            Dim foco = sucursal1.txt_buscar_producto.Focus()
+            sucursal1.txt_buscar_producto.Focus()
         Else
-            Dim foco = sucursal1.cantidad_p.Focus()
+            sucursal1.cantidad_p.Focus()
         End If
     End Sub
 
