@@ -217,9 +217,9 @@ Public Class inv_buscar
         If Me.Grid.CurrentRow Is Nothing Then Exit Sub
 
         If e.KeyCode = Keys.Up Then
-            If Val(Me.Grid.CurrentRow.Index - 1) >= 0 Then
+            If Me.Grid.CurrentRow.Index - 1 >= 0 Then
                 Me.Grid.ClearSelection()
-                Me.Grid.CurrentCell = Me.Grid.Rows(Val(Me.Grid.CurrentRow.Index - 1)).Cells.Item(0)
+                Me.Grid.CurrentCell = Me.Grid.Rows(Me.Grid.CurrentRow.Index - 1).Cells.Item(0)
                 Me.Grid.Refresh()
             Else
                 Beep()
@@ -228,9 +228,9 @@ Public Class inv_buscar
 
 
         If e.KeyCode = Keys.Down Then
-            If Val(Me.Grid.CurrentRow.Index + 1) < Me.Grid.RowCount Then
+            If Me.Grid.CurrentRow.Index + 1 < Me.Grid.RowCount Then
                 Me.Grid.ClearSelection()
-                Me.Grid.CurrentCell = Me.Grid.Rows(Val(Me.Grid.CurrentRow.Index + 1)).Cells.Item(0)
+                Me.Grid.CurrentCell = Me.Grid.Rows(Me.Grid.CurrentRow.Index + 1).Cells.Item(0)
                 Me.Grid.Refresh()
             Else
                 Beep()
