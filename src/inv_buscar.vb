@@ -116,24 +116,24 @@ Public Class inv_buscar
                             ' stock. The markers come in the order alm_id, id_empresa,
                             ' cod_producto, which differs from the update above. The parameter
                             ' order follows it.
-                            Dim UPDATE As New OdbcCommand("insert into tb_producto (cod_producto, pro_descripcion, id_unidad, uni_descripcion, categoria, pro_control, alm_id, id_empresa, pro_nstock, pro_valor, pro_codigobarra, cat_producto1, pro_tentrada, pro_pventa, pro_precio) " & _
+                            Dim insertar As New OdbcCommand("insert into tb_producto (cod_producto, pro_descripcion, id_unidad, uni_descripcion, categoria, pro_control, alm_id, id_empresa, pro_nstock, pro_valor, pro_codigobarra, cat_producto1, pro_tentrada, pro_pventa, pro_precio) " & _
                                                           "select cod_producto, pro_descripcion, id_unidad, uni_descripcion, categoria, pro_control, ?, ?, 1, pro_valor, pro_codigobarra, cat_producto1, pro_tentrada, pro_pventa, pro_precio from tb_producto where pro_control='m' and cod_producto=? limit 1;", conn)
-                            UPDATE.Parameters.AddWithValue("?", sucursal1.cmb_sucursal1.Text)
-                            UPDATE.Parameters.AddWithValue("?", "" & Principal.id_empresa)
-                            UPDATE.Parameters.AddWithValue("?", Trim(Me.Grid.CurrentRow.Cells.Item(0).Value))
-                            UPDATE.ExecuteNonQuery()
+                            insertar.Parameters.AddWithValue("?", sucursal1.cmb_sucursal1.Text)
+                            insertar.Parameters.AddWithValue("?", "" & Principal.id_empresa)
+                            insertar.Parameters.AddWithValue("?", Trim(Me.Grid.CurrentRow.Cells.Item(0).Value))
+                            insertar.ExecuteNonQuery()
                             exe = 1
                         Else
                             MessageBox.Show("Error, el item tiene entradas en fecha superiores a la actual", "CUIDADO!!!", MessageBoxButtons.OK, MessageBoxIcon.Information)
                             exe = 0
                         End If
                     Else
-                        Dim UPDATE As New OdbcCommand("insert into tb_producto (cod_producto, pro_descripcion, id_unidad, uni_descripcion, categoria, pro_control, alm_id, id_empresa, pro_nstock, pro_valor, pro_codigobarra, cat_producto1, pro_tentrada, pro_pventa, pro_precio) " & _
+                        Dim insertar As New OdbcCommand("insert into tb_producto (cod_producto, pro_descripcion, id_unidad, uni_descripcion, categoria, pro_control, alm_id, id_empresa, pro_nstock, pro_valor, pro_codigobarra, cat_producto1, pro_tentrada, pro_pventa, pro_precio) " & _
                                                           "select cod_producto, pro_descripcion, id_unidad, uni_descripcion, categoria, pro_control, ?, ?, 1, pro_valor, pro_codigobarra, cat_producto1, pro_tentrada, pro_pventa, pro_precio from tb_producto where pro_control='m' and cod_producto=? limit 1;", conn)
-                        UPDATE.Parameters.AddWithValue("?", sucursal1.cmb_sucursal1.Text)
-                        UPDATE.Parameters.AddWithValue("?", "" & Principal.id_empresa)
-                        UPDATE.Parameters.AddWithValue("?", "" & Me.Grid.CurrentRow.Cells.Item(0).Value)
-                        UPDATE.ExecuteNonQuery()
+                        insertar.Parameters.AddWithValue("?", sucursal1.cmb_sucursal1.Text)
+                        insertar.Parameters.AddWithValue("?", "" & Principal.id_empresa)
+                        insertar.Parameters.AddWithValue("?", "" & Me.Grid.CurrentRow.Cells.Item(0).Value)
+                        insertar.ExecuteNonQuery()
                         exe = 1
                     End If
 
@@ -322,25 +322,25 @@ Public Class inv_buscar
                     ElseIf sucursal1.fijar_precio.Checked = True And Trim(dt4.Rows(0).Item("cat_producto1")) = "SI" Then
                         If 1 <= dt4.Rows(0).Item("pro_tentrada") Then
 
-                            Dim UPDATE As New OdbcCommand("insert into tb_producto (cod_producto, pro_descripcion, id_unidad, uni_descripcion, categoria, pro_control, alm_id, id_empresa, pro_nstock, pro_valor, pro_codigobarra, cat_producto1, pro_tentrada, pro_pventa, pro_precio) " & _
+                            Dim insertar As New OdbcCommand("insert into tb_producto (cod_producto, pro_descripcion, id_unidad, uni_descripcion, categoria, pro_control, alm_id, id_empresa, pro_nstock, pro_valor, pro_codigobarra, cat_producto1, pro_tentrada, pro_pventa, pro_precio) " & _
                                                           "select cod_producto, pro_descripcion, id_unidad, uni_descripcion, categoria, pro_control, ?, ?, 1, pro_valor, pro_codigobarra, cat_producto1, pro_tentrada, pro_pventa, pro_precio from tb_producto where pro_control='m' and cod_producto=? limit 1;", conn)
                             ' Positional markers: alm_id, id_empresa, cod_producto.
-                            UPDATE.Parameters.AddWithValue("?", sucursal1.cmb_sucursal1.Text)
-                            UPDATE.Parameters.AddWithValue("?", "" & Principal.id_empresa)
-                            UPDATE.Parameters.AddWithValue("?", Trim(Me.Grid.CurrentRow.Cells.Item(0).Value))
-                            UPDATE.ExecuteNonQuery()
+                            insertar.Parameters.AddWithValue("?", sucursal1.cmb_sucursal1.Text)
+                            insertar.Parameters.AddWithValue("?", "" & Principal.id_empresa)
+                            insertar.Parameters.AddWithValue("?", Trim(Me.Grid.CurrentRow.Cells.Item(0).Value))
+                            insertar.ExecuteNonQuery()
                             exe = 1
                         Else
                             MessageBox.Show("Error, el item tiene entradas en fecha superiores a la actual", "CUIDADO!!!", MessageBoxButtons.OK, MessageBoxIcon.Information)
                             exe = 0
                         End If
                     Else
-                        Dim UPDATE As New OdbcCommand("insert into tb_producto (cod_producto, pro_descripcion, id_unidad, uni_descripcion, categoria, pro_control, alm_id, id_empresa, pro_nstock, pro_valor, pro_codigobarra, cat_producto1, pro_tentrada, pro_pventa, pro_precio) " & _
+                        Dim insertar As New OdbcCommand("insert into tb_producto (cod_producto, pro_descripcion, id_unidad, uni_descripcion, categoria, pro_control, alm_id, id_empresa, pro_nstock, pro_valor, pro_codigobarra, cat_producto1, pro_tentrada, pro_pventa, pro_precio) " & _
                                                           "select cod_producto, pro_descripcion, id_unidad, uni_descripcion, categoria, pro_control, ?, ?, 1, pro_valor, pro_codigobarra, cat_producto1, pro_tentrada, pro_pventa, pro_precio from tb_producto where pro_control='m' and cod_producto=? limit 1;", conn)
-                        UPDATE.Parameters.AddWithValue("?", sucursal1.cmb_sucursal1.Text)
-                        UPDATE.Parameters.AddWithValue("?", "" & Principal.id_empresa)
-                        UPDATE.Parameters.AddWithValue("?", "" & Me.Grid.CurrentRow.Cells.Item(0).Value)
-                        UPDATE.ExecuteNonQuery()
+                        insertar.Parameters.AddWithValue("?", sucursal1.cmb_sucursal1.Text)
+                        insertar.Parameters.AddWithValue("?", "" & Principal.id_empresa)
+                        insertar.Parameters.AddWithValue("?", "" & Me.Grid.CurrentRow.Cells.Item(0).Value)
+                        insertar.ExecuteNonQuery()
                         exe = 1
                     End If
 
