@@ -61,7 +61,7 @@ Public Class inv_buscar
 
                     If dt3.Rows.Count > 0 Then
                         Dim last_stock As Object
-                        Dim stock_total As Object
+                        Dim tasa As Object
                         Dim nvo_stock As Object
                         Dim nuevostock As Object
                         ' Worked example: pro_nstock 4, pro_valor 2.5 and pro_codigobarra 0.25
@@ -70,8 +70,8 @@ Public Class inv_buscar
                         ' pro_precio 12.5.
                         nvo_stock = dt3.Rows(0).Item("pro_nstock") + 1
                         last_stock = (Val(nvo_stock) * dt3.Rows(0).Item("pro_valor"))
-                        stock_total = dt3.Rows(0).Item("pro_codigobarra")
-                        nuevostock = last_stock / (1 + stock_total)
+                        tasa = dt3.Rows(0).Item("pro_codigobarra")
+                        nuevostock = last_stock / (1 + tasa)
 
 
                         ' Both the fijar_precio check and cat_producto1 = "SI" are needed to apply
@@ -276,13 +276,13 @@ Public Class inv_buscar
 
                     If dt3.Rows.Count > 0 Then
                         Dim last_stock As Object
-                        Dim stock_total As Object
+                        Dim tasa As Object
                         Dim nvo_stock As Object
                         Dim nuevostock As Object
                         nvo_stock = dt3.Rows(0).Item("pro_nstock") + 1
                         last_stock = (Val(nvo_stock) * dt3.Rows(0).Item("pro_valor"))
-                        stock_total = dt3.Rows(0).Item("pro_codigobarra")
-                        nuevostock = last_stock / (1 + stock_total)
+                        tasa = dt3.Rows(0).Item("pro_codigobarra")
+                        nuevostock = last_stock / (1 + tasa)
 
                         If sucursal1.fijar_precio.Checked = True And Trim(dt3.Rows(0).Item("cat_producto1")) = "SI" Then
                             If nvo_stock <= dt3.Rows(0).Item("pro_tentrada") Then
