@@ -12,7 +12,6 @@ Public Class inv_ajustar
         Dim strhoy = hoy.ToString("yyyy-MM-dd")
         Using conn = conexion()
 
-            Dim okk As Integer
             ' Every read of the selected row must happen before the grid is rebound below, because
             ' CurrentRow then points into the new data.
             Dim totalCantidad = cantidad.Value + orden_venta.productos.CurrentRow.Cells(3).Value
@@ -33,7 +32,7 @@ Public Class inv_ajustar
             insertventa3.Parameters.AddWithValue("@valor", saldoTotal)
             insertventa3.Parameters.AddWithValue("@unitario", Val(totalCantidad))
             insertventa3.Parameters.AddWithValue("@codigo", Trim(orden_venta.productos.CurrentRow.Cells(2).Value))
-            okk = insertventa3.ExecuteNonQuery
+            insertventa3.ExecuteNonQuery()
             Dim a = DateTime.Now.ToLongTimeString()
             Dim tipoTrans
             If cantidad.Value > 0 Then
@@ -51,7 +50,7 @@ Public Class inv_ajustar
             insertar.Parameters.AddWithValue("@cantidad", cantidad.Value)
             insertar.Parameters.AddWithValue("@hora", a)
             insertar.Parameters.AddWithValue("@tipo", tipoTrans)
-            okk = insertar.ExecuteNonQuery
+            insertar.ExecuteNonQuery()
             ' The products again, each with the quantity and cost of its last adjustment, as orden_venta lists them.
             Dim selecordenada As New OdbcCommand("SELECT p.tran_unidad, p.tran_lista, p.tran_prod_codigo, coalesce(x.TRAN_UNITARIO, p.tran_cantidad) AS tran_cantidad, coalesce(x.TRAN_VALOR, p.tran_valor) AS tran_valor " &
                                                  "FROM pos_transaction_XY p LEFT JOIN POSCR_TRANSACTION_XCR x ON x.TRAN_ID = (SELECT max(TRAN_ID) FROM POSCR_TRANSACTION_XCR WHERE TRAN_PROD_CODIGO = p.tran_prod_codigo)", conn)
@@ -69,7 +68,7 @@ Public Class inv_ajustar
         End Using
         orden_venta.descripcion.Focus()
         Me.Close()
-        Dim ppppp = MessageBox.Show("Transacción ajustada", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        MessageBox.Show("Transacción ajustada", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
 
