@@ -28,12 +28,12 @@ Public Class inv_ajustar
             End If
 
             ' The average cost goes into TRAN_VALOR and the new quantity into TRAN_UNITARIO.
-            Dim insertventa3 As New OdbcCommand("INSERT INTO POSCR_TRANSACTION_XCR (TRAN_VALOR,TRAN_UNITARIO,TRAN_CONTADOR,TRAN_PROD_CODIGO) VALUES (?,?,4,?)", conn)
-            insertventa3.Parameters.AddWithValue("@valor", saldoTotal)
-            insertventa3.Parameters.AddWithValue("@unitario", Val(totalCantidad))
-            insertventa3.Parameters.AddWithValue("@codigo", Trim(orden_venta.productos.CurrentRow.Cells(2).Value))
-            insertventa3.ExecuteNonQuery()
-            Dim a = DateTime.Now.ToLongTimeString()
+            Dim insertarCosto As New OdbcCommand("INSERT INTO POSCR_TRANSACTION_XCR (TRAN_VALOR,TRAN_UNITARIO,TRAN_CONTADOR,TRAN_PROD_CODIGO) VALUES (?,?,4,?)", conn)
+            insertarCosto.Parameters.AddWithValue("@valor", saldoTotal)
+            insertarCosto.Parameters.AddWithValue("@unitario", Val(totalCantidad))
+            insertarCosto.Parameters.AddWithValue("@codigo", Trim(orden_venta.productos.CurrentRow.Cells(2).Value))
+            insertarCosto.ExecuteNonQuery()
+            Dim hora = DateTime.Now.ToLongTimeString()
             Dim tipoTrans
             If cantidad.Value > 0 Then
                 tipoTrans = "ADJUST +"
@@ -48,17 +48,17 @@ Public Class inv_ajustar
             insertar.Parameters.AddWithValue("@codigo", Trim(orden_venta.productos.CurrentRow.Cells(2).Value))
             insertar.Parameters.AddWithValue("@lista", Trim(orden_venta.productos.CurrentRow.Cells(1).Value))
             insertar.Parameters.AddWithValue("@cantidad", cantidad.Value)
-            insertar.Parameters.AddWithValue("@hora", a)
+            insertar.Parameters.AddWithValue("@hora", hora)
             insertar.Parameters.AddWithValue("@tipo", tipoTrans)
             insertar.ExecuteNonQuery()
             ' The products again, each with the quantity and cost of its last adjustment, as orden_venta lists them.
-            Dim selecordenada As New OdbcCommand("SELECT p.tran_unidad, p.tran_lista, p.tran_prod_codigo, coalesce(x.TRAN_UNITARIO, p.tran_cantidad) AS tran_cantidad, coalesce(x.TRAN_VALOR, p.tran_valor) AS tran_valor " &
+            Dim selecProductos As New OdbcCommand("SELECT p.tran_unidad, p.tran_lista, p.tran_prod_codigo, coalesce(x.TRAN_UNITARIO, p.tran_cantidad) AS tran_cantidad, coalesce(x.TRAN_VALOR, p.tran_valor) AS tran_valor " &
                                                  "FROM pos_transaction_XY p LEFT JOIN POSCR_TRANSACTION_XCR x ON x.TRAN_ID = (SELECT max(TRAN_ID) FROM POSCR_TRANSACTION_XCR WHERE TRAN_PROD_CODIGO = p.tran_prod_codigo)", conn)
-            Dim tventas As OdbcDataReader = selecordenada.ExecuteReader
-            Dim datatablevent As New DataTable
-            datatablevent.Load(tventas)
+            Dim lectorProductos As OdbcDataReader = selecProductos.ExecuteReader
+            Dim tablaProductos As New DataTable
+            tablaProductos.Load(lectorProductos)
             ' Rebinding replaces the previous grid rows.
-            orden_venta.productos.DataSource = datatablevent
+            orden_venta.productos.DataSource = tablaProductos
             Dim selecf As New OdbcCommand("SELECT (Select sum(transs.tran_valor) from pos_transaction_XY as transs)as valor,count(*) as resultadoventa from pos_transaction_XY", conn)
             Dim valorventas As OdbcDataReader = selecf.ExecuteReader
             Dim tablaValores As New DataTable
