@@ -101,9 +101,6 @@ Public Class inv_importa
                 If IsDBNull(Grid1.Rows(i).Cells(10).Value) Then LTAG = "S" Else LTAG = Trim(Grid1.Rows(i).Cells(10).Value.ToString)
                 If IsDBNull(Grid1.Rows(i).Cells(11).Value) Then LPRI = 0 Else LPRI = Trim(Grid1.Rows(i).Cells(11).Value)
 
-                Dim ClaveAlter As New DataSet
-                Dim RsClav As New DataSet
-
                 ' An article already under this key selects the update; otherwise a new SIC_ARTIC
                 ' row is inserted.
                 Using cnn = Conexion(), cmd As New Odbc.OdbcCommand("SELECT CVE_ART FROM SIC_ARTIC WHERE CVE_ART = ?", cnn)
@@ -122,7 +119,7 @@ Public Class inv_importa
                                 For Each lo_valor As Object In New Object() {lc_coinv, LCPROD, LPRI, LTEMP, LSAC, (lc_coinv + 5 / 10), LSMIN, LSMAX, LTAG, LPRI, LPROD}
                                     cmd1.Parameters.AddWithValue("?", lo_valor)
                                 Next
-                                Dim intconta1 As Integer = cmd1.ExecuteNonQuery
+                                cmd1.ExecuteNonQuery()
                             End Using
                         Else
                             Using cmd2 As New Odbc.OdbcCommand("INSERT INTO SIC_ARTIC (CVE_ART, CVE_ART_ALT, DES_ART, UME_ART, TEMP_COMP, STK_ACT_COMP, DES_PRO, COM_PRO, PROM, ULT_COS, SAL_INI, ENT_TRA, SAL_TRA, ENT_CON, SAL_CON, FEC_ULT_MOV, VAR, FEC_PRX_REC, BLOQ_DAS_DEV_COM, MAX_DAS_DEV_COM_PRO, COSTO_MAXIMO, ESPACIO) VALUES(?, ?, ?, ?, ?, ?, ? , ?, 0, ?, ?, 0,  0,  0,  0 , '" & Format(Now, "yyyy/MM/dd") & "', ?, ?, 0, ?, ?, '.')", cnn)
@@ -131,7 +128,7 @@ Public Class inv_importa
                                 For Each lo_valor As Object In New Object() {LPROD, LPROD, LDESCP, LUMED, lc_coinv, LCPROD, LPRI, LTEMP, LSAC, (lc_coinv + 5 / 10), LSMIN, LSMAX, LTAG, LPRI}
                                     cmd2.Parameters.AddWithValue("?", lo_valor)
                                 Next
-                                Dim intconta2 As Integer = cmd2.ExecuteNonQuery
+                                cmd2.ExecuteNonQuery()
                             End Using
                         End If
                     End Using
