@@ -58,13 +58,11 @@ Public Class inv_importa
 
         Try
             Dim resultado As DataSet = New DataSet
-            Dim tablaB As New DataTable
             ' The first sheet row gives the column headers, so it is never imported as an article.
             resultado.Tables.Add(Microsoft.Office.Interop.Excel.Workbook.ReadSheet(lc_archivo, hoja.Text))
-            tablaB = resultado.Tables(0)
 
-            Grid1.DataSource = tablaB
-            Label1.Text = "Cantidad de registros en el archivo de excel = " + FormatNumber(Grid1.RowCount.ToString)
+            Grid1.DataSource = resultado.Tables(0)
+            Label1.Text = "Cantidad de registros en el archivo de excel = " + FormatNumber(Grid1.RowCount)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "RENRETRO")
             hoja.Text = ""
@@ -83,7 +81,7 @@ Public Class inv_importa
             ' Progress runs from 0 to 100*(n-1)/n and never reaches 100; with 4 rows it shows 0,
             ' 25, 50, 75.
             For i As Integer = 0 To Grid1.Rows.Count - 1
-                Dim LNTOT As Double = Val(Grid1.Rows.Count)
+                Dim LNTOT As Double = Grid1.Rows.Count
                 barra.Value = ((100 * i) / LNTOT)
                 Label1.Text = "Cantidad de registros importados =" & i
                 ' Cells are read by position 0 to 11, not by header name. Empty cells get
