@@ -80,9 +80,6 @@ Public Class clie_importar
                 Dim saldo As Double = Val(Grid1.Rows(i).Cells(5).Value.ToString)
                 Dim stock As Double = Val(Grid1.Rows(i).Cells(6).Value.ToString)
 
-                Dim dsLista As New DataSet
-                Dim dsTotales As New DataSet
-
                 'creo nueva conexion
                 Using conECEXCEL As OdbcConnection = BaseDatos.conexion()
 
