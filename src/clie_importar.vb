@@ -47,11 +47,9 @@ Public Class clie_importar
         Try
             Dim dsHojas As New DataSet 'dataset que almacena hojas y deptos de excel
 
-            Dim tabla As New DataTable
             dsHojas.Tables.Add(Excel.Workbook.ReadSheet(ruta, hoja.Text)) ' carga todos los datos de la hoja en dsHojas
-            tabla = dsHojas.Tables(0)
-            Grid1.DataSource = tabla
-            Label1.Text = "Clientes a importar:" & FormatNumber(Grid1.RowCount.ToString) 'total clientes del excel
+            Grid1.DataSource = dsHojas.Tables(0)
+            Label1.Text = "Clientes a importar:" & FormatNumber(Grid1.RowCount) 'total clientes del excel
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "error al cargar hoja") 'si hay un error muestro el mensaje 
@@ -65,7 +63,7 @@ Public Class clie_importar
             ' Columns are read by position, not header: 0 code, 1 names, 2 address, 3 phone, 4
             ' discount, 5 balance, 6 stock.
             For i = 0 To Grid1.Rows.Count - 1
-                Dim clientes As Double = Val(Grid1.Rows.Count)
+                Dim clientes As Double = Grid1.Rows.Count
                 ' i runs from 0 to n-1, so with 4 rows the bar shows 0, 25, 50 and 75 and never
                 ' reaches 100.
                 barra.Value = 100 * i / clientes
