@@ -81,11 +81,11 @@ Public Class clie_importar
                 'creo nueva conexion
                 Using conECEXCEL As OdbcConnection = BaseDatos.conexion()
 
-                    Dim cmAgregar As New OdbcCommand("SELECT * FROM SER_CLI WHERE codigo_cli=?", conECEXCEL)
+                    Dim cmLista As New OdbcCommand("SELECT * FROM SER_CLI WHERE codigo_cli=?", conECEXCEL)
                     ' The lookup, the update and the insert below all use the code as read from
                     ' the sheet.
-                    cmAgregar.Parameters.AddWithValue("@codigo", codigo)
-                    Dim drLista As OdbcDataReader = cmAgregar.ExecuteReader
+                    cmLista.Parameters.AddWithValue("@codigo", codigo)
+                    Dim drLista As OdbcDataReader = cmLista.ExecuteReader
                     Dim dtLista As New DataTable
                     dtLista.Load(drLista)
 
@@ -131,8 +131,8 @@ Public Class clie_importar
             'LLENO LA GRILLA
             'creo una nueva conexion
             Using CONCARGA As OdbcConnection = BaseDatos.conexion()
-                Dim cmAgregar As New OdbcCommand("SELECT * FROM SER_CLI", CONCARGA)
-                Dim drLista As OdbcDataReader = cmAgregar.ExecuteReader
+                Dim cmLista As New OdbcCommand("SELECT * FROM SER_CLI", CONCARGA)
+                Dim drLista As OdbcDataReader = cmLista.ExecuteReader
                 Dim dtLista As New DataTable
                 dtLista.Load(drLista)
                 ' Rebinds the main form's customer list to the fresh table.
@@ -157,11 +157,11 @@ Public Class clie_importar
     Private Sub clie_importar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Using conk As OdbcConnection = BaseDatos.conexion()
             'cargo grilla 
-            Dim Cmvotos As New OdbcCommand("select '-id' AS 'id', 'codigo' AS 'codigo', 'nombres' AS 'Nombres y Apellidos', 'direccion' AS 'direccion', 'telefono' AS 'telefono', '?' AS 'descuento', '$' AS 'Saldo', '#' AS 'stock' FROM SER_CLI", conk)
-            Dim Drvotos As OdbcDataReader = Cmvotos.ExecuteReader
-            Dim Tbvotos As New DataTable
-            Tbvotos.Load(Drvotos)
-            Grid1.DataSource = Tbvotos
+            Dim cmColumnas As New OdbcCommand("select '-id' AS 'id', 'codigo' AS 'codigo', 'nombres' AS 'Nombres y Apellidos', 'direccion' AS 'direccion', 'telefono' AS 'telefono', '?' AS 'descuento', '$' AS 'Saldo', '#' AS 'stock' FROM SER_CLI", conk)
+            Dim drColumnas As OdbcDataReader = cmColumnas.ExecuteReader
+            Dim tbColumnas As New DataTable
+            tbColumnas.Load(drColumnas)
+            Grid1.DataSource = tbColumnas
         End Using
     End Sub
 
