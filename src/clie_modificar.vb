@@ -7,8 +7,7 @@ Public Class clie_modificar
     End Sub
 
     Private Sub cancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cancelar.Click
-        Dim FoCo As Boolean
-        FoCo = Principal.bcliente.Focus
+        Principal.bcliente.Focus()
         Me.Close()
     End Sub
 
@@ -40,7 +39,7 @@ Public Class clie_modificar
                     ' The row is matched on the name as loaded, because nombre may have been
                     ' edited.
                     modificar.Parameters.AddWithValue("nombre_anterior", Principal.cliGrid.CurrentRow.Cells(0).Value)
-                    Dim filas As Integer = modificar.ExecuteNonQuery
+                    modificar.ExecuteNonQuery()
 
                     clie = New OdbcCommand("select *from Tclientes", cn2)
                     data = clie.ExecuteReader
@@ -60,10 +59,8 @@ Public Class clie_modificar
             End Using
         End If
         Me.Close()
-        Dim FoCo As Boolean
-        FoCo = Principal.bcliente.Focus
-        Dim pregunta As DialogResult
-        pregunta = MessageBox.Show("Cliente modificado satisfactoriamente", "Priberel", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Principal.bcliente.Focus()
+        MessageBox.Show("Cliente modificado satisfactoriamente", "Priberel", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
     End Sub
 
