@@ -12,7 +12,7 @@ Public Class departamento_agregar
             ' parameters must be added in placeholder order.
             Dim comando As New OdbcCommand("INSERT INTO departamento (nombre) VALUES (?)", conexion)
             comando.Parameters.AddWithValue("@nombre", departamento.Text)
-            Dim rows As Integer = comando.ExecuteNonQuery
+            comando.ExecuteNonQuery()
 
             ' Reading after the insert on the same connection puts the new name into the sorted
             ' list.

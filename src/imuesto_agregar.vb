@@ -14,7 +14,7 @@ Public Class imuesto_agregar
             sq.Parameters.AddWithValue("@imp_nombre", impuesto.Text)
             ' Saved as a fraction: 16 in the box is stored as 0.16.
             sq.Parameters.AddWithValue("@imp_porciento", porcentaje.Value / 100)
-            Dim rows As Integer = sq.ExecuteNonQuery()
+            sq.ExecuteNonQuery()
             Dim msq As New OdbcCommand("SELECT imp_id, imp_nombre, imp_porciento FROM impuesto", c)
             Dim reader As OdbcDataReader = msq.ExecuteReader()
 
