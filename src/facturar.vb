@@ -1,5 +1,4 @@
 Imports System.Windows.Forms.DataVisualization
-Imports System.Text
 Imports CrystalDecisions.CrystalReports.Engine
 Imports CrystalDecisions.Shared
 
@@ -69,9 +68,6 @@ Public Class facturar
     Private Sub ok_Click(sender As System.Object, e As System.EventArgs) Handles ok.Click
         espera.Visible = True
         Try
-            Dim Dt As New DataTable
-            Dim miquery As New StringBuilder
-            Dim miAdap As New OleDb.OleDbDataAdapter
             Using conn = BaseDatos.conexion()
                 ' Only this first sale row of the client becomes the report's data source.
                 Dim endu As New Odbc.OdbcCommand("select * from venta where idcliente=" & Val(nota.Text) & " limit 1", conn)
@@ -212,14 +208,14 @@ Public Class facturar
                 ' Val reads only the leading digits of the text, so a blank folio gives 0 and the
                 ' counter becomes 1.
                 Dim micom As New Odbc.OdbcCommand("update contador set numero_facturabox=" & Val(folio.Text) + 1, conn)
-                Dim sataran As Integer = micom.ExecuteNonQuery
+                micom.ExecuteNonQuery()
             End Using
         Finally
             ' The wait sign goes once the invoice is built, or its building has failed.
             espera.Visible = False
         End Try
         ' Modal. The dialog result is not used. One invoice per opening: the folio shown is used.
-        Dim dr = lafactura.ShowDialog
+        lafactura.ShowDialog()
         Me.Close()
     End Sub
 
@@ -244,7 +240,7 @@ Public Class facturar
             ' contador must hold a row. Close does not leave this method, so serie and folio below
             ' are still filled.
             If dt3.Rows(0).Item("numero_factura") <= dt3.Rows(0).Item("numero_facturabox") Then
-                Dim dr = MessageBox.Show("Se termino la numeración actualize en el menu -> configuración -> contador", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                MessageBox.Show("Se termino la numeración actualize en el menu -> configuración -> contador", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Me.Close()
             End If
             serie.Text = Trim(dt3.Rows(0).Item("serie"))
