@@ -93,7 +93,7 @@ Public Class facturar
                 Dim cdecimales1 As String = Mid(Format(CDbl(total), "00000000.00"), cdt - 2)
                 ' Continuing the example: 1234.5 - ".50" is 1234, and Mid(".50", 2) is "50". The
                 ' result reads "mil doscientos treinta y cuatro pesos 50/100 M.N.".
-                Dim ct As String = "" + Num2Text(total - cdecimales1) + " pesos " + Mid(cdecimales1, Len(cdecimales1) - 1) + "/100 M.N."
+                Dim ct As String = Num2Text(total - cdecimales1) + " pesos " + Mid(cdecimales1, Len(cdecimales1) - 1) + "/100 M.N."
                 Dim endu4 As New Odbc.OdbcCommand("select * from datos_de_emp ", conn)
                 Dim dtr26 As Odbc.OdbcDataReader = endu4.ExecuteReader
                 Dim dt26 As New DataTable
@@ -147,11 +147,11 @@ Public Class facturar
                 parametro13.ParameterFieldName = ""
                 valorDiscreto13.Value = Trim(ct)
                 parametro14.ParameterFieldName = ""
-                valorDiscreto14.Value = Trim(Trim("" + total.ToString()))
+                valorDiscreto14.Value = Trim(total.ToString())
                 parametro15.ParameterFieldName = ""
-                valorDiscreto15.Value = Trim(Trim("" + subtot.ToString()))
+                valorDiscreto15.Value = Trim(subtot)
                 parametro16.ParameterFieldName = ""
-                valorDiscreto16.Value = Trim(Trim("" + sust.ToString()))
+                valorDiscreto16.Value = Trim(sust)
                 parametro17.ParameterFieldName = ""
                 valorDiscreto17.Value = Trim(dt26.Rows(0).Item("telefono"))
                 parametro18.ParameterFieldName = ""
