@@ -70,23 +70,23 @@ Public Class facturar
         Try
             Using conn = BaseDatos.conexion()
                 ' Only this first sale row of the client becomes the report's data source.
-                Dim endu As New Odbc.OdbcCommand("select * from venta where idcliente=" & Val(nota.Text) & " limit 1", conn)
-                Dim dtr2 As Odbc.OdbcDataReader = endu.ExecuteReader
-                Dim dt2 As New DataTable
-                dt2.Load(dtr2)
-                Dim endu2 As New Odbc.OdbcCommand("select * from venta where idcliente=" & Val(nota.Text), conn)
-                Dim dtr24 As Odbc.OdbcDataReader = endu2.ExecuteReader
-                Dim dt25 As New DataTable
-                dt25.Load(dtr24)
+                Dim cmdVenta As New Odbc.OdbcCommand("select * from venta where idcliente=" & Val(nota.Text) & " limit 1", conn)
+                Dim drVenta As Odbc.OdbcDataReader = cmdVenta.ExecuteReader
+                Dim dtVenta As New DataTable
+                dtVenta.Load(drVenta)
+                Dim cmdVentas As New Odbc.OdbcCommand("select * from venta where idcliente=" & Val(nota.Text), conn)
+                Dim drVentas As Odbc.OdbcDataReader = cmdVentas.ExecuteReader
+                Dim dtVentas As New DataTable
+                dtVentas.Load(drVentas)
                 ' A client with no sale has nothing to bill: the form stays open and no folio is taken.
-                If dt25.Rows.Count = 0 Then
+                If dtVentas.Rows.Count = 0 Then
                     MessageBox.Show("El cliente no tiene ventas que facturar", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Exit Sub
                 End If
-                Dim total As Object = dt25.Rows(0).Item("total")
+                Dim total As Object = dtVentas.Rows(0).Item("total")
                 ' A total of 1234.5 gives "$1,234.50".
-                Dim subtot As String = Format(dt25.Rows(0).Item("total"), "$#,##0.00")
-                Dim sust As String = Format(dt25.Rows(0).Item("total") - dt25.Rows(0).Item("total"), "$#,##0.00")
+                Dim subtot As String = Format(dtVentas.Rows(0).Item("total"), "$#,##0.00")
+                Dim sust As String = Format(dtVentas.Rows(0).Item("total") - dtVentas.Rows(0).Item("total"), "$#,##0.00")
                 ' Worked example with total = 1234.5: the padded text is "00001234.50", so cdt is 11.
                 ' Mid from position 9 gives ".50". This assumes exactly two decimal places.
                 Dim cdt As Integer = Len(Format(CDbl(total), "00000000.00"))
@@ -94,24 +94,24 @@ Public Class facturar
                 ' Continuing the example: 1234.5 - ".50" is 1234, and Mid(".50", 2) is "50". The
                 ' result reads "mil doscientos treinta y cuatro pesos 50/100 M.N.".
                 Dim ct As String = Num2Text(total - cdecimales1) + " pesos " + Mid(cdecimales1, Len(cdecimales1) - 1) + "/100 M.N."
-                Dim endu4 As New Odbc.OdbcCommand("select * from datos_de_emp ", conn)
-                Dim dtr26 As Odbc.OdbcDataReader = endu4.ExecuteReader
-                Dim dt26 As New DataTable
-                dt26.Load(dtr26)
+                Dim cmdEmpresa As New Odbc.OdbcCommand("select * from datos_de_emp ", conn)
+                Dim drEmpresa As Odbc.OdbcDataReader = cmdEmpresa.ExecuteReader
+                Dim dtEmpresa As New DataTable
+                dtEmpresa.Load(drEmpresa)
                 ' ODBC binds "?" markers by position, so the name given to AddWithValue does not
                 ' select the marker.
-                Dim com As New Odbc.OdbcCommand("select * from dat_cliente where pk_id_cliente=?", conn)
-                com.Parameters.AddWithValue("?", Trim(elCliente.Text))
-                Dim dtr2345 As Odbc.OdbcDataReader = com.ExecuteReader
-                Dim dt2345 As New DataTable
-                dt2345.Load(dtr2345)
+                Dim cmdCliente As New Odbc.OdbcCommand("select * from dat_cliente where pk_id_cliente=?", conn)
+                cmdCliente.Parameters.AddWithValue("?", Trim(elCliente.Text))
+                Dim drCliente As Odbc.OdbcDataReader = cmdCliente.ExecuteReader
+                Dim dtCliente As New DataTable
+                dtCliente.Load(drCliente)
 
 
 
                 Dim cr As New CrystalDecisions.CrystalReports.Engine.ReportDocument
                 ' The template is loaded from a template folder next to the executable.
                 cr.Load(Application.StartupPath & "/template/factura.rpt")
-                cr.SetDataSource(dt2)
+                cr.SetDataSource(dtVenta)
                 lafactura.CrystalReportViewer1.ShowRefreshButton = False
                 lafactura.CrystalReportViewer1.ShowCloseButton = False
                 lafactura.CrystalReportViewer1.ShowGroupTreeButton = False
@@ -119,11 +119,11 @@ Public Class facturar
                 ' Each ParameterFieldName must match a parameter defined in factura.rpt, or the value
                 ' does not reach the report.
                 parametro1.ParameterFieldName = "nombre_com"
-                valorDiscreto1.Value = Trim(dt26.Rows(0).Item("nombre_com"))
+                valorDiscreto1.Value = Trim(dtEmpresa.Rows(0).Item("nombre_com"))
                 parametro2.ParameterFieldName = "calle"
-                valorDiscreto2.Value = Trim(dt26.Rows(0).Item("calle"))
+                valorDiscreto2.Value = Trim(dtEmpresa.Rows(0).Item("calle"))
                 parametro3.ParameterFieldName = "colonia"
-                valorDiscreto3.Value = Trim(dt26.Rows(0).Item("colonia"))
+                valorDiscreto3.Value = Trim(dtEmpresa.Rows(0).Item("colonia"))
                 parametro4.ParameterFieldName = "importe"
                 valorDiscreto4.Value = total
                 parametro5.ParameterFieldName = "localidad"
@@ -133,9 +133,9 @@ Public Class facturar
                 parametro6.ParameterFieldName = "municipio"
                 valorDiscreto6.Value = Trim(elCliente.Text)
                 parametro7.ParameterFieldName = "estado"
-                valorDiscreto7.Value = Trim(dt2345.Rows(0).Item("colonia"))
+                valorDiscreto7.Value = Trim(dtCliente.Rows(0).Item("colonia"))
                 parametro8.ParameterFieldName = "telefono"
-                valorDiscreto8.Value = Trim(dt2345.Rows(0).Item("telefono"))
+                valorDiscreto8.Value = Trim(dtCliente.Rows(0).Item("telefono"))
                 parametro9.ParameterFieldName = ""
                 valorDiscreto9.Value = ""
                 parametro10.ParameterFieldName = ""
@@ -153,7 +153,7 @@ Public Class facturar
                 parametro16.ParameterFieldName = ""
                 valorDiscreto16.Value = Trim(sust)
                 parametro17.ParameterFieldName = ""
-                valorDiscreto17.Value = Trim(dt26.Rows(0).Item("telefono"))
+                valorDiscreto17.Value = Trim(dtEmpresa.Rows(0).Item("telefono"))
                 parametro18.ParameterFieldName = ""
                 valorDiscreto18.Value = ""
                 parametro19.ParameterFieldName = ""
