@@ -22,8 +22,8 @@ Public Class ventas_cajero_g
             consult.Parameters.AddWithValue("@d1", d1)
             consult.Parameters.AddWithValue("@d2", d2)
             Dim cdr As OdbcDataReader = consult.ExecuteReader
-            Dim dtDepartamentos As New DataTable
-            dtDepartamentos.Load(cdr)
+            Dim dtCaestado As New DataTable
+            dtCaestado.Load(cdr)
 
 
             Chart1.ResetAutoValues()
@@ -32,7 +32,7 @@ Public Class ventas_cajero_g
             Chart1.Series.Item("Series1").XValueMember = "Caest02"
             Chart1.Series.Item("Series1").YValueMembers = "Caest19"
 
-            Chart1.DataSource = dtDepartamentos
+            Chart1.DataSource = dtCaestado
 
 
         End Using
