@@ -19,7 +19,7 @@ Public Class inv_importa
     ''' updates one SIC_ARTIC article per row and fills inv_inicial.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim LPROD, LDESCP, LUMED, lc_coinv, LCPROD, LTEMP, LSAC, LSACAC, LSMIN, LSMAX, LTAG, LPRI As Object
+        Dim LPROD, LDESCP, LUMED, lc_coinv, LCPROD, LTEMP, LSAC, LSMIN, LSMAX, LTAG, LPRI As Object
 
         With OpenFD
             .Title = "Base de Excel"
@@ -84,8 +84,8 @@ Public Class inv_importa
                 Dim LNTOT As Double = Grid1.Rows.Count
                 barra.Value = ((100 * i) / LNTOT)
                 Label1.Text = "Cantidad de registros importados =" & i
-                ' Cells are read by position 0 to 11, not by header name. Empty cells get
-                ' defaults, and Val turns non-numeric text into 0.
+                ' Cells are read by position 0 to 11 (7 is not used), not by header name. Empty
+                ' cells get defaults, and Val turns non-numeric text into 0.
                 If IsDBNull(Grid1.Rows(i).Cells(0).Value) Then LPROD = "" Else LPROD = Trim(Grid1.Rows(i).Cells(0).Value.ToString)
                 If IsDBNull(Grid1.Rows(i).Cells(1).Value) Then LDESCP = "S/D" Else LDESCP = Trim(Grid1.Rows(i).Cells(1).Value.ToString)
                 If IsDBNull(Grid1.Rows(i).Cells(2).Value) Then LUMED = "UNI" Else LUMED = Trim(Grid1.Rows(i).Cells(2).Value.ToString)
@@ -93,7 +93,6 @@ Public Class inv_importa
                 If IsDBNull(Grid1.Rows(i).Cells(4).Value) Then LCPROD = 0 Else LCPROD = Val(Grid1.Rows(i).Cells(4).Value)
                 If IsDBNull(Grid1.Rows(i).Cells(5).Value) Then LTEMP = 0 Else LTEMP = Val(Grid1.Rows(i).Cells(5).Value)
                 If IsDBNull(Grid1.Rows(i).Cells(6).Value) Then LSAC = 0 Else LSAC = Val(Grid1.Rows(i).Cells(6).Value)
-                If IsDBNull(Grid1.Rows(i).Cells(7).Value) Then LSACAC = 0 Else LSACAC = Val(Grid1.Rows(i).Cells(7).Value)
                 If IsDBNull(Grid1.Rows(i).Cells(8).Value) Then LSMIN = 0 Else LSMIN = Val(Grid1.Rows(i).Cells(8).Value)
                 If IsDBNull(Grid1.Rows(i).Cells(9).Value) Then LSMAX = "N" Else LSMAX = Trim(Grid1.Rows(i).Cells(9).Value.ToString)
                 If IsDBNull(Grid1.Rows(i).Cells(10).Value) Then LTAG = "S" Else LTAG = Trim(Grid1.Rows(i).Cells(10).Value.ToString)
