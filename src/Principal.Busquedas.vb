@@ -101,7 +101,7 @@ Partial Public Class Principal
                     If respuesta = DialogResult.OK Then
                         Dim cm2 As New OdbcCommand(Cadenas.Texto(77558) & "?" & Cadenas.Texto(3110), Conexion)
                         cm2.Parameters.AddWithValue("?", DgvRegistros.CurrentRow.Cells(0).Value)
-                        Dim n As Integer = cm2.ExecuteNonQuery()
+                        cm2.ExecuteNonQuery()
                         Dim cm As New OdbcCommand(Cadenas.Texto(15598), Conexion)
                         Dim dr As OdbcDataReader
                         Dim dt As New DataTable
@@ -117,13 +117,13 @@ Partial Public Class Principal
     End Sub
 
     Private Sub BtnAbrirSecundario_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnAbrirSecundario.Click
-        Dim dialog As DialogResult = My.Forms.FrmSecundario.ShowDialog()
+        My.Forms.FrmSecundario.ShowDialog()
     End Sub
 
     Private Sub CmbSeleccion_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CmbSeleccion.SelectedIndexChanged
         Using Conexion As OdbcConnection = BaseDatos.conexion()
             Dim cm2 As New OdbcCommand(Cadenas.Texto(77702) & CmbSeleccion.SelectedItem & Cadenas.Texto(3110), Conexion)
-            Dim n As Integer = cm2.ExecuteNonQuery()
+            cm2.ExecuteNonQuery()
         End Using
     End Sub
 
@@ -137,7 +137,7 @@ Partial Public Class Principal
         End If
     End Sub
     Private Sub BtnAbrirAuxiliar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnAbrirAuxiliar.Click
-        Dim dialog As DialogResult = My.Forms.FrmAuxiliar.ShowDialog()
+        My.Forms.FrmAuxiliar.ShowDialog()
     End Sub
 
     Private Sub cli_eliminar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cli_eliminar.Click
@@ -147,7 +147,7 @@ Partial Public Class Principal
                 If respuesta = DialogResult.OK Then
                     Dim cm2 As New OdbcCommand(Cadenas.Texto(70866) & "?" & Cadenas.Texto(3110), Conexion)
                     cm2.Parameters.AddWithValue("?", cliGrid.CurrentRow.Cells(0).Value)
-                    Dim m As Integer = cm2.ExecuteNonQuery()
+                    cm2.ExecuteNonQuery()
                     Dim cm As New OdbcCommand(Cadenas.Texto(17258), Conexion)
                     Dim dr As OdbcDataReader
                     Dim dt As New DataTable

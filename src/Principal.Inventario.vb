@@ -102,9 +102,9 @@ Partial Public Class Principal
             Dim sqlcmd As OdbcCommand
 
             sqlcmd = New OdbcCommand("" & Trim(txtActualizar1.Text) & "" & txtActualizar2.Text & "" & txtActualizar3.Text & "" & txtActualizar4.Text & "" & txtActualizar5.Text & "" & txtActualizar6.Text & "'", conexcionSQL)
-            Dim filas As Integer = sqlcmd.ExecuteNonQuery()
+            sqlcmd.ExecuteNonQuery()
         End Using
-        Dim result As DialogResult = MessageBox.Show("", "Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        MessageBox.Show("", "Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
     Private Sub btnModificarDatos_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnModificarDatos.Click
@@ -114,8 +114,8 @@ Partial Public Class Principal
 
             consulta = "" & Trim(txtModificar1.Text) & "" & Trim(txtModificar2.Text) & "" & Trim(txtModificar3.Text) & "" & Trim(txtModificar4.Text) & "'"
             sqlcmd = New OdbcCommand(consulta, conexcionSQL)
-            Dim filas As Integer = sqlcmd.ExecuteNonQuery()
-            Dim result As DialogResult = MessageBox.Show("", "Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            sqlcmd.ExecuteNonQuery()
+            MessageBox.Show("", "Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Using
     End Sub
 
@@ -226,7 +226,7 @@ Partial Public Class Principal
 
             dtgReporteRequisicion.DataSource = dtTable
             dtgReporteRequisicion.Columns(6).DefaultCellStyle.Format = ModGlobal.Formato
-            Dim enfocado As Boolean = dtgReporteRequisicion.Focus()
+            dtgReporteRequisicion.Focus()
 
         'Fin SQL
         End Using
@@ -262,21 +262,21 @@ Partial Public Class Principal
     End Sub
 
     Private Sub dgProductos_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgProductos.GotFocus
-        Dim enfocado As Boolean = txtCodigoProducto.Focus()
+        txtCodigoProducto.Focus()
     End Sub
 
     Private Sub dtgProductosFaltantes_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dtgProductosFaltantes.KeyPress, inventario.KeyPress
         If e.KeyChar = "t"c Then
-            Dim result As DialogResult = frmBuscarProductoPendiente.ShowDialog()
+            frmBuscarProductoPendiente.ShowDialog()
         End If
     End Sub
 
     Private Sub dtgProductosFaltantes_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dtgProductosFaltantes.KeyUp
         Select Case e.KeyCode
             Case Keys.F6
-                Dim resultAgregar As DialogResult = frmAgregarPendiente.ShowDialog()
+                frmAgregarPendiente.ShowDialog()
             Case Keys.F7
-                Dim resultEliminar As DialogResult = frmEliminarPendiente.ShowDialog()
+                frmEliminarPendiente.ShowDialog()
             Case Keys.F9
                 pnlPendientes.Show()
             Case Keys.F10

@@ -169,7 +169,7 @@ Partial Class Principal
         End If
         Using conexion As OdbcConnection = BaseDatos.conexion()
             Dim comando As OdbcCommand = New OdbcCommand(Cadenas.Texto(86161) & valor, conexion)
-            Dim filas As Integer = comando.ExecuteNonQuery()
+            comando.ExecuteNonQuery()
         End Using
     End Sub
 

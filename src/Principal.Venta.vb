@@ -51,7 +51,7 @@ Partial Public Class Principal
                                 Dim cmdSQLInsertMovimientos = New Odbc.OdbcCommand(CadenaSQL, conSQL)
                                 cmdSQLInsertMovimientos.Parameters.AddWithValue("?", ticket_activo.Text)
                                 cmdSQLInsertMovimientos.Parameters.AddWithValue("?", clav.Text)
-                                Dim intAfectadas As Integer = cmdSQLInsertMovimientos.ExecuteNonQuery()
+                                cmdSQLInsertMovimientos.ExecuteNonQuery()
                                 c = 1
                             Else
                                 c = 0
@@ -62,7 +62,7 @@ Partial Public Class Principal
                             Dim cmdSQLInsertMovimientos = New Odbc.OdbcCommand(CadenaSQL, conSQL)
                             cmdSQLInsertMovimientos.Parameters.AddWithValue("?", ticket_activo.Text)
                             cmdSQLInsertMovimientos.Parameters.AddWithValue("?", clav.Text)
-                            Dim intAfectadas As Integer = cmdSQLInsertMovimientos.ExecuteNonQuery()
+                            cmdSQLInsertMovimientos.ExecuteNonQuery()
                             c = 1
                         End If
                     ElseIf suficiente.Checked = True And Trim(datosMovMax.Rows(0)(Cadenas.Obtener(23250))) = Cadenas.Obtener(23271) Then
@@ -74,7 +74,7 @@ Partial Public Class Principal
                             cmdSQLInsertMovimientos.Parameters.AddWithValue("?", Trim(datosMovMax.Rows(0)(3).ToString))
                             cmdSQLInsertMovimientos.Parameters.AddWithValue("?", Trim(datosMovMax.Rows(0)(4)))
                             cmdSQLInsertMovimientos.Parameters.AddWithValue("?", ticket_activo.Text)
-                            Dim intAfectadas As Integer = cmdSQLInsertMovimientos.ExecuteNonQuery()
+                            cmdSQLInsertMovimientos.ExecuteNonQuery()
 
                             c = 1
                         Else

@@ -10,7 +10,7 @@ Partial Public Class Principal
                     If zzx = Windows.Forms.DialogResult.OK Then
                         Dim zc1 As New OdbcCommand(mensaje(69511) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
                         zc1.Parameters.AddWithValue("?", ticket_activo.Text)
-                        Dim zz1 = zc1.ExecuteNonQuery
+                        zc1.ExecuteNonQuery
                         Dim zz2 = New OdbcCommand(mensaje(69592), RegistroOdbc).ExecuteReader
                         Dim zz3 As New DataTable
                         zz3.Load(zz2)
@@ -65,8 +65,7 @@ Partial Public Class Principal
                         cox3 = New OdbcCommand(mensaje(3256) & Val(valorProx) & mensaje(3325) & Val(valorPre) & mensaje(3348) & Val(valorMax) & mensaje(3365) & "?" & mensaje(3058) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
                         cox3.Parameters.AddWithValue("?", ticket_activo.Text)
                         cox3.Parameters.AddWithValue("?", Gridcaja.CurrentRow.Cells(0).Value)
-                        Dim n3 As Integer
-                        n3 = cox3.ExecuteNonQuery
+                        cox3.ExecuteNonQuery
                     Else
                         'Edita para guardar numero de factura, Nuevo Tipo de Cambio, Minimo Tipo de Cambio, Nuevo Minimo
                         If valorPre <= table2.Rows(0).Item(0) Then
@@ -74,11 +73,10 @@ Partial Public Class Principal
                             cox3 = New OdbcCommand(mensaje(3256) & Val(valorProx) & mensaje(3325) & Val(valorPre) & mensaje(3348) & Val(valorMax) & mensaje(3365) & "?" & mensaje(3058) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
                             cox3.Parameters.AddWithValue("?", ticket_activo.Text)
                             cox3.Parameters.AddWithValue("?", Gridcaja.CurrentRow.Cells(0).Value)
-                            Dim n3 As Integer
-                            n3 = cox3.ExecuteNonQuery
+                            cox3.ExecuteNonQuery
                         Else
                             'Msg infomandole que es tipo de cambio esta por debajo del minimo permitido
-                            Dim xMensaje = MessageBox.Show(mensaje(70138), mensaje(5079), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                            MessageBox.Show(mensaje(70138), mensaje(5079), MessageBoxButtons.OK, MessageBoxIcon.Information)
                         End If
                     End If
 
@@ -257,31 +255,26 @@ Partial Public Class Principal
                 Select Case e.KeyCode
                     Case Keys.F6
                         If btnNuevo.Enabled = True Then
-                            Dim i As DialogResult
-                            i = frmVentas.ShowDialog()
+                            frmVentas.ShowDialog()
                         End If
                     Case Keys.F7
                         If btnTablas.Enabled = True Then
-                            Dim i As DialogResult
-                            i = frmTablas.ShowDialog()
+                            frmTablas.ShowDialog()
                         End If
                     Case Keys.F8
                         If Gridcaja.RowCount > 0 And btnImprimir.Enabled = True Then
-                            Dim i As DialogResult
-                            i = frmListadoFacturas.ShowDialog()
+                            frmListadoFacturas.ShowDialog()
                         End If
                     Case Keys.F9
                         If btnDelivery.Enabled = True Then
                             frmDeliveryFacturas.ShowDialog()
                         End If
                     Case Keys.F10
-                        Dim i As DialogResult
-                        i = frmLibroRepLibroCV.ShowDialog()
+                        frmLibroRepLibroCV.ShowDialog()
                     Case Keys.F11
                     Case Keys.F12
                         If Gridcaja.RowCount > 0 Then
-                            Dim i As DialogResult
-                            i = frmRegistroFacturas.ShowDialog()
+                            frmRegistroFacturas.ShowDialog()
                         End If
                 End Select
 
@@ -295,15 +288,13 @@ Partial Public Class Principal
 
                     Case Keys.F6
                         If a_inventario.Enabled = True Then
-                            Dim i As DialogResult
-                            i = frmVentaNC.ShowDialog()
+                            frmVentaNC.ShowDialog()
 
                         End If
 
                     Case Keys.F7
                         If m_inventario.Enabled = True Then
-                            Dim i As DialogResult
-                            i = frmInventario.ShowDialog()
+                            frmInventario.ShowDialog()
 
                         End If
 
@@ -313,7 +304,7 @@ Partial Public Class Principal
                             If xx = Windows.Forms.DialogResult.OK Then
                                 Dim zc1 As New OdbcCommand(mensaje(70731) & "?" & mensaje(3110), RegistroOdbc)
                                 zc1.Parameters.AddWithValue("?", inventario.CurrentRow.Cells(0).Value)
-                                Dim zz1 = zc1.ExecuteNonQuery
+                                zc1.ExecuteNonQuery
                                 Dim cxc As OdbcCommand
                                 cxc = New OdbcCommand(mensaje(41009), RegistroOdbc)
                                 Dim dar1 As OdbcDataReader
@@ -328,15 +319,13 @@ Partial Public Class Principal
 
                     Case Keys.F9
                         If btnEmitidas.Enabled = True Then
-                            Dim i As DialogResult
-                            i = frmLibroVenEmi.ShowDialog()
+                            frmLibroVenEmi.ShowDialog()
 
                         End If
 
                     Case Keys.F10
                         If btnRecibidas.Enabled = True Then
-                            Dim i As DialogResult
-                            i = frmLibroVenRec.ShowDialog()
+                            frmLibroVenRec.ShowDialog()
 
                         End If
                     Case Keys.Up
@@ -365,15 +354,13 @@ Partial Public Class Principal
             Select Case e.KeyCode
                 Case Keys.F6
                     If cli_agregar.Enabled = True Then
-                        Dim i As DialogResult
-                        i = frmCompras.ShowDialog()
+                        frmCompras.ShowDialog()
 
                     End If
 
                 Case Keys.F7
                     If cli_modificar.Enabled = True And cliGrid.RowCount > 0 Then
-                        Dim i As DialogResult
-                        i = frmRegistroOtrosGastos.ShowDialog
+                        frmRegistroOtrosGastos.ShowDialog
                     End If
 
                 Case Keys.F8

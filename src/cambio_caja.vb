@@ -55,7 +55,7 @@ Public Class cambio_caja
             cmd0.Parameters.AddWithValue("@fecha", fecha)
             cmd0.Parameters.AddWithValue("@usuario", Login.LabelLogin.Text)
             cmd0.Parameters.AddWithValue("@cantidad", cambio.Value)
-            Dim i = cmd0.ExecuteNonQuery
+            cmd0.ExecuteNonQuery
 
             'consulta
 

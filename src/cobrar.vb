@@ -231,7 +231,7 @@ Public Class cobrar
             Try
                 gaveta = "C:\print\USB_PULSE.exe " + My.Computer.Name + " " + Trim(General.c0_impre.Text) + " 10 "
                 Shell("C:\print\HOT.EXE", AppWinStyle.Hide)
-                Dim pid As Integer = Shell(gaveta, AppWinStyle.Hide)
+                Shell(gaveta, AppWinStyle.Hide)
             Catch ex As FileNotFoundException
             End Try
         End If
@@ -294,7 +294,7 @@ Public Class cobrar
                         existencia = dt4.Rows(0)("ART_EXISTENCIA") - dt3.Rows(dt3.Rows.Count - i)("VEN_CANTIDADPRODUCTO")
                         Dim cmd6 As New OdbcCommand("UPDATE ARTICULOS SET ART_EXISTENCIA='" & Val(existencia) & "' WHERE ART_ID=?", con)
                         cmd6.Parameters.AddWithValue("?", clave)
-                        Dim r6 As Integer = cmd6.ExecuteNonQuery()
+                        cmd6.ExecuteNonQuery()
                     End If
                 Else
                     cve = "VARI"
@@ -319,7 +319,7 @@ Public Class cobrar
                 cmd7.Parameters.AddWithValue("?", If(referencia, ""))
                 cmd7.Parameters.AddWithValue("?", Trim(nota))
                 cmd7.Parameters.AddWithValue("?", caja_id)
-                Dim r7 As Integer = cmd7.ExecuteNonQuery()
+                cmd7.ExecuteNonQuery()
             Next
             If moneda = "CRÉDITO" Then
                 Dim cmd8 As New OdbcCommand("SELECT * FROM VENTAS WHERE VEN_ID=? AND CAJA=?", con)
@@ -338,7 +338,7 @@ Public Class cobrar
                 adeudo = dt9.Rows(0)("EMP_ADEUDO") + dt8.Rows(0)(0)
                 Dim cmd10 As New OdbcCommand("UPDATE EMPLEADOS SET EMP_SUELDODIARIO='" & disponible & "',EMP_ADEUDO='" & adeudo & "' WHERE EMP_ID=?", con)
                 cmd10.Parameters.AddWithValue("?", cliente.Text)
-                Dim r10 As Integer = cmd10.ExecuteNonQuery()
+                cmd10.ExecuteNonQuery()
                 Dim fechacredito As String = Now.ToString("yyyy-MM-dd")
                 Dim horacredito As String = TimeOfDay.ToShortTimeString()
                 Dim cmd11 As New OdbcCommand("INSERT INTO CREDITOS (CRE_CLIENTE,CRE_NOMBRE,CRE_FECHA,CRE_HORA,CRE_IMPORTE) VALUES (?,?,?,?,?)", con)
@@ -347,7 +347,7 @@ Public Class cobrar
                 cmd11.Parameters.AddWithValue("?", fechacredito)
                 cmd11.Parameters.AddWithValue("?", horacredito)
                 cmd11.Parameters.AddWithValue("?", dt8.Rows(0)(0))
-                Dim r11 As Integer = cmd11.ExecuteNonQuery()
+                cmd11.ExecuteNonQuery()
             End If
             Dim cmd12 As New OdbcCommand("DELETE FROM VENTAS_DETALLE WHERE VEN_ID=? AND CAJA=?", con)
             cmd12.Parameters.AddWithValue("?", General.lbl_number.Text)
@@ -537,7 +537,7 @@ Public Class cobrar
                     Dim cmd3 As New OdbcCommand("DELETE FROM VENTAS_DETALLE WHERE VEN_ID=? AND CAJA=?", con)
                     cmd3.Parameters.AddWithValue("?", General.lbl_number.Text)
                     cmd3.Parameters.AddWithValue("?", caja_id)
-                    Dim r3 As Integer = cmd3.ExecuteNonQuery()
+                    cmd3.ExecuteNonQuery()
                     Dim cmd4 As New OdbcCommand("SELECT ART_ID,ART_DESCRIPCION FROM VENTAS_DETALLE WHERE CAJA=?", con)
                     cmd4.Parameters.AddWithValue("?", caja_id)
                     Dim dr4 As OdbcDataReader = cmd4.ExecuteReader
@@ -671,7 +671,7 @@ Public Class cobrar
                         existencia = dt4.Rows(0)("ART_EXISTENCIA") - dt3.Rows(dt3.Rows.Count - i)("VEN_CANTIDADPRODUCTO")
                         Dim cmd6 As New OdbcCommand("UPDATE ARTICULOS SET ART_EXISTENCIA='" & Val(existencia) & "' WHERE ART_ID=?", con)
                         cmd6.Parameters.AddWithValue("?", clave)
-                        Dim r6 As Integer = cmd6.ExecuteNonQuery()
+                        cmd6.ExecuteNonQuery()
                     End If
                 Else
                     cve = "VARI"
@@ -696,7 +696,7 @@ Public Class cobrar
                 cmd7.Parameters.AddWithValue("?", If(referencia, ""))
                 cmd7.Parameters.AddWithValue("?", Trim(nota))
                 cmd7.Parameters.AddWithValue("?", caja_id)
-                Dim r7 As Integer = cmd7.ExecuteNonQuery()
+                cmd7.ExecuteNonQuery()
             Next
             If moneda = "CRÉDITO" Then
                 Dim cmd8 As New OdbcCommand("SELECT * FROM VENTAS WHERE VEN_ID=? AND CAJA=?", con)
@@ -715,7 +715,7 @@ Public Class cobrar
                 adeudo = dt9.Rows(0)("EMP_ADEUDO") + dt8.Rows(0)(0)
                 Dim cmd10 As New OdbcCommand("UPDATE EMPLEADOS SET EMP_SUELDODIARIO='" & disponible & "',EMP_ADEUDO='" & adeudo & "' WHERE EMP_ID=?", con)
                 cmd10.Parameters.AddWithValue("?", cliente.Text)
-                Dim r10 As Integer = cmd10.ExecuteNonQuery()
+                cmd10.ExecuteNonQuery()
                 Dim fechacredito As String = Now.ToString("yyyy-MM-dd")
                 Dim horacredito As String = TimeOfDay.ToShortTimeString()
                 Dim cmd11 As New OdbcCommand("INSERT INTO CREDITOS (CRE_CLIENTE,CRE_NOMBRE,CRE_FECHA,CRE_HORA,CRE_IMPORTE) VALUES (?,?,?,?,?)", con)
@@ -724,7 +724,7 @@ Public Class cobrar
                 cmd11.Parameters.AddWithValue("?", fechacredito)
                 cmd11.Parameters.AddWithValue("?", horacredito)
                 cmd11.Parameters.AddWithValue("?", dt8.Rows(0)(0))
-                Dim r11 As Integer = cmd11.ExecuteNonQuery()
+                cmd11.ExecuteNonQuery()
             End If
             Dim cmd12 As New OdbcCommand("DELETE FROM VENTAS_DETALLE WHERE VEN_ID=? AND CAJA=?", con)
             cmd12.Parameters.AddWithValue("?", General.lbl_number.Text)

@@ -13,7 +13,7 @@ Public Class comentarioss
             cmd.Parameters.AddWithValue("@comentario", TextBox1.Text)
             cmd.Parameters.AddWithValue("@serie", TimbradoLote.dlotes.Text)
             cmd.Parameters.AddWithValue("@fecha", Globales.fecha)
-            Dim a = cmd.ExecuteNonQuery
+            cmd.ExecuteNonQuery
         End Using
         Me.Close()
         ' Only Aceptar shows the button.

@@ -47,11 +47,11 @@ Public Class efectivo_ing
                 cmm.Parameters.AddWithValue("sucursal", suc_insert)
                 cmm.Parameters.AddWithValue("comentario", comentario.Text)
                 cmm.Parameters.AddWithValue("cantidad", Me.cantidad.Value)
-                Dim nr_ins1 As Integer = cmm.ExecuteNonQuery
+                cmm.ExecuteNonQuery
             End Using
             Me.Close()
             caja_fuerte_entradas.caja.Focus()
-            Dim dialog_estado As DialogResult = MessageBox.Show("El Efectivo fue Ingresado" & vbNewLine & "al Sistema.", "PelbeTia", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show("El Efectivo fue Ingresado" & vbNewLine & "al Sistema.", "PelbeTia", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             MessageBox.Show("La Cantidad no Puede ser Menor o Igual que Cero(0)", "PelbeTia", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If

@@ -65,7 +65,7 @@ Public Class ofertas
                     grid.Columns(0).Visible = False
                     eltotal.Text = "Presentaciones  :" & dt2.Rows.Count
                 Else
-                    Dim rr As DialogResult = MessageBox.Show("La clave Ya Existe", "SISTEMA", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    MessageBox.Show("La clave Ya Existe", "SISTEMA", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     clave.Focus()
                 End If
             End Using

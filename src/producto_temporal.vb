@@ -25,7 +25,7 @@ Public Class producto_temporal
                 ca.Parameters.AddWithValue("@idproduccion", registro_produccion.ideespecif.Text)
                 ca.Parameters.AddWithValue("@total", Val(t))
                 ca.Parameters.AddWithValue("@adcddx", own.cdd)
-                Dim toof As Integer = ca.ExecuteNonQuery
+                ca.ExecuteNonQuery
 
                 ' Reloads every line of this production with the same adcddx used in the insert.
                 Dim d As New Odbc.OdbcCommand("SELECT * FROM produccionproductos WHERE idproduccion=? AND adcddx=? ", cn)

@@ -1,7 +1,7 @@
 Public Class reimprimir
 
     Private Sub devolver_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim foco As Boolean = General.cliente.Focus()
+        General.cliente.Focus()
         Me.Close()
     End Sub
 
@@ -260,7 +260,7 @@ Public Class reimprimir
 
             Else
 
-                Dim f5 As System.Windows.Forms.DialogResult = MessageBox.Show("Tiket anulado ", "Error ", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                MessageBox.Show("Tiket anulado ", "Error ", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
             End If
         End If
@@ -308,7 +308,7 @@ Public Class reimprimir
             ' exists even if a later step throws.
             Dim sql3 As New Odbc.OdbcCommand("INSERT INTO devoluciones (ticket,fecha) VALUES (" & Val(Me.nticket.Text) & ",'" & fechadevolucion & "')", cn)
 
-            Dim can As Integer = sql3.ExecuteNonQuery
+            sql3.ExecuteNonQuery
 
             ' pay and cliente are read from the first det_tickets row, not from tickets. Only sales
             ' paid with vouchers (cobrar's VALES) ask to settle; answering No still restores stock.
@@ -345,10 +345,10 @@ Public Class reimprimir
                         sql_0.Parameters.AddWithValue("num_3", pagado)
                         sql_0.Parameters.AddWithValue("id", table2.Rows(0)("cliente").ToString)
 
-                        Dim can3 As Integer = sql_0.ExecuteNonQuery
+                        sql_0.ExecuteNonQuery
                     Else
 
-                        Dim notific As Microsoft.VisualBasic.MsgBoxResult = MsgBox("¡ Cuenta vales NO ENCONTRADA !", vbCritical, "Atencion")
+                        MsgBox("¡ Cuenta vales NO ENCONTRADA !", vbCritical, "Atencion")
 
                     End If
 
@@ -408,7 +408,7 @@ Public Class reimprimir
     Private Sub factura_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles factura.Click
         reimprimir2.nticket.Text = Trim(Me.nticket.Text)
         Me.Close()
-        Dim result As DialogResult = reimprimir2.ShowDialog
+        reimprimir2.ShowDialog
     End Sub
 
 End Class
