@@ -1,7 +1,7 @@
 Imports PelbeTia
 
 ''' <summary>
-''' Inventory, departments, taxes, offers, clients and sales charts (issue 7): each job run on its
+''' Inventory, departments, taxes, offers, clients and sales charts: each job run on its
 ''' form, with the rows it needs laid in the test database.
 ''' </summary>
 Public Class InvTests
