@@ -13,7 +13,7 @@ Public Class General
     Friend WithEvents c0_inf As DataGridView
     Friend WithEvents cobrar_venta As Button
     Friend WithEvents c0_impre As ComboBox
-    Friend WithEvents C0_imagen, chaaa, c0_vend, c0_subto As CheckBox
+    Friend WithEvents C0_imagen, truncar, c0_vend, c0_subto As CheckBox
     Friend WithEvents C0_LOGO As PictureBox
     Friend WithEvents lblrazon, C0_direccion, C0_RFC, C0_telefono, C0_MES1, C0_MES2, C0_MES3 As Label
     Friend WithEvents numcar As NumericUpDown
@@ -29,7 +29,7 @@ Public Class General
         C0_MES1.Text = a("pie1") : C0_MES2.Text = a("pie2") : C0_MES3.Text = a("pie3")
         c0_impre.Text = a("impresora") : C0_imagen.Checked = a("imprimir_logo") = 1
         If a("logo") <> "" AndAlso IO.File.Exists(a("logo")) Then C0_LOGO.Image = Image.FromFile(a("logo"))
-        numcar.Value = a("max_caracteres") : chaaa.Checked = a("truncar") = 1
+        numcar.Value = a("max_caracteres") : truncar.Checked = a("truncar") = 1
         c0_vend.Checked = a("cajon") = 1 : c0_subto.Checked = a("subtotal") = 1
         tot.Text = a("moneda")
     End Sub
@@ -55,11 +55,11 @@ Public Class General
         lblrazon = rotulo("", 10, 110) : C0_direccion = rotulo("", 10, 130) : C0_RFC = rotulo("", 10, 150) : C0_telefono = rotulo("", 10, 170)
         C0_MES1 = rotulo("", 10, 200) : C0_MES2 = rotulo("", 10, 220) : C0_MES3 = rotulo("", 10, 240)
         numcar = New NumericUpDown With {.Location = New Point(120, 270), .Width = 60, .Maximum = 200, .Value = 20}
-        chaaa = New CheckBox With {.Location = New Point(10, 300), .Text = "Truncar descripción", .AutoSize = True}
+        truncar = New CheckBox With {.Location = New Point(10, 300), .Text = "Truncar descripción", .AutoSize = True}
         c0_vend = New CheckBox With {.Location = New Point(10, 325), .Text = "Abrir cajón", .AutoSize = True}
         c0_subto = New CheckBox With {.Location = New Point(10, 350), .Text = "Imprimir subtotal", .AutoSize = True}
         ajustes.Controls.AddRange({c0_impre, C0_imagen, C0_LOGO, lblrazon, C0_direccion, C0_RFC, C0_telefono, C0_MES1, C0_MES2, C0_MES3,
-                                   rotulo("Caracteres", 10, 272), numcar, chaaa, c0_vend, c0_subto})
+                                   rotulo("Caracteres", 10, 272), numcar, truncar, c0_vend, c0_subto})
         Controls.AddRange({rotulo("Venta Nº", 12, 12), lbl_number, rotulo("Cajero", 240, 12), NOM, rotulo("Código", 12, 43), cliente,
                            rotulo("Cliente", 12, 71), C0_CLIENTE, rotulo("Empleado", 12, 99), USD, c0_inf, CANT, tot, gran_TOTAL, total,
                            cobrar_venta, ajustes})

@@ -398,7 +398,7 @@ Public Class cobrar
                             lontexto = Len(campo2)
                         End If
 
-                        If General.chaaa.Checked Then
+                        If General.truncar.Checked Then
                             t.AnadirElemento(campo1, campo2.Substring(0, CInt(lontexto)), campo3)
                         Else
                             t.AnadirElemento(campo1, Trim(campo2), campo3)
@@ -576,7 +576,7 @@ Public Class cobrar
                             lontexto = Len(campo2)
                         End If
 
-                        If General.chaaa.Checked Then
+                        If General.truncar.Checked Then
                             t.AnadirElemento(campo1, campo2.Substring(0, CInt(lontexto)), campo3)
                         Else
                             t.AnadirElemento(campo1, Trim(campo2), campo3)

@@ -229,7 +229,7 @@ Public Class reimprimir
 
                         End If
 
-                        If General.chaaa.Checked = True Then
+                        If General.truncar.Checked = True Then
 
                             lista.AnadirElemento(rec, det.Substring(0, lontexto), partidas)
 
