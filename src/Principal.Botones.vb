@@ -10,25 +10,25 @@ Partial Public Class Principal
         End Get
     End Property
 
-    ' The buttons of the till and of the inventory do what their keys do on the same page (eventGridViral).
+    ' The buttons of the till and of the inventory do what their keys do on the same page (Principal_KeyUp).
     Private Sub cancelar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cancelar.Click
-        eventGridViral(sender, New KeyEventArgs(Keys.F11))
+        Principal_KeyUp(sender, New KeyEventArgs(Keys.F11))
     End Sub
 
     Private Sub borrar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles borrar.Click
-        eventGridViral(sender, New KeyEventArgs(Keys.Delete))
+        Principal_KeyUp(sender, New KeyEventArgs(Keys.Delete))
     End Sub
 
     Private Sub a_inventario_Click(ByVal sender As Object, ByVal e As EventArgs) Handles a_inventario.Click
-        eventGridViral(sender, New KeyEventArgs(Keys.F6))
+        Principal_KeyUp(sender, New KeyEventArgs(Keys.F6))
     End Sub
 
     Private Sub m_inventario_Click(ByVal sender As Object, ByVal e As EventArgs) Handles m_inventario.Click
-        eventGridViral(sender, New KeyEventArgs(Keys.F7))
+        Principal_KeyUp(sender, New KeyEventArgs(Keys.F7))
     End Sub
 
     Private Sub e_inventario_Click(ByVal sender As Object, ByVal e As EventArgs) Handles e_inventario.Click
-        eventGridViral(sender, New KeyEventArgs(Keys.F8))
+        Principal_KeyUp(sender, New KeyEventArgs(Keys.F8))
     End Sub
 
     ''' <summary>The page shown takes the focus in its entry box, as F1–F4 do; the clients page lists the clients.</summary>

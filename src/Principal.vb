@@ -2,7 +2,7 @@ Imports System.Data.Odbc
 Partial Public Class Principal
     Inherits System.Windows.Forms.Form
 
-    Private Sub eventGridViral(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+    Private Sub Principal_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
         If FICHAS.SelectedIndex = 0 Then
             Using RegistroOdbc As OdbcConnection = BaseDatos.conexion()
                 If e.KeyCode = Keys.F11 Then
