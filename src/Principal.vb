@@ -52,25 +52,25 @@ Partial Public Class Principal
                     Dim table2 As New DataTable
                     table2.Load(dar2)
 
-                    'Operacion para calcular el Proximo numero de factura
-                    Dim valorPre, valorMax, valorProxTxt As Object
-                    Dim valorProx As String
-                    valorPre = table1.Rows(0).Item(0) + 1
-                    valorMax = valorPre * table1.Rows(0).Item(mensaje(14392))
-                    valorProxTxt = valorMax / (1 + table2.Rows(0).Item(mensaje(70108)))
-                    valorProx = Format(valorProxTxt, mensaje(70125))
+                    'Operacion para calcular la nueva cantidad, su importe y su subtotal
+                    Dim nuevaCantidad, nuevoImporte, nuevoSubtotal As Object
+                    Dim subtotalTexto As String
+                    nuevaCantidad = table1.Rows(0).Item(0) + 1
+                    nuevoImporte = nuevaCantidad * table1.Rows(0).Item(mensaje(14392))
+                    nuevoSubtotal = nuevoImporte / (1 + table2.Rows(0).Item(mensaje(70108)))
+                    subtotalTexto = Format(nuevoSubtotal, mensaje(70125))
                     'Solo Calculando
                     If suficiente.Checked = False Then
                         Dim cox3 As OdbcCommand
-                        cox3 = New OdbcCommand(mensaje(3256) & Val(valorProx) & mensaje(3325) & Val(valorPre) & mensaje(3348) & Val(valorMax) & mensaje(3365) & "?" & mensaje(3058) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
+                        cox3 = New OdbcCommand(mensaje(3256) & Val(subtotalTexto) & mensaje(3325) & Val(nuevaCantidad) & mensaje(3348) & Val(nuevoImporte) & mensaje(3365) & "?" & mensaje(3058) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
                         cox3.Parameters.AddWithValue("?", ticket_activo.Text)
                         cox3.Parameters.AddWithValue("?", Gridcaja.CurrentRow.Cells(0).Value)
                         cox3.ExecuteNonQuery
                     Else
                         'Edita para guardar numero de factura, Nuevo Tipo de Cambio, Minimo Tipo de Cambio, Nuevo Minimo
-                        If valorPre <= table2.Rows(0).Item(0) Then
+                        If nuevaCantidad <= table2.Rows(0).Item(0) Then
                             Dim cox3 As OdbcCommand
-                            cox3 = New OdbcCommand(mensaje(3256) & Val(valorProx) & mensaje(3325) & Val(valorPre) & mensaje(3348) & Val(valorMax) & mensaje(3365) & "?" & mensaje(3058) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
+                            cox3 = New OdbcCommand(mensaje(3256) & Val(subtotalTexto) & mensaje(3325) & Val(nuevaCantidad) & mensaje(3348) & Val(nuevoImporte) & mensaje(3365) & "?" & mensaje(3058) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
                             cox3.Parameters.AddWithValue("?", ticket_activo.Text)
                             cox3.Parameters.AddWithValue("?", Gridcaja.CurrentRow.Cells(0).Value)
                             cox3.ExecuteNonQuery
@@ -126,17 +126,17 @@ Partial Public Class Principal
                     Dim table1 As New DataTable
                     table1.Load(dar1)
 
-                    Dim valorPre, valorMax As Object
-                    Dim valorProx As String
+                    Dim nuevaCantidad, nuevoImporte As Object
+                    Dim subtotalTexto As String
 
-                    valorPre = table1.Rows(0).Item(0) - 1
-                    valorMax = valorPre * table1.Rows(0).Item(mensaje(2766))
-                    valorProx = Format(valorMax / (1 + table1.Rows(0).Item(mensaje(3216))), mensaje(70125))
+                    nuevaCantidad = table1.Rows(0).Item(0) - 1
+                    nuevoImporte = nuevaCantidad * table1.Rows(0).Item(mensaje(2766))
+                    subtotalTexto = Format(nuevoImporte / (1 + table1.Rows(0).Item(mensaje(3216))), mensaje(70125))
 
                     'Operación solo es aplicable cuando puede retroceder
                     If table1.Rows(0).Item(0) > 1 Then
                         Dim cox1 As OdbcCommand
-                        cox1 = New OdbcCommand(mensaje(3256) & Val(valorProx) & mensaje(3325) & Val(valorPre) & mensaje(3348) & Val(valorMax) & mensaje(3365) & "?" & mensaje(3058) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
+                        cox1 = New OdbcCommand(mensaje(3256) & Val(subtotalTexto) & mensaje(3325) & Val(nuevaCantidad) & mensaje(3348) & Val(nuevoImporte) & mensaje(3365) & "?" & mensaje(3058) & "?" & mensaje(3085) & ModGlobal.Usuario & mensaje(3110), RegistroOdbc)
                         cox1.Parameters.AddWithValue("?", ticket_activo.Text)
                         cox1.Parameters.AddWithValue("?", Gridcaja.CurrentRow.Cells(0).Value)
                         Dim n2 As Integer
